@@ -1,0 +1,33 @@
+Public Class FormYesNo
+
+    Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+        Title_Name1.LblTituloVenta.Text = "Indicar Forma de Pago"
+    End Sub
+
+    Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
+
+        ' The combo box accepts typed text, so any non-empty value passes, not only Contado or
+        ' Crédito.
+        If cbTipoPago.Text.Length = 0 Then
+            MsgBox("Favor indicar un método de pago valido, para continuar procesar proforma.", MsgBoxStyle.Exclamation, "POSTrax")
+            Exit Sub
+        End If
+
+        If MsgBox("Está seguro del método de pago para generar Proforma?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "POSTrax") = MsgBoxResult.Yes Then
+            Dim frmProformas As New ViewProformas()
+            ' Set through the type name, so the value is shared and outlives this dialog.
+            ViewProformas._FormaPago = cbTipoPago.Text
+            Me.Hide()
+        End If
+
+    End Sub
+
+    Private Sub FormYesNo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class

@@ -1,0 +1,57 @@
+Public Class InfoExtraProvider
+    Dim _SQL As New My_Data
+    Dim _MSG As New My_Data
+    Dim _Result As Boolean
+    Private Sub InfoExtraProvider_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Runs on Load, so lblCodProvider.Text must be set before the form is shown. Quotes are
+        ' doubled to keep the code inside the SQL literal.
+        Dim DT As DataTable = _SQL.Conect.SQLDataTable("Select name_provider,Phone_provider from dbo.Provider_DataExtra where Code_Provider='" & Replace(lblCodProvider.Text, "'", "''") & "'")
+        If DT.Rows.Count > 0 Then
+            ' With no stored rows the grid stays on the empty designer Table1, so new rows can
+            ' still be entered.
+            RadGridView1.DataSource = DT
+            DataSet1.Merge(DT)
+        End If
+
+    End Sub
+    Private Sub RadMenuItem1_Click(sender As Object, e As EventArgs) Handles RadMenuItem1.Click
+        Try
+            Dim DT As DataTable = _SQL.Conect.SQLDataTable("Select name_provider,Phone_provider from dbo.Provider_DataExtra where Code_Provider='" & Replace(lblCodProvider.Text, "'", "''") & "'")
+            ' Insert or update is chosen once for the whole grid, by whether any record exists for
+            ' this code.
+            If DT.Rows.Count = 0 Then
+                For i As Integer = 0 To RadGridView1.Rows.Count - 1
+                    _Result = _SQL.Conect.SQLCommand("Insert Into Provider_DataExtra (Code_Provider,Name_Provider,Phone_Provider)  values ('" & Replace(lblCodProvider.Text, "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Name_Provider").Value), "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Phone_Provider").Value), "'", "''") & "')")
+                Next
+            Else
+                For i As Integer = 0 To RadGridView1.Rows.Count - 1
+                    _Result = _SQL.Conect.SQLCommand("Update Provider_DataExtra set Name_Provider='" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Name_Provider").Value), "'", "''") & "',Phone_Provider='" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Phone_Provider").Value), "'", "''") & "' where Code_Provider='" & Replace(lblCodProvider.Text, "'", "''") & "'")
+                Next
+            End If
+            If _Result Then
+                _MSG.SetMessage("Datos a Proveedor agregados correctamente", True, "POSTrax")
+                Me.Dispose()
+                Me.Hide()
+            End If
+        Catch ex As Exception
+
+        End Try
+
+
+    End Sub
+
+    Private Sub RadGridView1_RowValidating(sender As Object, e As Telerik.WinControls.UI.RowValidatingEventArgs) Handles RadGridView1.RowValidating
+        e.Row.ErrorText = String.Empty
+        Dim dataRow = TryCast(e.Row, Telerik.WinControls.UI.GridViewDataRowInfo)
+        If dataRow IsNot Nothing Then
+            ' Cells(2) is Phone_Provider. Only Nothing is rejected, an empty string passes, and
+            ' Cancel keeps the user on the row.
+            If e.Row.Cells(2).Value Is Nothing Then
+                e.Row.ErrorText = "Empty value is not allowed"
+                e.Cancel = True
+            End If
+        End If
+    End Sub
+
+
+End Class
