@@ -3,7 +3,7 @@
 # port that src/app.config names, then MIBENIA under Mono. Needs a display.
 set -e
 cd "$(dirname "$0")"
-PORT=$(grep -o '127.0.0.1,[0-9]*' src/app.config | head -1 | cut -d, -f2)
+PORT=$(grep -o "127.0.0.1,[0-9]*" src/app.config | head -1 | cut -d, -f2)
 dotnet build -c Release stubs/SqlServer/SqlServer.vbproj -v q -nologo
 dotnet build -c Release src/MIBENIA.vbproj -v q -nologo
 mkdir -p data

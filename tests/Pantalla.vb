@@ -5,6 +5,8 @@ Public Module Pantalla
 
     ' Starts answering message boxes: each one is recorded and closed as soon as it shows.
     Public Sub Preparar()
+        ' Mono's settings provider reads the program's own config, so the tests' database is set here.
+        MIBENIA.My.MySettings.Default("MIBENIAConnectionString") = Configuration.ConfigurationManager.ConnectionStrings("MIBENIA.My.MySettings.MIBENIAConnectionString").ConnectionString
         Mensajes.Clear()
         If Reloj Is Nothing Then
             Reloj = New Timer With {.Interval = 50}
