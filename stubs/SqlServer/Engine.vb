@@ -127,7 +127,7 @@ Public Class Engine
         If Views.TryGetValue(k, v) Then
             Dim r = tx.Query(v.SelectStatement.QueryExpression, Nothing)
             Dim cols = If(v.Columns.Count > 0, r.Cols.Select(Function(c, i) New Col(v.Columns(i).Value, c.T)).ToList(), r.Cols)
-            If v.Columns.Count > 0 Then Return Tuple.Create("(SELECT " & String.Join(", ", cols.Select(Function(c, i) "column" & (i + 1) & " AS " & Tx.Q(c.Name))) & " FROM (" & r.Sql & "))", cols, CType(Nothing, TableInfo))
+            If v.Columns.Count > 0 Then Return Tuple.Create(Tx.Renamed(r, cols), cols, CType(Nothing, TableInfo))
             Return Tuple.Create("(" & r.Sql & ")", cols, CType(Nothing, TableInfo))
         End If
         If If(n.SchemaIdentifier?.Value, "").Equals("sys", StringComparison.OrdinalIgnoreCase) Then

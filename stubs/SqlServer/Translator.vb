@@ -219,7 +219,7 @@ Public Class Tx
             Dim al = d.Alias.Value
             s.Srcs.Add(New Src With {.AliasName = al, .Table = al, .Cols = cols})
             If d.Columns.Count > 0 Then
-                Return "(SELECT " & String.Join(", ", r.Cols.Select(Function(c, i) "column" & (i + 1) & " AS " & Q(cols(i).Name))) & " FROM (" & r.Sql & ")) AS " & Q(al)
+                Return Renamed(r, cols) & " AS " & Q(al)
             End If
             Return "(" & r.Sql & ") AS " & Q(al)
         ElseIf TypeOf t Is QualifiedJoin Then
@@ -235,6 +235,11 @@ Public Class Tx
             Return "(" & FromRef(CType(t, JoinParenthesisTableReference).Join, s) & ")"
         End If
         Throw New SqlErr("Unsupported table source: " & t.GetType().Name)
+    End Function
+
+    ''' <summary>A query whose columns get the names of a column list (derived table or view).</summary>
+    Shared Function Renamed(r As QResult, cols As List(Of Col)) As String
+        Return "(SELECT " & String.Join(", ", r.Cols.Select(Function(c, i) "__r." & Q(c.Name) & " AS " & Q(cols(i).Name))) & " FROM (" & r.Sql & ") AS __r)"
     End Function
 
     Private Shared Function Select1(k As QualifiedJoinType) As String

@@ -1,0 +1,4 @@
+Public Class AddDetailMayoreo
+    Inherits UserControl
+    Public Shared _codigoProducto As String
+End Class

@@ -1,0 +1,4 @@
+Public Class Autorization
+    Inherits Form
+    Public _UserValidate As Boolean
+End Class

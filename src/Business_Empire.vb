@@ -1,0 +1,4 @@
+Public Class Business_Empire
+    Inherits UserControl
+    Public ValueBusines As Integer
+End Class

@@ -1,0 +1,3 @@
+Public Class FormGeneral_
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class ObjectQuery
+    Inherits UserControl
+End Class

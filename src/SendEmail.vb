@@ -1,0 +1,4 @@
+Public Class SendEmail
+    Inherits Form
+    Public CodProvider As String
+End Class

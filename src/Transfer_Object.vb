@@ -1,0 +1,3 @@
+Public Class Transfer_Object
+    Inherits UserControl
+End Class

@@ -1,0 +1,5 @@
+Public Class VendedorABodega
+    Inherits UserControl
+    Public Sub New(ByVal codEmpleado As Integer)
+    End Sub
+End Class

@@ -1,0 +1,3 @@
+Public Class WaitFormPOSTrax
+    Inherits DevExpress.XtraWaitForm.WaitForm
+End Class
