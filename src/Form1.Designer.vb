@@ -24,7 +24,15 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label()
         Me.TxtClave = New System.Windows.Forms.TextBox()
         Me.BtnEntrar = New System.Windows.Forms.Button()
+        Me.components = New System.ComponentModel.Container()
+        Me.MenuPrincipal = New System.Windows.Forms.MenuStrip()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.SuspendLayout()
+        '
+        'MenuPrincipal
+        '
+        Me.MenuPrincipal.Name = "MenuPrincipal"
+        Me.MenuPrincipal.Visible = False
         '
         'Label1
         '
@@ -73,6 +81,8 @@ Partial Class Form1
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.TxtClave)
         Me.Controls.Add(Me.BtnEntrar)
+        Me.Controls.Add(Me.MenuPrincipal)
+        Me.MainMenuStrip = Me.MenuPrincipal
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.Name = "Form1"
@@ -87,4 +97,6 @@ Partial Class Form1
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents TxtClave As System.Windows.Forms.TextBox
     Friend WithEvents BtnEntrar As System.Windows.Forms.Button
+    Friend WithEvents MenuPrincipal As System.Windows.Forms.MenuStrip
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
 End Class

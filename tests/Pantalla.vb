@@ -1,28 +1,93 @@
-' Test helpers: answers the program's modal message boxes and pumps the window messages.
+' Test helpers: answers the program's modal message boxes, logs in through Form1 and pumps the
+' window messages. The program's default form instances (Form1, Container...) belong to a thread,
+' so every test runs on its own and does its work through this module.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Module Pantalla
     Public ReadOnly Mensajes As New List(Of String)
-    Private WithEvents Reloj As Timer
+    ' The button a test answers the next message boxes with (Yes for "¿Está seguro?").
+    Public Respuesta As DialogResult = DialogResult.OK
+    <ThreadStatic> Private Reloj As Timer
+    ' What a test does in a modal window of the program when it opens, by the window's Name.
+    Private ReadOnly Acciones As New Dictionary(Of String, Action(Of Form))
 
-    ' Starts answering message boxes: each one is recorded and closed as soon as it shows.
+    Public Sub AlAbrir(ByVal Ventana As String, ByVal Accion As Action(Of Form))
+        Acciones(Ventana) = Accion
+    End Sub
+
+    ' Starts answering message boxes: each one is recorded and answered as soon as it shows.
     Public Sub Preparar()
         ' Mono's settings provider reads the program's own config, so the tests' database is set here.
         MIBENIA.My.MySettings.Default("MIBENIAConnectionString") = Configuration.ConfigurationManager.ConnectionStrings("MIBENIA.My.MySettings.MIBENIAConnectionString").ConnectionString
         Mensajes.Clear()
+        Respuesta = DialogResult.OK
         If Reloj Is Nothing Then
             Reloj = New Timer With {.Interval = 50}
+            AddHandler Reloj.Tick, AddressOf Contestar
             Reloj.Start()
         End If
     End Sub
 
-    Private Sub Reloj_Tick(sender As Object, e As EventArgs) Handles Reloj.Tick
+    Private Sub Contestar(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible Then
+            If f.Visible AndAlso Acciones.ContainsKey(f.Name) Then
+                Dim Accion = Acciones(f.Name)
+                Acciones.Remove(f.Name)
+                f.BeginInvoke(Accion, f)
+            ElseIf f.GetType.Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
                 Dim texto = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Mensajes.Add(If(texto Is Nothing, f.Text, texto.GetValue(f)))
-                f.Close()
+                f.DialogResult = Respuesta
             End If
         Next
     End Sub
+
+    ' Prepares the test and logs the user in through this thread's Form1, as the screens read
+    ' Form1.CboUsuario; Form1 stays open as the main window.
+    Public Function Entrar(Optional ByVal usuario As String = "1", Optional ByVal clave As String = "admin") As MIBENIA.Form1
+        Preparar()
+        Dim principal As MIBENIA.Form1 = MIBENIA.My.MyProject.Forms.Form1
+        If principal.MenuPrincipal.Items.Count = 0 Then
+            principal.Show()
+            Esperar()
+            principal.CboUsuario.SelectedValue = usuario
+            principal.TxtClave.Text = clave
+            principal.BtnEntrar.PerformClick()
+            Esperar()
+        End If
+        Return principal
+    End Function
+
+    ' Runs a second session of the program (its own Form1 and screens) on a new thread.
+    Public Sub EnHilo(ByVal Accion As Action)
+        Dim Fallo As Exception = Nothing
+        Dim Hilo As New Threading.Thread(Sub()
+                                             Try
+                                                 Accion()
+                                             Catch ex As Exception
+                                                 Fallo = ex
+                                             End Try
+                                             ' Mono crashes finalizing forms of a finished thread, so they are disposed here.
+                                             For Each Campo In GetType(MIBENIA.My.MyProject.MyForms).GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public)
+                                                 Dim Ventana = TryCast(Campo.GetValue(MIBENIA.My.MyProject.Forms), Form)
+                                                 If Ventana IsNot Nothing AndAlso Not Ventana.IsDisposed Then Ventana.Dispose()
+                                             Next
+                                         End Sub)
+        Hilo.SetApartmentState(Threading.ApartmentState.STA)
+        Hilo.Start()
+        Hilo.Join()
+        If Fallo IsNot Nothing Then Throw New Exception(Fallo.ToString)
+    End Sub
+
+    ' Raises the control's KeyDown as a key press does.
+    Public Sub Tecla(ByVal Control As Control, ByVal Key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Control, {New KeyEventArgs(Key)})
+    End Sub
+
+    ' Runs SQL for a test's own data.
+    Public Function Sql(ByVal Texto As String) As DataTable
+        Return New SQLOperations.My_Data().Conect.SQLDataTable(Texto)
+    End Function
 
     Public Sub Esperar(Optional ByVal veces As Integer = 5)
         For i As Integer = 1 To veces
