@@ -85,9 +85,12 @@ Public Class Form1
         BarManager1.Form = Me
         BarManager1.EndInit()
         MenuPrincipal.Visible = True
+        MenuPrincipal.SendToBack()
         Me.Text = "MIBENIA - " & CboUsuario.Text
         Me.FormBorderStyle = FormBorderStyle.Sizable
         Me.MaximizeBox = True
+        Me.Size = New Size(1000, 650)
+        Me.CenterToScreen()
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
