@@ -517,6 +517,39 @@ BEGIN
 END
 GO
 
+-- Moves @Qty of product @Part into location @To of company @ToBusiness, taking it out of location
+-- @From first (oldest stock rows first) when @From is given; logs the move in Audit_trial.
+CREATE PROCEDURE dbo.SP_MoveStock @Part varchar(50), @Qty int, @From varchar(10), @To varchar(10), @ToBusiness int, @Users varchar(10), @Description varchar(250), @Type char(1)
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @serial int, @left int, @oid int, @have int, @take int
+    SET @serial = CAST(@Part AS int)
+    SET @left = @Qty
+    IF @From IS NOT NULL
+    BEGIN
+        SELECT @oid = MIN(ID_Object_Stock) FROM dbo.Object WHERE Serial = @serial AND Location = @From AND Quantity > 0
+        WHILE @left > 0 AND @oid IS NOT NULL
+        BEGIN
+            SELECT @have = Quantity FROM dbo.Object WHERE ID_Object_Stock = @oid
+            SET @take = CASE WHEN @have < @left THEN @have ELSE @left END
+            UPDATE dbo.Object SET Quantity = Quantity - @take WHERE ID_Object_Stock = @oid
+            SET @left = @left - @take
+            SELECT @oid = MIN(ID_Object_Stock) FROM dbo.Object WHERE Serial = @serial AND Location = @From AND Quantity > 0
+        END
+    END
+    SET @oid = NULL
+    SELECT @oid = MIN(ID_Object_Stock) FROM dbo.Object WHERE Serial = @serial AND Location = @To
+    IF @oid IS NULL
+        INSERT INTO dbo.Object (Serial, Part, Location, Description, Quantity, Users, idbusiness, Date_Stemp)
+        VALUES (@serial, @Part, @To, @Description, @Qty, @Users, @ToBusiness, GETDATE())
+    ELSE
+        UPDATE dbo.Object SET Quantity = Quantity + @Qty, Users = @Users, Date_Stemp = GETDATE() WHERE ID_Object_Stock = @oid
+    INSERT INTO dbo.Audit_trial (Serial, Part, To_From, To_Loc, Description, Quantity, Users, TransferATType, Date_Stamp)
+    VALUES (@serial, @Part, ISNULL(@From, ''), @To, @Description, @Qty, @Users, @Type, GETDATE())
+END
+GO
+
 -- Opens the cash register of a company with an amount.
 CREATE PROCEDURE CAJA.OpenCashBack @Idempresa int, @Monto decimal(18,2), @Usuario int
 AS

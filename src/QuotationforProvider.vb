@@ -6,13 +6,19 @@ Imports CrystalDecisions.CrystalReports.Engine
 Public Class QuotationforProvider
     Public _IDQuotation As Integer
     Private Sub RadMenuItem1_Click(sender As Object, e As EventArgs) Handles RadMenuItem1.Click
-
-
+        If _IDQuotation = 0 Then Exit Sub
+        RportViwer.NameParameter1 = CStr(_IDQuotation)
+        RportViwer.NameReport = "Quotation_Purchase"
+        RportViwer.Show()
     End Sub
 
     Private Sub QuotationforProvider_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
-      
+        ' With no quotation given, the latest one is shown.
+        If _IDQuotation = 0 Then _IDQuotation = CInt(New My_Data().Conect.SQLDlookup("isnull(max(quotation_provider),0)", "Quotation_Header_Provider", ""))
+        Cotizacion_ProveedorTableAdapter.FillByCotizacion(DsConection.Cotizacion_Proveedor, _IDQuotation)
+        Details_QuotationTableAdapter.Fill(DsConection.Details_Quotation, _IDQuotation)
+        Title_Name1.LblTituloVenta.Text = "Cotizacion de Proveedor " & _IDQuotation
+        If DsConection.Cotizacion_Proveedor.Rows.Count > 0 Then Title_Name1.LblTituloVenta.Text &= " - " & DsConection.Cotizacion_Proveedor(0).Nombre_del_Proveedor
     End Sub
 
 

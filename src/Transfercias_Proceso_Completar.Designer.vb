@@ -38,6 +38,7 @@ Partial Class Transfercias_Proceso_Completar
         Me.RadMenuItem3 = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem1 = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem2 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadGridView1 = New Telerik.WinControls.UI.RadGridView()
         Me.GroupBox2.SuspendLayout()
         CType(Me.RadLabel2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RadLabel4, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -205,10 +206,21 @@ Partial Class Transfercias_Proceso_Completar
         Me.RadMenuItem2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.RadMenuItem2.UseCompatibleTextRendering = False
         '
+        'RadGridView1
+        '
+        Me.RadGridView1.Location = New System.Drawing.Point(134, 375)
+        Me.RadGridView1.MasterTemplate.AllowAddNewRow = False
+        Me.RadGridView1.MasterTemplate.AutoSizeColumnsMode = Telerik.WinControls.UI.GridViewAutoSizeColumnsMode.Fill
+        Me.RadGridView1.Name = "RadGridView1"
+        Me.RadGridView1.ReadOnly = True
+        Me.RadGridView1.Size = New System.Drawing.Size(1018, 340)
+        Me.RadGridView1.TabIndex = 31
+        '
         'Transfercias_Proceso_Completar
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.RadGridView1)
         Me.Controls.Add(Me.RadMenu1)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.GroupBox3)
@@ -230,6 +242,7 @@ Partial Class Transfercias_Proceso_Completar
 
     End Sub
 
+    Friend WithEvents RadGridView1 As Telerik.WinControls.UI.RadGridView
     Friend WithEvents GroupBox2 As GroupBox
     Friend WithEvents cboUbicacionOrigen As ComboBox
     Friend WithEvents RadLabel2 As Telerik.WinControls.UI.RadLabel

@@ -19,6 +19,12 @@ Public Class Transferencias_Proceso
         DisplayWindows.Show()
     End Sub
 
+    Private Sub RadMenuItem1_Click(sender As Object, e As EventArgs) Handles RadMenuItem1.Click
+        If RadGridView1.CurrentRow Is Nothing Then Exit Sub
+        Dim frm As New Form_ContainerReports(CStr(RadGridView1.CurrentRow.Cells(0).Value), "OrderTransfer", "", "", "", "", "", "", "")
+        frm.Show()
+    End Sub
+
     Sub LoadData(ByVal desde As String, ByVal hasta As String)
         ' Only orders with Status_Transfer 0 are listed, and a null status counts as 1. A number
         ' of 1 to 4 digits is zero-padded to five characters (7 becomes "00007"), and longer
