@@ -6,8 +6,8 @@ Public Class List_ComprobanteEntrega
     Private Sub LoadDataShipper()
         Dim CodigoWhere, NombreWhere As String
         ' DISTINCT collapses the repeated rows the product joins give an invoice with several
-        ' items. Both picker values are cut to midnight before use.
-        SQLstring = "SELECT distinct Q.N_Shipper AS NFactura, CASE WHEN Q.Type_Shipper = 0 THEN 'Cliente Detalle' ELSE 'Cliente Empresarial' END AS[Tipo Factura],  [Nombre Cliente]=CASE WHEN Q.Type_Shipper = 0 then Q.Name else C.Name end,  Q.Seller AS Vendedor,Name=E.Name+' ' + E.LastName, Estatus= Q.Status,  [Existe Comprobante]=dbo.Comprobante(q.N_Shipper)  FROM  Shipper AS Q INNER JOIN   Object AS O ON Q.Serial_Product = O.Serial Left JOIN    Cliente AS C ON C.Cod_Client = Q.ID_Client INNER JOIN   Employe AS E ON E.Cod_Empleoye = Q.Seller INNER JOIN   Part_Definition AS PD ON PD.Cod_Product = O.Part  where Q.Date_Shipper between '" & DateTimePicker1.Value.Date & "' and '" & DateTimePicker2.Value.Date & "'"
+        ' items. The range runs from midnight of the first day to the last second of the second.
+        SQLstring = "SELECT distinct Q.N_Shipper AS NFactura, CASE WHEN Q.Type_Shipper = 0 THEN 'Cliente Detalle' ELSE 'Cliente Empresarial' END AS[Tipo Factura],  [Nombre Cliente]=CASE WHEN Q.Type_Shipper = 0 then Q.Name else C.Name end,  Q.Seller AS Vendedor,Name=E.Name+' ' + E.LastName, Estatus= Q.Status,  [Existe Comprobante]=dbo.Comprobante(q.N_Shipper)  FROM  Shipper AS Q INNER JOIN   Object AS O ON Q.Serial_Product = O.Serial Left JOIN    Cliente AS C ON C.Cod_Client = Q.ID_Client INNER JOIN   Employe AS E ON E.Cod_Empleoye = Q.Seller INNER JOIN   Part_Definition AS PD ON PD.Cod_Product = O.Part  where Q.Date_Shipper between '" & DateTimePicker1.Value.Date & "' and '" & DateTimePicker2.Value.Date.AddDays(1).AddSeconds(-1) & "'"
         CodigoWhere = String.Empty
         NombreWhere = String.Empty
         If ComboBox1.Text = "NFactura" Then

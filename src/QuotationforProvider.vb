@@ -15,10 +15,12 @@ Public Class QuotationforProvider
     Private Sub QuotationforProvider_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' With no quotation given, the latest one is shown.
         If _IDQuotation = 0 Then _IDQuotation = CInt(New My_Data().Conect.SQLDlookup("isnull(max(quotation_provider),0)", "Quotation_Header_Provider", ""))
-        Cotizacion_ProveedorTableAdapter.FillByCotizacion(DsConection.Cotizacion_Proveedor, _IDQuotation)
+        Cotizacion_ProveedorTableAdapter.Fill(DsConection.Cotizacion_Proveedor)
         Details_QuotationTableAdapter.Fill(DsConection.Details_Quotation, _IDQuotation)
         Title_Name1.LblTituloVenta.Text = "Cotizacion de Proveedor " & _IDQuotation
-        If DsConection.Cotizacion_Proveedor.Rows.Count > 0 Then Title_Name1.LblTituloVenta.Text &= " - " & DsConection.Cotizacion_Proveedor(0).Nombre_del_Proveedor
+        For Each r As DataRow In DsConection.Cotizacion_Proveedor.Select("NCotizacion=" & _IDQuotation)
+            Title_Name1.LblTituloVenta.Text &= " - " & CStr(r("Nombre del Proveedor"))
+        Next
     End Sub
 
 

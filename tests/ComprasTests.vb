@@ -1,0 +1,233 @@
+Imports MIBENIA
+Imports Telerik.WinControls.UI
+
+' Purchases, delivery receipts, supplier quotations and transfers (jobs 36-43, 76-78), opened from
+' the main window's options as the user does.
+Public Class ComprasTests
+    Private Shared Function Abrir(ByVal Texto As String) As Control
+        Dim Principal = Pantalla.Entrar()
+        Principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).SelectMany(Function(g) g.DropDownItems.Cast(Of ToolStripItem)).First(Function(i) i.Text = Texto).PerformClick()
+        Pantalla.Esperar()
+        Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls.Cast(Of Control).FirstOrDefault
+    End Function
+
+    Private Shared Sub DobleClic(ByVal Grid As RadGridView, ByVal Fila As Integer)
+        Dim Tabla = Grid.Controls.OfType(Of DataGridView).First
+        Tabla.CurrentCell = Tabla.Rows(Fila).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tabla, {New DataGridViewCellEventArgs(0, Fila)})
+        Pantalla.Esperar()
+    End Sub
+
+    Private Shared Function Reporte() As String
+        Dim Texto = MIBENIA.My.MyProject.Forms.RportViwer.CrystalReportViewer1.Text
+        MIBENIA.My.MyProject.Forms.RportViwer.Close()
+        Return Texto
+    End Function
+
+    <Fact>
+    Public Sub CompraManualSeGuardaDesdeOrdenesDeCompra()
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Provider (Code_Provider, Name_Provider, Company, Phone, Status) values ('PV36', 'Ana Prov', 'Prov 36', '2222', 1)")
+        Abrir("Ordenes de Compra")
+        Dim Log = MIBENIA.My.MyProject.Forms.Ver_LogPurchase
+        Log.RadMenuItem1.PerformClick()
+        Pantalla.Esperar()
+        Dim Compra = CType(MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0), Add_Purchase)
+        Compra.Proveedor.SelectedValue = "PV36"
+        ' The typed line goes into the grid's table; Mono's grid loses it while its new-row line is open.
+        Compra.RadGridView1.MasterTemplate.AllowAddNewRow = False
+        Dim Lineas = CType(Compra.PurchaseDetailsBindingSource.DataSource, DataSet).Tables("Purchase_Details")
+        Dim Linea = Lineas.NewRow
+        Linea("Descripcion") = "91036" : Linea("Cantidad") = 3 : Linea("Precio") = 12.5D
+        Lineas.Rows.Add(Linea)
+        Dim Orden = Compra.OrdenN.Text
+        Pantalla.Respuesta = DialogResult.Yes
+        Compra.RadMenuItem1.PerformClick()
+        Log.Close()
+        Assert.Contains("Compra fue creada Exitosamente con Numero:" & Orden, Pantalla.Mensajes)
+        Assert.Equal("Ana Prov", Pantalla.Sql("select name_provider from Purchase_Header where Code_Provider='PV36' and Purchase_Code='" & Orden & "'").Rows(0)(0))
+        Assert.Equal(3, CInt(Pantalla.Sql("select Qty from Purchase_Details where Part='91036' and Purchase_Code='" & Orden & "'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub PlantillaExigeSubirArchivoAntesDeSalvar()
+        Abrir("Ordenes de Compra")
+        Dim Log = MIBENIA.My.MyProject.Forms.Ver_LogPurchase
+        Log.RadMenuItem2.PerformClick()
+        Pantalla.Esperar()
+        Dim Compra = CType(MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0), Add_Purchase)
+        Log.Close()
+        Assert.False(Compra.RadGridView1.Visible)
+        Assert.True(Compra.RadMenuItem3.Enabled)
+        Compra.RadMenuItem1.PerformClick()
+        Assert.Contains("Es necesario subir plantilla para proceder con ingreso", Pantalla.Mensajes)
+    End Sub
+
+    <Fact>
+    Public Sub OrdenesDeCompraSeListanEImprimen()
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Purchase_Header (Purchase_Code, Code_Provider, name_provider, Save_Complete) values ('3838', 'PV38', 'Luis', 1)
+                      insert into Purchase_Details (Purchase_Code, Part, Qty, Precie, Sva_Complete) values ('3838', '91038', 2, 5, 1)")
+        Abrir("Ordenes de Compra")
+        Dim Log = MIBENIA.My.MyProject.Forms.Ver_LogPurchase
+        Dim Fila = Log.RadGridView1.Rows.First(Function(r) CStr(r.Cells(0).Value) = "3838")
+        Assert.Equal(10D, CDec(Fila.Cells("Total").Value))
+        Log.RadGridView1.CurrentRow = Fila
+        Log.RadMenuItem3.PerformClick()
+        Log.Close()
+        Dim Texto = Reporte()
+        Assert.Contains("Report_Purchase.rpt", Texto)
+        Assert.Contains("@Parm = 3838", Texto)
+    End Sub
+
+    Private Shared Function ComprobanteDeOrden(ByVal Orden As String) As Comprobante_Entrega
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Purchase_Header (Purchase_Code, Code_Provider, Save_Complete) values ('" & Orden & "', 'PV39', 1)")
+        Dim Pantalla_ = CType(Abrir("Comprobante de Entrega"), Comprobante_Entrega)
+        Pantalla_.OrdenCompra.SelectedValue = Orden
+        Return Pantalla_
+    End Function
+
+    <Fact>
+    Public Sub ComprobanteDeEntregaSeGeneraParaLaOrden()
+        Dim Comprobante = ComprobanteDeOrden("3939")
+        Dim Numero = Comprobante.Entrega.Text
+        Comprobante.Nombre.Text = "Bodega Central"
+        Comprobante.Direccion.Text = "Calle 1"
+        Comprobante.Atencion.Text = "Marta"
+        Comprobante.Vendedor.SelectedValue = 1
+        Comprobante.RadMenuItem1.PerformClick()
+        Assert.Contains("Numero de Orden de Compra, Asignado Correctamente Proceder a Generar", Pantalla.Mensajes)
+        Assert.Equal("Bodega Central", Pantalla.Sql("select Nombre from Delivery_Receipt where Purchase_Code='3939' and ID_Delivery=" & Numero).Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub ComprobanteDeEntregaSeImprimeYSeConsulta()
+        Dim Comprobante = ComprobanteDeOrden("4040")
+        Pantalla.Sql("insert into Delivery_Receipt (ID_Delivery, Nombre, Purchase_Code, Seller) values (940, 'Recibe 40', '4040', 1)")
+        Comprobante.RadMenuItem3.PerformClick()
+        Pantalla.Esperar()
+        Dim Texto = Reporte()
+        Assert.Contains("Delivery_Receiot.rpt", Texto)
+        Assert.Contains("Delivery = 4040", Texto)
+
+        Comprobante.RadMenuItem2.PerformClick()
+        Pantalla.Esperar()
+        Dim Vista = MIBENIA.My.MyProject.Forms.FormGeneral_
+        Dim Oc = Vista.View_OC1.DataGridView1
+        Dim Fila = Oc.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "4040").Index
+        Oc.CurrentCell = Oc.Rows(Fila).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Oc, {New DataGridViewCellEventArgs(0, Fila)})
+        Pantalla.Esperar()
+        Dim Recibos = Vista.RadGridView1.Rows.Select(Function(r) CStr(r.Cells("Nombre").Value)).ToList
+        Vista.Close()
+        Assert.Equal({"Recibe 40"}, Recibos)
+    End Sub
+
+    <Fact>
+    Public Sub FacturaRecibeYAnulaSuComprobante()
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Part_Definition (Cod_Product, Description) values ('91042', 'Silla')
+                      insert into Object (Serial, Part, Location, Quantity) values (91042, '91042', 'B42', 1)
+                      insert into Shipper (N_Shipper, Type_Shipper, Name, Address, Seller, Serial_Product, Quantity) values (4242, 0, 'Cliente 42', 'Col. Centro', 1, 91042, 1)")
+        Dim Lista = CType(Abrir("Comprobantes por Factura"), List_ComprobanteEntrega)
+        Lista.ComboBox1.Text = "NFactura"
+        Lista.RadTextBox1.Text = "4242"
+        Pantalla.Tecla(Lista.RadTextBox1, Keys.Enter)
+        Assert.Equal("No", Lista.RadGridView1.Rows(0).Cells("Existe Comprobante").Value)
+        Lista.RadMenuItem2.PerformClick()
+        Assert.Equal("Si", Lista.RadGridView1.Rows(0).Cells("Existe Comprobante").Value)
+        Assert.Equal("Col. Centro", Pantalla.Sql("select Address from Delivery_Receipt where Purchase_Code='4242' and Nombre='Cliente 42'").Rows(0)(0))
+        Pantalla.Respuesta = DialogResult.Yes
+        Lista.RadMenuItem3.PerformClick()
+        Assert.Equal("No", Lista.RadGridView1.Rows(0).Cells("Existe Comprobante").Value)
+    End Sub
+
+    <Fact>
+    Public Sub CotizacionDeProveedorSeVeYSeImprime()
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Quotation_Header_Provider (quotation_provider, cod_provider, name_provider, users, Status) values (94343, 'PV43', 'Prov 43', 1, 0)
+                      insert into Quotation_Details_Provider (ID_ProviderQuotation, Part, Qty, Precie) values (94343, 'Tornillos', 100, 1.5)")
+        Dim Cotizacion = CType(Abrir("Cotizaciones de Proveedor"), QuotationforProvider)
+        Assert.Equal("Tornillos", Cotizacion.RadGridView1.Rows(0).Cells("Part").Value)
+        Assert.EndsWith("94343 - Prov 43", Cotizacion.Title_Name1.LblTituloVenta.Text)
+        Cotizacion.RadMenuItem1.PerformClick()
+        Pantalla.Esperar()
+        Assert.Contains("@Cotizacion = 94343", Reporte())
+    End Sub
+
+    Private Shared Sub Ubicaciones()
+        If Pantalla.Sql("select * from Location where Code='T76'").Rows.Count = 0 Then
+            Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, IDBusiness, Status) values ('91076', 'Mesa', 1, 1)
+                          insert into Location (Code, Description, IDBusiness) values ('B76', 'Bodega 76', 1)
+                          insert into Location (Code, Description, IDBusiness) values ('T76', 'Tienda 76', 1)")
+        End If
+    End Sub
+
+    <Fact>
+    Public Sub OrdenesDeTransferenciaSeListanYReimprimen()
+        Pantalla.Entrar()
+        Ubicaciones()
+        Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (761, 'Orden 761', 1, '91076', 1, 'B76', 'T76', 1)")
+        Dim Log = CType(Abrir("Ordenes de Transferencia"), LogTransfers)
+        Log.RadGridView1.CurrentRow = Log.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 761)
+        Assert.Equal("Orden 761", Log.RadGridView1.CurrentRow.Cells("Comentario").Value)
+        Log.RadMenuItem1.PerformClick()
+        Dim Reportes = Application.OpenForms.OfType(Of Form_ContainerReports).ToList
+        Assert.NotEmpty(Reportes)
+        Reportes.ForEach(Sub(f) f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub OrdenDeTransferenciaSeCreaDesdeElHistorico()
+        Pantalla.Entrar()
+        Ubicaciones()
+        Dim Log = CType(Abrir("Ordenes de Transferencia"), LogTransfers)
+        Log.RadMenuItem2.PerformClick()
+        Pantalla.Esperar()
+        Dim Nueva = CType(MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0).Controls(0), Transfercias_Proceso_Completar)
+        Nueva.cboUbicacionOrigen.SelectedValue = "B76"
+        Nueva.cboUbicacionDestino.SelectedValue = "T76"
+        Pantalla.AlAbrir("ShowDialoGeneral", Sub(f)
+                                                 Dim Linea = CType(f, ShowDialoGeneral).Transfer_Object1
+                                                 Linea.Codigo.Text = "91076"
+                                                 Linea.Cantidad.Text = "4"
+                                                 Linea.RadButton2.PerformClick()
+                                             End Sub)
+        Nueva.RadMenuItem3.PerformClick()
+        Assert.Equal("Mesa", Nueva.RadGridView1.Rows(0).Cells("Producto").Value)
+        Nueva.RadMenuItem2.PerformClick()
+        Dim Orden = Pantalla.Sql("select Cantidad, Status_Transfer from TansferenciaOrden where Origen='B76' and Ubicacion='T76' and Codigo='91076' and Comentario like 'De MIBENIA / Bodega 76%'")
+        Assert.Equal(4, CInt(Orden.Rows(0)(0)))
+        Assert.Equal(0, CInt(Orden.Rows(0)(1)))
+    End Sub
+
+    <Fact>
+    Public Sub TransferenciaPendienteSeCompletaMoviendoInventario()
+        Pantalla.Entrar()
+        Ubicaciones()
+        Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (783, 'Pendiente 783', 1, '91076', 5, 'B76', 'T76', 0)")
+        Dim Recibo = CType(Abrir("Recibir Productos"), Receiving_Production)
+        Recibo.cboUbicacion.SelectedValue = "B76"
+        Recibo.Codigo.Text = "91076"
+        Recibo.Cantidad.Text = "3"
+        Recibo.RadMenuItem2.PerformClick()
+
+        Dim Pendientes = CType(Abrir("Transferencias Pendientes"), Transferencias_Proceso)
+        DobleClic(Pendientes.RadGridView1, Pendientes.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 783).Index)
+        Dim Orden = CType(MIBENIA.My.MyProject.Forms.DisplayWindows.Panel1.Controls(0), Add_Transfers)
+        Orden.RadMenuItem1.PerformClick()
+        Assert.Contains("Inventario insuficiente del producto 91076 en la ubicación B76", Pantalla.Mensajes)
+
+        Recibo.Codigo.Text = "91076"
+        Recibo.Cantidad.Text = "2"
+        Recibo.RadMenuItem2.PerformClick()
+        Pantalla.Respuesta = DialogResult.Yes
+        Orden.RadMenuItem1.PerformClick()
+        MIBENIA.My.MyProject.Forms.DisplayWindows.Close()
+        Assert.Contains("Transferencia completada", Pantalla.Mensajes)
+        Dim Stock = Pantalla.Sql("select Location, sum(Quantity) from Object where Serial=91076 group by Location order by Location")
+        Assert.Equal({"B76:0", "T76:5"}, Stock.Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & CInt(r(1))))
+        Assert.Equal(1, CInt(Pantalla.Sql("select Status_Transfer from TansferenciaOrden where Norden=783").Rows(0)(0)))
+    End Sub
+End Class
