@@ -38,50 +38,50 @@ Partial Class Transfer_Object
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(15, 68)
+        Me.Label1.Location = New System.Drawing.Point(10, 60)
         Me.Label1.Name = "Label1"
         Me.Label1.Text = "Producto"
         '
         'Codigo
         '
-        Me.Codigo.Location = New System.Drawing.Point(100, 65)
+        Me.Codigo.Location = New System.Drawing.Point(70, 57)
         Me.Codigo.Name = "Codigo"
-        Me.Codigo.Size = New System.Drawing.Size(130, 20)
+        Me.Codigo.Size = New System.Drawing.Size(100, 20)
         Me.Codigo.TabIndex = 1
         '
         'RadButton1
         '
-        Me.RadButton1.Location = New System.Drawing.Point(240, 63)
+        Me.RadButton1.Location = New System.Drawing.Point(175, 55)
         Me.RadButton1.Name = "RadButton1"
-        Me.RadButton1.Size = New System.Drawing.Size(100, 24)
+        Me.RadButton1.Size = New System.Drawing.Size(70, 24)
         Me.RadButton1.TabIndex = 2
         Me.RadButton1.Text = "Buscar"
         '
         'Descripcion
         '
-        Me.Descripcion.Location = New System.Drawing.Point(100, 95)
+        Me.Descripcion.Location = New System.Drawing.Point(70, 85)
         Me.Descripcion.Name = "Descripcion"
-        Me.Descripcion.Size = New System.Drawing.Size(240, 18)
+        Me.Descripcion.Size = New System.Drawing.Size(175, 18)
         '
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(15, 128)
+        Me.Label2.Location = New System.Drawing.Point(10, 115)
         Me.Label2.Name = "Label2"
         Me.Label2.Text = "Cantidad"
         '
         'Cantidad
         '
-        Me.Cantidad.Location = New System.Drawing.Point(100, 125)
+        Me.Cantidad.Location = New System.Drawing.Point(70, 112)
         Me.Cantidad.Name = "Cantidad"
-        Me.Cantidad.Size = New System.Drawing.Size(130, 20)
+        Me.Cantidad.Size = New System.Drawing.Size(100, 20)
         Me.Cantidad.TabIndex = 3
         '
         'RadButton2
         '
-        Me.RadButton2.Location = New System.Drawing.Point(240, 190)
+        Me.RadButton2.Location = New System.Drawing.Point(175, 140)
         Me.RadButton2.Name = "RadButton2"
-        Me.RadButton2.Size = New System.Drawing.Size(100, 30)
+        Me.RadButton2.Size = New System.Drawing.Size(70, 28)
         Me.RadButton2.TabIndex = 4
         Me.RadButton2.Text = "Agregar"
         '

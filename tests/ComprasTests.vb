@@ -4,35 +4,47 @@ Imports Telerik.WinControls.UI
 ' Purchases, delivery receipts, supplier quotations and transfers (jobs 36-43, 76-78), opened from
 ' the main window's options as the user does.
 Public Class ComprasTests
+    Private Shared ReadOnly Property F As MIBENIA.My.MyProject.MyForms
+        Get
+            Return MIBENIA.My.MyProject.Forms
+        End Get
+    End Property
+
     Private Shared Function Abrir(ByVal Texto As String) As Control
         Dim Principal = Pantalla.Entrar()
         Principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).SelectMany(Function(g) g.DropDownItems.Cast(Of ToolStripItem)).First(Function(i) i.Text = Texto).PerformClick()
         Pantalla.Esperar()
-        Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls.Cast(Of Control).FirstOrDefault
+        Return F.Container.Panel1.Controls.Cast(Of Control).FirstOrDefault
     End Function
 
-    Private Shared Sub DobleClic(ByVal Grid As RadGridView, ByVal Fila As Integer)
-        Dim Tabla = Grid.Controls.OfType(Of DataGridView).First
+    ' Clicks (OnCellClick) or double-clicks (OnCellDoubleClick) a row of a grid.
+    Private Shared Sub Clic(ByVal Tabla As DataGridView, ByVal Fila As Integer, Optional ByVal Evento As String = "OnCellDoubleClick")
         Tabla.CurrentCell = Tabla.Rows(Fila).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tabla, {New DataGridViewCellEventArgs(0, Fila)})
+        GetType(DataGridView).GetMethod(Evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tabla, {New DataGridViewCellEventArgs(0, Fila)})
         Pantalla.Esperar()
     End Sub
 
     Private Shared Function Reporte() As String
-        Dim Texto = MIBENIA.My.MyProject.Forms.RportViwer.CrystalReportViewer1.Text
-        MIBENIA.My.MyProject.Forms.RportViwer.Close()
+        Dim Texto = F.RportViwer.CrystalReportViewer1.Text
+        F.RportViwer.Close()
         Return Texto
+    End Function
+
+    ' Opens Add_Purchase from the purchase-order log with its "Nueva Orden" or "Ingreso por Plantilla".
+    Private Shared Function Compra(ByVal Plantilla As Boolean) As Add_Purchase
+        Abrir("Ordenes de Compra")
+        Dim Opcion = If(Plantilla, F.Ver_LogPurchase.RadMenuItem2, F.Ver_LogPurchase.RadMenuItem1)
+        Opcion.PerformClick()
+        F.Ver_LogPurchase.Close()
+        Pantalla.Esperar()
+        Return CType(F.Container.Panel1.Controls(0), Add_Purchase)
     End Function
 
     <Fact>
     Public Sub CompraManualSeGuardaDesdeOrdenesDeCompra()
         Pantalla.Entrar()
         Pantalla.Sql("insert into Provider (Code_Provider, Name_Provider, Company, Phone, Status) values ('PV36', 'Ana Prov', 'Prov 36', '2222', 1)")
-        Abrir("Ordenes de Compra")
-        Dim Log = MIBENIA.My.MyProject.Forms.Ver_LogPurchase
-        Log.RadMenuItem1.PerformClick()
-        Pantalla.Esperar()
-        Dim Compra = CType(MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0), Add_Purchase)
+        Dim Compra = ComprasTests.Compra(False)
         Compra.Proveedor.SelectedValue = "PV36"
         ' The typed line goes into the grid's table; Mono's grid loses it while its new-row line is open.
         Compra.RadGridView1.MasterTemplate.AllowAddNewRow = False
@@ -43,7 +55,6 @@ Public Class ComprasTests
         Dim Orden = Compra.OrdenN.Text
         Pantalla.Respuesta = DialogResult.Yes
         Compra.RadMenuItem1.PerformClick()
-        Log.Close()
         Assert.Contains("Compra fue creada Exitosamente con Numero:" & Orden, Pantalla.Mensajes)
         Assert.Equal("Ana Prov", Pantalla.Sql("select name_provider from Purchase_Header where Code_Provider='PV36' and Purchase_Code='" & Orden & "'").Rows(0)(0))
         Assert.Equal(3, CInt(Pantalla.Sql("select Qty from Purchase_Details where Part='91036' and Purchase_Code='" & Orden & "'").Rows(0)(0)))
@@ -51,12 +62,7 @@ Public Class ComprasTests
 
     <Fact>
     Public Sub PlantillaExigeSubirArchivoAntesDeSalvar()
-        Abrir("Ordenes de Compra")
-        Dim Log = MIBENIA.My.MyProject.Forms.Ver_LogPurchase
-        Log.RadMenuItem2.PerformClick()
-        Pantalla.Esperar()
-        Dim Compra = CType(MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0), Add_Purchase)
-        Log.Close()
+        Dim Compra = ComprasTests.Compra(True)
         Assert.False(Compra.RadGridView1.Visible)
         Assert.True(Compra.RadMenuItem3.Enabled)
         Compra.RadMenuItem1.PerformClick()
@@ -69,15 +75,13 @@ Public Class ComprasTests
         Pantalla.Sql("insert into Purchase_Header (Purchase_Code, Code_Provider, name_provider, Save_Complete) values ('3838', 'PV38', 'Luis', 1)
                       insert into Purchase_Details (Purchase_Code, Part, Qty, Precie, Sva_Complete) values ('3838', '91038', 2, 5, 1)")
         Abrir("Ordenes de Compra")
-        Dim Log = MIBENIA.My.MyProject.Forms.Ver_LogPurchase
+        Dim Log = F.Ver_LogPurchase
         Dim Fila = Log.RadGridView1.Rows.First(Function(r) CStr(r.Cells(0).Value) = "3838")
         Assert.Equal(10D, CDec(Fila.Cells("Total").Value))
         Log.RadGridView1.CurrentRow = Fila
         Log.RadMenuItem3.PerformClick()
         Log.Close()
-        Dim Texto = Reporte()
-        Assert.Contains("Report_Purchase.rpt", Texto)
-        Assert.Contains("@Parm = 3838", Texto)
+        Assert.Matches("Report_Purchase\.rpt(.|\n)*@Parm = 3838", Reporte())
     End Sub
 
     Private Shared Function ComprobanteDeOrden(ByVal Orden As String) As Comprobante_Entrega
@@ -107,18 +111,13 @@ Public Class ComprasTests
         Pantalla.Sql("insert into Delivery_Receipt (ID_Delivery, Nombre, Purchase_Code, Seller) values (940, 'Recibe 40', '4040', 1)")
         Comprobante.RadMenuItem3.PerformClick()
         Pantalla.Esperar()
-        Dim Texto = Reporte()
-        Assert.Contains("Delivery_Receiot.rpt", Texto)
-        Assert.Contains("Delivery = 4040", Texto)
+        Assert.Matches("Delivery_Receiot\.rpt(.|\n)*Delivery = 4040", Reporte())
 
         Comprobante.RadMenuItem2.PerformClick()
         Pantalla.Esperar()
-        Dim Vista = MIBENIA.My.MyProject.Forms.FormGeneral_
+        Dim Vista = F.FormGeneral_
         Dim Oc = Vista.View_OC1.DataGridView1
-        Dim Fila = Oc.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "4040").Index
-        Oc.CurrentCell = Oc.Rows(Fila).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Oc, {New DataGridViewCellEventArgs(0, Fila)})
-        Pantalla.Esperar()
+        Clic(Oc, Oc.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "4040").Index, "OnCellClick")
         Dim Recibos = Vista.RadGridView1.Rows.Select(Function(r) CStr(r.Cells("Nombre").Value)).ToList
         Vista.Close()
         Assert.Equal({"Recibe 40"}, Recibos)
@@ -185,7 +184,7 @@ Public Class ComprasTests
         Dim Log = CType(Abrir("Ordenes de Transferencia"), LogTransfers)
         Log.RadMenuItem2.PerformClick()
         Pantalla.Esperar()
-        Dim Nueva = CType(MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0).Controls(0), Transfercias_Proceso_Completar)
+        Dim Nueva = CType(F.Container.Panel1.Controls(0).Controls(0), Transfercias_Proceso_Completar)
         Nueva.cboUbicacionOrigen.SelectedValue = "B76"
         Nueva.cboUbicacionDestino.SelectedValue = "T76"
         Pantalla.AlAbrir("ShowDialoGeneral", Sub(f)
@@ -214,8 +213,8 @@ Public Class ComprasTests
         Recibo.RadMenuItem2.PerformClick()
 
         Dim Pendientes = CType(Abrir("Transferencias Pendientes"), Transferencias_Proceso)
-        DobleClic(Pendientes.RadGridView1, Pendientes.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 783).Index)
-        Dim Orden = CType(MIBENIA.My.MyProject.Forms.DisplayWindows.Panel1.Controls(0), Add_Transfers)
+        Clic(Pendientes.RadGridView1.Controls.OfType(Of DataGridView).First, Pendientes.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 783).Index)
+        Dim Orden = CType(F.DisplayWindows.Panel1.Controls(0), Add_Transfers)
         Orden.RadMenuItem1.PerformClick()
         Assert.Contains("Inventario insuficiente del producto 91076 en la ubicación B76", Pantalla.Mensajes)
 
@@ -224,7 +223,7 @@ Public Class ComprasTests
         Recibo.RadMenuItem2.PerformClick()
         Pantalla.Respuesta = DialogResult.Yes
         Orden.RadMenuItem1.PerformClick()
-        MIBENIA.My.MyProject.Forms.DisplayWindows.Close()
+        F.DisplayWindows.Close()
         Assert.Contains("Transferencia completada", Pantalla.Mensajes)
         Dim Stock = Pantalla.Sql("select Location, sum(Quantity) from Object where Serial=91076 group by Location order by Location")
         Assert.Equal({"B76:0", "T76:5"}, Stock.Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & CInt(r(1))))
