@@ -3,7 +3,7 @@
 ''' </summary>
 Partial Public Class Ver_LogPurchase
     Dim _SQL As New My_Data
-    Public Valor As Integer
+    Public Shared Valor As Integer
 
     Private Sub LoadData()
         RadGridView1.DataSource = _SQL.Conect.SQLDataTable("Select [Orden Compra]=H.Purchase_Code,Fecha=H.Date_Purchase,Proveedor=P.Company,Vendedor=H.name_provider,Factura=H.N_Shipper," &
