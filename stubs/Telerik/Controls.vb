@@ -95,15 +95,17 @@ Namespace Telerik.WinControls.UI
         Inherits DateTimePicker
         Implements ISupportInitialize
 
-        ''' <summary>The designer stores the date as text in the culture it was made in; text this
-        ''' culture can't read leaves the date alone (the designer sets Value next).</summary>
+        ''' <summary>The designer stores the date as text in the culture it was made in; text that
+        ''' can't be read leaves the date alone (the designer sets Value next).</summary>
         Public Overrides Property Text As String
             Get
                 Return MyBase.Text
             End Get
             Set(value As String)
-                Dim d As Date
-                If String.IsNullOrEmpty(value) OrElse Date.TryParse(value, d) Then MyBase.Text = value
+                Try
+                    MyBase.Text = value
+                Catch ex As FormatException
+                End Try
             End Set
         End Property
 

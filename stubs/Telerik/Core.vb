@@ -33,10 +33,10 @@ Namespace Telerik.WinControls
 
         Public ReadOnly Property RootElement As New RootRadElement
 
-        Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
-        Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 

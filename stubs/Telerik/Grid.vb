@@ -13,6 +13,10 @@ Namespace Telerik.WinControls.UI
             .Dock = DockStyle.Fill, .AutoGenerateColumns = False, .MultiSelect = False,
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .BackgroundColor = SystemColors.Window,
             .BorderStyle = BorderStyle.None, .RowHeadersWidth = 44, .ShowRowErrors = True}
+        Private WithEvents NewRowBar As New Label With {
+            .Dock = DockStyle.Top, .Height = 22, .Text = "Click here to add a new row", .Cursor = Cursors.Hand,
+            .BackColor = SystemColors.Window, .ForeColor = SystemColors.GrayText, .TextAlign = ContentAlignment.MiddleLeft,
+            .Padding = New Padding(48, 0, 0, 0), .BorderStyle = BorderStyle.FixedSingle}
         Private _readOnly As Boolean
 
         Public Sub New()
@@ -20,6 +24,7 @@ Namespace Telerik.WinControls.UI
             Rows = New GridViewRowCollection(Me)
             SelectedRows = New GridViewSelectedRowsCollection(Me)
             Controls.Add(Surface)
+            Controls.Add(NewRowBar)
             ApplyOptions()
         End Sub
 
@@ -85,15 +90,13 @@ Namespace Telerik.WinControls.UI
                     Surface.CurrentCell = Nothing
                 Else
                     Dim cell = value.Row.Cells.Cast(Of DataGridViewCell)().FirstOrDefault(Function(c) c.Visible)
-                    If cell IsNot Nothing Then Surface.CurrentCell = cell
+                    Try
+                        If cell IsNot Nothing Then Surface.CurrentCell = cell
+                    Catch ex As ArgumentOutOfRangeException
+                        ' Mono's grid fails to scroll when it has no room to show rows; the row is current.
+                    End Try
                 End If
             End Set
-        End Property
-
-        Public ReadOnly Property RowCount As Integer
-            Get
-                Return Rows.Count
-            End Get
         End Property
 
         Public Sub BeginUpdate()
@@ -113,12 +116,13 @@ Namespace Telerik.WinControls.UI
 
         Friend Function Wrap(r As DataGridViewRow) As GridViewRowInfo
             If r Is Nothing OrElse r.Index < 0 Then Return Nothing
-            Return If(r.IsNewRow, New GridViewRowInfo(Me, r), New GridViewDataRowInfo(Me, r))
+            Return New GridViewDataRowInfo(Me, r)
         End Function
 
         Friend Sub ApplyOptions()
             Surface.ReadOnly = _readOnly OrElse Not MasterTemplate.AllowEditRow
-            Surface.AllowUserToAddRows = Not _readOnly AndAlso MasterTemplate.AllowAddNewRow
+            Surface.AllowUserToAddRows = False
+            NewRowBar.Visible = Not _readOnly AndAlso MasterTemplate.AllowAddNewRow
             Surface.AllowUserToDeleteRows = Not _readOnly AndAlso MasterTemplate.AllowDeleteRow
             For Each c In Columns
                 c.Sync()
@@ -146,8 +150,21 @@ Namespace Telerik.WinControls.UI
         ''' <summary>Makes the columns for the data (unless the designer gave them), shows them and binds.</summary>
         Friend Sub Bind()
             Dim src = MasterTemplate.DataSource, member = MasterTemplate.DataMember
+            Dim pending = TryCast(src, ISupportInitializeNotification)
+            If pending IsNot Nothing AndAlso Not pending.IsInitialized Then
+                RemoveHandler pending.Initialized, AddressOf SourceInitialized
+                AddHandler pending.Initialized, AddressOf SourceInitialized
+                Return
+            End If
             Surface.DataSource = Nothing
             Surface.Columns.Clear()
+            If src IsNot Nothing AndAlso member <> "" Then
+                Try
+                    ListBindingHelper.GetList(src, member)
+                Catch ex As ArgumentException
+                    member = "" ' a member the new source lacks (e.g. a table name left from the designer)
+                End Try
+            End If
             Dim cols = Columns
             If cols.All(Function(c) c.Generated) Then
                 MasterTemplate.Initializing = True
@@ -192,11 +209,17 @@ Namespace Telerik.WinControls.UI
             Return ListBindingHelper.GetListItemProperties(ListBindingHelper.GetList(src, member))
         End Function
 
+        ''' <summary>A data set still being set up by the designer is bound once it is ready.</summary>
+        Private Sub SourceInitialized(sender As Object, e As EventArgs)
+            RemoveHandler DirectCast(sender, ISupportInitializeNotification).Initialized, AddressOf SourceInitialized
+            If sender Is MasterTemplate.DataSource Then Bind()
+        End Sub
+
         Private Sub ApplySort()
             Dim s = MasterTemplate.SortDescriptors.FirstOrDefault()
             If s Is Nothing Then Return
-            Dim list = TryCast(ListBindingHelper.GetList(MasterTemplate.DataSource, MasterTemplate.DataMember), IBindingList)
-            Dim pd = ItemProperties(MasterTemplate.DataSource, MasterTemplate.DataMember).Find(s.PropertyName, True)
+            Dim list = TryCast(ListBindingHelper.GetList(Surface.DataSource, Surface.DataMember), IBindingList)
+            Dim pd = ItemProperties(Surface.DataSource, Surface.DataMember).Find(s.PropertyName, True)
             If list IsNot Nothing AndAlso list.SupportsSorting AndAlso pd IsNot Nothing Then list.ApplySort(pd, s.Direction)
         End Sub
 
@@ -235,13 +258,43 @@ Namespace Telerik.WinControls.UI
             Surface.InvalidateRow(r.Index)
         End Sub
 
+        ''' <summary>Adds an empty row (a new item of the bound list) and makes it current.</summary>
+        Friend Function AddNewRow() As GridViewRowInfo
+            If Surface.Columns.Count = 0 OrElse Not ChangingAllowed() Then Return Nothing
+            If Surface.DataSource Is Nothing Then
+                Surface.Rows.Add()
+            Else
+                Dim cm = DirectCast(If(BindingContext, New BindingContext)(Surface.DataSource, Surface.DataMember), CurrencyManager)
+                cm.AddNew()
+                cm.EndCurrentEdit()
+                If Surface.Rows.Count <> cm.Count Then cm.Refresh()
+            End If
+            If Surface.Rows.Count = 0 Then Return Nothing
+            Dim r = Surface.Rows(Surface.Rows.Count - 1)
+            CurrentRow = Wrap(r)
+            RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
+            Return Wrap(r)
+        End Function
+
+        Private Sub NewRowBar_Click(sender As Object, e As EventArgs) Handles NewRowBar.Click
+            If AddNewRow() IsNot Nothing Then Surface.Focus()
+        End Sub
+
+        Private Function ChangingAllowed() As Boolean
+            Dim c As New GridViewCollectionChangingEventArgs
+            RaiseEvent RowsChanging(Me, c)
+            Return Not c.Cancel
+        End Function
+
         Friend Sub DeleteRow(r As DataGridViewRow)
+            If Not ChangingAllowed() Then Return
             Dim item = r.DataBoundItem
             If TypeOf item Is DataRowView Then
                 DirectCast(item, DataRowView).Delete()
-            ElseIf r.DataGridView IsNot Nothing AndAlso Not r.IsNewRow Then
+            ElseIf r.DataGridView IsNot Nothing Then
                 Surface.Rows.Remove(r)
             End If
+            RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
         End Sub
 
         Private Function Args(row As Integer, col As Integer) As GridViewCellEventArgs
@@ -268,14 +321,10 @@ Namespace Telerik.WinControls.UI
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.ColumnIndex >= Columns.Count Then Return
             Dim editor = If(Surface.IsCurrentCellInEditMode AndAlso TypeOf Surface.EditingControl Is TextBox,
                             New RadTextBoxEditor With {.Value = e.FormattedValue}, Nothing)
-            Dim a As New CellValidatingEventArgs(Wrap(Surface.Rows(e.RowIndex)), Columns(e.ColumnIndex), editor, e.FormattedValue)
+            Dim a As New CellValidatingEventArgs(Wrap(Surface.Rows(e.RowIndex)), Columns(e.ColumnIndex), editor)
             RaiseEvent CellValidating(Me, a)
             e.Cancel = a.Cancel
-            If Not a.Cancel AndAlso Surface.IsCurrentCellDirty Then
-                Dim c As New GridViewCollectionChangingEventArgs
-                RaiseEvent RowsChanging(Me, c)
-                e.Cancel = c.Cancel
-            End If
+            If Not a.Cancel AndAlso Surface.IsCurrentCellDirty Then e.Cancel = Not ChangingAllowed()
         End Sub
 
         Private Sub Surface_RowValidating(sender As Object, e As DataGridViewCellCancelEventArgs) Handles Surface.RowValidating
@@ -289,14 +338,8 @@ Namespace Telerik.WinControls.UI
             If e.RowIndex >= 0 Then RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
         End Sub
 
-        Private Sub Surface_UserAddedRow(sender As Object, e As DataGridViewRowEventArgs) Handles Surface.UserAddedRow
-            RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
-        End Sub
-
         Private Sub Surface_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs) Handles Surface.UserDeletingRow
-            Dim c As New GridViewCollectionChangingEventArgs
-            RaiseEvent RowsChanging(Me, c)
-            e.Cancel = c.Cancel
+            e.Cancel = Not ChangingAllowed()
         End Sub
 
         Private Sub Surface_UserDeletedRow(sender As Object, e As DataGridViewRowEventArgs) Handles Surface.UserDeletedRow
@@ -349,11 +392,9 @@ Namespace Telerik.WinControls.UI
             _grid = grid
         End Sub
 
-        ''' <summary>The data rows (the grid's row for entering a new one is not counted).</summary>
         Public ReadOnly Property Count As Integer
             Get
-                Dim rows = _grid.View.Rows
-                Return rows.Count - If(rows.Count > 0 AndAlso rows(rows.Count - 1).IsNewRow, 1, 0)
+                Return _grid.View.Rows.Count
             End Get
         End Property
 
@@ -363,6 +404,11 @@ Namespace Telerik.WinControls.UI
                 Return _grid.Wrap(_grid.View.Rows(index))
             End Get
         End Property
+
+        ''' <summary>What clicking the grid's new-row strip does: adds an empty row and makes it current.</summary>
+        Public Function AddNew() As GridViewRowInfo
+            Return _grid.AddNewRow()
+        End Function
 
         Public Iterator Function GetEnumerator() As IEnumerator(Of GridViewRowInfo) Implements IEnumerable(Of GridViewRowInfo).GetEnumerator
             For i = 0 To Count - 1
@@ -385,8 +431,7 @@ Namespace Telerik.WinControls.UI
         End Sub
 
         Private Function Selected() As List(Of GridViewRowInfo)
-            Return _grid.View.SelectedRows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
-                OrderBy(Function(r) r.Index).Select(Function(r) _grid.Wrap(r)).ToList()
+            Return _grid.View.SelectedRows.Cast(Of DataGridViewRow)().OrderBy(Function(r) r.Index).Select(Function(r) _grid.Wrap(r)).ToList()
         End Function
 
         Public ReadOnly Property Count As Integer
@@ -414,7 +459,7 @@ Namespace Telerik.WinControls.UI
         End Function
     End Class
 
-    ''' <summary>A grid row: the row for entering a new one, or (as GridViewDataRowInfo) a data row.</summary>
+    ''' <summary>A grid row; the rows of a grid are GridViewDataRowInfo.</summary>
     Public Class GridViewRowInfo
         Friend ReadOnly Grid As RadGridView
         Friend ReadOnly Row As DataGridViewRow
@@ -430,12 +475,6 @@ Namespace Telerik.WinControls.UI
         Public ReadOnly Property Index As Integer
             Get
                 Return Row.Index
-            End Get
-        End Property
-
-        Public ReadOnly Property DataBoundItem As Object
-            Get
-                Return Row.DataBoundItem
             End Get
         End Property
 

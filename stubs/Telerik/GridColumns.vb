@@ -73,12 +73,6 @@ Namespace Telerik.WinControls.UI
             End Get
         End Property
 
-        Public ReadOnly Property Index As Integer
-            Get
-                Return If(Owner Is Nothing, -1, Owner.Columns.IndexOf(DirectCast(Me, GridViewDataColumn)))
-            End Get
-        End Property
-
         ''' <summary>Copies the settings onto the shown column.</summary>
         Friend Overridable Sub Sync()
             If Shown Is Nothing Then Return

@@ -93,12 +93,6 @@ Namespace Telerik.WinControls.UI
         Public ReadOnly Property ColumnInfo As GridViewColumn
         Public ReadOnly Property RowIndex As Integer
         Public ReadOnly Property Value As Object
-
-        Public ReadOnly Property ColumnIndex As Integer
-            Get
-                Return If(ColumnInfo Is Nothing, -1, ColumnInfo.Index)
-            End Get
-        End Property
     End Class
 
     Public Class GridDataCellElement
@@ -146,12 +140,6 @@ Namespace Telerik.WinControls.UI
         Public ReadOnly Property Column As GridViewColumn
         Public ReadOnly Property RowIndex As Integer
         Public ReadOnly Property ColumnIndex As Integer
-
-        Public ReadOnly Property Value As Object
-            Get
-                Return If(Row Is Nothing OrElse ColumnIndex < 0, Nothing, Row.Cells(ColumnIndex).Value)
-            End Get
-        End Property
     End Class
 
     Public Class CellFormattingEventArgs
@@ -168,12 +156,6 @@ Namespace Telerik.WinControls.UI
                 Return CellElement.RowInfo
             End Get
         End Property
-
-        Public ReadOnly Property Column As GridViewColumn
-            Get
-                Return CellElement.ColumnInfo
-            End Get
-        End Property
     End Class
 
     Public Class RowFormattingEventArgs
@@ -183,17 +165,15 @@ Namespace Telerik.WinControls.UI
     Public Class CellValidatingEventArgs
         Inherits CancelEventArgs
 
-        Public Sub New(row As GridViewRowInfo, column As GridViewColumn, activeEditor As Object, value As Object)
+        Public Sub New(row As GridViewRowInfo, column As GridViewColumn, activeEditor As Object)
             Me.Row = row
             Me.Column = column
             Me.ActiveEditor = activeEditor
-            Me.Value = value
         End Sub
 
         Public ReadOnly Property Row As GridViewRowInfo
         Public ReadOnly Property Column As GridViewColumn
         Public ReadOnly Property ActiveEditor As Object
-        Public ReadOnly Property Value As Object
     End Class
 
     Public Class RowValidatingEventArgs

@@ -175,8 +175,6 @@ Namespace Telerik.WinControls.UI
         Private Const StripHeight As Integer = 30
         Private _selected As RadPageViewPage
 
-        Public Event SelectedPageChanged As EventHandler
-
         Public Sub New()
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
         End Sub
@@ -192,7 +190,6 @@ Namespace Telerik.WinControls.UI
                 _selected = value
                 Arrange()
                 Invalidate()
-                RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
