@@ -542,6 +542,151 @@ BEGIN
 END
 GO
 
+-- ==== Report data for Form_ContainerReports, one procedure per report name ====
+-- Closing of register opening @ncaja: the opening amount, the payments of its day and its withdrawals.
+CREATE PROCEDURE dbo.SP_Cierre @ncaja int
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT Caja = AC.Ncaja, Apertura = AC.Fecha, Cierre = AC.FechaCierre,
+           Estado = CASE WHEN AC.Status = 1 THEN 'Abierto' ELSE 'Cerrado' END,
+           Usuario = RTRIM(E.Name + ' ' + ISNULL(E.LastName, '')), M.Concepto, M.Detalle, M.Monto
+    FROM CAJA.Apertura_Caja AC
+    JOIN (SELECT Orden = 1, Ncaja, Concepto = 'Apertura', Detalle = 'Monto inicial', Monto = Monto FROM CAJA.Apertura_Caja
+          UNION ALL
+          SELECT 2, A.Ncaja, 'Venta', 'Factura ' + CAST(P.N_shipper AS varchar(20)) + ' ' + ISNULL(P.Type_Payment, ''), P.Value_Payment
+          FROM dbo.Payment_Shipper P JOIN CAJA.Apertura_Caja A ON CAST(P.DatePayment AS date) = CAST(A.Fecha AS date)
+          UNION ALL
+          SELECT 3, IdNCaja, 'Retiro', Descripcion, -Monto FROM CAJA.Retiros_Caja) M ON M.Ncaja = AC.Ncaja
+    LEFT JOIN dbo.Employe E ON E.Cod_Empleoye = AC.Usuario
+    WHERE AC.Ncaja = @ncaja
+    ORDER BY M.Orden
+END
+GO
+-- Lines of transfer order @Norden.
+CREATE PROCEDURE dbo.SP_OrderTransfer @Norden int
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT Orden = T.Norden, Fecha = T.FechaOrden, Empresa = B.ShortName, T.Comentario, Codigo = T.Codigo,
+           Descripcion = PD.Description, T.Cantidad, Origen = ISNULL(LO.Description, T.Origen), Destino = ISNULL(LD.Description, T.Ubicacion),
+           Estado = CASE WHEN T.Status_Transfer = 0 THEN 'Pendiente' ELSE 'Completada' END
+    FROM dbo.TansferenciaOrden T
+    LEFT JOIN dbo.Business B ON B.ID = T.Idbusiness
+    LEFT JOIN dbo.Part_Definition PD ON PD.Cod_Product = T.Codigo
+    LEFT JOIN dbo.Location LO ON LO.Code = T.Origen
+    LEFT JOIN dbo.Location LD ON LD.Code = T.Ubicacion
+    WHERE T.Norden = @Norden
+    ORDER BY T.ID
+END
+GO
+-- Lines of return @NShipper with their amounts.
+CREATE PROCEDURE dbo.SP_Devolucion @NShipper int
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT Devolucion = D.N_Shipper, Fecha = D.Date_Shipper, Factura = D.ID_Quotation, Cliente = D.Name, Codigo = D.Serial_Product,
+           Descripcion = PD.Description, Cantidad = A.Qty, Precio = CAST(A.Precio AS decimal(18,2)), Subtotal = CAST(A.Subtotal - A.DescuentoN AS decimal(18,2)),
+           ISV = CAST(A.Iva AS decimal(18,2)), Total = CAST(A.Total AS decimal(18,2))
+    FROM dbo.Shipper_Dev D
+    JOIN dbo.Doc_Amounts A ON A.DocType = 'D' AND A.ID = D.ID
+    LEFT JOIN dbo.Part_Definition PD ON PD.Cod_Product = CAST(D.Serial_Product AS varchar(50))
+    WHERE D.N_Shipper = @NShipper
+    ORDER BY D.ID
+END
+GO
+-- Lines of proforma @NProforma with their amounts.
+CREATE PROCEDURE dbo.SP_FProforma @NProforma int
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT Proforma = P.N_Shipper, Fecha = P.Date_Shipper, Empresa = B.Business_Name, Cliente = P.Name, Direccion = P.Address,
+           Vendedor = RTRIM(E.Name + ' ' + ISNULL(E.LastName, '')), Codigo = P.Serial_Product, Descripcion = PD.Description,
+           Cantidad = A.Qty, Precio = CAST(A.Precio AS decimal(18,2)), Descuento = CAST(A.DescuentoN AS decimal(18,2)),
+           Subtotal = CAST(A.Subtotal - A.DescuentoN AS decimal(18,2)), ISV = CAST(A.Iva AS decimal(18,2)), Total = CAST(A.Total AS decimal(18,2))
+    FROM dbo.Shipper_Proforma P
+    JOIN dbo.Doc_Amounts A ON A.DocType = 'P' AND A.ID = P.ID
+    LEFT JOIN dbo.Part_Definition PD ON PD.Cod_Product = CAST(P.Serial_Product AS varchar(50))
+    LEFT JOIN dbo.Business B ON B.ID = P.ID_Business
+    LEFT JOIN dbo.Employe E ON E.Cod_Empleoye = P.Seller
+    WHERE P.N_Shipper = @NProforma
+    ORDER BY P.ID
+END
+GO
+-- Issued invoices of company @Empresa between two dates by seller (@Todo = 1: every seller).
+CREATE PROCEDURE dbo.SP_VentaXemple @Todo int, @Vendedor varchar(10), @FInicial datetime, @FFinal datetime, @Empresa int
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT Vendedor = RTRIM(E.Name + ' ' + ISNULL(E.LastName, '')), Factura = CD.NShipper, Fecha = CD.ShipperDate, Cliente = C.Name,
+           CD.TipoFactura, Subtotal = CD.Subtotal - CD.Descuento, CD.ISV, CD.Total
+    FROM dbo.CierreDiario CD
+    LEFT JOIN dbo.Employe E ON E.Cod_Empleoye = CD.Seller
+    LEFT JOIN dbo.Cliente C ON C.ID = CD.IdClient
+    WHERE (@Todo = 1 OR CAST(CD.Seller AS varchar(10)) = @Vendedor) AND CD.ID_Business = @Empresa
+      AND CAST(CD.ShipperDate AS date) BETWEEN CAST(@FInicial AS date) AND CAST(@FFinal AS date)
+    ORDER BY E.Name, CD.NShipper
+END
+GO
+-- Credit invoices of company @Empresa issued between two dates that still have a balance.
+CREATE PROCEDURE dbo.SP_CuentaXCobrar @FInicial datetime, @FFinal datetime, @Empresa int
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT Factura = CD.NShipper, Fecha = CD.ShipperDate, Cliente = C.Name, CD.Total, Abono = ISNULL(P.Pagado, 0),
+           Saldo = CD.Total - ISNULL(P.Pagado, 0), Dias = DATEDIFF(dd, CD.ShipperDate, GETDATE())
+    FROM dbo.CierreDiario CD
+    LEFT JOIN dbo.Cliente C ON C.ID = CD.IdClient
+    LEFT JOIN (SELECT N_shipper, Pagado = SUM(Value_Payment) FROM dbo.Payment_Shipper GROUP BY N_shipper) P ON P.N_shipper = CD.NShipper
+    WHERE CD.TipoFactura <> 'Contado' AND CD.ID_Business = @Empresa AND CD.Total - ISNULL(P.Pagado, 0) > 0
+      AND CAST(CD.ShipperDate AS date) BETWEEN CAST(@FInicial AS date) AND CAST(@FFinal AS date)
+    ORDER BY CD.NShipper
+END
+GO
+-- Stock rows of company @Empresa entered between two dates, in location @Location ('00000' = all).
+CREATE PROCEDURE dbo.SP_IngresoInventario @FInicial datetime, @FFinal datetime, @Empresa int, @Location varchar(10)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT Fecha = O.Date_Stemp, Codigo = O.Part, Descripcion = ISNULL(PD.Description, O.Description),
+           Ubicacion = ISNULL(L.Description, O.Location), Existencia = O.Quantity, Usuario = O.Users
+    FROM dbo.Object O
+    LEFT JOIN dbo.Part_Definition PD ON PD.Cod_Product = O.Part
+    LEFT JOIN dbo.Location L ON L.Code = O.Location
+    WHERE O.idbusiness = @Empresa AND (@Location = '00000' OR O.Location = @Location)
+      AND CAST(O.Date_Stemp AS date) BETWEEN CAST(@FInicial AS date) AND CAST(@FFinal AS date)
+    ORDER BY O.Date_Stemp
+END
+GO
+-- Wholesale prices of client @Cliente (0 = every client) in company @Empresa against cost and retail price.
+CREATE PROCEDURE dbo.SP_CostoMayoreo @Empresa int, @Cliente int
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT Cliente = C.Name, Codigo = PD.Cod_Product, Descripcion = PD.Description, Costo = PD.UNC,
+           PrecioDetalle = PD.UNV, PrecioMayoreo = M.UNV, Margen = M.UNV - PD.UNC
+    FROM dbo.PartClientMayoreo M
+    JOIN dbo.Cliente C ON C.ID = M.idCliente
+    LEFT JOIN dbo.Part_Definition PD ON PD.Cod_Product = CAST(M.Cod_Product AS varchar(50))
+    WHERE M.idBusiness = @Empresa AND (@Cliente = 0 OR M.idCliente = @Cliente)
+    ORDER BY C.Name, PD.Cod_Product
+END
+GO
+-- Stock of company @Empresa by location, in @Location ('00000' = all).
+CREATE PROCEDURE dbo.SP_InvXUbicacion @Empresa int, @Location varchar(10)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT Ubicacion = ISNULL(L.Description, O.Location), Codigo = O.Part, Descripcion = PD.Description, Existencia = SUM(O.Quantity)
+    FROM dbo.Object O
+    LEFT JOIN dbo.Part_Definition PD ON PD.Cod_Product = O.Part
+    LEFT JOIN dbo.Location L ON L.Code = O.Location
+    WHERE O.Quantity > 0 AND O.idbusiness = @Empresa AND (@Location = '00000' OR O.Location = @Location)
+    GROUP BY ISNULL(L.Description, O.Location), O.Part, PD.Description
+    ORDER BY 1, 2
+END
+GO
+
 -- First-run rows
 INSERT INTO dbo.Business (ShortName, Business_Name, Address, City, Email, Phone, RTN, Layout, Path_Imagen, Status)
 VALUES ('MIBENIA', 'MIBENIA', '', 'Tegucigalpa', '', '', '', 'La factura es beneficio de todos, exíjala.', '', 1)

@@ -233,7 +233,7 @@ Public Class ReportsParameters
             ComboBox2.ValueMember = "IdBusiness"
             ComboBox2.DataSource = _dt2
         End If
-        If _OptionName = "BarButtonItem7" Or _OptionName = "BarButtonItem20" Or _OptionName = "BarButtonItem2" Or _OptionName = "BarButtonItem20" Or _OptionName = "BarButtonItem10" Or _OptionName = "BarButtonItem11" Or _OptionName = "BarButtonItem12" Then
+        If _OptionName = "BarButtonItem7" Or _OptionName = "BarButtonItem20" Or _OptionName = "BarButtonItem2" Or _OptionName = "BarButtonItem020" Or _OptionName = "BarButtonItem10" Or _OptionName = "BarButtonItem11" Or _OptionName = "BarButtonItem12" Then
             OptionN = _OptionName
             GrpCuentxCobrar.Visible = True
             GrpCuentxCobrar.Dock = DockStyle.Fill
