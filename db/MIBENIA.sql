@@ -288,7 +288,7 @@ BEGIN
 END
 GO
 
--- Invoice print data: one row per line of invoice @Fact.
+-- Invoice print data: one row per line of invoice @Fact (Path_Imagen: as in SP_PrintQuotation).
 CREATE PROCEDURE dbo.SP_GenerateShipper @Fact int
 AS
 BEGIN
@@ -346,7 +346,7 @@ BEGIN
            TipoFactura = S.TipoFactura, Apply_Discount = ISNULL(S.Apply_Discount, 0), Iva = CAST(A.Iva AS decimal(18,2)),
            VentaExenta = CAST(CASE WHEN A.Rate = 0 THEN A.Subtotal - A.DescuentoN ELSE 0 END AS decimal(18,2)),
            VentaGrabada15 = CAST(CASE WHEN A.Rate > 0 THEN A.Subtotal - A.DescuentoN ELSE 0 END AS decimal(18,2)),
-           Path_Imagen = B.Path_Imagen
+           Path_Imagen = CAST(NULL AS varbinary(max))
     FROM dbo.Shipper S
     JOIN dbo.Doc_Amounts A ON A.DocType = 'S' AND A.ID = S.ID
     LEFT JOIN dbo.Part_Definition PD ON PD.Cod_Product = CAST(S.Serial_Product AS varchar(50))
@@ -361,7 +361,8 @@ BEGIN
 END
 GO
 
--- Quotation print data: one row per line of quotation @NQuotation.
+-- Quotation print data: one row per line of quotation @NQuotation. The report's picture takes bytes
+-- and Business keeps only the logo's file name, so Path_Imagen is empty.
 CREATE PROCEDURE dbo.SP_PrintQuotation @NQuotation int
 AS
 BEGIN
@@ -370,7 +371,7 @@ BEGIN
            RTNEmpresa = B.RTN, Layout3 = B.Layout, Cai = CH.Cai,
            Rango1 = '000-001-01-' + RIGHT('00000000' + CAST(CD.Cai_Begin AS varchar(8)), 8),
            Rango2 = '000-001-01-' + RIGHT('00000000' + CAST(CD.Cai_End AS varchar(8)), 8),
-           Path_Imagen = B.Path_Imagen, Fecha_Limite = CH.Date_Limit,
+           Path_Imagen = CAST(NULL AS varbinary(max)), Fecha_Limite = CH.Date_Limit,
            NQuotation = RIGHT('00000000' + CAST(Q.NQuotation AS varchar(8)), 8),
            Type_Client = C.Type_Client, Cod_Client = RTRIM(Q.ID_Client),
            NombreCliente = CASE WHEN ISNULL(Q.Name_Client, '') <> '' THEN Q.Name_Client ELSE C.Name END,
@@ -394,7 +395,8 @@ BEGIN
 END
 GO
 
--- Cash-sale invoices of company @Empresa issued between two dates, with what was paid.
+-- Cash-sale invoices of company @Empresa issued between two dates, with what was paid (Imagen: as in
+-- SP_PrintQuotation).
 CREATE PROCEDURE dbo.SP_PrintVentaContado @FInicial datetime, @FFinal datetime, @Empresa int
 AS
 BEGIN
@@ -403,7 +405,7 @@ BEGIN
            FechaFact = CAST(CD.ShipperDate AS datetime), Vendedor = RTRIM(E.Name + ' ' + ISNULL(E.LastName, '')), Cliente = C.Name,
            Subtotal = CAST(CD.Subtotal - CD.Descuento AS decimal(18,2)), IVA = CAST(CD.ISV AS decimal(18,2)), Total = CAST(CD.Total AS decimal(18,2)),
            FInicial = CAST(@FInicial AS datetime), FFinal = CAST(@FFinal AS datetime),
-           Empresa = B.Business_Name, Imagen = B.Path_Imagen,
+           Empresa = B.Business_Name, Imagen = CAST(NULL AS varbinary(max)),
            Estatus = CASE WHEN ISNULL(P.Pagado, 0) >= CD.Total THEN 'Pagada' ELSE 'Pendiente' END,
            Abono = CAST(ISNULL(P.Pagado, 0) AS decimal(18,2)), Saldo = CAST(CD.Total - ISNULL(P.Pagado, 0) AS decimal(18,2))
     FROM dbo.CierreDiario CD
