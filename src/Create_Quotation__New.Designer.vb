@@ -641,7 +641,7 @@ Partial Class Create_Quotation__New
         Me.DataGridView2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView2.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn2, Me.CodigoDataGridViewTextBoxColumn2, Me.DescriptionDataGridViewTextBoxColumn2, Me.QuantityDataGridViewTextBoxColumn3, Me.PrecioDataGridViewTextBoxColumn2, Me.SubtotalDataGridViewTextBoxColumn2, Me.DescuentoDataGridViewTextBoxColumn2})
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.IDDataGridViewTextBoxColumn2, Me.CodigoDataGridViewTextBoxColumn2, Me.DescriptionDataGridViewTextBoxColumn2, Me.QuantityDataGridViewTextBoxColumn3, Me.PrecioDataGridViewTextBoxColumn2, Me.SubtotalDataGridViewTextBoxColumn2, Me.DescuentoDataGridViewTextBoxColumn2, Me.Desc6, Me.Desc7})
         Me.DataGridView2.DataMember = "Table2"
         Me.DataGridView2.DataSource = Me.DataSet2
         Me.DataGridView2.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnKeystroke

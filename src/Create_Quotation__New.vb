@@ -201,6 +201,7 @@ Public Class Create_Quotation__New
 
                     If Qty > 0 Then
                         AddProductQuotation()
+                        Mostrar()
                     Else
                         _MSG.SetMessage("Debe Ingresar Cantidad Mayor a cero", True, "")
                     End If
@@ -256,7 +257,7 @@ Public Class Create_Quotation__New
         End If
     End Sub
 
-    Private Sub RadTextBox2_KeyDown(sender As Object, e As KeyEventArgs) Handles RadTextBox2.KeyDown
+    Friend Sub RadTextBox2_KeyDown(sender As Object, e As KeyEventArgs) Handles RadTextBox2.KeyDown
         If e.KeyCode = Keys.Enter And CheckBox1.Checked = False Then
             If RadTextBox2.Text.Length = 0 Then
                 _MSG.SetMessage("Es necesario ingresar una medida.", True, "")
@@ -278,6 +279,12 @@ Public Class Create_Quotation__New
                        " union all Select Codigo=Serial,Descripcion=Part " &
                        " from Object where Quantity>0 and Part like '%" & Replace(Kits, "'", "''") & "%'")
         End If
+        DataGridView1.DataSource = dtProduct
+    End Sub
+
+    Friend Sub Mostrar()
+        DataProduct(Me.NCotizacion.Text, Id_Cliente)
+        CalcMoney(Me.NCotizacion.Text)
     End Sub
 
     Private Sub DoSomeHardWork()
