@@ -131,7 +131,7 @@ Public Class Create_Quotation__New
                         Dim ID As Integer = 0
                         Select Case cboSelec.Value.ToString
                             Case "True"
-                                _Descuento = 0.05D
+                                _Descuento = 5D
                                 ID = DataGridView2.CurrentRow.Cells(1).Value
 
                             Case "False"
@@ -153,7 +153,7 @@ Public Class Create_Quotation__New
                         Dim ID As Integer = 0
                         Select Case cboSelec.Value.ToString
                             Case "True"
-                                _Descuento = 0.1D
+                                _Descuento = 10D
                                 ID = DataGridView2.CurrentRow.Cells(1).Value
 
                             Case "False"
@@ -326,8 +326,8 @@ Public Class Create_Quotation__New
             Dim _dtViewMoney As New DataTable()
             _dtViewMoney = _SQL.Conect.SQLDataTable("Select Subtotal=Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15))), " &
                                                     " Imp=Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15, " &
-                                                    " Descuento= case when sum(isnull(Q.Discount,0))=0 then 0 else sum(round(((isnull(PD.UNV,0)/1.15)-isnull(Discount,0)*((isnull(PD.UNV,0)/1.15))),0)) end, " &
-                                                    " Total=Round(case when sum(isnull(Q.Discount,0))>0 then Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15)-sum(round(((isnull(PD.UNV,0)/1.15)-isnull(Discount,0)*((isnull(PD.UNV,0)/1.15))),2)) " &
+                                                    " Descuento= case when sum(isnull(Q.Discount,0))=0 then 0 else sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),0)) end, " &
+                                                    " Total=Round(case when sum(isnull(Q.Discount,0))>0 then Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15)-sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),2)) " &
                                                     " else Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15) end,2) " &
                                                     " from Quotation Q" &
                                                     " join Object O " &
@@ -354,8 +354,8 @@ Public Class Create_Quotation__New
             Dim _dtViewMoney As New DataTable()
             _dtViewMoney = _SQL.Conect.SQLDataTable("Select Subtotal=Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15))), " &
                                                     " Imp=Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))*0.15," &
-                                                    " Descuento= case when sum(isnull(Q.Discount,0))=0 then 0 else sum(round(((isnull(PD.UNV,0)/1.15)-isnull(Discount,0)*((isnull(PD.UNV,0)/1.15))),0)) end, " &
-                                                    " Total=Round(case when sum(isnull(Q.Discount,0))>0 then Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))*0.15)-sum(round(((isnull(PD.UNV,0)/1.15)-isnull(Discount,0)*((isnull(PD.UNV,0)/1.15))),2)) " &
+                                                    " Descuento= case when sum(isnull(Q.Discount,0))=0 then 0 else sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),0)) end, " &
+                                                    " Total=Round(case when sum(isnull(Q.Discount,0))>0 then Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))*0.15)-sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),2)) " &
                                                     " else Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))*0.15) end,2)" &
                                                     " from Quotation Q" &
                                                     " join Part_Kits O" &

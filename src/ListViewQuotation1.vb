@@ -325,7 +325,7 @@ Public Class ListViewQuotation1
         Try
             Dim file As New FolderBrowserDialog
             If file.ShowDialog = DialogResult.OK Then
-                Dim ex As New ExportToCSV(RadGridView1)
+                Dim ex As New ExportToCSV(RadGridView2)
                 ex.FileExtension = "csv"
                 ex.HiddenColumnOption = HiddenOption.DoNotExport
                 ex.HiddenRowOption = HiddenOption.DoNotExport
@@ -518,8 +518,8 @@ Public Class ListViewQuotation1
     End Sub
 
     Private Sub RadMenuItem4_Click(sender As Object, e As EventArgs) Handles RadMenuItem4.Click
-        ' Payments open only when column 9 of the current row reads exactly "Crédito".
-        If RadGridView1.CurrentRow.Cells(9).Value.ToString = "Crédito" Then
+        ' Payments open only when column 10 (Tipo Factura) of the current row reads exactly "Crédito".
+        If RadGridView1.CurrentRow.Cells(10).Value.ToString = "Crédito" Then
             Dim mdd As Decimal = Convert.ToDecimal(SQL.Conect.SQLDlookup("ISNULL(Total,0)", "Shipper_Details", "IdQuotatio=" & Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value)))
             Dim pagshipper As Decimal = Convert.ToDecimal(SQL.Conect.SQLDlookup("ISNULL(SUM(Value_Payment),0)", "Payment_Shipper", "N_shipper=" & Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value)))
             ' A payment is refused only when the amount paid equals the total exactly. A missing

@@ -71,6 +71,22 @@ Public Class Pago
         End If
     End Sub
 
+    Private Sub AgregarCheque()
+        If DtCheques.Columns.Count = 1 Then DtCheques.Columns.AddRange({New DataGridViewTextBoxColumn With {.HeaderText = "# Cheque"}, New DataGridViewTextBoxColumn With {.HeaderText = "Banco"}, New DataGridViewTextBoxColumn With {.HeaderText = "#Cuenta"}, New DataGridViewTextBoxColumn With {.HeaderText = "Valor"}})
+        DtCheques.Rows.Add(False, NCheque.Text, Banco.Text, Cuenta.Text, Valor.Text)
+    End Sub
+
+    Private Function Pagar(ByVal Tipo As String, ByVal Numero As Object, ByVal Monto As Object) As Boolean
+        Using cn As New System.Data.SqlClient.SqlConnection(_SQL.OldDataConnect), cmd As New System.Data.SqlClient.SqlCommand("Insert into Payment_Shipper (N_shipper,DatePayment,Type_Payment,Check_Number,Value_Payment) values (@N,GETDATE(),@T,@C,@V)", cn)
+            cmd.Parameters.AddWithValue("@N", CInt(NShipper.Text))
+            cmd.Parameters.AddWithValue("@T", Tipo)
+            cmd.Parameters.AddWithValue("@C", Convert.ToString(Numero))
+            cmd.Parameters.AddWithValue("@V", Decimal.Parse(Convert.ToString(Monto), Globalization.CultureInfo.InvariantCulture))
+            cn.Open()
+            Return cmd.ExecuteNonQuery() > 0
+        End Using
+    End Function
+
     Private Sub _ReadCheck()
         ValorEfectivo.Enabled = False
         dateTikect.Enabled = False
@@ -107,7 +123,14 @@ Public Class Pago
                     Exit Sub
                 End If
             End If
-            _Result = _SQL.Conect.SQLCommand("")
+            ' Each cheque of the list, the card and the cash are recorded as payments of the invoice.
+            If CheckBox1.Checked And DtCheques.Rows.Count = 0 Then AgregarCheque()
+            _Result = False
+            For Each row As DataGridViewRow In DtCheques.Rows.Cast(Of DataGridViewRow).ToList
+                _Result = Pagar("Cheque", row.Cells(1).Value, row.Cells(4).Value) Or _Result
+            Next
+            If CheckBox2.Checked Then _Result = Pagar("Tarjeta Credito/Debito", NTikect.Text, ValorTikect.Text) Or _Result
+            If CheckBox3.Checked Then _Result = Pagar("Efectivo", "", ValorEfectivo.Text) Or _Result
             If _Result = True Then
                 _MSG.SetMessage("Proceso de Pago Efectuado exitosamente.", True, "POSTrax")
                 Me.Close()
@@ -126,9 +149,7 @@ Public Class Pago
                         Exit Sub
                     End If
                 End If
-                _Result = _SQL.Conect.SQLCommand("")
-                If _Result = True Then
-                End If
+                AgregarCheque()
 
             Catch ex As Exception
                 _MSG.SetMessage("Ocurrio siguiente error: " & ex.Message.ToString, True, "POSTrax")
@@ -139,15 +160,14 @@ Public Class Pago
     Private Sub btnBorrarCheque_Click(sender As Object, e As EventArgs) Handles btnBorrarCheque.Click
         Try
             Dim GeneralPOS As New Pago
-            For Each row As DataGridViewRow In DtCheques.Rows
+            For Each row As DataGridViewRow In DtCheques.Rows.Cast(Of DataGridViewRow).ToList
                 Dim marcado As New DataGridViewCheckBoxCell
                 marcado = row.Cells(0)
                 If marcado.Value Is Nothing Then
                     marcado.Value = "False"
                 End If
                 Dim Value = marcado.Value.ToString
-                If Value = "True" Then
-                End If
+                If Value = "True" Then DtCheques.Rows.Remove(row)
             Next
         Catch ex As Exception
             _MSG.SetMessage("Ocurrio el siguiente error: ", ex.Message.ToString, "POSTrax")

@@ -34,6 +34,7 @@ Public Class Payments
 
             If CheckBox1.Checked Then
                 Dim r As New Form_ContainerReports(CStr(_shipper), "FDetalle", "", "", "", "", "", "", "")
+                r.Show()
                 Me.Close()
             Else
                 Dim _dt As New DataTable
