@@ -327,8 +327,6 @@ Partial Class Create_Quotation
         Me.DataGridView1.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.CodigoDataGridViewTextBoxColumn, Me.DescriptionDataGridViewTextBoxColumn, Me.QuantityDataGridViewTextBoxColumn, Me.PrecioDataGridViewTextBoxColumn, Me.SubtotalDataGridViewTextBoxColumn, Me.Column1})
-        Me.DataGridView1.DataMember = "Table1"
-        Me.DataGridView1.DataSource = Me.DataSet1
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.DataGridView1.Location = New System.Drawing.Point(0, 0)
@@ -973,6 +971,8 @@ Partial Class Create_Quotation
         Me.SplitPanel3.ResumeLayout(False)
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.DataGridView1.DataMember = "Table1"
+        Me.DataGridView1.DataSource = Me.DataSet1
         CType(Me.DataTable1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SplitPanel4, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitPanel4.ResumeLayout(False)

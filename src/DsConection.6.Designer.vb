@@ -179,7 +179,7 @@ Partial Public Class DsConection
             Me.columnTotal.ReadOnly = true
             Me.columnName.MaxLength = 50
             Me.columnTipo_Factura.ReadOnly = true
-            Me.columnTipo_Factura.MaxLength = 15
+            Me.columnTipo_Factura.MaxLength = 19
             Me.columnStatus.MaxLength = 10
         End Sub
         

@@ -22,7 +22,7 @@ Public Class FormYesNo
             Dim frmProformas As New ViewProformas()
             ' Set through the type name, so the value is shared and outlives this dialog.
             ViewProformas._FormaPago = cbTipoPago.Text
-            Me.Hide()
+            Me.DialogResult = DialogResult.OK
         End If
 
     End Sub

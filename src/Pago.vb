@@ -81,7 +81,7 @@ Public Class Pago
             cmd.Parameters.AddWithValue("@N", CInt(NShipper.Text))
             cmd.Parameters.AddWithValue("@T", Tipo)
             cmd.Parameters.AddWithValue("@C", Convert.ToString(Numero))
-            cmd.Parameters.AddWithValue("@V", Decimal.Parse(Convert.ToString(Monto), Globalization.CultureInfo.InvariantCulture))
+            cmd.Parameters.AddWithValue("@V", CDec(Val(Convert.ToString(Monto))))
             cn.Open()
             Return cmd.ExecuteNonQuery() > 0
         End Using

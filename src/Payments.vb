@@ -97,7 +97,7 @@ Public Class Payments
             ' Column 0 is the id. It is hidden but kept so the delete can read it.
             RadGridView1.Columns(0).IsVisible = False
             DisplayData()
-            txtDiferencia.Text = _data.Conect.SQLDlookup("sum(isnull(Value_Payment,0))", "Payment_Shipper", "N_shipper=" & _shipper)
+            txtDiferencia.Text = _data.Conect.SQLDlookup("isnull(sum(Value_Payment),0)", "Payment_Shipper", "N_shipper=" & _shipper)
             txtDiferencia.Text = Val(txtDiferencia.Text) - Val(txtCantidad.Text)
 
         Else
@@ -110,7 +110,7 @@ Public Class Payments
                                         where N_shipper=" & _shipper)
         RadGridView1.DataSource = _dt
         RadGridView1.Columns(0).IsVisible = False
-        txtDiferencia.Text = _data.Conect.SQLDlookup("sum(isnull(Value_Payment,0))", "Payment_Shipper", "N_shipper=" & _shipper)
+        txtDiferencia.Text = _data.Conect.SQLDlookup("isnull(sum(Value_Payment),0)", "Payment_Shipper", "N_shipper=" & _shipper)
         ' Balance equals the stored payments minus the amount still in the field. Right after an
         ' add the field still holds that amount, so payments of 100 and 50 with "50" in the field
         ' show 100. Val treats an empty field as 0.

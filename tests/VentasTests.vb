@@ -1,66 +1,100 @@
 Imports MIBENIA
 
 Public Class VentasTests
-    ' Client HN-T9, product 9101 (115 with tax), stock in the user's sales warehouse, a CAI range
+    ' Client HN-T9, product 9101 (115 with tax) with 50 in the user's sales warehouse, a CAI range
     ' and today's cash register. Returns the warehouse.
     Private Shared Function Datos() As String
         Pantalla.Entrar()
-        If Pantalla.Sql("select * from Cliente where Cod_Client='HN-T9'").Rows.Count = 0 Then
-            Pantalla.Sql("insert into Cliente (Cod_Client, Name, Identidad, Type_Client, Status, IdBusiness, FormatPrinted, Email) values ('HN-T9', 'Cliente Nueve', '0801', 'Detalle', 1, 1, 0, 'c9@x.hn')
-                          insert into Part_Definition (Cod_Product, Description, UNV, IVAQuote, Status, IDBusiness) values ('9101', 'Tornillo 9', 115, 15, 1, 1)
-                          insert into Cai_Header (Cai, Date_Limit, Status, ID_Empire) values ('CAI-9', DATEADD(year,1,GETDATE()), 1, 1)
-                          insert into Cai_Detail (ID_Cai_Header, Doc_Description, Cai_Begin, Cai_End, Status) select max(ID), 'Factura', 1, 99999999, 1 from Cai_Header
-                          insert into CAJA.Apertura_Caja (Idempresa, Ncaja, Fecha, Monto, Usuario, Status) values (1, 90, GETDATE(), 100, 1, 1)")
-            If Pantalla.Sql("select * from bodegaventa where users=1 and empresa=1").Rows.Count = 0 Then Pantalla.Sql("insert into bodegaventa (users, empresa, Locacion) values (1, 1, 'T9V')")
+        If Sql("select * from Cliente where Cod_Client='HN-T9'").Rows.Count = 0 Then
+            Sql("insert into Cliente (Cod_Client, Name, Identidad, Type_Client, Status, IdBusiness, FormatPrinted, Email) values ('HN-T9', 'Cliente Nueve', '0801', 'Detalle', 1, 1, 0, 'c9@x.hn')
+                 insert into Part_Definition (Cod_Product, Description, UNV, IVAQuote, Status, IDBusiness) values ('9101', 'Tornillo 9', 115, 15, 1, 1)
+                 insert into Cai_Header (Cai, Date_Limit, Status, ID_Empire) values ('CAI-9', DATEADD(year,1,GETDATE()), 1, 1)
+                 insert into Cai_Detail (ID_Cai_Header, Doc_Description, Cai_Begin, Cai_End, Status) select max(ID), 'Factura', 1, 99999999, 1 from Cai_Header
+                 insert into CAJA.Apertura_Caja (Idempresa, Ncaja, Fecha, Monto, Usuario, Status) values (1, 90, GETDATE(), 100, 1, 1)")
+            If Sql("select * from bodegaventa where users=1 and empresa=1").Rows.Count = 0 Then Sql("insert into bodegaventa (users, empresa, Locacion) values (1, 1, 'T9V')")
         End If
-        Dim Bodega = Pantalla.Sql("select Locacion from bodegaventa where users=1 and empresa=1").Rows(0)(0).ToString
-        Pantalla.Sql("delete from Object where Serial=9101 insert into Object (Serial, Part, Location, Quantity, idbusiness) values (9101, '9101', '" & Bodega & "', 50, 1)")
+        Dim Bodega = Sql("select Locacion from bodegaventa where users=1 and empresa=1").Rows(0)(0).ToString
+        Sql("delete from Object where Serial=9101 insert into Object (Serial, Part, Location, Quantity, idbusiness) values (9101, '9101', '" & Bodega & "', 50, 1)")
         Return Bodega
     End Function
 
+    Private Shared Function Sql(ByVal Texto As String) As DataTable
+        Return Pantalla.Sql(Texto)
+    End Function
+
+    Private Shared Function Valor(ByVal Texto As String) As Decimal
+        Return CDec(Sql(Texto).Rows(0)(0))
+    End Function
+
+    Private Shared Function Stock() As Decimal
+        Return Valor("select sum(Quantity) from Object where Serial=9101")
+    End Function
+
+    ' A saved quotation of HN-T9 for Qty of 9101 (Paypal 1 cash, 2 credit).
+    Private Shared Function Cotizacion(ByVal Qty As Integer, Optional ByVal Paypal As Integer = 1) As Integer
+        Dim N = CInt(Valor("select N_Quotation from Parameters"))
+        Sql("update Parameters set N_Quotation=N_Quotation+1
+             insert into Quotation (NQuotation, ID_Client, idCliente, Serial_Product, Quantity, Status, QuotatioToShipper, ID_Business, Paypal, Seller, Users, Name_Client)
+             select " & N & ", 'HN-T9', ID, 9101, " & Qty & ", 1, 1, 1, " & Paypal & ", 1, '1', Name from Cliente where Cod_Client='HN-T9'")
+        Return N
+    End Function
+
+    ' An invoice made from a new quotation by the database's procedure.
+    Private Shared Function Factura(ByVal Qty As Integer, Optional ByVal Paypal As Integer = 1) As Integer
+        Dim N = Cotizacion(Qty, Paypal)
+        Sql("declare @n int exec SP_CreateQuotation_Shipper " & N & ", 1, @n out")
+        Return CInt(Valor("select max(N_Shipper) from Shipper where ID_Quotation=" & N))
+    End Function
+
     Private Shared Function Abrir(ByVal Opcion As String) As Control
-        Dim Ventas = Pantalla.Entrar().MenuPrincipal.Items.Cast(Of ToolStripMenuItem).First(Function(i) i.Text = If(Opcion = "Clientes", "Clientes", "Ventas"))
-        Ventas.DropDownItems.Cast(Of ToolStripItem).First(Function(i) i.Text = Opcion).PerformClick()
+        For Each Grupo In Pantalla.Entrar().MenuPrincipal.Items.Cast(Of ToolStripMenuItem)
+            Dim Item = Grupo.DropDownItems.Cast(Of ToolStripItem).FirstOrDefault(Function(i) i.Text = Opcion)
+            If Item IsNot Nothing Then Item.PerformClick() : Exit For
+        Next
         Pantalla.Esperar()
         Dim Vista = Application.OpenForms.OfType(Of PreviewDatavb).LastOrDefault(Function(f) f.Visible)
         If Vista IsNot Nothing Then Vista.RadMenuItem3.PerformClick()
-        Pantalla.Esperar()
         Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0)
+    End Function
+
+    Private Shared Function Facturas(ByVal F As Integer) As ListViewQuotation1
+        Dim Lista = CType(Abrir("Facturas"), ListViewQuotation1)
+        Fila(Lista.RadGridView1, 0, F.ToString)
+        Return Lista
     End Function
 
     Private Shared Sub Fila(ByVal Grid As Telerik.WinControls.UI.RadGridView, ByVal Columna As Integer, ByVal Valor As String)
         Grid.CurrentRow = Grid.Rows.First(Function(r) r.Cells(Columna).Value.ToString.Trim = Valor)
     End Sub
 
-    ' Types a quantity in the product grid of the quotation and leaves the cell: the grid raises
-    ' CellLeave while still editing, then CellParsing, as Windows does.
-    Private Shared Sub Cantidad(ByVal Cot As Create_Quotation__New, ByVal Qty As Integer)
-        Dim g = Cot.DataGridView1
-        g.CurrentCell = g.Rows(0).Cells(2)
-        g.BeginEdit(True)
-        Evento(g, "OnCellLeave", New DataGridViewCellEventArgs(2, 0))
-        Evento(g, "OnCellParsing", New DataGridViewCellParsingEventArgs(0, 2, Qty.ToString, GetType(Decimal), New DataGridViewCellStyle))
-        g.EndEdit()
-    End Sub
+    Private Shared Function Reportes() As Integer
+        Return Application.OpenForms.OfType(Of Form_ContainerReports).Count
+    End Function
 
     Private Shared Sub Evento(ByVal Grid As DataGridView, ByVal Metodo As String, ByVal Args As EventArgs)
         GetType(DataGridView).GetMethod(Metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Args.GetType}, Nothing).Invoke(Grid, {Args})
     End Sub
 
-    ' Job 44: ViewAllClient "Facturar" opens the quotation window; a product picked by code is
-    ' added with its quantity, the totals show it, and "Salvar" stores the quotation.
+    ' Jobs 44 and the product picker: ViewAllClient "Facturar" opens the quotation window, a product
+    ' picked in BuscarProducto is found, a quantity typed in the grid adds the line and refreshes the
+    ' totals (the grid raises CellLeave while still editing, then CellParsing), and "Salvar" stores it.
     <Fact>
     Public Sub CotizacionNuevaDesdeClientes()
         Datos()
-        Dim N = CInt(Pantalla.Sql("select N_Quotation from Parameters").Rows(0)(0))
+        Dim N = CInt(Valor("select N_Quotation from Parameters"))
         Dim Clientes = CType(Abrir("Clientes"), ViewAllClient)
         Fila(Clientes.RadGridView1, 1, "HN-T9")
         Dim Total As String = ""
+        Pantalla.AlAbrir("BuscarProducto", Sub(f) CType(f, BuscarProducto).FunctionGetValueDoble_or_Click("9101"))
         Pantalla.AlAbrir("Contenedor_Create_Quotation_New", Sub(f)
                                                                 Dim C = CType(f, Contenedor_Create_Quotation_New)
                                                                 Dim Cot = CType(C.Panel2.Controls(0), Create_Quotation__New)
-                                                                C.RadTextBox2.Text = "9101"
-                                                                Cantidad(Cot, 2)
+                                                                C.RadMenuItem1.PerformClick()
+                                                                Dim g = Cot.DataGridView1
+                                                                g.CurrentCell = g.Rows(0).Cells(2)
+                                                                g.BeginEdit(True)
+                                                                Evento(g, "OnCellLeave", New DataGridViewCellEventArgs(2, 0))
+                                                                Evento(g, "OnCellParsing", New DataGridViewCellParsingEventArgs(0, 2, "2", GetType(Decimal), New DataGridViewCellStyle))
                                                                 Total = Cot.total.Text
                                                                 Cot.Vendedor.SelectedValue = 1
                                                                 Cot.Pago.SelectedValue = 1
@@ -68,9 +102,227 @@ Public Class VentasTests
                                                             End Sub)
         Clientes.RadMenuItem2.PerformClick()
         Assert.Equal(230D, CDec(Total))
-        Dim Q = Pantalla.Sql("select Status, Quantity from Quotation where NQuotation=" & N)
+        Dim Q = Sql("select Status, Quantity from Quotation where NQuotation=" & N)
         Assert.Equal(1, CInt(Q.Rows(0)("Status")))
         Assert.Equal(2, CInt(Q.Rows(0)("Quantity")))
-        Assert.Equal(N + 1, CInt(Pantalla.Sql("select N_Quotation from Parameters").Rows(0)(0)))
+        Assert.Equal(N + 1, CInt(Valor("select N_Quotation from Parameters")))
+    End Sub
+
+    ' Jobs 46-49, 51, 52: the list shows the quotation, prints it, opens it with its lines (closing
+    ' without saving keeps it), mails it and deletes it.
+    <Fact>
+    Public Sub CotizacionListadaImpresaAbiertaEnviadaYBorrada()
+        Datos()
+        Dim N = Cotizacion(1)
+        Dim Lista = CType(Abrir("Cotizaciones"), ListViewQuotation1)
+        Fila(Lista.RadGridView2, 0, N.ToString)
+        Dim Antes = Reportes()
+        Lista.MenuPrintCoti.PerformClick()
+        Assert.Equal(Antes + 1, Reportes())
+        Dim Lineas = 0
+        Pantalla.AlAbrir("Contenedor_Create_Quotation_New", Sub(f)
+                                                                Lineas = CType(CType(f, Contenedor_Create_Quotation_New).Panel2.Controls(0), Create_Quotation__New).DataGridView2.Rows.Count
+                                                                f.Close()
+                                                            End Sub)
+        Dim v = Lista.RadGridView2.Controls.OfType(Of DataGridView).First
+        Evento(v, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, v.CurrentRow.Index))
+        Assert.Equal(1, Lineas)
+        Assert.Equal(1D, Valor("select Status from Quotation where NQuotation=" & N))
+        Lista.MenuCotiMail.PerformClick()
+        Assert.Equal("c9@x.hn", MIBENIA.My.MyProject.Forms.SendEmail.txtPara.Text)
+        Assert.Contains(N.ToString, MIBENIA.My.MyProject.Forms.SendEmail.txtAsunto.Text)
+        MIBENIA.My.MyProject.Forms.SendEmail.Close()
+        Lista.MenuAnularCoti.PerformClick()
+        Assert.Equal(0D, Valor("select count(*) from Quotation where NQuotation=" & N))
+    End Sub
+
+    ' Jobs 50, 54, 58, 64: "Crear Factura" makes the invoice and takes its stock, Payments records
+    ' the cash payment and shows the detail invoice; the list shows it paid and refuses a second payment.
+    <Fact>
+    Public Sub CotizacionFacturadaYPagadaAlContado()
+        Datos()
+        Dim N = Cotizacion(3)
+        Dim Lista = CType(Abrir("Cotizaciones"), ListViewQuotation1)
+        Fila(Lista.RadGridView2, 0, N.ToString)
+        Dim Antes = Reportes()
+        Pantalla.AlAbrir("Payments", Sub(w)
+                                         Dim P = CType(w, Payments)
+                                         P.cbTipoPago.Text = "Efectivo"
+                                         P.CheckBox1.Checked = True
+                                         P.txtCantidad.Text = P.txtTotal.Text
+                                         P.RadMenuItem1.PerformClick()
+                                     End Sub)
+        Lista.MenuCrearFact.PerformClick()
+        Dim F = CInt(Valor("select max(N_Shipper) from Shipper where ID_Quotation=" & N))
+        Assert.Equal(47D, Stock())
+        Assert.Equal(345D, Valor("select sum(Value_Payment) from Payment_Shipper where N_shipper=" & F))
+        Assert.Equal(Antes + 1, Reportes())
+        Dim Lista2 = Facturas(F)
+        Assert.Equal("Pagada", Lista2.RadGridView1.CurrentRow.Cells(9).Value)
+        Lista2.MenuPDFFact.PerformClick()
+        Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("ya tiene Pago realizado"))
+    End Sub
+
+    ' Jobs 55, 56, 59, 61: a credit invoice takes a partial payment ("Abonar Credito"), is printed
+    ' as original then as copy, and its products are viewed.
+    <Fact>
+    Public Sub CreditoAbonadoImpresoYVisto()
+        Datos()
+        Dim F = Factura(1, 2)
+        Dim Lista = Facturas(F)
+        Lista.RadMenuItem4.PerformClick()
+        Dim P = Application.OpenForms.OfType(Of Payments).Last
+        P.cbTipoPago.Text = "Efectivo"
+        P.txtCantidad.Text = "50"
+        P.RadMenuItem1.PerformClick()
+        P.Close()
+        Assert.Equal(50D, Valor("select sum(Value_Payment) from Payment_Shipper where N_shipper=" & F))
+        Lista.MenuPrintFacOriginal.PerformClick()
+        Assert.Equal(1D, Valor("select max(PrintCopie) from Shipper where N_Shipper=" & F))
+        Pantalla.AlAbrir("RportViwer", Sub(w) w.Close())
+        Lista.MenuPrintFactCopia.PerformClick()
+        Assert.Equal(0D, Valor("select max(PrintCopie) from Shipper where N_Shipper=" & F))
+        Lista.RadMenuItem2.PerformClick()
+        Assert.EndsWith(F.ToString, MIBENIA.My.MyProject.Forms.ViewShipper.txtFactura.Text)
+        MIBENIA.My.MyProject.Forms.ViewShipper.Close()
+    End Sub
+
+    ' Jobs 57, 63: voiding returns the stock; both voided lists show the invoice.
+    <Fact>
+    Public Sub FacturaAnuladaDevuelveInventario()
+        Datos()
+        Dim F = Factura(4)
+        Assert.Equal(46D, Stock())
+        Dim Lista = Facturas(F)
+        Pantalla.Respuesta = DialogResult.Yes
+        Lista.MenuAnularFact.PerformClick()
+        Assert.Equal("Anulada", Sql("select max(Status) from Shipper where N_Shipper=" & F).Rows(0)(0))
+        Assert.Equal(50D, Stock())
+        Fila(CType(Abrir("Facturas Anuladas"), ListViewQuotation1).RadGridView1, 0, F.ToString)
+        Fila(CType(Abrir("Consulta de Anuladas"), VerFact_Anuladas).RadGridView1, 0, F.ToString)
+    End Sub
+
+    ' Jobs 60, 69: a partial return puts one unit back, a second return is refused, and the returns
+    ' list shows and reprints it.
+    <Fact>
+    Public Sub DevolucionParcialListadaYReimpresa()
+        Datos()
+        Dim F = Factura(2)
+        Dim Lista = Facturas(F)
+        Lista.RadMenuItem3.PerformClick()
+        Dim D = Application.OpenForms.OfType(Of Contenedor_Devolucion).Last
+        D.RadGridView1.Rows(0).Cells(4).Value = 1
+        D.RadMenuItem1.PerformClick()
+        D.Close()
+        Dim R = Sql("select N_Shipper, Quantity_Complete, Part_Complete from Shipper_Dev where ID_Quotation=" & F)
+        Assert.Equal(1, CInt(R.Rows(0)("Quantity_Complete")))
+        Assert.Equal("Parcial", R.Rows(0)("Part_Complete"))
+        Assert.Equal(49D, Stock())
+        Lista.RadMenuItem3.PerformClick()
+        Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("ya tiene una Devolucion"))
+        Dim Dev = CType(Abrir("Devoluciones"), ViewAllDevolution)
+        Fila(Dev.RadGridView1, 0, R.Rows(0)("N_Shipper").ToString)
+        Dim Antes = Reportes()
+        Dev.RadMenuItem3.PerformClick()
+        Assert.Equal(Antes + 1, Reportes())
+    End Sub
+
+    ' Job 45: the legacy quotation asks for approval of its discount; an administrator's password
+    ' approves it and the discount is stored as a percent.
+    <Fact>
+    Public Sub CotizacionRapidaConDescuentoAutorizado()
+        Datos()
+        Dim C = CType(Abrir("Cotizacion Rapida"), Create_Quotation)
+        C.ComboBox1.Text = "Cliente Nueve"
+        C.Vendedor.SelectedValue = 1
+        C.txtMedida.Text = "9101"
+        Pantalla.Tecla(C.txtMedida, Keys.Enter)
+        C.QTY.Text = "2"
+        Pantalla.Tecla(C.QTY, Keys.Enter)
+        C.CheckBox1.Checked = True
+        C.Descuento.Text = "10"
+        Pantalla.Respuesta = DialogResult.Yes
+        Pantalla.AlAbrir("Autorization", Sub(f)
+                                             Dim A = CType(f, Autorization)
+                                             A.Usuario.SelectedValue = "1"
+                                             A.Clave.Text = "admin"
+                                             A.RadButton1.PerformClick()
+                                         End Sub)
+        Dim N = C.NCotizacion.Text
+        C.RadMenuItem1.PerformClick()
+        Assert.Equal(10D, Valor("select max(Discount) from Quotation where NQuotation=" & N))
+    End Sub
+
+    ' Job 53: a direct invoice takes its stock and advances the invoice number.
+    <Fact>
+    Public Sub FacturaDirecta()
+        Datos()
+        Dim S = CType(Abrir("Facturacion Directa"), CreateShipper)
+        Dim F = CInt(S.NFactura.Text)
+        S.Vendedor.SelectedValue = 1
+        S.txtBuscar.Text = "9101"
+        Pantalla.Tecla(S.txtBuscar, Keys.Enter)
+        Evento(S.dtgObject, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+        S.QTY.Text = "5"
+        Pantalla.Tecla(S.QTY, Keys.Enter)
+        S.RadMenuButtonItem1.PerformClick()
+        Assert.Equal(45D, Stock())
+        Assert.Equal(F + 1, CInt(Valor("select N_Shipper from Parameters")))
+    End Sub
+
+    ' Job 65: the cash desk pays a picked invoice with a cheque and cash.
+    <Fact>
+    Public Sub CajaPagaConChequeYEfectivo()
+        Datos()
+        Dim F = Factura(1)
+        Dim R = CType(Abrir("Registro de Caja"), RegistroCaja)
+        R.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells(1).Value) = F).Cells(0).Value = True
+        R.RadMenuItem2.PerformClick()
+        Dim P = MIBENIA.My.MyProject.Forms.Pago
+        P.CheckBox1.Checked = True
+        P.NCheque.Text = "77" : P.Banco.Text = "BAC" : P.Cuenta.Text = "1" : P.Valor.Text = "15"
+        Pantalla.Tecla(P.Valor, Keys.Enter)
+        P.CheckBox3.Checked = True
+        P.ValorEfectivo.Text = "100"
+        P.RadMenuItem1.PerformClick()
+        Assert.Equal(115D, Valor("select sum(Value_Payment) from Payment_Shipper where N_shipper=" & F))
+        Assert.Equal("77", Sql("select Check_Number from Payment_Shipper where Type_Payment='Cheque' and N_shipper=" & F).Rows(0)(0))
+    End Sub
+
+    ' Jobs 66-68: a proforma is listed, printed and invoiced as "Contado" through FormYesNo.
+    <Fact>
+    Public Sub ProformaListadaImpresaYFacturada()
+        Dim Bodega = Datos()
+        Sql("insert into Object (Serial, Part, Location, Quantity, idbusiness) values (9101, '9101', '" & Bodega & "', 5, 2)
+             insert into Shipper_Proforma (N_Shipper, Type_Shipper, ID_Client, IdCliente, Seller, Serial_Product, Quantity, ID_Business, Users)
+             select 99001, 1, 'HN-T9', ID, 1, 9101, 2, 2, '1' from Cliente where Cod_Client='HN-T9'")
+        Dim V = CType(Abrir("Proformas"), ViewProformas)
+        Fila(V.RadGridView2, 0, "99001")
+        Dim Antes = Reportes()
+        V.MenuPrintCoti.PerformClick()
+        Assert.Equal(Antes + 1, Reportes())
+        Pantalla.Respuesta = DialogResult.Yes
+        Pantalla.AlAbrir("FormYesNo", Sub(f)
+                                          f.Controls("cbTipoPago").Text = "Contado"
+                                          CType(f.Controls("SimpleButton1"), Button).PerformClick()
+                                      End Sub)
+        Pantalla.AlAbrir("Payments", Sub(f) f.Close())
+        V.MenuCrearFact.PerformClick()
+        Assert.Equal(53D, Stock())
+        Assert.Equal("Facturada", V.RadGridView2.Rows.First(Function(r) r.Cells(0).Value.ToString = "99001").Cells(8).Value)
+    End Sub
+
+    ' Wholesale price of a client for a product picked in BuscarProducto ("Mayorista").
+    <Fact>
+    Public Sub PrecioMayoristaDeCliente()
+        Datos()
+        Dim M = CType(Abrir("Precios Mayoristas"), AddDetailMayoreo)
+        M.ComboBox1.Text = "Cliente Nueve"
+        Pantalla.AlAbrir("BuscarProducto", Sub(f) CType(f, BuscarProducto).FunctionGetValueDoble_or_Click("9101"))
+        M.RadMenuItem1.PerformClick()
+        Assert.Equal("115", CDec(M.txtPrecio.Text).ToString("0"))
+        M.txtPrecio.Text = "90"
+        M.RadMenuItem2.PerformClick()
+        Assert.Equal(90D, Valor("select UNV from PartClientMayoreo P join Cliente C on C.ID=P.idCliente where C.Cod_Client='HN-T9' and P.Cod_Product=9101"))
     End Sub
 End Class
