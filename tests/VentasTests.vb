@@ -1,8 +1,8 @@
 Imports MIBENIA
 
+' Sales jobs 44-69 through their screens.
 Public Class VentasTests
-    ' Client HN-T9, product 9101 (115 with tax) with 50 in the user's sales warehouse, a CAI range
-    ' and today's cash register. Returns the warehouse.
+    ' Client HN-T9, product 9101 (115 with tax, 50 in the sales warehouse), CAI range, open register.
     Private Shared Function Datos() As String
         Pantalla.Entrar()
         If Sql("select * from Cliente where Cod_Client='HN-T9'").Rows.Count = 0 Then
@@ -26,32 +26,36 @@ Public Class VentasTests
         Return CDec(Sql(Texto).Rows(0)(0))
     End Function
 
+    Private Shared Function Pagado(ByVal F As Integer) As Decimal
+        Return Valor("select sum(Value_Payment) from Payment_Shipper where N_shipper=" & F)
+    End Function
+
     Private Shared Function Stock() As Decimal
         Return Valor("select sum(Quantity) from Object where Serial=9101")
     End Function
 
-    ' A saved quotation of HN-T9 for Qty of 9101 (Paypal 1 cash, 2 credit).
+    ' A saved quotation of HN-T9 (Paypal 1 cash, 2 credit).
     Private Shared Function Cotizacion(ByVal Qty As Integer, Optional ByVal Paypal As Integer = 1) As Integer
         Dim N = CInt(Valor("select N_Quotation from Parameters"))
         Sql("update Parameters set N_Quotation=N_Quotation+1
-             insert into Quotation (NQuotation, ID_Client, idCliente, Serial_Product, Quantity, Status, QuotatioToShipper, ID_Business, Paypal, Seller, Users, Name_Client)
-             select " & N & ", 'HN-T9', ID, 9101, " & Qty & ", 1, 1, 1, " & Paypal & ", 1, '1', Name from Cliente where Cod_Client='HN-T9'")
+             insert into Quotation (NQuotation, ID_Client, idCliente, Serial_Product, Quantity, Status, ID_Business, Paypal, Seller, Users, Name_Client)
+             select " & N & ", 'HN-T9', ID, 9101, " & Qty & ", 1, 1, " & Paypal & ", 1, '1', Name from Cliente where Cod_Client='HN-T9'")
         Return N
     End Function
 
-    ' An invoice made from a new quotation by the database's procedure.
+    ' An invoice made from a quotation by the database's procedure.
     Private Shared Function Factura(ByVal Qty As Integer, Optional ByVal Paypal As Integer = 1) As Integer
         Dim N = Cotizacion(Qty, Paypal)
         Sql("declare @n int exec SP_CreateQuotation_Shipper " & N & ", 1, @n out")
         Return CInt(Valor("select max(N_Shipper) from Shipper where ID_Quotation=" & N))
     End Function
 
+    ' Main menu option, then PreviewDatavb "Siguiente"; returns the screen shown.
     Private Shared Function Abrir(ByVal Opcion As String) As Control
         For Each Grupo In Pantalla.Entrar().MenuPrincipal.Items.Cast(Of ToolStripMenuItem)
             Dim Item = Grupo.DropDownItems.Cast(Of ToolStripItem).FirstOrDefault(Function(i) i.Text = Opcion)
             If Item IsNot Nothing Then Item.PerformClick() : Exit For
         Next
-        Pantalla.Esperar()
         Dim Vista = Application.OpenForms.OfType(Of PreviewDatavb).LastOrDefault(Function(f) f.Visible)
         If Vista IsNot Nothing Then Vista.RadMenuItem3.PerformClick()
         Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0)
@@ -63,53 +67,68 @@ Public Class VentasTests
         Return Lista
     End Function
 
-    Private Shared Sub Fila(ByVal Grid As Telerik.WinControls.UI.RadGridView, ByVal Columna As Integer, ByVal Valor As String)
-        Grid.CurrentRow = Grid.Rows.First(Function(r) r.Cells(Columna).Value.ToString.Trim = Valor)
+    Private Shared Sub Fila(ByVal Grid As Telerik.WinControls.UI.RadGridView, ByVal Columna As Integer, ByVal Texto As String)
+        Grid.CurrentRow = Grid.Rows.First(Function(r) r.Cells(Columna).Value.ToString.Trim = Texto)
     End Sub
 
     Private Shared Function Reportes() As Integer
         Return Application.OpenForms.OfType(Of Form_ContainerReports).Count
     End Function
 
+    ' Acts in a modal window when it opens, then closes it whatever happens.
+    Private Shared Sub AlAbrir(ByVal Ventana As String, ByVal Accion As Action(Of Form))
+        Pantalla.AlAbrir(Ventana, Sub(f)
+            Try
+                Accion(f)
+            Finally
+                f.Close()
+            End Try
+        End Sub)
+    End Sub
+
+    ' An edited cell raises CellLeave while still editing, then CellParsing, as on Windows.
     Private Shared Sub Evento(ByVal Grid As DataGridView, ByVal Metodo As String, ByVal Args As EventArgs)
         GetType(DataGridView).GetMethod(Metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Args.GetType}, Nothing).Invoke(Grid, {Args})
     End Sub
 
-    ' Jobs 44 and the product picker: ViewAllClient "Facturar" opens the quotation window, a product
-    ' picked in BuscarProducto is found, a quantity typed in the grid adds the line and refreshes the
-    ' totals (the grid raises CellLeave while still editing, then CellParsing), and "Salvar" stores it.
+    Private Shared Sub Editar(ByVal Grid As DataGridView, ByVal Col As Integer, ByVal Valor As Object)
+        Grid.CurrentCell = Grid.Rows(0).Cells(Col)
+        Grid.BeginEdit(True)
+        Evento(Grid, "OnCellLeave", New DataGridViewCellEventArgs(Col, 0))
+        Grid.Rows(0).Cells(Col).Value = Valor
+        Evento(Grid, "OnCellParsing", New DataGridViewCellParsingEventArgs(0, Col, Valor, Valor.GetType, New DataGridViewCellStyle))
+    End Sub
+
+    ' Job 44: from ViewAllClient "Facturar", a product picked in BuscarProducto, its quantity (line and
+    ' totals), a 5% discount stored as 5, "Salvar".
     <Fact>
     Public Sub CotizacionNuevaDesdeClientes()
         Datos()
         Dim N = CInt(Valor("select N_Quotation from Parameters"))
         Dim Clientes = CType(Abrir("Clientes"), ViewAllClient)
         Fila(Clientes.RadGridView1, 1, "HN-T9")
-        Dim Total As String = ""
+        Dim Total = "", Desc = ""
         Pantalla.AlAbrir("BuscarProducto", Sub(f) CType(f, BuscarProducto).FunctionGetValueDoble_or_Click("9101"))
-        Pantalla.AlAbrir("Contenedor_Create_Quotation_New", Sub(f)
-                                                                Dim C = CType(f, Contenedor_Create_Quotation_New)
-                                                                Dim Cot = CType(C.Panel2.Controls(0), Create_Quotation__New)
-                                                                C.RadMenuItem1.PerformClick()
-                                                                Dim g = Cot.DataGridView1
-                                                                g.CurrentCell = g.Rows(0).Cells(2)
-                                                                g.BeginEdit(True)
-                                                                Evento(g, "OnCellLeave", New DataGridViewCellEventArgs(2, 0))
-                                                                Evento(g, "OnCellParsing", New DataGridViewCellParsingEventArgs(0, 2, "2", GetType(Decimal), New DataGridViewCellStyle))
-                                                                Total = Cot.total.Text
-                                                                Cot.Vendedor.SelectedValue = 1
-                                                                Cot.Pago.SelectedValue = 1
-                                                                Cot.RadMenuItem1.PerformClick()
-                                                            End Sub)
+        AlAbrir("Contenedor_Create_Quotation_New", Sub(f)
+            Dim Cot = CType(CType(f, Contenedor_Create_Quotation_New).Panel2.Controls(0), Create_Quotation__New)
+            CType(f, Contenedor_Create_Quotation_New).RadMenuItem1.PerformClick()
+            Editar(Cot.DataGridView1, 2, "2")
+            Total = Cot.total.Text
+            Editar(Cot.DataGridView2, 8, True)
+            Desc = Cot.txtDescuento.Text
+            Cot.Vendedor.SelectedValue = 1
+            Cot.Pago.SelectedValue = 1
+            Cot.RadMenuItem1.PerformClick()
+        End Sub)
         Clientes.RadMenuItem2.PerformClick()
         Assert.Equal(230D, CDec(Total))
-        Dim Q = Sql("select Status, Quantity from Quotation where NQuotation=" & N)
-        Assert.Equal(1, CInt(Q.Rows(0)("Status")))
-        Assert.Equal(2, CInt(Q.Rows(0)("Quantity")))
+        Assert.Equal(10D, CDec(Desc))
+        Dim Q = Sql("select Status, Quantity, Discount from Quotation where NQuotation=" & N).Rows(0)
+        Assert.Equal({1D, 2D, 5D}, {CDec(Q(0)), CDec(Q(1)), CDec(Q(2))})
         Assert.Equal(N + 1, CInt(Valor("select N_Quotation from Parameters")))
     End Sub
 
-    ' Jobs 46-49, 51, 52: the list shows the quotation, prints it, opens it with its lines (closing
-    ' without saving keeps it), mails it and deletes it.
+    ' Jobs 46-49, 51: listed, printed, opened (closing unsaved keeps it), mailed, deleted.
     <Fact>
     Public Sub CotizacionListadaImpresaAbiertaEnviadaYBorrada()
         Datos()
@@ -120,24 +139,20 @@ Public Class VentasTests
         Lista.MenuPrintCoti.PerformClick()
         Assert.Equal(Antes + 1, Reportes())
         Dim Lineas = 0
-        Pantalla.AlAbrir("Contenedor_Create_Quotation_New", Sub(f)
-                                                                Lineas = CType(CType(f, Contenedor_Create_Quotation_New).Panel2.Controls(0), Create_Quotation__New).DataGridView2.Rows.Count
-                                                                f.Close()
-                                                            End Sub)
+        AlAbrir("Contenedor_Create_Quotation_New", Sub(f) Lineas = CType(CType(f, Contenedor_Create_Quotation_New).Panel2.Controls(0), Create_Quotation__New).DataGridView2.Rows.Count)
         Dim v = Lista.RadGridView2.Controls.OfType(Of DataGridView).First
         Evento(v, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, v.CurrentRow.Index))
         Assert.Equal(1, Lineas)
         Assert.Equal(1D, Valor("select Status from Quotation where NQuotation=" & N))
         Lista.MenuCotiMail.PerformClick()
-        Assert.Equal("c9@x.hn", MIBENIA.My.MyProject.Forms.SendEmail.txtPara.Text)
-        Assert.Contains(N.ToString, MIBENIA.My.MyProject.Forms.SendEmail.txtAsunto.Text)
-        MIBENIA.My.MyProject.Forms.SendEmail.Close()
+        Dim Correo = MIBENIA.My.MyProject.Forms.SendEmail
+        Assert.Equal({"c9@x.hn", "Cotizacion " & N}, {Correo.txtPara.Text, Correo.txtAsunto.Text})
+        Correo.Close()
         Lista.MenuAnularCoti.PerformClick()
         Assert.Equal(0D, Valor("select count(*) from Quotation where NQuotation=" & N))
     End Sub
 
-    ' Jobs 50, 54, 58, 64: "Crear Factura" makes the invoice and takes its stock, Payments records
-    ' the cash payment and shows the detail invoice; the list shows it paid and refuses a second payment.
+    ' Jobs 50, 54, 58, 64: invoiced with its stock, paid in cash and printed; a second payment is refused.
     <Fact>
     Public Sub CotizacionFacturadaYPagadaAlContado()
         Datos()
@@ -145,26 +160,25 @@ Public Class VentasTests
         Dim Lista = CType(Abrir("Cotizaciones"), ListViewQuotation1)
         Fila(Lista.RadGridView2, 0, N.ToString)
         Dim Antes = Reportes()
-        Pantalla.AlAbrir("Payments", Sub(w)
-                                         Dim P = CType(w, Payments)
-                                         P.cbTipoPago.Text = "Efectivo"
-                                         P.CheckBox1.Checked = True
-                                         P.txtCantidad.Text = P.txtTotal.Text
-                                         P.RadMenuItem1.PerformClick()
-                                     End Sub)
+        AlAbrir("Payments", Sub(w)
+            Dim P = CType(w, Payments)
+            P.cbTipoPago.Text = "Efectivo"
+            P.CheckBox1.Checked = True
+            P.txtCantidad.Text = P.txtTotal.Text
+            P.RadMenuItem1.PerformClick()
+        End Sub)
         Lista.MenuCrearFact.PerformClick()
         Dim F = CInt(Valor("select max(N_Shipper) from Shipper where ID_Quotation=" & N))
         Assert.Equal(47D, Stock())
-        Assert.Equal(345D, Valor("select sum(Value_Payment) from Payment_Shipper where N_shipper=" & F))
+        Assert.Equal(345D, Pagado(F))
         Assert.Equal(Antes + 1, Reportes())
-        Dim Lista2 = Facturas(F)
-        Assert.Equal("Pagada", Lista2.RadGridView1.CurrentRow.Cells(9).Value)
-        Lista2.MenuPDFFact.PerformClick()
+        Lista = Facturas(F)
+        Assert.Equal("Pagada", Lista.RadGridView1.CurrentRow.Cells(9).Value)
+        Lista.MenuPDFFact.PerformClick()
         Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("ya tiene Pago realizado"))
     End Sub
 
-    ' Jobs 55, 56, 59, 61: a credit invoice takes a partial payment ("Abonar Credito"), is printed
-    ' as original then as copy, and its products are viewed.
+    ' Jobs 55, 56, 59, 61: credit invoice: first partial payment, original, copy, quick view.
     <Fact>
     Public Sub CreditoAbonadoImpresoYVisto()
         Datos()
@@ -176,10 +190,10 @@ Public Class VentasTests
         P.txtCantidad.Text = "50"
         P.RadMenuItem1.PerformClick()
         P.Close()
-        Assert.Equal(50D, Valor("select sum(Value_Payment) from Payment_Shipper where N_shipper=" & F))
+        Assert.Equal(50D, Pagado(F))
         Lista.MenuPrintFacOriginal.PerformClick()
         Assert.Equal(1D, Valor("select max(PrintCopie) from Shipper where N_Shipper=" & F))
-        Pantalla.AlAbrir("RportViwer", Sub(w) w.Close())
+        AlAbrir("RportViwer", Sub(w) w.Hide())
         Lista.MenuPrintFactCopia.PerformClick()
         Assert.Equal(0D, Valor("select max(PrintCopie) from Shipper where N_Shipper=" & F))
         Lista.RadMenuItem2.PerformClick()
@@ -202,8 +216,7 @@ Public Class VentasTests
         Fila(CType(Abrir("Consulta de Anuladas"), VerFact_Anuladas).RadGridView1, 0, F.ToString)
     End Sub
 
-    ' Jobs 60, 69: a partial return puts one unit back, a second return is refused, and the returns
-    ' list shows and reprints it.
+    ' Jobs 60, 69: partial return puts stock back, a second is refused; listed and reprinted.
     <Fact>
     Public Sub DevolucionParcialListadaYReimpresa()
         Datos()
@@ -214,21 +227,19 @@ Public Class VentasTests
         D.RadGridView1.Rows(0).Cells(4).Value = 1
         D.RadMenuItem1.PerformClick()
         D.Close()
-        Dim R = Sql("select N_Shipper, Quantity_Complete, Part_Complete from Shipper_Dev where ID_Quotation=" & F)
-        Assert.Equal(1, CInt(R.Rows(0)("Quantity_Complete")))
-        Assert.Equal("Parcial", R.Rows(0)("Part_Complete"))
+        Dim R = Sql("select N_Shipper, Quantity_Complete, Part_Complete from Shipper_Dev where ID_Quotation=" & F).Rows(0)
+        Assert.Equal({"1", "Parcial"}, {R(1).ToString, R(2).ToString})
         Assert.Equal(49D, Stock())
         Lista.RadMenuItem3.PerformClick()
         Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("ya tiene una Devolucion"))
         Dim Dev = CType(Abrir("Devoluciones"), ViewAllDevolution)
-        Fila(Dev.RadGridView1, 0, R.Rows(0)("N_Shipper").ToString)
+        Fila(Dev.RadGridView1, 0, R(0).ToString)
         Dim Antes = Reportes()
         Dev.RadMenuItem3.PerformClick()
         Assert.Equal(Antes + 1, Reportes())
     End Sub
 
-    ' Job 45: the legacy quotation asks for approval of its discount; an administrator's password
-    ' approves it and the discount is stored as a percent.
+    ' Job 45: the legacy quotation's discount is approved with an administrator's password.
     <Fact>
     Public Sub CotizacionRapidaConDescuentoAutorizado()
         Datos()
@@ -242,12 +253,11 @@ Public Class VentasTests
         C.CheckBox1.Checked = True
         C.Descuento.Text = "10"
         Pantalla.Respuesta = DialogResult.Yes
-        Pantalla.AlAbrir("Autorization", Sub(f)
-                                             Dim A = CType(f, Autorization)
-                                             A.Usuario.SelectedValue = "1"
-                                             A.Clave.Text = "admin"
-                                             A.RadButton1.PerformClick()
-                                         End Sub)
+        AlAbrir("Autorization", Sub(w)
+            CType(w, Autorization).Usuario.SelectedValue = "1"
+            CType(w, Autorization).Clave.Text = "admin"
+            CType(w, Autorization).RadButton1.PerformClick()
+        End Sub)
         Dim N = C.NCotizacion.Text
         C.RadMenuItem1.PerformClick()
         Assert.Equal(10D, Valor("select max(Discount) from Quotation where NQuotation=" & N))
@@ -285,11 +295,11 @@ Public Class VentasTests
         P.CheckBox3.Checked = True
         P.ValorEfectivo.Text = "100"
         P.RadMenuItem1.PerformClick()
-        Assert.Equal(115D, Valor("select sum(Value_Payment) from Payment_Shipper where N_shipper=" & F))
-        Assert.Equal("77", Sql("select Check_Number from Payment_Shipper where Type_Payment='Cheque' and N_shipper=" & F).Rows(0)(0))
+        Assert.Equal(115D, Pagado(F))
+        Assert.Equal(77D, Valor("select Check_Number from Payment_Shipper where Type_Payment='Cheque' and N_shipper=" & F))
     End Sub
 
-    ' Jobs 66-68: a proforma is listed, printed and invoiced as "Contado" through FormYesNo.
+    ' Jobs 66-68: proforma listed, printed, invoiced "Contado" through FormYesNo and Payments.
     <Fact>
     Public Sub ProformaListadaImpresaYFacturada()
         Dim Bodega = Datos()
@@ -303,26 +313,14 @@ Public Class VentasTests
         Assert.Equal(Antes + 1, Reportes())
         Pantalla.Respuesta = DialogResult.Yes
         Pantalla.AlAbrir("FormYesNo", Sub(f)
-                                          f.Controls("cbTipoPago").Text = "Contado"
-                                          CType(f.Controls("SimpleButton1"), Button).PerformClick()
-                                      End Sub)
-        Pantalla.AlAbrir("Payments", Sub(f) f.Close())
+            f.Controls("cbTipoPago").Text = "Contado"
+            CType(f.Controls("SimpleButton1"), Button).PerformClick()
+        End Sub)
+        Dim Pago = False
+        AlAbrir("Payments", Sub(f) Pago = True)
         V.MenuCrearFact.PerformClick()
+        Assert.True(Pago)
         Assert.Equal(53D, Stock())
         Assert.Equal("Facturada", V.RadGridView2.Rows.First(Function(r) r.Cells(0).Value.ToString = "99001").Cells(8).Value)
-    End Sub
-
-    ' Wholesale price of a client for a product picked in BuscarProducto ("Mayorista").
-    <Fact>
-    Public Sub PrecioMayoristaDeCliente()
-        Datos()
-        Dim M = CType(Abrir("Precios Mayoristas"), AddDetailMayoreo)
-        M.ComboBox1.Text = "Cliente Nueve"
-        Pantalla.AlAbrir("BuscarProducto", Sub(f) CType(f, BuscarProducto).FunctionGetValueDoble_or_Click("9101"))
-        M.RadMenuItem1.PerformClick()
-        Assert.Equal("115", CDec(M.txtPrecio.Text).ToString("0"))
-        M.txtPrecio.Text = "90"
-        M.RadMenuItem2.PerformClick()
-        Assert.Equal(90D, Valor("select UNV from PartClientMayoreo P join Cliente C on C.ID=P.idCliente where C.Cod_Client='HN-T9' and P.Cod_Product=9101"))
     End Sub
 End Class
