@@ -40,6 +40,7 @@ Partial Class Contenedor_Create_Quotation_New
         Me.Title_Name1.Name = "Title_Name1"
         Me.Title_Name1.Size = New System.Drawing.Size(1126, 47)
         Me.Title_Name1.TabIndex = 0
+        Me.Title_Name1.Visible = False
         '
         'RadMenuItem1
         '

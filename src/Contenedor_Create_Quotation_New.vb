@@ -31,8 +31,8 @@ Partial Public Class Contenedor_Create_Quotation_New
     Private Sub Contenedor_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Visible Or Cotizacion IsNot Nothing Then Exit Sub
         If _OptionOperation = 99 Then NQuotation = CInt(NCotizacion.Text)
-        Cotizacion = New Create_Quotation__New With {.Cod_Cliente = Cod_Cliente, .Id_Cliente = Id_Cliente, .Dock = DockStyle.Fill}
-        Cotizacion.Title_Name1.Visible = False
+        ' The caller's title shows in the hosted control's own title bar.
+        Cotizacion = New Create_Quotation__New With {.Cod_Cliente = Cod_Cliente, .Id_Cliente = Id_Cliente, .Cliente_Titulo = Title_Name1.LblTituloVenta.Text, .Dock = DockStyle.Fill}
         Panel2.Controls.Add(Cotizacion)
         Cotizacion.CreateControl()
         If NQuotation > 0 Then Cotizacion.NCotizacion.Text = NQuotation.ToString
