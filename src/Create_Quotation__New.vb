@@ -131,7 +131,7 @@ Public Class Create_Quotation__New
                         Dim ID As Integer = 0
                         Select Case cboSelec.Value.ToString
                             Case "True"
-                                _Descuento = 0.05D
+                                _Descuento = 5D
                                 ID = DataGridView2.CurrentRow.Cells(1).Value
 
                             Case "False"
@@ -153,7 +153,7 @@ Public Class Create_Quotation__New
                         Dim ID As Integer = 0
                         Select Case cboSelec.Value.ToString
                             Case "True"
-                                _Descuento = 0.1D
+                                _Descuento = 10D
                                 ID = DataGridView2.CurrentRow.Cells(1).Value
 
                             Case "False"
@@ -201,6 +201,7 @@ Public Class Create_Quotation__New
 
                     If Qty > 0 Then
                         AddProductQuotation()
+                        Mostrar()
                     Else
                         _MSG.SetMessage("Debe Ingresar Cantidad Mayor a cero", True, "")
                     End If
@@ -256,7 +257,7 @@ Public Class Create_Quotation__New
         End If
     End Sub
 
-    Private Sub RadTextBox2_KeyDown(sender As Object, e As KeyEventArgs) Handles RadTextBox2.KeyDown
+    Friend Sub RadTextBox2_KeyDown(sender As Object, e As KeyEventArgs) Handles RadTextBox2.KeyDown
         If e.KeyCode = Keys.Enter And CheckBox1.Checked = False Then
             If RadTextBox2.Text.Length = 0 Then
                 _MSG.SetMessage("Es necesario ingresar una medida.", True, "")
@@ -278,6 +279,12 @@ Public Class Create_Quotation__New
                        " union all Select Codigo=Serial,Descripcion=Part " &
                        " from Object where Quantity>0 and Part like '%" & Replace(Kits, "'", "''") & "%'")
         End If
+        DataGridView1.DataSource = dtProduct
+    End Sub
+
+    Friend Sub Mostrar()
+        DataProduct(Me.NCotizacion.Text, Id_Cliente)
+        CalcMoney(Me.NCotizacion.Text)
     End Sub
 
     Private Sub DoSomeHardWork()
@@ -319,8 +326,8 @@ Public Class Create_Quotation__New
             Dim _dtViewMoney As New DataTable()
             _dtViewMoney = _SQL.Conect.SQLDataTable("Select Subtotal=Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15))), " &
                                                     " Imp=Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15, " &
-                                                    " Descuento= case when sum(isnull(Q.Discount,0))=0 then 0 else sum(round(((isnull(PD.UNV,0)/1.15)-isnull(Discount,0)*((isnull(PD.UNV,0)/1.15))),0)) end, " &
-                                                    " Total=Round(case when sum(isnull(Q.Discount,0))>0 then Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15)-sum(round(((isnull(PD.UNV,0)/1.15)-isnull(Discount,0)*((isnull(PD.UNV,0)/1.15))),2)) " &
+                                                    " Descuento= case when sum(isnull(Q.Discount,0))=0 then 0 else sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),0)) end, " &
+                                                    " Total=Round(case when sum(isnull(Q.Discount,0))>0 then Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15)-sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),2)) " &
                                                     " else Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15) end,2) " &
                                                     " from Quotation Q" &
                                                     " join Object O " &
@@ -347,8 +354,8 @@ Public Class Create_Quotation__New
             Dim _dtViewMoney As New DataTable()
             _dtViewMoney = _SQL.Conect.SQLDataTable("Select Subtotal=Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15))), " &
                                                     " Imp=Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))*0.15," &
-                                                    " Descuento= case when sum(isnull(Q.Discount,0))=0 then 0 else sum(round(((isnull(PD.UNV,0)/1.15)-isnull(Discount,0)*((isnull(PD.UNV,0)/1.15))),0)) end, " &
-                                                    " Total=Round(case when sum(isnull(Q.Discount,0))>0 then Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))*0.15)-sum(round(((isnull(PD.UNV,0)/1.15)-isnull(Discount,0)*((isnull(PD.UNV,0)/1.15))),2)) " &
+                                                    " Descuento= case when sum(isnull(Q.Discount,0))=0 then 0 else sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),0)) end, " &
+                                                    " Total=Round(case when sum(isnull(Q.Discount,0))>0 then Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))*0.15)-sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),2)) " &
                                                     " else Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity_Complete,0)*(isnull(PD.UNV,0)/1.15)))*0.15) end,2)" &
                                                     " from Quotation Q" &
                                                     " join Part_Kits O" &

@@ -102,10 +102,8 @@ Namespace Telerik.WinControls.UI
                 Return MyBase.Text
             End Get
             Set(value As String)
-                Try
-                    MyBase.Text = value
-                Catch ex As FormatException
-                End Try
+                Dim d As Date
+                If Date.TryParse(value, d) Then MyBase.Value = d
             End Set
         End Property
 
