@@ -47,6 +47,10 @@ Public Module Pantalla
     Public Function Entrar(Optional ByVal usuario As String = "1", Optional ByVal clave As String = "admin") As MIBENIA.Form1
         Preparar()
         Dim principal As MIBENIA.Form1 = MIBENIA.My.MyProject.Forms.Form1
+        ' Each test starts from the main window alone: what an earlier test left open is closed.
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If f IsNot principal Then f.Close()
+        Next
         If principal.MenuPrincipal.Items.Count = 0 Then
             principal.Show()
             Esperar()

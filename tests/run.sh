@@ -16,7 +16,7 @@ for i in $(seq 1 300); do grep -q ready tests/out/sqlserver.log && break; sleep 
 grep -q ready tests/out/sqlserver.log || { cat tests/out/sqlserver.log; exit 1; }
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 set +e
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x800x24" mono "$RUNNER" tests/bin/Release/net48/MIBENIA.Tests.dll -noshadow -xml tests/out/results.xml | tee tests/out/console.txt
+MONO_IOMAP=all timeout 1500 xvfb-run -a -s "-screen 0 1280x800x24" mono "$RUNNER" tests/bin/Release/net48/MIBENIA.Tests.dll -noshadow -verbose -xml tests/out/results.xml | tee tests/out/console.txt
 set -e
 python3 - <<'PY'
 import xml.etree.ElementTree as ET, sys
