@@ -37,33 +37,28 @@ Public Class BuscarProducto
         ' The _origen text given to the constructor decides which screen gets the code. An
         ' unmatched origin passes nothing and just closes.
         If _origen = "Cotizacion" Or _origen = "Devolucion" Then
-            Dim Quotes As New Contenedor_Create_Quotation_New
+            ' The code goes to the quotation screen that is open, or to the default instance.
+            Dim Quotes As Contenedor_Create_Quotation_New = If(Application.OpenForms.OfType(Of Contenedor_Create_Quotation_New).FirstOrDefault, Contenedor_Create_Quotation_New)
             Quotes.RadTextBox2.Text = Codigo
-
-            ' The value goes to the form's default instance, the one already shown, not to a new
-            ' instance.
-            Contenedor_Create_Quotation_New.RadTextBox2.Text = Codigo
-            Contenedor_Create_Quotation_New.RadTextBox2.Focus()
-            Contenedor_Create_Quotation_New.RadTextBox2.Refresh()
+            Quotes.RadTextBox2.Focus()
+            Quotes.RadTextBox2.Refresh()
 
         ElseIf _origen = "Productos" Then
-            Dim frm As New View_Product
             View_Product._codigoProducto = Codigo
 
         ElseIf _origen = "Recibo" Then
-            Dim Rp As New Receiving_Production
             Receiving_Production._codigoProducto = Codigo
 
         ElseIf _origen = "Mayorista" Then
-            Dim frm As New AddDetailMayoreo
             AddDetailMayoreo._codigoProducto = Codigo
 
         ElseIf _origen = "Transferencia" Then
-            Dim frm As New Add_Transfers("")
             Add_Transfers._codigoProducto = Codigo
 
         End If
 
+        ' OK tells the screen that opened this dialog that a code was picked.
+        Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
 

@@ -32,6 +32,7 @@ Partial Class ViewAllClient
         Me.RadMenuItem6 = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem4 = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem5 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem7 = New Telerik.WinControls.UI.RadMenuItem()
         Me.Title_Name1 = New MIBENIA.Title_Name()
         Me.SplitPanel2 = New Telerik.WinControls.UI.SplitPanel()
         Me.RadGridView1 = New Telerik.WinControls.UI.RadGridView()
@@ -81,7 +82,7 @@ Partial Class ViewAllClient
         '
         'RadMenu1
         '
-        Me.RadMenu1.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem1, Me.RadMenuItem2, Me.RadMenuItem3, Me.RadMenuItem6, Me.RadMenuItem4, Me.RadMenuItem5})
+        Me.RadMenu1.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem1, Me.RadMenuItem2, Me.RadMenuItem3, Me.RadMenuItem6, Me.RadMenuItem7, Me.RadMenuItem4, Me.RadMenuItem5})
         Me.RadMenu1.Location = New System.Drawing.Point(0, 48)
         Me.RadMenu1.Margin = New System.Windows.Forms.Padding(4)
         Me.RadMenu1.Name = "RadMenu1"
@@ -138,6 +139,13 @@ Partial Class ViewAllClient
         Me.RadMenuItem5.Name = "RadMenuItem5"
         Me.RadMenuItem5.Text = "Ver Cotizaciones"
         Me.RadMenuItem5.Visibility = Telerik.WinControls.ElementVisibility.Hidden
+        '
+        'RadMenuItem7
+        '
+        Me.RadMenuItem7.Font = New System.Drawing.Font("Segoe UI", 10.2!)
+        Me.RadMenuItem7.Image = My.Resources.Resources.account_balances
+        Me.RadMenuItem7.Name = "RadMenuItem7"
+        Me.RadMenuItem7.Text = "Estado de Cuenta"
         '
         'Title_Name1
         '
@@ -219,4 +227,5 @@ Partial Class ViewAllClient
     Friend WithEvents RadMenuItem5 As Telerik.WinControls.UI.RadMenuItem
     Friend WithEvents Title_Name1 As Title_Name
     Friend WithEvents RadMenuItem6 As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents RadMenuItem7 As Telerik.WinControls.UI.RadMenuItem
 End Class

@@ -164,7 +164,6 @@ Public Class ViewAllClient
     End Sub
 
     Private Sub RadMenuItem6_Click(sender As Object, e As EventArgs) Handles RadMenuItem6.Click
-        ' The grid is not refreshed after this dialog closes.
         Using _NewUserControl As New AddClient
             Using _Form As New System.Windows.Forms.Form With {.Width = _NewUserControl.Width, .Height = _NewUserControl.Height}
                 _NewUserControl._ViewAddClient = True
@@ -175,6 +174,13 @@ Public Class ViewAllClient
                 _Form.ShowDialog()
             End Using
         End Using
+        RadMenuItem1.PerformClick()
+    End Sub
+
+    Private Sub RadMenuItem7_Click(sender As Object, e As EventArgs) Handles RadMenuItem7.Click
+        If RadGridView1.CurrentRow Is Nothing Then Exit Sub
+        Dim Estado As New Estado_Cuenta With {.Cod_Client = CStr(RadGridView1.CurrentRow.Cells(1).Value).Trim}
+        Estado.Show()
     End Sub
 
 End Class
