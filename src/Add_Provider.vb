@@ -67,26 +67,20 @@ Partial Public Class Add_Provider
     End Sub
 
     ' CAIProveedor reads Label1 as the supplier when saving and as the CAI row when viewing, so a
-    ' viewed row cannot be saved again.
+    ' viewed row cannot be saved again. It hides itself after a save, so it is shown modeless.
     Private Sub AbrirCAI(ByVal Id As Integer, ByVal IsView As Integer)
-        Using Cai As New CAIProveedor
-            Cai.Label1.Text = Id.ToString
-            Cai._IsView = IsView
-            Cai._IDProveedor = _iDProveedor
-            Cai.RadMenuItem1.Enabled = IsView = 0
-            Cai.StartPosition = FormStartPosition.CenterScreen
-            Cai.ShowDialog()
-        End Using
-        VerCAI()
+        Dim Cai As New CAIProveedor With {._IsView = IsView, ._IDProveedor = _iDProveedor, .StartPosition = FormStartPosition.CenterScreen}
+        Cai.Label1.Text = Id.ToString
+        Cai.RadMenuItem1.Enabled = IsView = 0
+        AddHandler Cai.VisibleChanged, Sub() If Not IsDisposed Then VerCAI()
+        Cai.Show(FindForm)
     End Sub
 
     Private Sub RadMenuItem3_Click(sender As Object, e As EventArgs) Handles RadMenuItem3.Click
         If Not Guardado() Then Exit Sub
-        Using Extra As New InfoExtraProvider
-            Extra.lblCodProvider.Text = Codigo.Text.Trim
-            Extra.StartPosition = FormStartPosition.CenterScreen
-            Extra.ShowDialog()
-        End Using
+        Dim Extra As New InfoExtraProvider With {.StartPosition = FormStartPosition.CenterScreen}
+        Extra.lblCodProvider.Text = Codigo.Text.Trim
+        Extra.Show(FindForm)
     End Sub
 
     Private Function Guardado() As Boolean

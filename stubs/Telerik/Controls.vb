@@ -103,7 +103,7 @@ Namespace Telerik.WinControls.UI
             End Get
             Set(value As String)
                 Dim d As Date
-                If String.IsNullOrEmpty(value) OrElse Date.TryParse(value, d) Then MyBase.Text = value
+                If Date.TryParse(value, d) Then MyBase.Value = d
             End Set
         End Property
 

@@ -182,6 +182,9 @@ Namespace Telerik.WinControls.UI
                 c.Sync()
             Next
             If src Is Nothing Then Return
+            ' A DataSet (or its table) still in BeginInit is bound once the designer ends its init.
+            Dim Pendiente = If(TypeOf src Is DataSet, If(DirectCast(src, DataSet).Tables.Contains(member), CType(DirectCast(src, DataSet).Tables(member), ISupportInitializeNotification), CType(src, ISupportInitializeNotification)), Nothing)
+            If Pendiente IsNot Nothing AndAlso Not Pendiente.IsInitialized Then AddHandler Pendiente.Initialized, AddressOf Bind : Return
             Surface.DataMember = member
             Surface.DataSource = src
             ApplySort()

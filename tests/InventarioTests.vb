@@ -1,0 +1,117 @@
+Imports MIBENIA
+
+' Jobs 18-35: clients, suppliers, products, stock and kits, through the main window's options.
+Public Class InventarioTests
+    ' Clicks the main window's option and returns the screen it puts in the Container.
+    Private Shared Function Abrir(ByVal Opcion As String) As Control
+        Dim Principal = Pantalla.Entrar()
+        Principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).SelectMany(Function(g) g.DropDownItems.Cast(Of ToolStripItem)).First(Function(i) i.Text = Opcion).PerformClick()
+        Pantalla.Esperar()
+        Dim Vista = Application.OpenForms.OfType(Of PreviewDatavb).LastOrDefault
+        If Vista IsNot Nothing AndAlso Vista.Visible Then Vista.RadMenuItem3.PerformClick()
+        Return Pantalla_()
+    End Function
+
+    Private Shared Function Pantalla_() As Control
+        Pantalla.Esperar()
+        Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0)
+    End Function
+
+    Private Shared Sub Fila(ByVal Grid As Telerik.WinControls.UI.RadGridView, ByVal Columna As Integer, ByVal Valor As String)
+        Grid.CurrentRow = Grid.Rows.First(Function(r) Convert.ToString(r.Cells(Columna).Value).Trim = Valor)
+    End Sub
+
+    <Fact>
+    Public Sub AgregarEditarClienteYVerSuEstadoDeCuenta()
+        Dim Lista = CType(Abrir("Clientes"), ViewAllClient)
+        Dim Numero = CInt(Pantalla.Sql("select Cod_Client from Parameters").Rows(0)(0))
+        Lista.RadMenuItem3.PerformClick()
+        Dim Nuevo = CType(Pantalla_(), AddClient)
+        Nuevo.Nombre.Text = "Cliente Prueba 8"
+        Nuevo.Identidad.Text = "0801-1990-00008"
+        Nuevo.Credito.Text = "5000"
+        Nuevo.Formato.SelectedIndex = 1
+        Nuevo.RadMenuItem1.PerformClick()
+        Dim Codigo = "HN-" & Numero.ToString("0000000000")
+        Dim Cliente = Pantalla.Sql("select ID, Credito, FormatPrinted, Status from Cliente where Cod_Client='" & Codigo & "'").Rows(0)
+        Assert.Equal({5000D, 1, 1}, {CDec(Cliente(1)), CDec(Cliente(2)), CDec(Cliente(3))})
+        Assert.Equal(Numero + 1, CInt(Pantalla.Sql("select Cod_Client from Parameters").Rows(0)(0)))
+
+        ' Back in the list, edit the client: the list shows the new limit.
+        Lista = CType(Pantalla_(), ViewAllClient)
+        Fila(Lista.RadGridView1, 1, Codigo)
+        Pantalla.AlAbrir("", Sub(f)
+                                 Dim Editar = CType(f.Controls(0), AddClient)
+                                 Editar.Credito.Text = "7500"
+                                 Editar.RadMenuItem1.PerformClick()
+                             End Sub)
+        Lista.RadMenuItem6.PerformClick()
+        Fila(Lista.RadGridView1, 1, Codigo)
+        Assert.Equal(7500D, CDec(Lista.RadGridView1.CurrentRow.Cells(4).Value))
+
+        ' One issued invoice of 2 x 115 gives a balance of 230.
+        Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8801', 'Producto Cuenta', 115)
+                      insert into Object (Serial, Part, Location, Quantity) values (8801, '8801', 'B8', 3)
+                      insert into Shipper (N_Shipper, ID_Client, IdCliente, Serial_Product, Quantity, Status, Date_Shipper) values (880001, '" & Codigo & "', " & Cliente(0).ToString & ", 8801, 2, 'Emitida', GETDATE())")
+        Lista.RadMenuItem7.PerformClick()
+        Pantalla.Esperar()
+        Dim Estado = Application.OpenForms.OfType(Of Estado_Cuenta).Last
+        Assert.Equal("Cliente Prueba 8", Estado.Detalle_Cuenta1.Client.Text)
+        Assert.Equal(230D, CDec(Estado.Detalle_Cuenta1.Saldo.Text))
+        Assert.Equal(1, Estado.RadGridView1.Rows.Count)
+        Estado.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NuevoProveedorConCAIYContactos()
+        Dim Lista = CType(Abrir("Proveedores"), ViewAllProvider)
+        Pantalla.AlAbrir("", Sub(f)
+                                 Dim Nuevo = CType(f.Controls(0), Add_Provider)
+                                 Nuevo.Codigo.Text = "PRV8"
+                                 Nuevo.Empresa.Text = "Distribuidora Ocho"
+                                 Nuevo.RadMenuItem1.PerformClick()
+                                 Pantalla.AlAbrir("CAIProveedor", Sub(c)
+                                                                      Dim Cai = CType(c, CAIProveedor)
+                                                                      Cai.CAI.Text = "CAI-8-XYZ"
+                                                                      Cai.NumeroDesde.Text = "100"
+                                                                      Cai.NumeroHasta.Text = "900"
+                                                                      Cai.RadMenuItem1.PerformClick()
+                                                                  End Sub)
+                                 Nuevo.RadMenuItem2.PerformClick()
+                                 Pantalla.Esperar(30)
+                                 Pantalla.AlAbrir("InfoExtraProvider", Sub(c)
+                                                                           ' Typed into the grid's row for a new contact.
+                                                                           Dim Extra = CType(c, InfoExtraProvider), Celdas = CType(Extra.RadGridView1.Controls(0), DataGridView)
+                                                                           Celdas.CurrentCell = Celdas.Rows(0).Cells(1)
+                                                                           Celdas.BeginEdit(True)
+                                                                           Celdas.EditingControl.Text = "Ana Ocho"
+                                                                           Celdas.EndEdit()
+                                                                           Celdas.CurrentCell = Celdas.CurrentRow.Cells(2)
+                                                                           Celdas.BeginEdit(True)
+                                                                           Celdas.EditingControl.Text = "2222-8888"
+                                                                           Celdas.EndEdit()
+                                                                           Celdas.BindingContext(Celdas.DataSource, Celdas.DataMember).EndCurrentEdit()
+                                                                           Extra.RadMenuItem1.PerformClick()
+                                                                       End Sub)
+                                 Nuevo.RadMenuItem3.PerformClick()
+                                 Pantalla.Esperar(30)
+                                 f.Close()
+                             End Sub)
+        Lista.RadMenuItem1.PerformClick()
+        Dim Id = CInt(Pantalla.Sql("select ID from Provider where Code_Provider='PRV8'").Rows(0)(0))
+        Assert.Equal("CAI-8-XYZ", Pantalla.Sql("select CAI from Provider_DataCAI where ID_Proveedor=" & Id).Rows(0)(0))
+        Assert.Equal(1, Pantalla.Sql("select ID from Provider_DataExtra where Code_Provider='PRV8' and Name_Provider='Ana Ocho' and Phone_Provider='2222-8888'").Rows.Count)
+
+        ' Ver Detalle shows the saved supplier with its CAI range.
+        Lista.RadMenuItem4.PerformClick()
+        Fila(Lista.RadGridView1, 1, "PRV8")
+        Dim Visto As String = ""
+        Pantalla.AlAbrir("", Sub(f)
+                                 Dim Detalle = CType(f.Controls(0), Add_Provider)
+                                 Visto = Detalle.Empresa.Text & "/" & Detalle.RadGridView1.Rows.Count
+                                 f.Close()
+                             End Sub)
+        Lista.RadMenuItem2.PerformClick()
+        Assert.Equal("Distribuidora Ocho/1", Visto)
+    End Sub
+End Class
