@@ -114,4 +114,126 @@ Public Class InventarioTests
         Lista.RadMenuItem2.PerformClick()
         Assert.Equal("Distribuidora Ocho/1", Visto)
     End Sub
+
+    <Fact>
+    Public Sub ProductoNuevoSeBuscaYSuCostoPorProveedorSeCambia()
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Provider (Code_Provider, Name_Provider, Company, Type_Prov) values ('PRV81', 'Luis', 'Costos Ocho', 1)")
+        Dim Productos = CType(Abrir("Productos"), View_Product)
+        Productos.Codigo.Text = "8102"
+        Productos.Descripcion.Text = "Tornillo Ocho"
+        Productos.Precio.Text = "23"
+        Productos.Costo.Text = "10"
+        Productos.Proveedor.SelectedIndex = Productos.Proveedor.FindStringExact("Costos Ocho")
+        Productos.RadMenuItem2.PerformClick()
+        Assert.Equal(23D, CDec(Pantalla.Sql("select UNV from Part_Definition where Cod_Product='8102' and Status=1").Rows(0)(0)))
+
+        ' Buscar: the pick of BuscarProducto comes back to this screen.
+        Productos.RadMenuItem1.PerformClick()
+        Pantalla.AlAbrir("BuscarProducto", Sub(f)
+                                               Dim Buscar = CType(f, BuscarProducto)
+                                               Buscar.TextBox1.Text = "Tornillo Ocho"
+                                               Pantalla.Tecla(Buscar.TextBox1, Keys.Enter)
+                                               Buscar.GridView1.FocusedRowHandle = 0
+                                               Buscar.RadMenuItem1.PerformClick()
+                                           End Sub)
+        Productos.RadMenuItem3.PerformClick()
+        Assert.Equal({"8102", "Tornillo Ocho", "True"}, {Productos.Codigo.Text, Productos.Descripcion.Text, Productos.Codigo.ReadOnly.ToString})
+
+        ' Its cost from that supplier is changed in LogProvider.
+        Pantalla.AlAbrir("LogProvider", Sub(f)
+                                            Dim Costos = CType(f, LogProvider)
+                                            Costos.RadGridView1.CurrentRow = Costos.RadGridView1.Rows(0)
+                                            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Costos.RadGridView1, {EventArgs.Empty})
+                                            Costos.TextBox2.Text = "12.75"
+                                            Costos.RadMenuItem1.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        Productos.RadMenuItem4.PerformClick()
+        Assert.Equal(12.75D, CDec(Pantalla.Sql("select CostProduct from CostLogProvider where Part='8102'").Rows(0)(0)))
+    End Sub
+
+    Private Shared Function Cantidad(ByVal Serial As Integer) As Integer
+        Return CInt(Pantalla.Sql("select sum(Quantity) from Object where Serial=" & Serial).Rows(0)(0))
+    End Function
+
+    <Fact>
+    Public Sub RebajarYSumarInventario()
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Object (Serial, Part, Location, Quantity) values (8201, '8201', 'B8', 10)
+                      insert into Audit_trial (Serial, Part, To_From, Description, Quantity, Users) values (8201, '8201', 'B8', 'Ingreso', 10, '1')")
+        Dim Ajuste = CType(Abrir("Ajustar Inventario"), Adjust_Inventory)
+        Ajuste.ComboBox1.SelectedIndex = Ajuste.ComboBox1.FindStringExact("8201")
+        Ajuste.Qty.Text = "3"
+        Ajuste.Razon.Text = "Dañado ocho"
+        Pantalla.Respuesta = DialogResult.Yes
+        Ajuste.RadMenuItem1.PerformClick()
+        Assert.Equal(7, Cantidad(8201))
+        Assert.Equal(7, CInt(Pantalla.Sql("select Quantity from Audit_trial where Serial=8201 and Description='Dañado ocho'").Rows(0)(0)))
+
+        Ajuste.RadTextBox2.Text = "8201"
+        Pantalla.Tecla(Ajuste.RadTextBox2, Keys.Enter)
+        Ajuste.RadGridView1.CurrentRow = Ajuste.RadGridView1.Rows(0)
+        Ajuste.RadTextBox1.Text = "5"
+        Ajuste.RadMenuItem2.PerformClick()
+        Assert.Equal(12, Cantidad(8201))
+    End Sub
+
+    <Fact>
+    Public Sub CambiarCantidadDeUnSerialConEspera()
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8202', 'Cable Ocho', 50)
+                      insert into Object (Serial, Part, Location, Description, Quantity) values (8202, '8202', 'B8', 'Cable Ocho', 9)")
+        Dim Cambio = CType(Abrir("Cambiar Inventario"), CambiarInventario)
+        Cambio.txtSerial.Text = "8202"
+        Pantalla.Tecla(Cambio.txtSerial, Keys.Enter)
+        Assert.Equal("Cable Ocho", Cambio.lblNombre.Text)
+        Cambio.Quantity.Text = "40"
+        Pantalla.Respuesta = DialogResult.Yes
+        Cambio.RadMenuItem2.PerformClick()
+        Assert.Equal(40, Cantidad(8202))
+        Assert.Contains("Cambio fue aplicado, de forma exitosa.", Pantalla.Mensajes)
+        Assert.Empty(Application.OpenForms.OfType(Of WaitFormPOSTrax))
+    End Sub
+
+    <Fact>
+    Public Sub VerInventarioPorProductoYUbicacion()
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8203', 'Foco Ocho', 20)
+                      insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'B8', 5)
+                      insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'B8', 3)
+                      insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'T8', 2)")
+        Dim Consulta = CType(Abrir("Ver Inventario"), ObjectQuery)
+        Consulta.RadTextBox1.Text = "Foco Ocho"
+        Pantalla.Tecla(Consulta.RadTextBox1, Keys.Enter)
+        Assert.Equal({"B8=8", "T8=2"}, Consulta.RadGridView1.Rows.Select(Function(r) r.Cells(2).Value.ToString & "=" & r.Cells(3).Value.ToString))
+    End Sub
+
+    <Fact>
+    Public Sub CrearKitYVerloEnLaListaDeKits()
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8204', 'Llanta Ocho', 80)")
+        Dim Kit = CType(Abrir("Generar Kits"), GenerateKit)
+        Kit.ComboBox1.Text = "KIT8"
+        Kit.RadButton3.PerformClick()
+        Kit.TextBox1.Text = "8204"
+        Pantalla.Tecla(Kit.TextBox1, Keys.Enter)
+        Kit.DataGridView1.Rows(0).Cells(2).Value = True
+        Kit.RadButton1.PerformClick()
+        Kit.RadMenuItem1.PerformClick()
+        Assert.Equal(1, CInt(Pantalla.Sql("select Status from Part_Kits where Part_KitFather='KIT8'").Rows(0)(0)))
+
+        ' The quotation screen's "Factura con Kit" shows the kits.
+        Dim Kits As New List(Of String)
+        Pantalla.AlAbrir("ViewAllKits", Sub(f)
+                                            Kits.AddRange(CType(f, ViewAllKits).RadGridView1.Rows.Select(Function(r) r.Cells(0).Value.ToString & "/" & r.Cells(1).Value.ToString))
+                                            f.Close()
+                                        End Sub)
+        Using Host As New Form, Cotizacion As New Create_Quotation__New
+            Host.Controls.Add(Cotizacion)
+            Host.Show()
+            Cotizacion.CheckBox1.Checked = True
+        End Using
+        Assert.Contains("KIT8/Llanta Ocho", Kits)
+    End Sub
 End Class
