@@ -256,7 +256,7 @@ Partial Class AddClient
         Me.Controls.Add(Me.RadMenu1)
         Me.Controls.Add(Me.Panel1)
         Me.Name = "AddClient"
-        Me.Size = New System.Drawing.Size(560, 440)
+        Me.Size = New System.Drawing.Size(560, 470)
         Me.Panel1.ResumeLayout(False)
         CType(Me.RadMenu1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

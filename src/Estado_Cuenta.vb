@@ -33,6 +33,8 @@ Public Class Estado_Cuenta
     End Sub
 
     Private Sub RadMenuItem2_Click(sender As Object, e As EventArgs) Handles RadMenuItem2.Click
+        ' RportViwer has no case for "Estado_Cuenta_Cliente" (and there is no such .rpt): the viewer
+        ' opens empty, with no report and no message.
         RportViwer.NameParameter1 = Cod_Client
         RportViwer.NameReport = "Estado_Cuenta_Cliente"
         RportViwer.Show()

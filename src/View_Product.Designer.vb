@@ -246,7 +246,7 @@ Partial Class View_Product
         '
         'RadGridView1
         '
-        Me.RadGridView1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RadGridView1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.RadGridView1.Location = New System.Drawing.Point(0, 270)
         Me.RadGridView1.MasterTemplate.AllowAddNewRow = False
         Me.RadGridView1.MasterTemplate.AutoSizeColumnsMode = Telerik.WinControls.UI.GridViewAutoSizeColumnsMode.Fill

@@ -41,10 +41,10 @@ Public Class InventarioTests
         Lista = CType(Pantalla_(), ViewAllClient)
         Fila(Lista.RadGridView1, 1, Codigo)
         Pantalla.AlAbrir("", Sub(f)
-                                 Dim Editar = CType(f.Controls(0), AddClient)
-                                 Editar.Credito.Text = "7500"
-                                 Editar.RadMenuItem1.PerformClick()
-                             End Sub)
+            Dim Editar = CType(f.Controls(0), AddClient)
+            Editar.Credito.Text = "7500"
+            Editar.RadMenuItem1.PerformClick()
+        End Sub)
         Lista.RadMenuItem6.PerformClick()
         Fila(Lista.RadGridView1, 1, Codigo)
         Assert.Equal(7500D, CDec(Lista.RadGridView1.CurrentRow.Cells(4).Value))
@@ -62,41 +62,43 @@ Public Class InventarioTests
         Estado.Close()
     End Sub
 
+    ' Types a value into a cell of a grid, as the user does.
+    Private Shared Sub Escribir(ByVal Celdas As DataGridView, ByVal Columna As Integer, ByVal Texto As String)
+        Celdas.CurrentCell = Celdas.CurrentRow.Cells(Columna)
+        Celdas.BeginEdit(True)
+        Celdas.EditingControl.Text = Texto
+        Celdas.EndEdit()
+    End Sub
+
     <Fact>
     Public Sub NuevoProveedorConCAIYContactos()
         Dim Lista = CType(Abrir("Proveedores"), ViewAllProvider)
         Pantalla.AlAbrir("", Sub(f)
-                                 Dim Nuevo = CType(f.Controls(0), Add_Provider)
-                                 Nuevo.Codigo.Text = "PRV8"
-                                 Nuevo.Empresa.Text = "Distribuidora Ocho"
-                                 Nuevo.RadMenuItem1.PerformClick()
-                                 Pantalla.AlAbrir("CAIProveedor", Sub(c)
-                                                                      Dim Cai = CType(c, CAIProveedor)
-                                                                      Cai.CAI.Text = "CAI-8-XYZ"
-                                                                      Cai.NumeroDesde.Text = "100"
-                                                                      Cai.NumeroHasta.Text = "900"
-                                                                      Cai.RadMenuItem1.PerformClick()
-                                                                  End Sub)
-                                 Nuevo.RadMenuItem2.PerformClick()
-                                 Pantalla.Esperar(30)
-                                 Pantalla.AlAbrir("InfoExtraProvider", Sub(c)
-                                                                           ' Typed into the grid's row for a new contact.
-                                                                           Dim Extra = CType(c, InfoExtraProvider), Celdas = CType(Extra.RadGridView1.Controls(0), DataGridView)
-                                                                           Celdas.CurrentCell = Celdas.Rows(0).Cells(1)
-                                                                           Celdas.BeginEdit(True)
-                                                                           Celdas.EditingControl.Text = "Ana Ocho"
-                                                                           Celdas.EndEdit()
-                                                                           Celdas.CurrentCell = Celdas.CurrentRow.Cells(2)
-                                                                           Celdas.BeginEdit(True)
-                                                                           Celdas.EditingControl.Text = "2222-8888"
-                                                                           Celdas.EndEdit()
-                                                                           Celdas.BindingContext(Celdas.DataSource, Celdas.DataMember).EndCurrentEdit()
-                                                                           Extra.RadMenuItem1.PerformClick()
-                                                                       End Sub)
-                                 Nuevo.RadMenuItem3.PerformClick()
-                                 Pantalla.Esperar(30)
-                                 f.Close()
-                             End Sub)
+            Dim Nuevo = CType(f.Controls(0), Add_Provider)
+            Nuevo.Codigo.Text = "PRV8"
+            Nuevo.Empresa.Text = "Distribuidora Ocho"
+            Nuevo.RadMenuItem1.PerformClick()
+            Pantalla.AlAbrir("CAIProveedor", Sub(c)
+                Dim Cai = CType(c, CAIProveedor)
+                Cai.CAI.Text = "CAI-8-XYZ"
+                Cai.NumeroDesde.Text = "100"
+                Cai.NumeroHasta.Text = "900"
+                Cai.RadMenuItem1.PerformClick()
+            End Sub)
+            Nuevo.RadMenuItem2.PerformClick()
+            Pantalla.Esperar(30)
+            Pantalla.AlAbrir("InfoExtraProvider", Sub(c)
+                Dim Extra = CType(c, InfoExtraProvider), Celdas = CType(Extra.RadGridView1.Controls(0), DataGridView)
+                Celdas.CurrentCell = Celdas.Rows(0).Cells(1)
+                Escribir(Celdas, 1, "Ana Ocho")
+                Escribir(Celdas, 2, "2222-8888")
+                Celdas.BindingContext(Celdas.DataSource, Celdas.DataMember).EndCurrentEdit()
+                Extra.RadMenuItem1.PerformClick()
+            End Sub)
+            Nuevo.RadMenuItem3.PerformClick()
+            Pantalla.Esperar(30)
+            f.Close()
+        End Sub)
         Lista.RadMenuItem1.PerformClick()
         Dim Id = CInt(Pantalla.Sql("select ID from Provider where Code_Provider='PRV8'").Rows(0)(0))
         Assert.Equal("CAI-8-XYZ", Pantalla.Sql("select CAI from Provider_DataCAI where ID_Proveedor=" & Id).Rows(0)(0))
@@ -107,10 +109,10 @@ Public Class InventarioTests
         Fila(Lista.RadGridView1, 1, "PRV8")
         Dim Visto As String = ""
         Pantalla.AlAbrir("", Sub(f)
-                                 Dim Detalle = CType(f.Controls(0), Add_Provider)
-                                 Visto = Detalle.Empresa.Text & "/" & Detalle.RadGridView1.Rows.Count
-                                 f.Close()
-                             End Sub)
+            Dim Detalle = CType(f.Controls(0), Add_Provider)
+            Visto = Detalle.Empresa.Text & "/" & Detalle.RadGridView1.Rows.Count
+            f.Close()
+        End Sub)
         Lista.RadMenuItem2.PerformClick()
         Assert.Equal("Distribuidora Ocho/1", Visto)
     End Sub
@@ -131,24 +133,24 @@ Public Class InventarioTests
         ' Buscar: the pick of BuscarProducto comes back to this screen.
         Productos.RadMenuItem1.PerformClick()
         Pantalla.AlAbrir("BuscarProducto", Sub(f)
-                                               Dim Buscar = CType(f, BuscarProducto)
-                                               Buscar.TextBox1.Text = "Tornillo Ocho"
-                                               Pantalla.Tecla(Buscar.TextBox1, Keys.Enter)
-                                               Buscar.GridView1.FocusedRowHandle = 0
-                                               Buscar.RadMenuItem1.PerformClick()
-                                           End Sub)
+            Dim Buscar = CType(f, BuscarProducto)
+            Buscar.TextBox1.Text = "Tornillo Ocho"
+            Pantalla.Tecla(Buscar.TextBox1, Keys.Enter)
+            Buscar.GridView1.FocusedRowHandle = 0
+            Buscar.RadMenuItem1.PerformClick()
+        End Sub)
         Productos.RadMenuItem3.PerformClick()
         Assert.Equal({"8102", "Tornillo Ocho", "True"}, {Productos.Codigo.Text, Productos.Descripcion.Text, Productos.Codigo.ReadOnly.ToString})
 
         ' Its cost from that supplier is changed in LogProvider.
         Pantalla.AlAbrir("LogProvider", Sub(f)
-                                            Dim Costos = CType(f, LogProvider)
-                                            Costos.RadGridView1.CurrentRow = Costos.RadGridView1.Rows(0)
-                                            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Costos.RadGridView1, {EventArgs.Empty})
-                                            Costos.TextBox2.Text = "12.75"
-                                            Costos.RadMenuItem1.PerformClick()
-                                            f.Close()
-                                        End Sub)
+            Dim Costos = CType(f, LogProvider)
+            Costos.RadGridView1.CurrentRow = Costos.RadGridView1.Rows(0)
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Costos.RadGridView1, {EventArgs.Empty})
+            Costos.TextBox2.Text = "12.75"
+            Costos.RadMenuItem1.PerformClick()
+            f.Close()
+        End Sub)
         Productos.RadMenuItem4.PerformClick()
         Assert.Equal(12.75D, CDec(Pantalla.Sql("select CostProduct from CostLogProvider where Part='8102'").Rows(0)(0)))
     End Sub
@@ -226,9 +228,9 @@ Public Class InventarioTests
         ' The quotation screen's "Factura con Kit" shows the kits.
         Dim Kits As New List(Of String)
         Pantalla.AlAbrir("ViewAllKits", Sub(f)
-                                            Kits.AddRange(CType(f, ViewAllKits).RadGridView1.Rows.Select(Function(r) r.Cells(0).Value.ToString & "/" & r.Cells(1).Value.ToString))
-                                            f.Close()
-                                        End Sub)
+            Kits.AddRange(CType(f, ViewAllKits).RadGridView1.Rows.Select(Function(r) r.Cells(0).Value.ToString & "/" & r.Cells(1).Value.ToString))
+            f.Close()
+        End Sub)
         Using Host As New Form, Cotizacion As New Create_Quotation__New
             Host.Controls.Add(Cotizacion)
             Host.Show()
