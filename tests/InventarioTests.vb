@@ -2,6 +2,7 @@ Imports MIBENIA
 
 ' Jobs 18-35: clients, suppliers, products, stock and kits, through the main window's options.
 Public Class InventarioTests
+    Private Const Oculto = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
     ' Clicks the main window's option and returns the screen it puts in the Container.
     Private Shared Function Abrir(ByVal Opcion As String) As Control
         Dim Principal = Pantalla.Entrar()
@@ -37,8 +38,15 @@ Public Class InventarioTests
         Assert.Equal({5000D, 1, 1}, {CDec(Cliente(1)), CDec(Cliente(2)), CDec(Cliente(3))})
         Assert.Equal(Numero + 1, CInt(Pantalla.Sql("select Cod_Client from Parameters").Rows(0)(0)))
 
-        ' Back in the list, edit the client: the list shows the new limit.
+        ' Back in the list: export it to a folder, then edit the client and the list shows the new limit.
         Lista = CType(Pantalla_(), ViewAllClient)
+        Dim Carpeta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath, "inventario8")).FullName
+        Pantalla.AlAbrir("", Sub(f)
+            CType(f.GetType.GetField("owner", Oculto).GetValue(f), FolderBrowserDialog).SelectedPath = Carpeta
+            f.DialogResult = DialogResult.OK
+        End Sub)
+        Lista.RadMenuItem4.PerformClick()
+        Assert.Contains(",Cliente Prueba 8,0801-1990-00008,5000", IO.File.ReadAllText(IO.Path.Combine(Carpeta, "Producto.csv")))
         Fila(Lista.RadGridView1, 1, Codigo)
         Pantalla.AlAbrir("", Sub(f)
             Dim Editar = CType(f.Controls(0), AddClient)
@@ -51,8 +59,8 @@ Public Class InventarioTests
 
         ' One issued invoice of 2 x 115 gives a balance of 230.
         Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8801', 'Producto Cuenta', 115)
-                      insert into Object (Serial, Part, Location, Quantity) values (8801, '8801', 'B8', 3)
-                      insert into Shipper (N_Shipper, ID_Client, IdCliente, Serial_Product, Quantity, Status, Date_Shipper) values (880001, '" & Codigo & "', " & Cliente(0).ToString & ", 8801, 2, 'Emitida', GETDATE())")
+            insert into Object (Serial, Part, Location, Quantity) values (8801, '8801', 'B8', 3)
+            insert into Shipper (N_Shipper, ID_Client, IdCliente, Serial_Product, Quantity, Status, Date_Shipper) values (880001, '" & Codigo & "', " & Cliente(0).ToString & ", 8801, 2, 'Emitida', GETDATE())")
         Lista.RadMenuItem7.PerformClick()
         Pantalla.Esperar()
         Dim Estado = Application.OpenForms.OfType(Of Estado_Cuenta).Last
@@ -146,7 +154,7 @@ Public Class InventarioTests
         Pantalla.AlAbrir("LogProvider", Sub(f)
             Dim Costos = CType(f, LogProvider)
             Costos.RadGridView1.CurrentRow = Costos.RadGridView1.Rows(0)
-            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Costos.RadGridView1, {EventArgs.Empty})
+            GetType(Control).GetMethod("OnDoubleClick", Oculto).Invoke(Costos.RadGridView1, {EventArgs.Empty})
             Costos.TextBox2.Text = "12.75"
             Costos.RadMenuItem1.PerformClick()
             f.Close()
@@ -163,7 +171,7 @@ Public Class InventarioTests
     Public Sub RebajarYSumarInventario()
         Pantalla.Entrar()
         Pantalla.Sql("insert into Object (Serial, Part, Location, Quantity) values (8201, '8201', 'B8', 10)
-                      insert into Audit_trial (Serial, Part, To_From, Description, Quantity, Users) values (8201, '8201', 'B8', 'Ingreso', 10, '1')")
+            insert into Audit_trial (Serial, Part, To_From, Description, Quantity, Users) values (8201, '8201', 'B8', 'Ingreso', 10, '1')")
         Dim Ajuste = CType(Abrir("Ajustar Inventario"), Adjust_Inventory)
         Ajuste.ComboBox1.SelectedIndex = Ajuste.ComboBox1.FindStringExact("8201")
         Ajuste.Qty.Text = "3"
@@ -185,7 +193,7 @@ Public Class InventarioTests
     Public Sub CambiarCantidadDeUnSerialConEspera()
         Pantalla.Entrar()
         Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8202', 'Cable Ocho', 50)
-                      insert into Object (Serial, Part, Location, Description, Quantity) values (8202, '8202', 'B8', 'Cable Ocho', 9)")
+            insert into Object (Serial, Part, Location, Description, Quantity) values (8202, '8202', 'B8', 'Cable Ocho', 9)")
         Dim Cambio = CType(Abrir("Cambiar Inventario"), CambiarInventario)
         Cambio.txtSerial.Text = "8202"
         Pantalla.Tecla(Cambio.txtSerial, Keys.Enter)
@@ -202,9 +210,9 @@ Public Class InventarioTests
     Public Sub VerInventarioPorProductoYUbicacion()
         Pantalla.Entrar()
         Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8203', 'Foco Ocho', 20)
-                      insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'B8', 5)
-                      insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'B8', 3)
-                      insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'T8', 2)")
+            insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'B8', 5)
+            insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'B8', 3)
+            insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'T8', 2)")
         Dim Consulta = CType(Abrir("Ver Inventario"), ObjectQuery)
         Consulta.RadTextBox1.Text = "Foco Ocho"
         Pantalla.Tecla(Consulta.RadTextBox1, Keys.Enter)
