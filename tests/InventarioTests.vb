@@ -97,6 +97,7 @@ Public Class InventarioTests
             Pantalla.Esperar(30)
             Pantalla.AlAbrir("InfoExtraProvider", Sub(c)
                 Dim Extra = CType(c, InfoExtraProvider), Celdas = CType(Extra.RadGridView1.Controls(0), DataGridView)
+                Extra.RadGridView1.Rows.AddNew()
                 Celdas.CurrentCell = Celdas.Rows(0).Cells(1)
                 Escribir(Celdas, 1, "Ana Ocho")
                 Escribir(Celdas, 2, "2222-8888")
