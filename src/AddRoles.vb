@@ -41,8 +41,9 @@ Public Class AddRoles
         ' name.
         If _iResult = True Then
             TextBox1.Text = ""
-            Dim Form As New View_Access
-            Form.LoadRol()
+            For Each Form In My.Forms.Container.Panel1.Controls.OfType(Of View_Access)()
+                Form.LoadRol()
+            Next
         End If
     End Sub
 End Class

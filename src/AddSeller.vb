@@ -81,7 +81,7 @@ Public Class AddSeller
 
                 If Clave.Text.Length > 0 Then
                     Ingreso = _SQL.Conect.SQLCommand("Insert into Users (Users,Password,NextChangePaswords,Status,IsFirtsTime) 
-                                              values ('" & SqlText(Cod_Employe.Text) & "','" & SqlText(_Encry.encryptMe(Clave.Text.ToString())) & "',DATEADD(dd,30,GETDATE()),'True',0)")
+                                              values ('" & SqlText(Cod_Employe.Text) & "','" & SqlText(_Encry.encryptMe(Clave.Text.ToString())) & "',DATEADD(dd,30,GETDATE()),0,0)")
                 End If
             Else
                 _SQL.Conect.SQLCommand("update Employe set  Name='" & SqlText(Nombre.Text.ToString()) & "',Email='" & SqlText(txtEmail.Text.ToString()) & "'  ,LastName='" & SqlText(Apellido.Text.ToString()) & "',Identidad='" & SqlText(Identidad.Text) & "',Phone='" & SqlText(Telefo.Text.ToString()) & "' where Cod_Empleoye='" & SqlText(Cod_Employe.Text) & "'")

@@ -19,10 +19,10 @@ Public Class View_Access
             ' Passing 0 makes AddRoles insert a new role instead of updating one.
             Dim f = New AddRoles(Convert.ToInt32(0))
             ' The container is sized to the control before the control is placed in it.
-            My.Forms.Container.Width = f.Width
-            My.Forms.Container.Height = f.Height
-            My.Forms.Container.AbrirControlUserInPanel(f)
-            My.Forms.Container.Show()
+            DisplayWindows.Width = f.Width
+            DisplayWindows.Height = f.Height
+            DisplayWindows.AbrirControlUserInPanel(f)
+            DisplayWindows.Show()
         Catch ex As Exception
 
         End Try
@@ -31,10 +31,10 @@ Public Class View_Access
     Private Sub RadMenuItem2_Click(sender As Object, e As EventArgs) Handles RadMenuItem2.Click
         ' The hidden idnumber of the selected row makes AddRoles load and rename that role.
         Dim f = New AddRoles(Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value))
-        My.Forms.Container.Width = f.Width
-        My.Forms.Container.Height = f.Height
-        My.Forms.Container.AbrirControlUserInPanel(f)
-        My.Forms.Container.Show()
+        DisplayWindows.Width = f.Width
+        DisplayWindows.Height = f.Height
+        DisplayWindows.AbrirControlUserInPanel(f)
+        DisplayWindows.Show()
     End Sub
 
     Private Sub RadMenuItem3_Click(sender As Object, e As EventArgs) Handles RadMenuItem3.Click

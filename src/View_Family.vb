@@ -8,10 +8,10 @@ Public Class View_Family
     Private Opcion As Integer
     Private Ingreso As Boolean
     Private fmrFamily As New Family_Tor
-    Private Sub LoadFormAddoredit()
+    Private Sub LoadFormAddoredit(Optional ByVal ID As Integer = 0)
         Try
             Dim frmDispla As New Title_Name
-            Dim frmOrderPurchase As New Family_Tor
+            Dim frmOrderPurchase As New Family_Tor With {.ID = ID}
             frmDispla.LblTituloVenta.Text = "Registro de Tipos de Productos"
             ' The shared window takes the entry form's size before the form is placed in it.
             DisplayWindows.Width = frmOrderPurchase.Width
@@ -52,7 +52,6 @@ Public Class View_Family
     Private Sub RadMenuItem3_Click(sender As Object, e As EventArgs) Handles RadMenuItem3.Click
         ' Nothing is selected when the grid is empty, so editing does nothing.
         If RadGridView1.CurrentRow Is Nothing Then Return
-        fmrFamily.ID = Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value)
-        LoadFormAddoredit()
+        LoadFormAddoredit(Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value))
     End Sub
 End Class

@@ -145,7 +145,12 @@ Namespace Telerik.WinControls.UI
 
         ''' <summary>Makes the columns for the data (unless the designer gave them), shows them and binds.</summary>
         Friend Sub Bind()
-            Dim src = MasterTemplate.DataSource, member = MasterTemplate.DataMember
+            Dim src = MasterTemplate.DataSource, member = MasterTemplate.DataMember, init = TryCast(src, ISupportInitializeNotification)
+            ' A designer DataSet adds its tables at its own EndInit, which comes after the grid's.
+            If init IsNot Nothing AndAlso Not init.IsInitialized Then
+                AddHandler init.Initialized, Sub(o, e) Bind()
+                Return
+            End If
             Surface.DataSource = Nothing
             Surface.Columns.Clear()
             Dim cols = Columns
