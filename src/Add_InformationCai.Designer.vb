@@ -31,8 +31,10 @@ Partial Class Add_InformationCai
         Me.txtDesde = New Telerik.WinControls.UI.RadTextBox()
         Me.RadLabel5 = New Telerik.WinControls.UI.RadLabel()
         Me.txtHasta = New Telerik.WinControls.UI.RadTextBox()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.RadGridView1 = New Telerik.WinControls.UI.RadGridView()
         Me.Panel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
         CType(Me.RadMenu1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RadGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -72,7 +74,7 @@ Partial Class Add_InformationCai
         '
         'RadLabel1
         '
-        Me.RadLabel1.Location = New System.Drawing.Point(30, 111)
+        Me.RadLabel1.Location = New System.Drawing.Point(30, 21)
         Me.RadLabel1.Name = "RadLabel1"
         Me.RadLabel1.TabIndex = 2
         Me.RadLabel1.Text = "Empresa"
@@ -80,28 +82,28 @@ Partial Class Add_InformationCai
         'ComboBox1
         '
         Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox1.Location = New System.Drawing.Point(150, 108)
+        Me.ComboBox1.Location = New System.Drawing.Point(150, 18)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(200, 24)
         Me.ComboBox1.TabIndex = 3
         '
         'RadLabel2
         '
-        Me.RadLabel2.Location = New System.Drawing.Point(30, 145)
+        Me.RadLabel2.Location = New System.Drawing.Point(30, 55)
         Me.RadLabel2.Name = "RadLabel2"
         Me.RadLabel2.TabIndex = 4
         Me.RadLabel2.Text = "CAI"
         '
         'txtCai
         '
-        Me.txtCai.Location = New System.Drawing.Point(150, 142)
+        Me.txtCai.Location = New System.Drawing.Point(150, 52)
         Me.txtCai.Name = "txtCai"
         Me.txtCai.Size = New System.Drawing.Size(420, 24)
         Me.txtCai.TabIndex = 5
         '
         'RadLabel3
         '
-        Me.RadLabel3.Location = New System.Drawing.Point(30, 179)
+        Me.RadLabel3.Location = New System.Drawing.Point(30, 89)
         Me.RadLabel3.Name = "RadLabel3"
         Me.RadLabel3.TabIndex = 6
         Me.RadLabel3.Text = "Fecha Limite"
@@ -109,42 +111,60 @@ Partial Class Add_InformationCai
         'dtLimite
         '
         Me.dtLimite.Format = System.Windows.Forms.DateTimePickerFormat.Short
-        Me.dtLimite.Location = New System.Drawing.Point(150, 176)
+        Me.dtLimite.Location = New System.Drawing.Point(150, 86)
         Me.dtLimite.Name = "dtLimite"
         Me.dtLimite.Size = New System.Drawing.Size(200, 24)
         Me.dtLimite.TabIndex = 7
         '
         'RadLabel4
         '
-        Me.RadLabel4.Location = New System.Drawing.Point(30, 213)
+        Me.RadLabel4.Location = New System.Drawing.Point(30, 123)
         Me.RadLabel4.Name = "RadLabel4"
         Me.RadLabel4.TabIndex = 8
         Me.RadLabel4.Text = "Factura Desde"
         '
         'txtDesde
         '
-        Me.txtDesde.Location = New System.Drawing.Point(150, 210)
+        Me.txtDesde.Location = New System.Drawing.Point(150, 120)
         Me.txtDesde.Name = "txtDesde"
         Me.txtDesde.Size = New System.Drawing.Size(200, 24)
         Me.txtDesde.TabIndex = 9
         '
         'RadLabel5
         '
-        Me.RadLabel5.Location = New System.Drawing.Point(30, 247)
+        Me.RadLabel5.Location = New System.Drawing.Point(30, 157)
         Me.RadLabel5.Name = "RadLabel5"
         Me.RadLabel5.TabIndex = 10
         Me.RadLabel5.Text = "Factura Hasta"
         '
         'txtHasta
         '
-        Me.txtHasta.Location = New System.Drawing.Point(150, 244)
+        Me.txtHasta.Location = New System.Drawing.Point(150, 154)
         Me.txtHasta.Name = "txtHasta"
         Me.txtHasta.Size = New System.Drawing.Size(200, 24)
         Me.txtHasta.TabIndex = 11
         '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.RadLabel1)
+        Me.Panel2.Controls.Add(Me.ComboBox1)
+        Me.Panel2.Controls.Add(Me.RadLabel2)
+        Me.Panel2.Controls.Add(Me.txtCai)
+        Me.Panel2.Controls.Add(Me.RadLabel3)
+        Me.Panel2.Controls.Add(Me.dtLimite)
+        Me.Panel2.Controls.Add(Me.RadLabel4)
+        Me.Panel2.Controls.Add(Me.txtDesde)
+        Me.Panel2.Controls.Add(Me.RadLabel5)
+        Me.Panel2.Controls.Add(Me.txtHasta)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel2.Location = New System.Drawing.Point(0, 90)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(640, 190)
+        Me.Panel2.TabIndex = 9
+        '
         'RadGridView1
         '
-        Me.RadGridView1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RadGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.RadGridView1.Location = New System.Drawing.Point(0, 290)
         Me.RadGridView1.MasterTemplate.AllowAddNewRow = False
         Me.RadGridView1.MasterTemplate.AutoSizeColumnsMode = Telerik.WinControls.UI.GridViewAutoSizeColumnsMode.Fill
@@ -159,21 +179,14 @@ Partial Class Add_InformationCai
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.RadGridView1)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.RadLabel1)
-        Me.Controls.Add(Me.txtCai)
-        Me.Controls.Add(Me.RadLabel2)
-        Me.Controls.Add(Me.dtLimite)
-        Me.Controls.Add(Me.RadLabel3)
-        Me.Controls.Add(Me.txtDesde)
-        Me.Controls.Add(Me.RadLabel4)
-        Me.Controls.Add(Me.txtHasta)
-        Me.Controls.Add(Me.RadLabel5)
+        Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.RadMenu1)
         Me.Controls.Add(Me.Panel1)
         Me.Name = "Add_InformationCai"
         Me.Size = New System.Drawing.Size(640, 420)
         Me.Panel1.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
         CType(Me.RadMenu1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
@@ -195,5 +208,6 @@ Partial Class Add_InformationCai
     Friend WithEvents txtDesde As Telerik.WinControls.UI.RadTextBox
     Friend WithEvents RadLabel5 As Telerik.WinControls.UI.RadLabel
     Friend WithEvents txtHasta As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents Panel2 As Panel
     Friend WithEvents RadGridView1 As Telerik.WinControls.UI.RadGridView
 End Class

@@ -27,8 +27,10 @@ Partial Class VendedorABodega
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.RadLabel3 = New Telerik.WinControls.UI.RadLabel()
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.RadGridView1 = New Telerik.WinControls.UI.RadGridView()
         Me.Panel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
         CType(Me.RadMenu1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RadGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -68,7 +70,7 @@ Partial Class VendedorABodega
         '
         'RadLabel1
         '
-        Me.RadLabel1.Location = New System.Drawing.Point(30, 108)
+        Me.RadLabel1.Location = New System.Drawing.Point(30, 18)
         Me.RadLabel1.Name = "RadLabel1"
         Me.RadLabel1.TabIndex = 2
         Me.RadLabel1.Text = "Vendedor"
@@ -76,13 +78,13 @@ Partial Class VendedorABodega
         'lblVendedor
         '
         Me.lblVendedor.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.lblVendedor.Location = New System.Drawing.Point(130, 108)
+        Me.lblVendedor.Location = New System.Drawing.Point(130, 18)
         Me.lblVendedor.Name = "lblVendedor"
         Me.lblVendedor.TabIndex = 3
         '
         'RadLabel2
         '
-        Me.RadLabel2.Location = New System.Drawing.Point(30, 143)
+        Me.RadLabel2.Location = New System.Drawing.Point(30, 53)
         Me.RadLabel2.Name = "RadLabel2"
         Me.RadLabel2.TabIndex = 4
         Me.RadLabel2.Text = "Empresa"
@@ -90,14 +92,14 @@ Partial Class VendedorABodega
         'ComboBox1
         '
         Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox1.Location = New System.Drawing.Point(130, 140)
+        Me.ComboBox1.Location = New System.Drawing.Point(130, 50)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(250, 24)
         Me.ComboBox1.TabIndex = 5
         '
         'RadLabel3
         '
-        Me.RadLabel3.Location = New System.Drawing.Point(30, 178)
+        Me.RadLabel3.Location = New System.Drawing.Point(30, 88)
         Me.RadLabel3.Name = "RadLabel3"
         Me.RadLabel3.TabIndex = 6
         Me.RadLabel3.Text = "Bodega Venta"
@@ -105,14 +107,28 @@ Partial Class VendedorABodega
         'ComboBox2
         '
         Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox2.Location = New System.Drawing.Point(130, 175)
+        Me.ComboBox2.Location = New System.Drawing.Point(130, 85)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(250, 24)
         Me.ComboBox2.TabIndex = 7
         '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.RadLabel1)
+        Me.Panel2.Controls.Add(Me.lblVendedor)
+        Me.Panel2.Controls.Add(Me.RadLabel2)
+        Me.Panel2.Controls.Add(Me.ComboBox1)
+        Me.Panel2.Controls.Add(Me.RadLabel3)
+        Me.Panel2.Controls.Add(Me.ComboBox2)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel2.Location = New System.Drawing.Point(0, 90)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(620, 120)
+        Me.Panel2.TabIndex = 9
+        '
         'RadGridView1
         '
-        Me.RadGridView1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RadGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.RadGridView1.Location = New System.Drawing.Point(0, 215)
         Me.RadGridView1.MasterTemplate.AllowAddNewRow = False
         Me.RadGridView1.MasterTemplate.AutoSizeColumnsMode = Telerik.WinControls.UI.GridViewAutoSizeColumnsMode.Fill
@@ -127,17 +143,14 @@ Partial Class VendedorABodega
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.RadGridView1)
-        Me.Controls.Add(Me.ComboBox2)
-        Me.Controls.Add(Me.RadLabel3)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.RadLabel2)
-        Me.Controls.Add(Me.lblVendedor)
-        Me.Controls.Add(Me.RadLabel1)
+        Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.RadMenu1)
         Me.Controls.Add(Me.Panel1)
         Me.Name = "VendedorABodega"
         Me.Size = New System.Drawing.Size(620, 380)
         Me.Panel1.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
         CType(Me.RadMenu1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
@@ -155,5 +168,6 @@ Partial Class VendedorABodega
     Friend WithEvents ComboBox1 As ComboBox
     Friend WithEvents RadLabel3 As Telerik.WinControls.UI.RadLabel
     Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Panel2 As Panel
     Friend WithEvents RadGridView1 As Telerik.WinControls.UI.RadGridView
 End Class
