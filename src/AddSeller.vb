@@ -118,7 +118,7 @@ Public Class AddSeller
                 End If
 
                 _EmployeCod = CInt(Cod_Employe.Text)
-                My.Forms.Container.Hide()
+                DisplayWindows.Hide()
             End If
         Catch ex As Exception
 
