@@ -116,17 +116,17 @@ Public Class CajaReportesTests
 
     Private Shared Sub Datos()
         If Pantalla.Sql("select * from Cliente where Cod_Client='RPT-1'").Rows.Count > 0 Then Exit Sub
-        Pantalla.Sql("insert into Location (Code, Description, IDBusiness, Area) values ('R1101', 'Bodega Reportes', 1, 1)
+        Pantalla.Sql("insert into Location (Code, Description, IDBusiness, Area) values ('91101', 'Bodega Reportes', 1, 1)
             insert into Cliente (Cod_Client, Name, Identidad, Type_Client, Credito, IdBusiness, Status, FormatPrinted) values ('RPT-1', 'Cliente Reportes', '0801', 'Mayorista', 1000, 1, 1, 1)
             insert into Part_Definition (Cod_Product, Description, UNV, UNC, IVAQuote, StockMinimoTienda, Status, IDBusiness) values ('91101', 'Tornillo Reportes', 115, 60, 15, 1, 1, 1)
-            insert into Object (Serial, Part, Location, Description, Quantity, Users, idbusiness) values (91101, '91101', 'R1101', 'Tornillo Reportes', 40, '1', 1)
+            insert into Object (Serial, Part, Location, Description, Quantity, Users, idbusiness) values (91101, '91101', '91101', 'Tornillo Reportes', 40, '1', 1)
             insert into PartClientMayoreo (Cod_Product, UNV, IVAQuote, idBusiness, idCliente, Is_Kit) select 91101, 100, 15, 1, ID, 0 from Cliente where Cod_Client='RPT-1'
             insert into Shipper (N_Shipper, Type_Shipper, ID_Client, IdCliente, Name, Seller, Serial_Product, Quantity, ID_Business, Users, TipoFactura, ID_Type_Payment) select 911011, 1, 'RPT-1', ID, 'Cliente Reportes', 1, 91101, 3, 1, '1', 'Contado', 1 from Cliente where Cod_Client='RPT-1'
             insert into Shipper (N_Shipper, Type_Shipper, ID_Client, IdCliente, Name, Seller, Serial_Product, Quantity, ID_Business, Users, TipoFactura, ID_Type_Payment) select 911012, 1, 'RPT-1', ID, 'Cliente Reportes', 1, 91101, 2, 1, '1', 'Crédito', 2 from Cliente where Cod_Client='RPT-1'
             insert into Payment_Shipper (N_shipper, Type_Payment, Value_Payment) values (911011, 'Efectivo', 345)
             insert into Shipper_Proforma (N_Shipper, Type_Shipper, ID_Client, IdCliente, Name, Seller, Serial_Product, Quantity, ID_Business, Users) select 911013, 1, 'RPT-1', ID, 'Cliente Reportes', 1, 91101, 4, 1, '1' from Cliente where Cod_Client='RPT-1'
             insert into Shipper_Dev (N_Shipper, Type_Shipper, ID_Client, IdCliente, Name, Seller, Serial_Product, Quantity_Complete, ID_Business, Users) select 911014, 1, 'RPT-1', ID, 'Cliente Reportes', 1, 91101, 1, 1, '1' from Cliente where Cod_Client='RPT-1'
-            insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Users, Status_Transfer) values (911015, 'Traslado Reportes', 1, '91101', 5, 'R1101', 'R1101', '1', 0)
+            insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Users, Status_Transfer) values (911015, 'Traslado Reportes', 1, '91101', 5, '91101', '91101', '1', 0)
             insert into Quotation (NQuotation, ID_Client, Name_Client, Type_Quotation, Serial_Product, Quantity, Status, ID_Business, Paypal, Seller, Users) values (911016, 'RPT-1', 'Cliente Reportes', 1, 91101, 6, 1, 1, 1, 1, '1')")
     End Sub
 

@@ -156,10 +156,10 @@ Public Class ComprasTests
     End Sub
 
     Private Shared Sub Ubicaciones()
-        If Pantalla.Sql("select * from Location where Code='T76'").Rows.Count = 0 Then
+        If Pantalla.Sql("select * from Location where Code='97602'").Rows.Count = 0 Then
             Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, IDBusiness, Status) values ('91076', 'Mesa', 1, 1)
-                          insert into Location (Code, Description, IDBusiness) values ('B76', 'Bodega 76', 1)
-                          insert into Location (Code, Description, IDBusiness) values ('T76', 'Tienda 76', 1)")
+                          insert into Location (Code, Description, IDBusiness) values ('97601', 'Bodega 76', 1)
+                          insert into Location (Code, Description, IDBusiness) values ('97602', 'Tienda 76', 1)")
         End If
     End Sub
 
@@ -167,7 +167,7 @@ Public Class ComprasTests
     Public Sub OrdenesDeTransferenciaSeListanYReimprimen()
         Pantalla.Entrar()
         Ubicaciones()
-        Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (761, 'Orden 761', 1, '91076', 1, 'B76', 'T76', 1)")
+        Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (761, 'Orden 761', 1, '91076', 1, '97601', '97602', 1)")
         Dim Log = CType(Abrir("Ordenes de Transferencia"), LogTransfers)
         Log.RadGridView1.CurrentRow = Log.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 761)
         Assert.Equal("Orden 761", Log.RadGridView1.CurrentRow.Cells("Comentario").Value)
@@ -185,8 +185,8 @@ Public Class ComprasTests
         Log.RadMenuItem2.PerformClick()
         Pantalla.Esperar()
         Dim Nueva = CType(F.Container.Panel1.Controls(0).Controls(0), Transfercias_Proceso_Completar)
-        Nueva.cboUbicacionOrigen.SelectedValue = "B76"
-        Nueva.cboUbicacionDestino.SelectedValue = "T76"
+        Nueva.cboUbicacionOrigen.SelectedValue = "97601"
+        Nueva.cboUbicacionDestino.SelectedValue = "97602"
         Pantalla.AlAbrir("ShowDialoGeneral", Sub(f)
                                                  Dim Linea = CType(f, ShowDialoGeneral).Transfer_Object1
                                                  Linea.Codigo.Text = "91076"
@@ -196,7 +196,7 @@ Public Class ComprasTests
         Nueva.RadMenuItem3.PerformClick()
         Assert.Equal("Mesa", Nueva.RadGridView1.Rows(0).Cells("Producto").Value)
         Nueva.RadMenuItem2.PerformClick()
-        Dim Orden = Pantalla.Sql("select Cantidad, Status_Transfer from TansferenciaOrden where Origen='B76' and Ubicacion='T76' and Codigo='91076' and Comentario like 'De MIBENIA / Bodega 76%'")
+        Dim Orden = Pantalla.Sql("select Cantidad, Status_Transfer from TansferenciaOrden where Origen='97601' and Ubicacion='97602' and Codigo='91076' and Comentario like 'De MIBENIA / Bodega 76%'")
         Assert.Equal(4, CInt(Orden.Rows(0)(0)))
         Assert.Equal(0, CInt(Orden.Rows(0)(1)))
     End Sub
@@ -205,9 +205,9 @@ Public Class ComprasTests
     Public Sub TransferenciaPendienteSeCompletaMoviendoInventario()
         Pantalla.Entrar()
         Ubicaciones()
-        Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (783, 'Pendiente 783', 1, '91076', 5, 'B76', 'T76', 0)")
+        Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (783, 'Pendiente 783', 1, '91076', 5, '97601', '97602', 0)")
         Dim Recibo = CType(Abrir("Recibir Productos"), Receiving_Production)
-        Recibo.cboUbicacion.SelectedValue = "B76"
+        Recibo.cboUbicacion.SelectedValue = "97601"
         Recibo.Codigo.Text = "91076"
         Recibo.Cantidad.Text = "3"
         Recibo.RadMenuItem2.PerformClick()
@@ -216,7 +216,7 @@ Public Class ComprasTests
         Clic(Pendientes.RadGridView1.Controls.OfType(Of DataGridView).First, Pendientes.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 783).Index)
         Dim Orden = CType(F.DisplayWindows.Panel1.Controls(0), Add_Transfers)
         Orden.RadMenuItem1.PerformClick()
-        Assert.Contains("Inventario insuficiente del producto 91076 en la ubicación B76", Pantalla.Mensajes)
+        Assert.Contains("Inventario insuficiente del producto 91076 en la ubicación 97601", Pantalla.Mensajes)
 
         Recibo.Codigo.Text = "91076"
         Recibo.Cantidad.Text = "2"
@@ -226,7 +226,7 @@ Public Class ComprasTests
         F.DisplayWindows.Close()
         Assert.Contains("Transferencia completada", Pantalla.Mensajes)
         Dim Stock = Pantalla.Sql("select Location, sum(Quantity) from Object where Serial=91076 group by Location order by Location")
-        Assert.Equal({"B76:0", "T76:5"}, Stock.Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & CInt(r(1))))
+        Assert.Equal({"97601:0", "97602:5"}, Stock.Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & CInt(r(1))))
         Assert.Equal(1, CInt(Pantalla.Sql("select Status_Transfer from TansferenciaOrden where Norden=783").Rows(0)(0)))
     End Sub
 End Class
