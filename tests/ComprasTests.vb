@@ -153,6 +153,13 @@ Public Class ComprasTests
         Cotizacion.RadMenuItem1.PerformClick()
         Pantalla.Esperar()
         Assert.Contains("@Cotizacion = 94343", Reporte())
+
+        ' Job 81: the supplier quotations list ("Envios") prints the chosen one too.
+        Dim Lista = CType(Abrir("Envios"), ListViewShipper)
+        Lista.RadGridView1.CurrentRow = Lista.RadGridView1.Rows.First(Function(r) CStr(r.Cells("NCotizacion").Value) = "94343")
+        Lista.RadMenuButtonItem1.PerformClick()
+        Pantalla.Esperar()
+        Assert.Contains("@Cotizacion = 94343", Reporte())
     End Sub
 
     Private Shared Sub Ubicaciones()

@@ -324,4 +324,21 @@ Public Class VentasTests
         Assert.Equal(53D, Stock())
         Assert.Equal("Facturada", V.RadGridView2.Rows.First(Function(r) r.Cells(0).Value.ToString = "99001").Cells(8).Value)
     End Sub
+    ' Jobs 52, 62: "Exportar" writes the list on screen (quotations, invoices) as Producto.csv.
+    <Fact>
+    Public Sub ListasSeExportan()
+        Datos()
+        Dim F = Factura(1)
+        Dim Q = Cotizacion(2)
+        Dim Carpeta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath, "ventas9")).FullName
+        For Each Caso In {New With {.Opcion = "Cotizaciones", .Numero = Q}, New With {.Opcion = "Facturas", .Numero = F}}
+            Dim Lista = CType(Abrir(Caso.Opcion), ListViewQuotation1)
+            Pantalla.AlAbrir("", Sub(d)
+                                     CType(d.GetType.GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d), FolderBrowserDialog).SelectedPath = Carpeta
+                                     d.DialogResult = DialogResult.OK
+                                 End Sub)
+            If Caso.Opcion = "Facturas" Then Lista.MenuEmialFact.PerformClick() Else Lista.MenuContPDF.PerformClick()
+            Assert.Contains(Caso.Numero.ToString & ",", IO.File.ReadAllText(IO.Path.Combine(Carpeta, "Producto.csv")))
+        Next
+    End Sub
 End Class
