@@ -8,6 +8,7 @@ PORT=${TEST_PORT:-14340}
 dotnet build -c Release stubs/SqlServer/SqlServer.vbproj -v q -nologo
 dotnet build -c Release tests/MIBENIA.Tests.vbproj -v q -nologo
 mkdir -p tests/out
+rm -f tests/out/results.xml
 sed -i "s/127.0.0.1,[0-9]*/127.0.0.1,$PORT/" tests/bin/Release/net48/MIBENIA.Tests.dll.config
 dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll --port $PORT --db tests/out/test.db --script db/MIBENIA.sql --reset > tests/out/sqlserver.log 2>&1 &
 SERVER=$!
