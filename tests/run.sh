@@ -15,7 +15,8 @@ SERVER=$!
 trap 'kill $SERVER 2>/dev/null || true' EXIT
 for i in $(seq 1 300); do grep -q ready tests/out/sqlserver.log && break; sleep 0.2; done
 grep -q ready tests/out/sqlserver.log || { cat tests/out/sqlserver.log; exit 1; }
-RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+PACKAGES=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")
+RUNNER="$PACKAGES/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
 MONO_IOMAP=all timeout 1500 xvfb-run -a -s "-screen 0 1280x800x24" mono "$RUNNER" tests/bin/Release/net48/MIBENIA.Tests.dll -noshadow -verbose -xml tests/out/results.xml | tee tests/out/console.txt
 set -e
