@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Adds a client (code HN-… from Parameters.Cod_Client of the company) or, with _ViewAddClient,
@@ -17,7 +16,7 @@ Partial Public Class AddClient
         RadMenuItem2.Visibility = If(_ViewAddClient, Telerik.WinControls.ElementVisibility.Collapsed, Telerik.WinControls.ElementVisibility.Visible)
         Limpiar()
         If _ViewAddClient Then
-            Dim dt = Consulta("Select * from Cliente where ID=@p0", IDCliente)
+            Dim dt = _SQL.Conect.Consultar("Select * from Cliente where ID=@p0", IDCliente)
             If dt.Rows.Count = 0 Then Exit Sub
             Dim r = dt.Rows(0)
             Codigo.Text = r("Cod_Client").ToString.Trim
@@ -54,13 +53,13 @@ Partial Public Class AddClient
         End If
         Dim Datos() As Object = {Nombre.Text.Trim, Identidad.Text.Trim, Tipo.Text, Limite, Correo.Text.Trim, Telefono.Text.Trim, Contacto.Text.Trim, Direccion.Text.Trim, Formato.SelectedIndex}
         If _ViewAddClient Then
-            Consulta("Update Cliente set Name=@p0,Identidad=@p1,Type_Client=@p2,Credito=@p3,Email=@p4,Telf_Contacto=@p5,Contacto=@p6,Address=@p7,FormatPrinted=@p8 where ID=@p9", Datos.Concat({CObj(IDCliente)}).ToArray)
+            _SQL.Conect.Consultar("Update Cliente set Name=@p0,Identidad=@p1,Type_Client=@p2,Credito=@p3,Email=@p4,Telf_Contacto=@p5,Contacto=@p6,Address=@p7,FormatPrinted=@p8 where ID=@p9", Datos.Concat({CObj(IDCliente)}).ToArray)
             MsgBox("Cliente actualizado correctamente.", MsgBoxStyle.Information, "POSTrax")
             FindForm().Close()
         Else
-            Dim Numero As Integer = CInt(Consulta("Select isnull(Cod_Client,1) from Parameters where IDBussines=@p0", _IdEmpresa).Rows(0)(0))
+            Dim Numero As Integer = CInt(_SQL.Conect.Consultar("Select isnull(Cod_Client,1) from Parameters where IDBussines=@p0", _IdEmpresa).Rows(0)(0))
             Codigo.Text = "HN-" & Numero.ToString("0000000000")
-            Consulta("Insert into Cliente (Name,Identidad,Type_Client,Credito,Email,Telf_Contacto,Contacto,Address,FormatPrinted,Cod_Client,Status,IdBusiness) values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,1,@p10)
+            _SQL.Conect.Consultar("Insert into Cliente (Name,Identidad,Type_Client,Credito,Email,Telf_Contacto,Contacto,Address,FormatPrinted,Cod_Client,Status,IdBusiness) values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,1,@p10)
                       Update Parameters set Cod_Client=@p11 where IDBussines=@p10", Datos.Concat({Codigo.Text, _IdEmpresa, Numero + 1}).ToArray)
             MsgBox("Cliente " & Codigo.Text & " agregado correctamente.", MsgBoxStyle.Information, "POSTrax")
             ' Back to the client list, which AddClient replaced in the Container.
@@ -73,14 +72,4 @@ Partial Public Class AddClient
         Limpiar()
     End Sub
 
-    Private Function Consulta(ByVal Texto As String, ParamArray Valores() As Object) As DataTable
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter(Texto, cn)
-            For i As Integer = 0 To Valores.Length - 1
-                da.SelectCommand.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
 End Class

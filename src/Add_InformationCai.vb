@@ -1,19 +1,8 @@
-Imports System.Data.SqlClient
 Partial Public Class Add_InformationCai
     Dim _SQL As New My_Data
     ' 0 registers a new CAI; an ID shows that CAI and its ranges.
     Public IDCAI As Integer
 
-    Private Function Datos(ByVal Sql As String, ParamArray Valores() As Object) As DataTable
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter(Sql, cn)
-            For i As Integer = 0 To Valores.Length - 1
-                da.SelectCommand.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
 
     Private Sub Add_InformationCai_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Title_Name1.LblTituloVenta.Text = "Registro de Datos SAR"
@@ -24,12 +13,12 @@ Partial Public Class Add_InformationCai
     End Sub
 
     Private Sub Mostrar()
-        Dim dt = Datos("select * from Cai_Header where ID=@p0", IDCAI)
+        Dim dt = _SQL.Conect.Consultar("select * from Cai_Header where ID=@p0", IDCAI)
         If dt.Rows.Count = 0 Then Return
         ComboBox1.SelectedValue = dt.Rows(0)("ID_Empire")
         txtCai.Text = dt.Rows(0)("Cai").ToString
         dtLimite.Value = CDate(dt.Rows(0)("Date_Limit"))
-        RadGridView1.DataSource = Datos("select [Tipo Doc]=Doc_Description,Desde=Cai_Begin,Hasta=Cai_End,Cantidad=Qty_Otorgada,
+        RadGridView1.DataSource = _SQL.Conect.Consultar("select [Tipo Doc]=Doc_Description,Desde=Cai_Begin,Hasta=Cai_End,Cantidad=Qty_Otorgada,
                                                 Estado=case when Status=1 then 'Activo' else 'Inactivo' end
                                          from Cai_Detail where ID_Cai_Header=@p0", IDCAI)
         If RadGridView1.Rows.Count > 0 Then
@@ -54,10 +43,10 @@ Partial Public Class Add_InformationCai
             Return
         End If
         ' The new CAI replaces the company's active one: invoicing reads the active 'Factura' range.
-        IDCAI = CInt(Datos("update Cai_Header set Status=0 where ID_Empire=@p0 and Status=1
+        IDCAI = CInt(_SQL.Conect.Consultar("update Cai_Header set Status=0 where ID_Empire=@p0 and Status=1
                             insert into Cai_Header (Cai,Date_Limit,Status,ID_Empire,DateRegister) values (@p1,@p2,1,@p0,GETDATE())
                             select ID=SCOPE_IDENTITY()", ComboBox1.SelectedValue, txtCai.Text.Trim, dtLimite.Value.Date).Rows(0)(0))
-        Datos("insert into Cai_Detail (ID_Cai_Header,Doc_Description,Qty_Otorgada,Cai_Begin,Cai_End,Status) values (@p0,'Factura',@p1,@p2,@p3,1)",
+        _SQL.Conect.Consultar("insert into Cai_Detail (ID_Cai_Header,Doc_Description,Qty_Otorgada,Cai_Begin,Cai_End,Status) values (@p0,'Factura',@p1,@p2,@p3,1)",
               IDCAI, Hasta - Desde + 1, Desde, Hasta)
         MsgBox("Registros salvados correctamente", MsgBoxStyle.Information, "POSTrax")
         Mostrar()

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Adds a supplier (_ISViewProvider 0) or shows and edits the supplier _iDProveedor (1); from a
@@ -14,7 +13,7 @@ Partial Public Class Add_Provider
         Title_Name1.LblTituloVenta.Text = If(_ISViewProvider = 1, "Detalle de Proveedor", "Nuevo Proveedor")
         Tipo.SelectedIndex = 0
         If _ISViewProvider = 1 Then
-            Dim dt = Consulta("Select * from Provider where ID=@p0", _iDProveedor)
+            Dim dt = _SQL.Conect.Consultar("Select * from Provider where ID=@p0", _iDProveedor)
             If dt.Rows.Count > 0 Then
                 Dim r = dt.Rows(0)
                 Codigo.Text = r("Code_Provider").ToString
@@ -34,7 +33,7 @@ Partial Public Class Add_Provider
     End Sub
 
     Private Sub VerCAI()
-        RadGridView1.DataSource = Consulta("Select ID,CAI,Desde,Hasta,[Valido Desde]=Validar_Desde,[Valido Hasta]=Validar_Hasta from Provider_DataCAI where ID_Proveedor=@p0", _iDProveedor)
+        RadGridView1.DataSource = _SQL.Conect.Consultar("Select ID,CAI,Desde,Hasta,[Valido Desde]=Validar_Desde,[Valido Hasta]=Validar_Hasta from Provider_DataCAI where ID_Proveedor=@p0", _iDProveedor)
         RadGridView1.Columns(0).IsVisible = False
     End Sub
 
@@ -43,16 +42,16 @@ Partial Public Class Add_Provider
             MsgBox("Es necesario ingresar codigo y empresa del proveedor.", MsgBoxStyle.Information, "POSTrax")
             Exit Sub
         End If
-        If Consulta("Select ID from Provider where Code_Provider=@p0 and ID<>@p1", Codigo.Text.Trim, _iDProveedor).Rows.Count > 0 Then
+        If _SQL.Conect.Consultar("Select ID from Provider where Code_Provider=@p0 and ID<>@p1", Codigo.Text.Trim, _iDProveedor).Rows.Count > 0 Then
             MsgBox("Ya existe un proveedor con el codigo " & Codigo.Text.Trim & ".", MsgBoxStyle.Information, "POSTrax")
             Exit Sub
         End If
         Dim Datos() As Object = {Codigo.Text.Trim, Nombre.Text.Trim, Empresa.Text.Trim, Direccion.Text.Trim, Telefono.Text.Trim, Correo.Text.Trim, RTN.Text.Trim, If(Tipo.SelectedIndex = 0, 1, 2), _iDProveedor}
         If _iDProveedor = 0 Then
-            _iDProveedor = CInt(Consulta("Insert into Provider (Code_Provider,Name_Provider,Company,Address,Phone,Email,RTN,Type_Prov,Status) values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,1)
+            _iDProveedor = CInt(_SQL.Conect.Consultar("Insert into Provider (Code_Provider,Name_Provider,Company,Address,Phone,Email,RTN,Type_Prov,Status) values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,1)
                                           Select ID from Provider where Code_Provider=@p0", Datos).Rows(0)(0))
         Else
-            Consulta("Update Provider set Code_Provider=@p0,Name_Provider=@p1,Company=@p2,Address=@p3,Phone=@p4,Email=@p5,RTN=@p6,Type_Prov=@p7 where ID=@p8", Datos)
+            _SQL.Conect.Consultar("Update Provider set Code_Provider=@p0,Name_Provider=@p1,Company=@p2,Address=@p3,Phone=@p4,Email=@p5,RTN=@p6,Type_Prov=@p7 where ID=@p8", Datos)
         End If
         Codigo.ReadOnly = True
         MsgBox("Proveedor guardado correctamente.", MsgBoxStyle.Information, "POSTrax")
@@ -88,14 +87,4 @@ Partial Public Class Add_Provider
         Return _iDProveedor <> 0
     End Function
 
-    Private Function Consulta(ByVal Texto As String, ParamArray Valores() As Object) As DataTable
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter(Texto, cn)
-            For i As Integer = 0 To Valores.Length - 1
-                da.SelectCommand.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
 End Class

@@ -12,11 +12,7 @@ Partial Public Class Business_Empire
     Private Sub Business_Empire_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Title_Name1.LblTituloVenta.Text = "Registro de Datos Generales para Empresas"
         If ValueBusines = 0 Then Return
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter("select * from Business where ID=@ID", cn)
-            da.SelectCommand.Parameters.AddWithValue("@ID", ValueBusines)
-            da.Fill(dt)
-        End Using
+        Dim dt As DataTable = _SQL.Conect.Consultar("select * from Business where ID=@p0", ValueBusines)
         If dt.Rows.Count = 0 Then Return
         For Each Campo In Campos
             Caja(Campo).Text = dt.Rows(0)(Campo).ToString

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Public Class Form1
     Dim _SQL As New My_Data
     Dim _Encry As New My_Data.Encrypt
@@ -30,11 +28,7 @@ Public Class Form1
         If CBool(Usuario("IsFirtsTime")) OrElse (Not IsDBNull(Usuario("NextChangePaswords")) AndAlso CDate(Usuario("NextChangePaswords")) < Now) Then
             Change_Password.ShowDialog()
             If LeerUsuario(CboUsuario.SelectedValue.ToString)("Password").ToString = Usuario("Password").ToString Then Exit Sub
-            Using cn As New SqlConnection(_SQL.OldDataConnect), cmd As New SqlCommand("Update Users set IsFirtsTime=0, NextChangePaswords=DATEADD(dd,30,GETDATE()) where Users=@Users", cn)
-                cmd.Parameters.AddWithValue("@Users", CboUsuario.SelectedValue.ToString)
-                cn.Open()
-                cmd.ExecuteNonQuery()
-            End Using
+            _SQL.Conect.Consultar("Update Users set IsFirtsTime=0, NextChangePaswords=DATEADD(dd,30,GETDATE()) where Users=@p0", CboUsuario.SelectedValue.ToString)
         End If
         AbrirMenuPrincipal()
     End Sub
@@ -44,11 +38,7 @@ Public Class Form1
     End Sub
 
     Private Function LeerUsuario(ByVal Users As String) As DataRow
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter("Select Password, IsFirtsTime, NextChangePaswords from Users where Users=@Users and Status=0", cn)
-            da.SelectCommand.Parameters.AddWithValue("@Users", Users)
-            da.Fill(dt)
-        End Using
+        Dim dt As DataTable = _SQL.Conect.Consultar("Select Password, IsFirtsTime, NextChangePaswords from Users where Users=@p0 and Status=0", Users)
         Return If(dt.Rows.Count > 0, dt.Rows(0), Nothing)
     End Function
 
@@ -57,11 +47,7 @@ Public Class Form1
     ''' (Rol_a_Menu_Acceso), grouped as Menu_Acceso says, and a bar with the granted reports.
     ''' </summary>
     Private Sub AbrirMenuPrincipal()
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter("Select distinct M.idnumber, M.Nombre_Amigable, M.Opcion from Menu_Acceso M inner join Rol_a_Menu_Acceso R on R.idMenu=M.idnumber where R.Users=@Users order by M.idnumber", cn)
-            da.SelectCommand.Parameters.AddWithValue("@Users", CInt(CboUsuario.SelectedValue))
-            da.Fill(dt)
-        End Using
+        Dim dt As DataTable = _SQL.Conect.Consultar("Select distinct M.idnumber, M.Nombre_Amigable, M.Opcion from Menu_Acceso M inner join Rol_a_Menu_Acceso R on R.idMenu=M.idnumber where R.Users=@p0 order by M.idnumber", CInt(CboUsuario.SelectedValue))
         For Each c As Control In New Control() {Label1, CboUsuario, Label2, TxtClave, BtnEntrar}
             c.Visible = False
         Next

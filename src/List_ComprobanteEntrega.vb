@@ -58,7 +58,7 @@ Public Class List_ComprobanteEntrega
             Exit Sub
         End If
         Dim Id As Integer = CInt(SQL.Conect.SQLDlookup("Isnull(ID_Delivery,2016001)", "Parameters", ""))
-        Receiving_Production.Consultar("Insert into Delivery_Receipt (ID_Delivery,Nombre,Purchase_Code,Atencion,Address,Seller) Select top 1 @p0,@p1,@p2,@p1,Address,Seller from Shipper where N_Shipper=@p2 " &
+        SQL.Conect.Consultar("Insert into Delivery_Receipt (ID_Delivery,Nombre,Purchase_Code,Atencion,Address,Seller) Select top 1 @p0,@p1,@p2,@p1,Address,Seller from Shipper where N_Shipper=@p2 " &
                                        "Update Parameters set ID_Delivery=@p0+1", Id, Fila.Cells("Nombre Cliente").Value, CStr(Fila.Cells("NFactura").Value))
         MSG.SetMessage("Comprobante de entrega generado con numero: " & Id, True, "POSTrax")
         LoadDataShipper()
@@ -67,7 +67,7 @@ Public Class List_ComprobanteEntrega
     Private Sub RadMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadMenuItem3.Click
         If RadGridView1.CurrentRow Is Nothing OrElse CStr(RadGridView1.CurrentRow.Cells("Existe Comprobante").Value) <> "Si" Then Exit Sub
         If MsgBox("Esta seguro de anular el comprobante de la factura?", vbYesNo, "MIBENIA") = vbYes Then
-            Receiving_Production.Consultar("Delete from Delivery_Receipt where Purchase_Code=@p0", CStr(RadGridView1.CurrentRow.Cells("NFactura").Value))
+            SQL.Conect.Consultar("Delete from Delivery_Receipt where Purchase_Code=@p0", CStr(RadGridView1.CurrentRow.Cells("NFactura").Value))
             LoadDataShipper()
         End If
     End Sub

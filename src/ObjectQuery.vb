@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Stock view opened by PreviewDatavb("VerInventario"): Object quantities by product and location
@@ -11,7 +10,7 @@ Partial Public Class ObjectQuery
         Title_Name1.LblTituloVenta.Text = "Consulta de Inventario"
         Ubicacion.DisplayMember = "Description"
         Ubicacion.ValueMember = "Code"
-        Ubicacion.DataSource = Consulta("Select Code='',Description='Todas' union all Select Code,Description from Location where IDBusiness=@p0", Empresa())
+        Ubicacion.DataSource = _SQL.Conect.Consultar("Select Code='',Description='Todas' union all Select Code,Description from Location where IDBusiness=@p0", Empresa())
         Listar()
     End Sub
 
@@ -22,7 +21,7 @@ Partial Public Class ObjectQuery
     End Function
 
     Private Sub Listar()
-        RadGridView1.DataSource = Consulta("Select Codigo=O.Part,Producto=isnull(PD.Description,O.Description),Ubicacion=O.Location,Cantidad=sum(O.Quantity)
+        RadGridView1.DataSource = _SQL.Conect.Consultar("Select Codigo=O.Part,Producto=isnull(PD.Description,O.Description),Ubicacion=O.Location,Cantidad=sum(O.Quantity)
                                             from Object O left join Part_Definition PD on PD.Cod_Product=O.Part
                                             where isnull(O.idbusiness,isnull(PD.IDBusiness,@p0))=@p0 and (O.Part like @p1 or PD.Description like @p1) and (@p2='' or O.Location=@p2)
                                             group by O.Part,isnull(PD.Description,O.Description),O.Location order by 2,3", Empresa(), "%" & RadTextBox1.Text.Trim & "%", Convert.ToString(Ubicacion.SelectedValue))
@@ -40,14 +39,4 @@ Partial Public Class ObjectQuery
         Listar()
     End Sub
 
-    Private Function Consulta(ByVal Texto As String, ParamArray Valores() As Object) As DataTable
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter(Texto, cn)
-            For i As Integer = 0 To Valores.Length - 1
-                da.SelectCommand.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
 End Class

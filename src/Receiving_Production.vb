@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 ''' <summary>
 ''' Receives products into a company's location: raises Object stock and logs it in Audit_trial.
 ''' </summary>
@@ -6,39 +5,27 @@ Partial Public Class Receiving_Production
     Public Shared _codigoProducto As String
     Dim _MSG As New My_Data
 
-    ''' <summary>Runs new SQL with its values as parameters @p0, @p1...; returns the rows it selects.</summary>
-    Friend Shared Function Consultar(ByVal Texto As String, ParamArray Valores() As Object) As DataTable
-        Using cn As New SqlConnection(New My_Data().OldDataConnect), da As New SqlDataAdapter(Texto, cn)
-            For i As Integer = 0 To Valores.Length - 1
-                da.SelectCommand.Parameters.AddWithValue("@p" & i, If(Valores(i), DBNull.Value))
-            Next
-            Dim dt As New DataTable
-            da.Fill(dt)
-            Return dt
-        End Using
-    End Function
-
     Friend Shared Sub MoverStock(Codigo As String, Cantidad As Integer, Origen As Object, Destino As String, Empresa As Integer, Descripcion As String, Tipo As String)
-        Consultar("Exec dbo.SP_MoveStock @p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7", Codigo, Cantidad, Origen, Destino, Empresa, Form1.CboUsuario.SelectedValue.ToString, Descripcion, Tipo)
+        Call New My_Data().Conect.Consultar("Exec dbo.SP_MoveStock @p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7", Codigo, Cantidad, Origen, Destino, Empresa, Form1.CboUsuario.SelectedValue.ToString, Descripcion, Tipo)
     End Sub
 
     Friend Shared Sub Ubicaciones(Empresa As ComboBox, Ubicacion As ComboBox)
         Ubicacion.DisplayMember = "Description"
         Ubicacion.ValueMember = "Code"
-        Ubicacion.DataSource = Consultar("Select Code,Description from Location where IDBusiness=@p0 order by Description", If(Empresa.SelectedValue, 0))
+        Ubicacion.DataSource = New My_Data().Conect.Consultar("Select Code,Description from Location where IDBusiness=@p0 order by Description", If(Empresa.SelectedValue, 0))
     End Sub
 
     Private Sub Receiving_Production_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Title_Name1.LblTituloVenta.Text = "Recibir Productos"
         cboEmpresa.DisplayMember = "ShortName"
         cboEmpresa.ValueMember = "ID"
-        cboEmpresa.DataSource = Consultar("Select B.ID,B.ShortName from Business B join AccesoEmpresa A on A.IdBusiness=B.ID where A.Users=@p0", Form1.CboUsuario.SelectedValue.ToString)
+        cboEmpresa.DataSource = _MSG.Conect.Consultar("Select B.ID,B.ShortName from Business B join AccesoEmpresa A on A.IdBusiness=B.ID where A.Users=@p0", Form1.CboUsuario.SelectedValue.ToString)
         Ubicaciones(cboEmpresa, cboUbicacion)
         LoadData()
     End Sub
 
     Private Sub LoadData()
-        RadGridView1.DataSource = Consultar("Select top 100 Fecha=A.Date_Stamp,Producto=A.Part,Descripcion=PD.Description,Ubicacion=A.To_Loc,Cantidad=A.Quantity,Referencia=A.Description,Usuario=A.Users from Audit_trial A left join Part_Definition PD on PD.Cod_Product=A.Part where A.TransferATType='R' order by A.ID desc")
+        RadGridView1.DataSource = _MSG.Conect.Consultar("Select top 100 Fecha=A.Date_Stamp,Producto=A.Part,Descripcion=PD.Description,Ubicacion=A.To_Loc,Cantidad=A.Quantity,Referencia=A.Description,Usuario=A.Users from Audit_trial A left join Part_Definition PD on PD.Cod_Product=A.Part where A.TransferATType='R' order by A.ID desc")
     End Sub
 
     Private Sub cboEmpresa_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboEmpresa.SelectionChangeCommitted
@@ -55,7 +42,7 @@ Partial Public Class Receiving_Production
     End Sub
 
     Private Sub Codigo_Leave(sender As Object, e As EventArgs) Handles Codigo.Leave
-        Dim dt = Consultar("Select Description from Part_Definition where Cod_Product=@p0", Codigo.Text.Trim)
+        Dim dt = _MSG.Conect.Consultar("Select Description from Part_Definition where Cod_Product=@p0", Codigo.Text.Trim)
         Descripcion.Text = If(dt.Rows.Count > 0, CStr(dt.Rows(0)(0)), "")
     End Sub
 

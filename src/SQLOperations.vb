@@ -76,6 +76,18 @@ Namespace Global.SQLOperations
             Return Escalar("SELECT COUNT(" & Campo & ") FROM " & Tabla & If(Criterio = "", "", " WHERE " & Criterio))
         End Function
 
+        ' New SQL: its values go as the parameters @p0, @p1... (Nothing is NULL); an error reaches the caller.
+        Public Function Consultar(ByVal Sql As String, ParamArray Valores() As Object) As DataTable
+            Dim dt As New DataTable
+            Using cn As New SqlConnection(ConnectionString), da As New SqlDataAdapter(Sql, cn)
+                For i As Integer = 0 To Valores.Length - 1
+                    da.SelectCommand.Parameters.AddWithValue("@p" & i, If(Valores(i), DBNull.Value))
+                Next
+                da.Fill(dt)
+            End Using
+            Return dt
+        End Function
+
         Private Function Escalar(ByVal Sql As String) As Object
             Try
                 Using cn As New SqlConnection(ConnectionString)

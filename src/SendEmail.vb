@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 ''' <summary>
 ''' Mails quotation CodProvider to its client: the client's address, a subject and the quotation's
 ''' lines are filled in, and "Enviar" hands them to the user's mail program.
@@ -10,13 +9,9 @@ Partial Public Class SendEmail
     Private Sub SendEmail_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Visible Then Exit Sub
         Title_Name1.LblTituloVenta.Text = "Enviar Cotizacion por Correo"
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter("Select C.Email, PD.Description, A.Qty, A.Total from Quotation Q join Doc_Amounts A on A.DocType='Q' and A.ID=Q.ID
+        Dim dt As DataTable = _SQL.Conect.Consultar("Select C.Email, PD.Description, A.Qty, A.Total from Quotation Q join Doc_Amounts A on A.DocType='Q' and A.ID=Q.ID
                                                                                       left join Part_Definition PD on PD.Cod_Product=cast(Q.Serial_Product as varchar(50))
-                                                                                      left join Cliente C on C.Cod_Client=Q.ID_Client where Q.NQuotation=@N order by Q.ID", cn)
-            da.SelectCommand.Parameters.AddWithValue("@N", CInt(CodProvider))
-            da.Fill(dt)
-        End Using
+                                                                                      left join Cliente C on C.Cod_Client=Q.ID_Client where Q.NQuotation=@p0 order by Q.ID", CInt(CodProvider))
         txtPara.Text = If(dt.Rows.Count > 0, dt.Rows(0)("Email").ToString, "")
         txtAsunto.Text = "Cotizacion " & CodProvider
         txtMensaje.Text = String.Join(vbCrLf, dt.Rows.Cast(Of DataRow).Select(Function(r) r("Qty").ToString & " x " & r("Description").ToString & ": Lps " & CDec(r("Total")).ToString("N2"))) &

@@ -20,7 +20,7 @@ Partial Public Class Transfer_Object
     End Sub
 
     Private Sub Codigo_Leave(sender As Object, e As EventArgs) Handles Codigo.Leave
-        Dim dt = Receiving_Production.Consultar("Select Description from Part_Definition where Cod_Product=@p0", Codigo.Text.Trim)
+        Dim dt = _MSG.Conect.Consultar("Select Description from Part_Definition where Cod_Product=@p0", Codigo.Text.Trim)
         Descripcion.Text = If(dt.Rows.Count > 0, CStr(dt.Rows(0)(0)), "")
     End Sub
 

@@ -16,7 +16,7 @@ Public Class Transfercias_Proceso_Completar
         For Each c In {cboEmpresaOrigen, cboEmpresaDestino}
             c.DisplayMember = "ShortName"
             c.ValueMember = "ID"
-            c.DataSource = Receiving_Production.Consultar("Select ID,ShortName from Business where Status=1 order by ID")
+            c.DataSource = _MSG.Conect.Consultar("Select ID,ShortName from Business where Status=1 order by ID")
         Next
         Receiving_Production.Ubicaciones(cboEmpresaOrigen, cboUbicacionOrigen)
         Receiving_Production.Ubicaciones(cboEmpresaDestino, cboUbicacionDestino)
@@ -55,9 +55,9 @@ Public Class Transfercias_Proceso_Completar
             _MSG.SetMessage("Debe elegir ubicaciones de origen y destino distintas y agregar al menos un producto", True, "POSTrax")
             Exit Sub
         End If
-        Dim Norden As Integer = CInt(Receiving_Production.Consultar("Select isnull(max(Norden),0)+1 from TansferenciaOrden").Rows(0)(0))
+        Dim Norden As Integer = CInt(_MSG.Conect.Consultar("Select isnull(max(Norden),0)+1 from TansferenciaOrden").Rows(0)(0))
         For Each r As DataRow In Lineas.Rows
-            Receiving_Production.Consultar("Insert into TansferenciaOrden (Norden,FechaOrden,Comentario,Idbusiness,Codigo,Cantidad,Origen,Ubicacion,Users,Status_Transfer) values (@p0,GETDATE(),@p1,@p2,@p3,@p4,@p5,@p6,@p7,0)",
+            _MSG.Conect.Consultar("Insert into TansferenciaOrden (Norden,FechaOrden,Comentario,Idbusiness,Codigo,Cantidad,Origen,Ubicacion,Users,Status_Transfer) values (@p0,GETDATE(),@p1,@p2,@p3,@p4,@p5,@p6,@p7,0)",
                 Norden, "De " & cboEmpresaOrigen.Text & " / " & cboUbicacionOrigen.Text & " a " & cboEmpresaDestino.Text & " / " & cboUbicacionDestino.Text,
                 cboEmpresaDestino.SelectedValue, r("Codigo"), r("Cantidad"), cboUbicacionOrigen.SelectedValue, cboUbicacionDestino.SelectedValue, Form1.CboUsuario.SelectedValue.ToString)
         Next

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Partial Public Class VendedorABodega
     Dim _SQL As New My_Data
     Dim _CodEmpleado As Integer
@@ -8,16 +7,6 @@ Partial Public Class VendedorABodega
         _CodEmpleado = codEmpleado
     End Sub
 
-    Private Function Datos(ByVal Sql As String, ParamArray Valores() As Object) As DataTable
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter(Sql, cn)
-            For i As Integer = 0 To Valores.Length - 1
-                da.SelectCommand.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
 
     Private Sub VendedorABodega_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Title_Name1.LblTituloVenta.Text = "Asignar Bodega de Venta"
@@ -30,7 +19,7 @@ Partial Public Class VendedorABodega
 
     ' The warehouse the sales screens read: bodegaventa.Locacion for the seller and the company.
     Private Sub LoadAsignacion()
-        RadGridView1.DataSource = Datos("select Empresa=B.ShortName,Bodega=BV.Locacion,Descripcion=L.Description
+        RadGridView1.DataSource = _SQL.Conect.Consultar("select Empresa=B.ShortName,Bodega=BV.Locacion,Descripcion=L.Description
                                          from bodegaventa BV join Business B on BV.empresa=B.ID
                                              left join Location L on L.Code=BV.Locacion and L.IDBusiness=BV.empresa
                                          where BV.users=@p0", _CodEmpleado)
@@ -40,8 +29,8 @@ Partial Public Class VendedorABodega
         If ComboBox1.SelectedValue Is Nothing OrElse TypeOf ComboBox1.SelectedValue Is DataRowView Then Return
         ComboBox2.DisplayMember = "Nombre"
         ComboBox2.ValueMember = "Code"
-        ComboBox2.DataSource = Datos("select Code,Nombre=Code+' '+Description from Location where IDBusiness=@p0 order by Code", ComboBox1.SelectedValue)
-        Dim Actual = Datos("select Locacion from bodegaventa where users=@p0 and empresa=@p1", _CodEmpleado, ComboBox1.SelectedValue)
+        ComboBox2.DataSource = _SQL.Conect.Consultar("select Code,Nombre=Code+' '+Description from Location where IDBusiness=@p0 order by Code", ComboBox1.SelectedValue)
+        Dim Actual = _SQL.Conect.Consultar("select Locacion from bodegaventa where users=@p0 and empresa=@p1", _CodEmpleado, ComboBox1.SelectedValue)
         If Actual.Rows.Count > 0 Then ComboBox2.SelectedValue = Actual.Rows(0)(0).ToString
     End Sub
 
@@ -50,7 +39,7 @@ Partial Public Class VendedorABodega
             MsgBox("Seleccione empresa y bodega", MsgBoxStyle.Information, "POSTrax")
             Return
         End If
-        Datos("delete from bodegaventa where users=@p0 and empresa=@p1
+        _SQL.Conect.Consultar("delete from bodegaventa where users=@p0 and empresa=@p1
                insert into bodegaventa (users,empresa,Locacion) values (@p0,@p1,@p2)", _CodEmpleado, ComboBox1.SelectedValue, ComboBox2.SelectedValue)
         LoadAsignacion()
         MsgBox("Bodega asignada correctamente", MsgBoxStyle.Information, "POSTrax")

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Product master (Part_Definition): list, add, edit. "Buscar" picks a product with BuscarProducto,
@@ -14,16 +13,16 @@ Partial Public Class View_Product
         _IdEmpresa = Convert.ToInt32(_SQL.Conect.SQLDlookup("b.ID", "Business B", ""))
         Familia.DisplayMember = "Descripcion"
         Familia.ValueMember = "Id"
-        Familia.DataSource = Consulta("Select Id=0,Descripcion='Sin Familia' union all Select Id,Descripcion from Family_Part where IDBussines=@p0", _IdEmpresa)
+        Familia.DataSource = _SQL.Conect.Consultar("Select Id=0,Descripcion='Sin Familia' union all Select Id,Descripcion from Family_Part where IDBussines=@p0", _IdEmpresa)
         Proveedor.DisplayMember = "Proveedor"
         Proveedor.ValueMember = "ID"
-        Proveedor.DataSource = Consulta("Select ID=0,Proveedor='Sin Definir' union all Select ID,Company from Provider")
+        Proveedor.DataSource = _SQL.Conect.Consultar("Select ID=0,Proveedor='Sin Definir' union all Select ID,Company from Provider")
         Listar()
         Limpiar()
     End Sub
 
     Private Sub Listar()
-        RadGridView1.DataSource = Consulta("Select Codigo=P.Cod_Product,Descripcion=P.Description,Familia=isnull(F.Descripcion,''),[Precio Venta]=P.UNV,Costo=P.UNC,IVA=P.IVAQuote,Estado=case when P.Status=1 then 'Activo' else 'Inactivo' end
+        RadGridView1.DataSource = _SQL.Conect.Consultar("Select Codigo=P.Cod_Product,Descripcion=P.Description,Familia=isnull(F.Descripcion,''),[Precio Venta]=P.UNV,Costo=P.UNC,IVA=P.IVAQuote,Estado=case when P.Status=1 then 'Activo' else 'Inactivo' end
                                             from Part_Definition P left join Family_Part F on F.Id=P.ID_Group where isnull(P.Is_Kit,0)=0 and P.IDBusiness=@p0 order by P.Description", _IdEmpresa)
     End Sub
 
@@ -40,7 +39,7 @@ Partial Public Class View_Product
     End Sub
 
     Private Sub Cargar(ByVal Cod As String)
-        Dim dt = Consulta("Select * from Part_Definition where Cod_Product=@p0", Cod)
+        Dim dt = _SQL.Conect.Consultar("Select * from Part_Definition where Cod_Product=@p0", Cod)
         If dt.Rows.Count = 0 Then Exit Sub
         Dim r = dt.Rows(0)
         Codigo.Text = r("Cod_Product").ToString
@@ -69,17 +68,17 @@ Partial Public Class View_Product
             Exit Sub
         End If
         Dim Datos() As Object = {Cod.ToString, Descripcion.Text.Trim, Familia.SelectedValue, Venta, Compra, Impuesto, Tienda, Bodega, If(Activo.Checked, 1, 0), _IdEmpresa, Convert.ToString(Form1.CboUsuario.SelectedValue)}
-        If Consulta("Select Cod_Product from Part_Definition where Cod_Product=@p0", Cod.ToString).Rows.Count > 0 Then
+        If _SQL.Conect.Consultar("Select Cod_Product from Part_Definition where Cod_Product=@p0", Cod.ToString).Rows.Count > 0 Then
             If Not Codigo.ReadOnly Then
                 MsgBox("Ya existe un producto con el codigo " & Cod & ".", MsgBoxStyle.Information, "POSTrax")
                 Exit Sub
             End If
-            Consulta("Update Part_Definition set Description=@p1,ID_Group=@p2,UNV=@p3,UNC=@p4,IVAQuote=@p5,StockMinimoTienda=@p6,StockMinimoBodega=@p7,Status=@p8,Users=@p10 where Cod_Product=@p0", Datos)
+            _SQL.Conect.Consultar("Update Part_Definition set Description=@p1,ID_Group=@p2,UNV=@p3,UNC=@p4,IVAQuote=@p5,StockMinimoTienda=@p6,StockMinimoBodega=@p7,Status=@p8,Users=@p10 where Cod_Product=@p0", Datos)
         Else
-            Consulta("Insert into Part_Definition (Cod_Product,Description,ID_Group,UNV,UNC,IVAQuote,StockMinimoTienda,StockMinimoBodega,Status,IDBusiness,Users,Is_Kit) values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,0)", Datos)
+            _SQL.Conect.Consultar("Insert into Part_Definition (Cod_Product,Description,ID_Group,UNV,UNC,IVAQuote,StockMinimoTienda,StockMinimoBodega,Status,IDBusiness,Users,Is_Kit) values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,0)", Datos)
         End If
         If CInt(Proveedor.SelectedValue) <> 0 Then
-            Consulta("Insert into CostLogProvider (ID_Provider,Part,CostProduct) values (@p0,@p1,@p2)", Proveedor.SelectedValue, Cod.ToString, Compra)
+            _SQL.Conect.Consultar("Insert into CostLogProvider (ID_Provider,Part,CostProduct) values (@p0,@p1,@p2)", Proveedor.SelectedValue, Cod.ToString, Compra)
         End If
         Codigo.ReadOnly = True
         MsgBox("Producto guardado correctamente.", MsgBoxStyle.Information, "POSTrax")
@@ -111,14 +110,4 @@ Partial Public Class View_Product
         If RadGridView1.CurrentRow IsNot Nothing Then Cargar(RadGridView1.CurrentRow.Cells(0).Value.ToString)
     End Sub
 
-    Private Function Consulta(ByVal Texto As String, ParamArray Valores() As Object) As DataTable
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter(Texto, cn)
-            For i As Integer = 0 To Valores.Length - 1
-                da.SelectCommand.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
 End Class
