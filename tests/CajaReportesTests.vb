@@ -1,18 +1,13 @@
 Imports MIBENIA
 
 Public Class CajaReportesTests
-    Private Shared Sub Opcion(ByVal Principal As Form1, ByVal Texto As String)
-        Principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).SelectMany(Function(g) g.DropDownItems.Cast(Of ToolStripItem)).First(Function(o) o.Text = Texto).PerformClick()
-        Pantalla.Esperar()
-    End Sub
-
     Private Shared Function Abierta() As Control
         Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0)
     End Function
 
     ' Opens "Caja" from the menu with the row of register Ncaja focused.
     Private Shared Function Caja(ByVal Principal As Form1, ByVal Ncaja As Integer) As ViewAll_CashBack
-        Opcion(Principal, "Caja")
+        Pantalla.Opcion(Principal, "Caja")
         Dim Lista = CType(Abierta(), ViewAll_CashBack)
         Lista.GridView1.FocusedRowHandle = Enumerable.Range(0, Lista.DataSet1.Tables("Table1").Rows.Count).First(Function(i) CInt(Lista.GridView1.GetRowCellValue(i, Lista.colNcaja)) = Ncaja)
         Return Lista
@@ -37,7 +32,7 @@ Public Class CajaReportesTests
     Public Sub AbreCajaRegistraRetiroYMuestraSuDetalle()
         Dim Principal = Pantalla.Entrar()
         Pantalla.Sql("update CAJA.Apertura_Caja set Status=0 where Status=1")
-        Opcion(Principal, "Caja")
+        Pantalla.Opcion(Principal, "Caja")
         CType(Abierta(), ViewAll_CashBack).RadMenuItem4.PerformClick()
         Dim Apertura = CType(Abierta(), Open_CashBack)
         Apertura.TextBox1.Text = "750"
@@ -98,7 +93,7 @@ Public Class CajaReportesTests
                                             Texto = CType(f, RportViwer).CrystalReportViewer1.Text
                                             f.Close()
                                         End Sub)
-        Opcion(Principal, "Historico de Cierres")
+        Pantalla.Opcion(Principal, "Historico de Cierres")
         Dim Historico = MIBENIA.My.MyProject.Forms.Historico_Cierre
         Historico.RadDateTimePicker1.Value = New Date(2026, 3, 9)
         Historico.RadButton1.PerformClick()

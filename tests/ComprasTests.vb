@@ -10,13 +10,6 @@ Public Class ComprasTests
         End Get
     End Property
 
-    Private Shared Function Abrir(ByVal Texto As String) As Control
-        Dim Principal = Pantalla.Entrar()
-        Principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).SelectMany(Function(g) g.DropDownItems.Cast(Of ToolStripItem)).First(Function(i) i.Text = Texto).PerformClick()
-        Pantalla.Esperar()
-        Return F.Container.Panel1.Controls.Cast(Of Control).FirstOrDefault
-    End Function
-
     ' Clicks (OnCellClick) or double-clicks (OnCellDoubleClick) a row of a grid.
     Private Shared Sub Clic(ByVal Tabla As DataGridView, ByVal Fila As Integer, Optional ByVal Evento As String = "OnCellDoubleClick")
         Tabla.CurrentCell = Tabla.Rows(Fila).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
@@ -32,7 +25,7 @@ Public Class ComprasTests
 
     ' Opens Add_Purchase from the purchase-order log with its "Nueva Orden" or "Ingreso por Plantilla".
     Private Shared Function Compra(ByVal Plantilla As Boolean) As Add_Purchase
-        Abrir("Ordenes de Compra")
+        Pantalla.Abrir("Ordenes de Compra")
         Dim Opcion = If(Plantilla, F.Ver_LogPurchase.RadMenuItem2, F.Ver_LogPurchase.RadMenuItem1)
         Opcion.PerformClick()
         F.Ver_LogPurchase.Close()
@@ -74,7 +67,7 @@ Public Class ComprasTests
         Pantalla.Entrar()
         Pantalla.Sql("insert into Purchase_Header (Purchase_Code, Code_Provider, name_provider, Save_Complete) values ('3838', 'PV38', 'Luis', 1)
                       insert into Purchase_Details (Purchase_Code, Part, Qty, Precie, Sva_Complete) values ('3838', '91038', 2, 5, 1)")
-        Abrir("Ordenes de Compra")
+        Pantalla.Abrir("Ordenes de Compra")
         Dim Log = F.Ver_LogPurchase
         Dim Fila = Log.RadGridView1.Rows.First(Function(r) CStr(r.Cells(0).Value) = "3838")
         Assert.Equal(10D, CDec(Fila.Cells("Total").Value))
@@ -87,7 +80,7 @@ Public Class ComprasTests
     Private Shared Function ComprobanteDeOrden(ByVal Orden As String) As Comprobante_Entrega
         Pantalla.Entrar()
         Pantalla.Sql("insert into Purchase_Header (Purchase_Code, Code_Provider, Save_Complete) values ('" & Orden & "', 'PV39', 1)")
-        Dim Pantalla_ = CType(Abrir("Comprobante de Entrega"), Comprobante_Entrega)
+        Dim Pantalla_ = CType(Pantalla.Abrir("Comprobante de Entrega"), Comprobante_Entrega)
         Pantalla_.OrdenCompra.SelectedValue = Orden
         Return Pantalla_
     End Function
@@ -129,7 +122,7 @@ Public Class ComprasTests
         Pantalla.Sql("insert into Part_Definition (Cod_Product, Description) values ('91042', 'Silla')
                       insert into Object (Serial, Part, Location, Quantity) values (91042, '91042', 'B42', 1)
                       insert into Shipper (N_Shipper, Type_Shipper, Name, Address, Seller, Serial_Product, Quantity) values (4242, 0, 'Cliente 42', 'Col. Centro', 1, 91042, 1)")
-        Dim Lista = CType(Abrir("Comprobantes por Factura"), List_ComprobanteEntrega)
+        Dim Lista = CType(Pantalla.Abrir("Comprobantes por Factura"), List_ComprobanteEntrega)
         Lista.ComboBox1.Text = "NFactura"
         Lista.RadTextBox1.Text = "4242"
         Pantalla.Tecla(Lista.RadTextBox1, Keys.Enter)
@@ -147,7 +140,7 @@ Public Class ComprasTests
         Pantalla.Entrar()
         Pantalla.Sql("insert into Quotation_Header_Provider (quotation_provider, cod_provider, name_provider, users, Status) values (94343, 'PV43', 'Prov 43', 1, 0)
                       insert into Quotation_Details_Provider (ID_ProviderQuotation, Part, Qty, Precie) values (94343, 'Tornillos', 100, 1.5)")
-        Dim Cotizacion = CType(Abrir("Cotizaciones de Proveedor"), QuotationforProvider)
+        Dim Cotizacion = CType(Pantalla.Abrir("Cotizaciones de Proveedor"), QuotationforProvider)
         Assert.Equal("Tornillos", Cotizacion.RadGridView1.Rows(0).Cells("Part").Value)
         Assert.EndsWith("94343 - Prov 43", Cotizacion.Title_Name1.LblTituloVenta.Text)
         Cotizacion.RadMenuItem1.PerformClick()
@@ -155,7 +148,7 @@ Public Class ComprasTests
         Assert.Contains("@Cotizacion = 94343", Reporte())
 
         ' Job 81: the supplier quotations list ("Envios") prints the chosen one too.
-        Dim Lista = CType(Abrir("Envios"), ListViewShipper)
+        Dim Lista = CType(Pantalla.Abrir("Envios"), ListViewShipper)
         Lista.RadGridView1.CurrentRow = Lista.RadGridView1.Rows.First(Function(r) CStr(r.Cells("NCotizacion").Value) = "94343")
         Lista.RadMenuButtonItem1.PerformClick()
         Pantalla.Esperar()
@@ -175,7 +168,7 @@ Public Class ComprasTests
         Pantalla.Entrar()
         Ubicaciones()
         Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (761, 'Orden 761', 1, '91076', 1, '97601', '97602', 1)")
-        Dim Log = CType(Abrir("Ordenes de Transferencia"), LogTransfers)
+        Dim Log = CType(Pantalla.Abrir("Ordenes de Transferencia"), LogTransfers)
         Log.RadGridView1.CurrentRow = Log.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 761)
         Assert.Equal("Orden 761", Log.RadGridView1.CurrentRow.Cells("Comentario").Value)
         Log.RadMenuItem1.PerformClick()
@@ -188,7 +181,7 @@ Public Class ComprasTests
     Public Sub OrdenDeTransferenciaSeCreaDesdeElHistorico()
         Pantalla.Entrar()
         Ubicaciones()
-        Dim Log = CType(Abrir("Ordenes de Transferencia"), LogTransfers)
+        Dim Log = CType(Pantalla.Abrir("Ordenes de Transferencia"), LogTransfers)
         Log.RadMenuItem2.PerformClick()
         Pantalla.Esperar()
         Dim Nueva = CType(F.Container.Panel1.Controls(0).Controls(0), Transfercias_Proceso_Completar)
@@ -213,13 +206,13 @@ Public Class ComprasTests
         Pantalla.Entrar()
         Ubicaciones()
         Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (783, 'Pendiente 783', 1, '91076', 5, '97601', '97602', 0)")
-        Dim Recibo = CType(Abrir("Recibir Productos"), Receiving_Production)
+        Dim Recibo = CType(Pantalla.Abrir("Recibir Productos"), Receiving_Production)
         Recibo.cboUbicacion.SelectedValue = "97601"
         Recibo.Codigo.Text = "91076"
         Recibo.Cantidad.Text = "3"
         Recibo.RadMenuItem2.PerformClick()
 
-        Dim Pendientes = CType(Abrir("Transferencias Pendientes"), Transferencias_Proceso)
+        Dim Pendientes = CType(Pantalla.Abrir("Transferencias Pendientes"), Transferencias_Proceso)
         Clic(Pendientes.RadGridView1.Controls.OfType(Of DataGridView).First, Pendientes.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 783).Index)
         Dim Orden = CType(F.DisplayWindows.Panel1.Controls(0), Add_Transfers)
         Orden.RadMenuItem1.PerformClick()

@@ -3,16 +3,6 @@ Imports MIBENIA
 ' Jobs 18-35: clients, suppliers, products, stock and kits, through the main window's options.
 Public Class InventarioTests
     Private Const Oculto = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-    ' Clicks the main window's option and returns the screen it puts in the Container.
-    Private Shared Function Abrir(ByVal Opcion As String) As Control
-        Dim Principal = Pantalla.Entrar()
-        Principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).SelectMany(Function(g) g.DropDownItems.Cast(Of ToolStripItem)).First(Function(i) i.Text = Opcion).PerformClick()
-        Pantalla.Esperar()
-        Dim Vista = Application.OpenForms.OfType(Of PreviewDatavb).LastOrDefault
-        If Vista IsNot Nothing AndAlso Vista.Visible Then Vista.RadMenuItem3.PerformClick()
-        Return Pantalla_()
-    End Function
-
     Private Shared Function Pantalla_() As Control
         Pantalla.Esperar()
         Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0)
@@ -24,7 +14,7 @@ Public Class InventarioTests
 
     <Fact>
     Public Sub AgregarEditarClienteYVerSuEstadoDeCuenta()
-        Dim Lista = CType(Abrir("Clientes"), ViewAllClient)
+        Dim Lista = CType(Pantalla.Abrir("Clientes"), ViewAllClient)
         Dim Numero = CInt(Pantalla.Sql("select Cod_Client from Parameters").Rows(0)(0))
         Lista.RadMenuItem3.PerformClick()
         Dim Nuevo = CType(Pantalla_(), AddClient)
@@ -80,7 +70,7 @@ Public Class InventarioTests
 
     <Fact>
     Public Sub NuevoProveedorConCAIYContactos()
-        Dim Lista = CType(Abrir("Proveedores"), ViewAllProvider)
+        Dim Lista = CType(Pantalla.Abrir("Proveedores"), ViewAllProvider)
         Pantalla.AlAbrir("", Sub(f)
             Dim Nuevo = CType(f.Controls(0), Add_Provider)
             Nuevo.Codigo.Text = "PRV8"
@@ -130,7 +120,7 @@ Public Class InventarioTests
     Public Sub ProductoNuevoSeBuscaYSuCostoPorProveedorSeCambia()
         Pantalla.Entrar()
         Pantalla.Sql("insert into Provider (Code_Provider, Name_Provider, Company, Type_Prov) values ('PRV81', 'Luis', 'Costos Ocho', 1)")
-        Dim Productos = CType(Abrir("Productos"), View_Product)
+        Dim Productos = CType(Pantalla.Abrir("Productos"), View_Product)
         Productos.Codigo.Text = "8102"
         Productos.Descripcion.Text = "Tornillo Ocho"
         Productos.Precio.Text = "23"
@@ -173,7 +163,7 @@ Public Class InventarioTests
         Pantalla.Entrar()
         Pantalla.Sql("insert into Object (Serial, Part, Location, Quantity) values (8201, '8201', 'B8', 10)
             insert into Audit_trial (Serial, Part, To_From, Description, Quantity, Users) values (8201, '8201', 'B8', 'Ingreso', 10, '1')")
-        Dim Ajuste = CType(Abrir("Ajustar Inventario"), Adjust_Inventory)
+        Dim Ajuste = CType(Pantalla.Abrir("Ajustar Inventario"), Adjust_Inventory)
         Ajuste.ComboBox1.SelectedIndex = Ajuste.ComboBox1.FindStringExact("8201")
         Ajuste.Qty.Text = "3"
         Ajuste.Razon.Text = "Dañado ocho"
@@ -195,7 +185,7 @@ Public Class InventarioTests
         Pantalla.Entrar()
         Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8202', 'Cable Ocho', 50)
             insert into Object (Serial, Part, Location, Description, Quantity) values (8202, '8202', 'B8', 'Cable Ocho', 9)")
-        Dim Cambio = CType(Abrir("Cambiar Inventario"), CambiarInventario)
+        Dim Cambio = CType(Pantalla.Abrir("Cambiar Inventario"), CambiarInventario)
         Cambio.txtSerial.Text = "8202"
         Pantalla.Tecla(Cambio.txtSerial, Keys.Enter)
         Assert.Equal("Cable Ocho", Cambio.lblNombre.Text)
@@ -214,7 +204,7 @@ Public Class InventarioTests
             insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'B8', 5)
             insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'B8', 3)
             insert into Object (Serial, Part, Location, Quantity) values (8203, '8203', 'T8', 2)")
-        Dim Consulta = CType(Abrir("Ver Inventario"), ObjectQuery)
+        Dim Consulta = CType(Pantalla.Abrir("Ver Inventario"), ObjectQuery)
         Consulta.RadTextBox1.Text = "Foco Ocho"
         Pantalla.Tecla(Consulta.RadTextBox1, Keys.Enter)
         Assert.Equal({"B8=8", "T8=2"}, Consulta.RadGridView1.Rows.Select(Function(r) r.Cells(2).Value.ToString & "=" & r.Cells(3).Value.ToString))
@@ -224,7 +214,7 @@ Public Class InventarioTests
     Public Sub CrearKitYVerloEnLaListaDeKits()
         Pantalla.Entrar()
         Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8204', 'Llanta Ocho', 80)")
-        Dim Kit = CType(Abrir("Generar Kits"), GenerateKit)
+        Dim Kit = CType(Pantalla.Abrir("Generar Kits"), GenerateKit)
         Kit.ComboBox1.Text = "KIT8"
         Kit.RadButton3.PerformClick()
         Kit.TextBox1.Text = "8204"

@@ -93,6 +93,22 @@ Public Module Pantalla
         Return New SQLOperations.My_Data().Conect.SQLDataTable(Texto)
     End Function
 
+    ' Clicks an option of the main window's menu, as the user does.
+    Public Sub Opcion(ByVal Principal As MIBENIA.Form1, ByVal Texto As String)
+        Principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).SelectMany(Function(g) g.DropDownItems.Cast(Of ToolStripItem)).First(Function(i) i.Text = Texto).PerformClick()
+        Esperar()
+    End Sub
+
+    ' Logs in and opens the option, passing the company chooser ("Siguiente") where it shows;
+    ' returns the screen then shown in Container.
+    Public Function Abrir(ByVal Texto As String) As Control
+        Opcion(Entrar(), Texto)
+        Dim Vista = Application.OpenForms.OfType(Of MIBENIA.PreviewDatavb).LastOrDefault(Function(f) f.Visible)
+        If Vista IsNot Nothing Then Vista.RadMenuItem3.PerformClick()
+        Esperar()
+        Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls.Cast(Of Control).FirstOrDefault
+    End Function
+
     Public Sub Esperar(Optional ByVal veces As Integer = 5)
         For i As Integer = 1 To veces
             Application.DoEvents()

@@ -7,7 +7,7 @@ Public Class SeguridadTests
 
     ' Opens a main-window option and returns the screen it put in Container.
     Private Shared Function Abrir(ByVal Principal As Form1, ByVal Opcion As String) As Control
-        Principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).SelectMany(Function(g) g.DropDownItems.Cast(Of ToolStripItem)).First(Function(i) i.Text = Opcion).PerformClick()
+        Pantalla.Opcion(Principal, Opcion)
         Return Ventana(MIBENIA.My.MyProject.Forms.Container)
     End Function
 

@@ -50,19 +50,8 @@ Public Class VentasTests
         Return CInt(Valor("select max(N_Shipper) from Shipper where ID_Quotation=" & N))
     End Function
 
-    ' Main menu option, then PreviewDatavb "Siguiente"; returns the screen shown.
-    Private Shared Function Abrir(ByVal Opcion As String) As Control
-        For Each Grupo In Pantalla.Entrar().MenuPrincipal.Items.Cast(Of ToolStripMenuItem)
-            Dim Item = Grupo.DropDownItems.Cast(Of ToolStripItem).FirstOrDefault(Function(i) i.Text = Opcion)
-            If Item IsNot Nothing Then Item.PerformClick() : Exit For
-        Next
-        Dim Vista = Application.OpenForms.OfType(Of PreviewDatavb).LastOrDefault(Function(f) f.Visible)
-        If Vista IsNot Nothing Then Vista.RadMenuItem3.PerformClick()
-        Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0)
-    End Function
-
     Private Shared Function Facturas(ByVal F As Integer) As ListViewQuotation1
-        Dim Lista = CType(Abrir("Facturas"), ListViewQuotation1)
+        Dim Lista = CType(Pantalla.Abrir("Facturas"), ListViewQuotation1)
         Fila(Lista.RadGridView1, 0, F.ToString)
         Return Lista
     End Function
@@ -105,7 +94,7 @@ Public Class VentasTests
     Public Sub CotizacionNuevaDesdeClientes()
         Datos()
         Dim N = CInt(Valor("select N_Quotation from Parameters"))
-        Dim Clientes = CType(Abrir("Clientes"), ViewAllClient)
+        Dim Clientes = CType(Pantalla.Abrir("Clientes"), ViewAllClient)
         Fila(Clientes.RadGridView1, 1, "HN-T9")
         Dim Total = "", Desc = ""
         Pantalla.AlAbrir("BuscarProducto", Sub(f) CType(f, BuscarProducto).FunctionGetValueDoble_or_Click("9101"))
@@ -133,7 +122,7 @@ Public Class VentasTests
     Public Sub CotizacionListadaImpresaAbiertaEnviadaYBorrada()
         Datos()
         Dim N = Cotizacion(1)
-        Dim Lista = CType(Abrir("Cotizaciones"), ListViewQuotation1)
+        Dim Lista = CType(Pantalla.Abrir("Cotizaciones"), ListViewQuotation1)
         Fila(Lista.RadGridView2, 0, N.ToString)
         Dim Antes = Reportes()
         Lista.MenuPrintCoti.PerformClick()
@@ -157,7 +146,7 @@ Public Class VentasTests
     Public Sub CotizacionFacturadaYPagadaAlContado()
         Datos()
         Dim N = Cotizacion(3)
-        Dim Lista = CType(Abrir("Cotizaciones"), ListViewQuotation1)
+        Dim Lista = CType(Pantalla.Abrir("Cotizaciones"), ListViewQuotation1)
         Fila(Lista.RadGridView2, 0, N.ToString)
         Dim Antes = Reportes()
         AlAbrir("Payments", Sub(w)
@@ -213,8 +202,8 @@ Public Class VentasTests
         Lista.MenuAnularFact.PerformClick()
         Assert.Equal("Anulada", Sql("select max(Status) from Shipper where N_Shipper=" & F).Rows(0)(0))
         Assert.Equal(50D, Stock())
-        Fila(CType(Abrir("Facturas Anuladas"), ListViewQuotation1).RadGridView1, 0, F.ToString)
-        Fila(CType(Abrir("Consulta de Anuladas"), VerFact_Anuladas).RadGridView1, 0, F.ToString)
+        Fila(CType(Pantalla.Abrir("Facturas Anuladas"), ListViewQuotation1).RadGridView1, 0, F.ToString)
+        Fila(CType(Pantalla.Abrir("Consulta de Anuladas"), VerFact_Anuladas).RadGridView1, 0, F.ToString)
     End Sub
 
     ' Jobs 60, 69: partial return puts stock back, a second is refused; listed and reprinted.
@@ -233,7 +222,7 @@ Public Class VentasTests
         Assert.Equal(49D, Stock())
         Lista.RadMenuItem3.PerformClick()
         Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("ya tiene una Devolucion"))
-        Dim Dev = CType(Abrir("Devoluciones"), ViewAllDevolution)
+        Dim Dev = CType(Pantalla.Abrir("Devoluciones"), ViewAllDevolution)
         Fila(Dev.RadGridView1, 0, R(0).ToString)
         Dim Antes = Reportes()
         Dev.RadMenuItem3.PerformClick()
@@ -244,7 +233,7 @@ Public Class VentasTests
     <Fact>
     Public Sub CotizacionRapidaConDescuentoAutorizado()
         Datos()
-        Dim C = CType(Abrir("Cotizacion Rapida"), Create_Quotation)
+        Dim C = CType(Pantalla.Abrir("Cotizacion Rapida"), Create_Quotation)
         C.ComboBox1.Text = "Cliente Nueve"
         C.Vendedor.SelectedValue = 1
         C.txtMedida.Text = "9101"
@@ -268,7 +257,7 @@ Public Class VentasTests
     <Fact>
     Public Sub FacturaDirecta()
         Datos()
-        Dim S = CType(Abrir("Facturacion Directa"), CreateShipper)
+        Dim S = CType(Pantalla.Abrir("Facturacion Directa"), CreateShipper)
         Dim F = CInt(S.NFactura.Text)
         S.Vendedor.SelectedValue = 1
         S.txtBuscar.Text = "9101"
@@ -286,7 +275,7 @@ Public Class VentasTests
     Public Sub CajaPagaConChequeYEfectivo()
         Datos()
         Dim F = Factura(1)
-        Dim R = CType(Abrir("Registro de Caja"), RegistroCaja)
+        Dim R = CType(Pantalla.Abrir("Registro de Caja"), RegistroCaja)
         R.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(x) CInt(x.Cells(1).Value) = F).Cells(0).Value = True
         R.RadMenuItem2.PerformClick()
         Dim P = MIBENIA.My.MyProject.Forms.Pago
@@ -307,7 +296,7 @@ Public Class VentasTests
         Sql("insert into Object (Serial, Part, Location, Quantity, idbusiness) values (9101, '9101', '" & Bodega & "', 5, 2)
              insert into Shipper_Proforma (N_Shipper, Type_Shipper, ID_Client, IdCliente, Seller, Serial_Product, Quantity, ID_Business, Users)
              select 99001, 1, 'HN-T9', ID, 1, 9101, 2, 2, '1' from Cliente where Cod_Client='HN-T9'")
-        Dim V = CType(Abrir("Proformas"), ViewProformas)
+        Dim V = CType(Pantalla.Abrir("Proformas"), ViewProformas)
         Fila(V.RadGridView2, 0, "99001")
         Dim Antes = Reportes()
         V.MenuPrintCoti.PerformClick()
@@ -332,7 +321,7 @@ Public Class VentasTests
         Dim Q = Cotizacion(2)
         Dim Carpeta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath, "ventas9")).FullName
         For Each Caso In {New With {.Opcion = "Cotizaciones", .Numero = Q}, New With {.Opcion = "Facturas", .Numero = F}}
-            Dim Lista = CType(Abrir(Caso.Opcion), ListViewQuotation1)
+            Dim Lista = CType(Pantalla.Abrir(Caso.Opcion), ListViewQuotation1)
             Pantalla.AlAbrir("", Sub(d)
                                      CType(d.GetType.GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d), FolderBrowserDialog).SelectedPath = Carpeta
                                      d.DialogResult = DialogResult.OK
