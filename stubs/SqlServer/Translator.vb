@@ -305,14 +305,8 @@ Public Class Tx
             Return "UPDATE " & info.SqlName & " AS " & Q(al) & " SET " & String.Join(", ", sets) &
                 If(u.WhereClause IsNot Nothing, " WHERE " & Pred(u.WhereClause.SearchCondition, s), "")
         End If
-        Dim from = String.Join(", ", u.FromClause.TableReferences.Select(Function(t) FromRef(t, s)))
-        Dim tsrc = FindTarget(s, tgt)
-        If tsrc Is Nothing Then
-            Dim info = E.Table(tgt.SchemaObject)
-            tsrc = New Src With {.AliasName = baseName, .Table = baseName, .Info = info, .Cols = info.Cols}
-            s.Srcs.Add(tsrc)
-            from = info.SqlName & " AS " & Q(baseName) & ", " & from
-        End If
+        Dim from As String = Nothing
+        Dim tsrc = JoinTarget(u.FromClause, tgt, s, from)
         Dim vals As New List(Of String)
         Dim sets2 = SetList(u.SetClauses, s, tsrc.Info, vals)
         Return "UPDATE " & tsrc.Info.SqlName & " SET " & String.Join(", ", sets2) & " FROM (SELECT " & Q(tsrc.AliasName) & ".rowid AS __rid" &
@@ -348,6 +342,20 @@ Public Class Tx
         Return r
     End Function
 
+    ''' <summary>The FROM list of an UPDATE/DELETE ... FROM, with the target table added when the list
+    ''' does not name it; returns the target's source.</summary>
+    Private Function JoinTarget(ByVal fc As FromClause, ByVal tgt As NamedTableReference, ByVal s As Scope, ByRef from As String) As Src
+        from = String.Join(", ", fc.TableReferences.Select(Function(t) FromRef(t, s)))
+        Dim tsrc = FindTarget(s, tgt)
+        If tsrc Is Nothing Then
+            Dim baseName = tgt.SchemaObject.BaseIdentifier.Value, info = E.Table(tgt.SchemaObject)
+            tsrc = New Src With {.AliasName = baseName, .Table = baseName, .Info = info, .Cols = info.Cols}
+            s.Srcs.Add(tsrc)
+            from = info.SqlName & " AS " & Q(baseName) & ", " & from
+        End If
+        Return tsrc
+    End Function
+
     Function Delete(d As DeleteSpecification) As String
         Dim tgt = CType(d.Target, NamedTableReference)
         Dim baseName = tgt.SchemaObject.BaseIdentifier.Value
@@ -357,14 +365,8 @@ Public Class Tx
             s.Srcs.Add(New Src With {.AliasName = baseName, .Table = baseName, .Info = info, .Cols = info.Cols})
             Return "DELETE FROM " & info.SqlName & " AS " & Q(baseName) & If(d.WhereClause IsNot Nothing, " WHERE " & Pred(d.WhereClause.SearchCondition, s), "")
         End If
-        Dim from = String.Join(", ", d.FromClause.TableReferences.Select(Function(t) FromRef(t, s)))
-        Dim tsrc = FindTarget(s, tgt)
-        If tsrc Is Nothing Then
-            Dim info = E.Table(tgt.SchemaObject)
-            tsrc = New Src With {.AliasName = baseName, .Table = baseName, .Info = info, .Cols = info.Cols}
-            s.Srcs.Add(tsrc)
-            from = info.SqlName & " AS " & Q(baseName) & ", " & from
-        End If
+        Dim from As String = Nothing
+        Dim tsrc = JoinTarget(d.FromClause, tgt, s, from)
         Return "DELETE FROM " & tsrc.Info.SqlName & " WHERE rowid IN (SELECT " & Q(tsrc.AliasName) & ".rowid FROM " & from &
             If(d.WhereClause IsNot Nothing, " WHERE " & Pred(d.WhereClause.SearchCondition, s), "") & ")"
     End Function
