@@ -39,12 +39,17 @@ Public Class ComprasTests
         Pantalla.Sql("insert into Provider (Code_Provider, Name_Provider, Company, Phone, Status) values ('PV36', 'Ana Prov', 'Prov 36', '2222', 1)")
         Dim Compra = ComprasTests.Compra(False)
         Compra.Proveedor.SelectedValue = "PV36"
-        ' The typed line goes into the grid's table; Mono's grid loses it while its new-row line is open.
-        Compra.RadGridView1.MasterTemplate.AllowAddNewRow = False
-        Dim Lineas = CType(Compra.PurchaseDetailsBindingSource.DataSource, DataSet).Tables("Purchase_Details")
-        Dim Linea = Lineas.NewRow
-        Linea("Descripcion") = "91036" : Linea("Cantidad") = 3 : Linea("Precio") = 12.5D
-        Lineas.Rows.Add(Linea)
+        ' Each line is typed into the row the grid's "Click here to add a new row" strip adds.
+        Dim Celdas = Compra.RadGridView1.Controls.OfType(Of DataGridView).First
+        For Each Linea In {({"91036", "3", "12.5"}), ({"91037", "2", "10"})}
+            Dim Tira = Compra.RadGridView1.Controls.OfType(Of Label).First(Function(l) l.Text = "Click here to add a new row")
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tira, {EventArgs.Empty})
+            For Columna = 2 To 4
+                Pantalla.Escribir(Celdas, Columna, Linea(Columna - 2))
+            Next
+        Next
+        Pantalla.Tecla(Celdas, Keys.Enter)
+        Assert.Equal({57.5D, 8.625D, 66.125D}, {CDec(Compra.subtotal.Text), CDec(Compra.impuesto.Text), CDec(Compra.total.Text)})
         Dim Orden = Compra.OrdenN.Text
         Pantalla.Respuesta = DialogResult.Yes
         Compra.RadMenuItem1.PerformClick()

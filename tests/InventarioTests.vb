@@ -60,14 +60,6 @@ Public Class InventarioTests
         Estado.Close()
     End Sub
 
-    ' Types a value into a cell of a grid, as the user does.
-    Private Shared Sub Escribir(ByVal Celdas As DataGridView, ByVal Columna As Integer, ByVal Texto As String)
-        Celdas.CurrentCell = Celdas.CurrentRow.Cells(Columna)
-        Celdas.BeginEdit(True)
-        Celdas.EditingControl.Text = Texto
-        Celdas.EndEdit()
-    End Sub
-
     <Fact>
     Public Sub NuevoProveedorConCAIYContactos()
         Dim Lista = CType(Pantalla.Abrir("Proveedores"), ViewAllProvider)
@@ -89,8 +81,8 @@ Public Class InventarioTests
                 Dim Extra = CType(c, InfoExtraProvider), Celdas = CType(Extra.RadGridView1.Controls(0), DataGridView)
                 Extra.RadGridView1.Rows.AddNew()
                 Celdas.CurrentCell = Celdas.Rows(0).Cells(1)
-                Escribir(Celdas, 1, "Ana Ocho")
-                Escribir(Celdas, 2, "2222-8888")
+                Pantalla.Escribir(Celdas, 1, "Ana Ocho")
+                Pantalla.Escribir(Celdas, 2, "2222-8888")
                 Celdas.BindingContext(Celdas.DataSource, Celdas.DataMember).EndCurrentEdit()
                 Extra.RadMenuItem1.PerformClick()
             End Sub)

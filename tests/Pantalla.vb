@@ -88,6 +88,14 @@ Public Module Pantalla
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Control, {New KeyEventArgs(Key)})
     End Sub
 
+    ' Types a value into a cell of the grid's current row, as the user does.
+    Public Sub Escribir(ByVal Celdas As DataGridView, ByVal Columna As Integer, ByVal Texto As String)
+        Celdas.CurrentCell = Celdas.CurrentRow.Cells(Columna)
+        Celdas.BeginEdit(True)
+        Celdas.EditingControl.Text = Texto
+        Celdas.EndEdit()
+    End Sub
+
     ' Runs SQL for a test's own data.
     Public Function Sql(ByVal Texto As String) As DataTable
         Return New SQLOperations.My_Data().Conect.SQLDataTable(Texto)

@@ -18,6 +18,9 @@ Namespace Telerik.WinControls.UI
             .BackColor = SystemColors.Window, .ForeColor = SystemColors.GrayText, .TextAlign = ContentAlignment.MiddleLeft,
             .Padding = New Padding(48, 0, 0, 0), .BorderStyle = BorderStyle.FixedSingle}
         Private _readOnly As Boolean
+        ' The row added by the new-row strip while the user types it: as in Telerik's new row, its
+        ' edits raise no RowsChanging/RowsChanged until Enter, another row or the strip ends it.
+        Private NewRow As DataGridViewRow
 
         Public Sub New()
             MasterTemplate = New MasterGridViewTemplate With {.Grid = Me}
@@ -263,7 +266,8 @@ Namespace Telerik.WinControls.UI
 
         ''' <summary>Adds an empty row (a new item of the bound list) and makes it current.</summary>
         Friend Function AddNewRow() As GridViewRowInfo
-            If Surface.Columns.Count = 0 OrElse Not ChangingAllowed() Then Return Nothing
+            If Surface.Columns.Count = 0 Then Return Nothing
+            CommitNewRow()
             If Surface.DataSource Is Nothing Then
                 Surface.Rows.Add()
             Else
@@ -275,12 +279,35 @@ Namespace Telerik.WinControls.UI
             If Surface.Rows.Count = 0 Then Return Nothing
             Dim r = Surface.Rows(Surface.Rows.Count - 1)
             CurrentRow = Wrap(r)
-            RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
+            NewRow = r
             Return Wrap(r)
         End Function
 
+        ''' <summary>Ends the typing of the new row: RowsChanging with it as the current row (a
+        ''' cancelled row is taken out again), then RowsChanged.</summary>
+        Private Sub CommitNewRow()
+            Dim r = NewRow
+            NewRow = Nothing
+            If r Is Nothing OrElse r.Index < 0 Then Return
+            If ChangingAllowed() Then
+                RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
+            ElseIf TypeOf r.DataBoundItem Is DataRowView Then
+                DirectCast(r.DataBoundItem, DataRowView).Delete()
+            Else
+                Surface.Rows.Remove(r)
+            End If
+        End Sub
+
         Private Sub NewRowBar_Click(sender As Object, e As EventArgs) Handles NewRowBar.Click
             If AddNewRow() IsNot Nothing Then Surface.Focus()
+        End Sub
+
+        Private Sub Surface_RowValidated(sender As Object, e As DataGridViewCellEventArgs) Handles Surface.RowValidated
+            If e.RowIndex >= 0 AndAlso e.RowIndex < Surface.Rows.Count AndAlso Surface.Rows(e.RowIndex) Is NewRow Then CommitNewRow()
+        End Sub
+
+        Private Sub Surface_KeyDown(sender As Object, e As KeyEventArgs) Handles Surface.KeyDown
+            If e.KeyCode = Keys.Enter AndAlso NewRow IsNot Nothing Then CommitNewRow()
         End Sub
 
         Private Function ChangingAllowed() As Boolean
@@ -327,7 +354,7 @@ Namespace Telerik.WinControls.UI
             Dim a As New CellValidatingEventArgs(Wrap(Surface.Rows(e.RowIndex)), Columns(e.ColumnIndex), editor)
             RaiseEvent CellValidating(Me, a)
             e.Cancel = a.Cancel
-            If Not a.Cancel AndAlso Surface.IsCurrentCellDirty Then e.Cancel = Not ChangingAllowed()
+            If Not a.Cancel AndAlso Surface.IsCurrentCellDirty AndAlso Surface.Rows(e.RowIndex) IsNot NewRow Then e.Cancel = Not ChangingAllowed()
         End Sub
 
         Private Sub Surface_RowValidating(sender As Object, e As DataGridViewCellCancelEventArgs) Handles Surface.RowValidating
@@ -338,7 +365,7 @@ Namespace Telerik.WinControls.UI
         End Sub
 
         Private Sub Surface_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles Surface.CellValueChanged
-            If e.RowIndex >= 0 Then RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
+            If e.RowIndex >= 0 AndAlso Surface.Rows(e.RowIndex) IsNot NewRow Then RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
         End Sub
 
         Private Sub Surface_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs) Handles Surface.UserDeletingRow
