@@ -86,6 +86,7 @@ Public Class CreateShipper
         'Disabled tapages
         If Type_Qout = 0 And MonitoreoQuotatio = False Then
             TabControl1.TabPages.Remove(TabControl1.TabPages(0))
+            TabControl1.TabPages(0).Show()
 
         ElseIf Type_Qout = 1 And MonitoreoQuotatio = False Then
             TabControl1.TabPages.Remove(TabControl1.TabPages(1))

@@ -259,6 +259,8 @@ Public Class VentasTests
         Datos()
         Dim S = CType(Pantalla.Abrir("Facturacion Directa"), CreateShipper)
         Dim F = CInt(S.NFactura.Text)
+        Assert.True(S.NameClient.Visible)
+        S.NameClient.Text = "Cliente de Paso"
         S.Vendedor.SelectedValue = 1
         S.txtBuscar.Text = "9101"
         Pantalla.Tecla(S.txtBuscar, Keys.Enter)
@@ -268,6 +270,7 @@ Public Class VentasTests
         S.RadMenuButtonItem1.PerformClick()
         Assert.Equal(45D, Stock())
         Assert.Equal(F + 1, CInt(Valor("select N_Shipper from Parameters")))
+        Assert.Equal("Cliente de Paso", Sql("select max(Name) from Shipper where N_Shipper=" & F).Rows(0)(0))
     End Sub
 
     ' Job 65: the cash desk pays a picked invoice with a cheque and cash.
