@@ -250,19 +250,18 @@ Public Class Create_Quotation
                 Select Case checkValue
                     Case "True"
                         Ingreso = _SQL.Conect.SQLCommand("Delete from Quotation where ID=" & fila.Cells(0).Value & "")
-                        If Ingreso = True Then
-                            Dim dtQuotation As New DataTable
-                            dtQuotation = _SQL.Conect.SQLDataTable("Select Q.ID, Codigo=Q.Serial_Product,O.Description,Q.Quantity, Precio=Round(SUm((PD.UNV/1.15)),0.5), Subtotal=Round(Sum((Q.Quantity*PD.UNV)/1.15),0.5)  from Quotation Q  join Object O  on Q.Serial_Product=O.Serial  join Part_Definition PD  on PD.Cod_Product=o.Part  where Q.NQuotation=" & Me.NCotizacion.Text & " group by Q.ID,Q.Serial_Product,O.Description,Q.Quantity")
-                            DataGridView1.DataSource = dtQuotation
-                            CalcMoney(NCotizacion.Text)
-                            DataGridView1.Columns(1).Visible = False
-                        End If
 
                     Case Else
 
                 End Select
 
             Next
+            ' The grid is shown again once every ticked line is deleted: rebinding it inside the loop ends the loop.
+            Dim dtQuotation As New DataTable
+            dtQuotation = _SQL.Conect.SQLDataTable("Select Q.ID, Codigo=Q.Serial_Product,O.Description,Q.Quantity, Precio=Round(SUm((PD.UNV/1.15)),0.5), Subtotal=Round(Sum((Q.Quantity*PD.UNV)/1.15),0.5)  from Quotation Q  join Object O  on Q.Serial_Product=O.Serial  join Part_Definition PD  on PD.Cod_Product=o.Part  where Q.NQuotation=" & Me.NCotizacion.Text & " group by Q.ID,Q.Serial_Product,O.Description,Q.Quantity")
+            DataGridView1.DataSource = dtQuotation
+            CalcMoney(NCotizacion.Text)
+            DataGridView1.Columns(1).Visible = False
         Catch ex As Exception
             _MSG.SetMessage("Ocurrio el siguiente error: " & ex.Message, True, "POSTrax")
         End Try

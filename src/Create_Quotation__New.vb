@@ -459,16 +459,13 @@ Public Class Create_Quotation__New
                 Select Case cboSelec.Value.ToString
                     Case "True"
                         Ingreso = _SQL.Conect.SQLCommand("Delete from Quotation where NQuotation=" & Me.NCotizacion.Text & "  and ID=" & row.Cells(1).Value)
-                        If Ingreso = True Then
-                            If Ingreso Then
-                                DataProduct(Me.NCotizacion.Text, Id_Cliente)
-                                CalcMoney(Me.NCotizacion.Text)
-                            End If
-                        End If
                     Case "False"
 
                 End Select
             Next
+            ' The grid is shown again once every ticked line is deleted: rebinding it inside the loop ends the loop.
+            DataProduct(Me.NCotizacion.Text, Id_Cliente)
+            CalcMoney(Me.NCotizacion.Text)
         Catch ex As Exception
             _MSG.SetMessage("Ocurrio siguiente error: " & ex.Message, True, "DELETE DATA")
         End Try

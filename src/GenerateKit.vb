@@ -112,14 +112,15 @@ Public Class GenerateKit
                 Select Case original
                     Case "True"
                         ingreso = _SQL.Conect.SQLCommand("Delete from Part_Kits where ID=" & Myrow.Cells(0).Value)
-                        Dim Dt2 As New DataTable
-                        Dt2 = _SQL.Conect.SQLDataTable("SElect ID,PartKitF=Part_KitFather,PartKit=Part_KitSon from Part_Kits where Status=0 and Part_KitFather='" & ComboBox1.Text.Replace("'", "''") & "'")
-
-                        DataGridView2.DataSource = Dt2
 
                         CheckCell.Value = "False"
                 End Select
             Next
+            ' The grid is shown again once every ticked row is deleted: rebinding it inside the loop ends the loop.
+            Dim Dt2 As New DataTable
+            Dt2 = _SQL.Conect.SQLDataTable("SElect ID,PartKitF=Part_KitFather,PartKit=Part_KitSon from Part_Kits where Status=0 and Part_KitFather='" & ComboBox1.Text.Replace("'", "''") & "'")
+
+            DataGridView2.DataSource = Dt2
         Catch ex As Exception
             _MSG.SetMessage("Ocurrio siguiente error:" & ex.Message, True, "GarraLix")
         End Try

@@ -205,16 +205,25 @@ Public Class InventarioTests
     <Fact>
     Public Sub CrearKitYVerloEnLaListaDeKits()
         Pantalla.Entrar()
-        Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8204', 'Llanta Ocho', 80)")
+        Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8204', 'Llanta Ocho', 80), ('8205', 'Rin Ocho', 60), ('8206', 'Valvula Ocho', 5)")
         Dim Kit = CType(Pantalla.Abrir("Generar Kits"), GenerateKit)
         Kit.ComboBox1.Text = "KIT8"
         Kit.RadButton3.PerformClick()
-        Kit.TextBox1.Text = "8204"
+        Kit.TextBox1.Text = "820"
         Pantalla.Tecla(Kit.TextBox1, Keys.Enter)
-        Kit.DataGridView1.Rows(0).Cells(2).Value = True
+        For Each Parte As DataGridViewRow In Kit.DataGridView1.Rows
+            Parte.Cells(2).Value = True
+        Next
         Kit.RadButton1.PerformClick()
+        ' Two parts ticked in the kit go back with "<<".
+        For Each Parte As DataGridViewRow In Kit.DataGridView2.Rows
+            Parte.Cells(3).Value = CStr(Parte.Cells(2).Value) <> "Llanta Ocho"
+        Next
+        Kit.RadButton2.PerformClick()
+        Assert.Empty(Pantalla.Mensajes)
         Kit.RadMenuItem1.PerformClick()
-        Assert.Equal(1, CInt(Pantalla.Sql("select Status from Part_Kits where Part_KitFather='KIT8'").Rows(0)(0)))
+        Dim Partes = Pantalla.Sql("select Part_KitSon, Status from Part_Kits where Part_KitFather='KIT8'")
+        Assert.Equal({"Llanta Ocho=1"}, Partes.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & "=" & r(1).ToString))
 
         ' The quotation screen's "Factura con Kit" shows the kits.
         Dim Kits As New List(Of String)

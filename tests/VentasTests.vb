@@ -96,12 +96,20 @@ Public Class VentasTests
         Dim N = CInt(Valor("select N_Quotation from Parameters"))
         Dim Clientes = CType(Pantalla.Abrir("Clientes"), ViewAllClient)
         Fila(Clientes.RadGridView1, 1, "HN-T9")
-        Dim Total = "", Desc = ""
+        Dim Total = "", Desc = "", Quedan As Integer() = {}
         Pantalla.AlAbrir("BuscarProducto", Sub(f) CType(f, BuscarProducto).FunctionGetValueDoble_or_Click("9101"))
         AlAbrir("Contenedor_Create_Quotation_New", Sub(f)
             Dim Cot = CType(CType(f, Contenedor_Create_Quotation_New).Panel2.Controls(0), Create_Quotation__New)
             CType(f, Contenedor_Create_Quotation_New).RadMenuItem1.PerformClick()
-            Editar(Cot.DataGridView1, 2, "2")
+            ' Two of three lines typed are ticked and removed with "Borrar".
+            For Each Cantidad In {"1", "2", "1"}
+                Editar(Cot.DataGridView1, 2, Cantidad)
+            Next
+            For Each Linea As DataGridViewRow In Cot.DataGridView2.Rows
+                Linea.Cells(0).Value = CInt(Linea.Cells(4).Value) = 1
+            Next
+            Cot.RadMenuItem2.PerformClick()
+            Quedan = Cot.DataGridView2.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(4).Value)).ToArray
             Total = Cot.total.Text
             Editar(Cot.DataGridView2, 8, True)
             Desc = Cot.txtDescuento.Text
@@ -110,6 +118,8 @@ Public Class VentasTests
             Cot.RadMenuItem1.PerformClick()
         End Sub)
         Clientes.RadMenuItem2.PerformClick()
+        Assert.Equal({2}, Quedan)
+        Assert.DoesNotContain(Pantalla.Mensajes, Function(m) m.StartsWith("Ocurrio"))
         Assert.Equal(230D, CDec(Total))
         Assert.Equal(10D, CDec(Desc))
         Dim Q = Sql("select Status, Quantity, Discount from Quotation where NQuotation=" & N).Rows(0)
@@ -236,10 +246,19 @@ Public Class VentasTests
         Dim C = CType(Pantalla.Abrir("Cotizacion Rapida"), Create_Quotation)
         C.ComboBox1.Text = "Cliente Nueve"
         C.Vendedor.SelectedValue = 1
-        C.txtMedida.Text = "9101"
-        Pantalla.Tecla(C.txtMedida, Keys.Enter)
-        C.QTY.Text = "2"
-        Pantalla.Tecla(C.QTY, Keys.Enter)
+        ' Two of three lines are ticked and removed with "Eliminar".
+        For Each Cantidad In {"1", "2", "1"}
+            C.txtMedida.Text = "9101"
+            Pantalla.Tecla(C.txtMedida, Keys.Enter)
+            C.QTY.Text = Cantidad
+            Pantalla.Tecla(C.QTY, Keys.Enter)
+        Next
+        For Each Linea As DataGridViewRow In C.DataGridView1.Rows
+            Linea.Cells(6).Value = CInt(Linea.Cells(3).Value) = 1
+        Next
+        C.RadMenuItem3.PerformClick()
+        Assert.Equal({2}, C.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(3).Value)))
+        Assert.Empty(Pantalla.Mensajes)
         C.CheckBox1.Checked = True
         C.Descuento.Text = "10"
         Pantalla.Respuesta = DialogResult.Yes
