@@ -58,7 +58,7 @@ Public Class Family_Tor
                 Descrip.text = dt.Rows(0)("Descripcion").ToString
                 ' This must come after the DataSource is bound so the value matches an item in the
                 ' ID column.
-                ComboBox1.SelectedValue = dt.Rows(0)("IDBussines").ToString
+                ComboBox1.SelectedValue = dt.Rows(0)("IDBussines")
 
             End If
         Catch ex As Exception

@@ -211,6 +211,6 @@ Public Class SeguridadTests
         Ficha.Descrip.Text = "Rines S7"
         Ficha.RadMenuItem1.PerformClick()
         Assert.Equal(0, CInt(Valor("select count(*) from Family_Part where Descripcion='Llantas S7'")))
-        Assert.Equal(1, CInt(Valor("select count(*) from Family_Part where Descripcion='Rines S7'")))
+        Assert.Equal(1, CInt(Valor("select IDBussines from Family_Part where Descripcion='Rines S7'")))
     End Sub
 End Class
