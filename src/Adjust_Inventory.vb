@@ -85,8 +85,6 @@ Public Class Adjust_Inventory
         If e.KeyCode = Keys.Enter Then
             If _QtyObject < Qty.Text.ToString Then
                 _MSG.SetMessage("Cantidad Ingresada es menor a la actual.", True, "POSTrax")
-            Else
-                _QtyObject = _QtyObject - Val(Qty.Text)
             End If
         End If
     End Sub

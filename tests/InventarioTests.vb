@@ -158,6 +158,7 @@ Public Class InventarioTests
         Dim Ajuste = CType(Pantalla.Abrir("Ajustar Inventario"), Adjust_Inventory)
         Ajuste.ComboBox1.SelectedIndex = Ajuste.ComboBox1.FindStringExact("8201")
         Ajuste.Qty.Text = "3"
+        Pantalla.Tecla(Ajuste.Qty, Keys.Enter)
         Ajuste.Razon.Text = "Dañado ocho"
         Pantalla.Respuesta = DialogResult.Yes
         Ajuste.RadMenuItem1.PerformClick()
