@@ -26,7 +26,7 @@ Public Class ViewProformas
         If txtBuscarCoti.Text.Length > 0 Then
             ' Single quotes are doubled so a name with an apostrophe stays inside the SQL literal.
             ' The trailing "and " joins this to the date condition.
-            filtro = "data.Name like '%" + txtBuscarCoti.Text.Replace("'", "''") + "%' and "
+            filtro = "data.[Nombre Cliente] like '%" + txtBuscarCoti.Text.Replace("'", "''") + "%' and "
         Else
             filtro = ""
 

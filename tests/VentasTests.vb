@@ -319,6 +319,8 @@ Public Class VentasTests
              insert into Shipper_Proforma (N_Shipper, Type_Shipper, ID_Client, IdCliente, Seller, Serial_Product, Quantity, ID_Business, Users)
              select 99001, 1, 'HN-T9', ID, 1, 9101, 2, 2, '1' from Cliente where Cod_Client='HN-T9'")
         Dim V = CType(Pantalla.Abrir("Proformas"), ViewProformas)
+        V.txtBuscarCoti.Text = "Nueve"
+        Pantalla.Tecla(V.txtBuscarCoti, Keys.Enter)
         Fila(V.RadGridView2, 0, "99001")
         Dim Antes = Reportes()
         V.MenuPrintCoti.PerformClick()
