@@ -113,7 +113,8 @@ CREATE TABLE dbo.TansferenciaOrden (
     ID int IDENTITY(1,1) PRIMARY KEY, Norden int, FechaOrden datetime DEFAULT GETDATE(),
     Comentario varchar(250), Idbusiness int, Codigo varchar(50), Cantidad int,
     Origen varchar(10), Ubicacion varchar(10), Users varchar(10),
-    Status_Transfer int)                      -- 0 pending confirmation
+    Status_Transfer int,                      -- 0 pending confirmation
+    IdbusinessOrigen int)                     -- company of Origen (Idbusiness is Ubicacion's)
 GO
 
 -- Quotations, invoices, returns, proformas, payments
@@ -521,7 +522,7 @@ GO
 
 -- Moves @Qty of product @Part into location @To of company @ToBusiness, taking it out of location
 -- @From first (oldest stock rows first) when @From is given; logs the move in Audit_trial.
-CREATE PROCEDURE dbo.SP_MoveStock @Part varchar(50), @Qty int, @From varchar(10), @To varchar(10), @ToBusiness int, @Users varchar(10), @Description varchar(250), @Type char(1)
+CREATE PROCEDURE dbo.SP_MoveStock @Part varchar(50), @Qty int, @From varchar(10), @FromBusiness int, @To varchar(10), @ToBusiness int, @Users varchar(10), @Description varchar(250), @Type char(1)
 AS
 BEGIN
     SET NOCOUNT ON
@@ -530,18 +531,18 @@ BEGIN
     SET @left = @Qty
     IF @From IS NOT NULL
     BEGIN
-        SELECT @oid = MIN(ID_Object_Stock) FROM dbo.Object WHERE Serial = @serial AND Location = @From AND Quantity > 0
+        SELECT @oid = MIN(ID_Object_Stock) FROM dbo.Object WHERE Serial = @serial AND Location = @From AND idbusiness = @FromBusiness AND Quantity > 0
         WHILE @left > 0 AND @oid IS NOT NULL
         BEGIN
             SELECT @have = Quantity FROM dbo.Object WHERE ID_Object_Stock = @oid
             SET @take = CASE WHEN @have < @left THEN @have ELSE @left END
             UPDATE dbo.Object SET Quantity = Quantity - @take WHERE ID_Object_Stock = @oid
             SET @left = @left - @take
-            SELECT @oid = MIN(ID_Object_Stock) FROM dbo.Object WHERE Serial = @serial AND Location = @From AND Quantity > 0
+            SELECT @oid = MIN(ID_Object_Stock) FROM dbo.Object WHERE Serial = @serial AND Location = @From AND idbusiness = @FromBusiness AND Quantity > 0
         END
     END
     SET @oid = NULL
-    SELECT @oid = MIN(ID_Object_Stock) FROM dbo.Object WHERE Serial = @serial AND Location = @To
+    SELECT @oid = MIN(ID_Object_Stock) FROM dbo.Object WHERE Serial = @serial AND Location = @To AND idbusiness = @ToBusiness
     IF @oid IS NULL
         INSERT INTO dbo.Object (Serial, Part, Location, Description, Quantity, Users, idbusiness, Date_Stemp)
         VALUES (@serial, @Part, @To, @Description, @Qty, @Users, @ToBusiness, GETDATE())
@@ -609,8 +610,8 @@ BEGIN
     FROM dbo.TansferenciaOrden T
     LEFT JOIN dbo.Business B ON B.ID = T.Idbusiness
     LEFT JOIN dbo.Part_Definition PD ON PD.Cod_Product = T.Codigo
-    LEFT JOIN dbo.Location LO ON LO.Code = T.Origen
-    LEFT JOIN dbo.Location LD ON LD.Code = T.Ubicacion
+    LEFT JOIN dbo.Location LO ON LO.Code = T.Origen AND LO.IDBusiness = T.IdbusinessOrigen
+    LEFT JOIN dbo.Location LD ON LD.Code = T.Ubicacion AND LD.IDBusiness = T.Idbusiness
     WHERE T.Norden = @Norden
     ORDER BY T.ID
 END

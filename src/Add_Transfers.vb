@@ -17,7 +17,7 @@ Partial Public Class Add_Transfers
     End Sub
 
     Private Function Lineas() As DataTable
-        Return _MSG.Conect.Consultar("Select T.Codigo,Producto=PD.Description,T.Cantidad,Origen=T.Origen,Destino=T.Ubicacion,Empresa=T.Idbusiness,T.Status_Transfer,T.Comentario from TansferenciaOrden T left join Part_Definition PD on PD.Cod_Product=T.Codigo where T.Norden=@p0 order by T.ID", Norden)
+        Return _MSG.Conect.Consultar("Select T.Codigo,Producto=PD.Description,T.Cantidad,Origen=T.Origen,EmpresaOrigen=T.IdbusinessOrigen,Destino=T.Ubicacion,Empresa=T.Idbusiness,T.Status_Transfer,T.Comentario from TansferenciaOrden T left join Part_Definition PD on PD.Cod_Product=T.Codigo where T.Norden=@p0 order by T.ID", Norden)
     End Function
 
     Private Sub Add_Transfers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -33,7 +33,7 @@ Partial Public Class Add_Transfers
             Exit Sub
         End If
         For Each r As DataRow In dt.Rows
-            Dim Existe = _MSG.Conect.Consultar("Select isnull(sum(Quantity),0) from Object where Serial=@p0 and Location=@p1 and Quantity>0", CInt(r("Codigo")), r("Origen")).Rows(0)(0)
+            Dim Existe = _MSG.Conect.Consultar("Select isnull(sum(Quantity),0) from Object where Serial=@p0 and Location=@p1 and idbusiness=@p2 and Quantity>0", CInt(r("Codigo")), r("Origen"), r("EmpresaOrigen")).Rows(0)(0)
             If CInt(Existe) < CInt(r("Cantidad")) Then
                 _MSG.SetMessage("Inventario insuficiente del producto " & CStr(r("Codigo")) & " en la ubicación " & CStr(r("Origen")), True, "POSTrax")
                 Exit Sub
@@ -41,7 +41,7 @@ Partial Public Class Add_Transfers
         Next
         If MsgBox("Esta seguro de completar la transferencia?", vbYesNo, "MIBENIA") <> vbYes Then Exit Sub
         For Each r As DataRow In dt.Rows
-            Receiving_Production.MoverStock(CStr(r("Codigo")), CInt(r("Cantidad")), r("Origen"), CStr(r("Destino")), CInt(r("Empresa")), "Transferencia: " & Norden, "T")
+            Receiving_Production.MoverStock(CStr(r("Codigo")), CInt(r("Cantidad")), r("Origen"), r("EmpresaOrigen"), CStr(r("Destino")), CInt(r("Empresa")), "Transferencia: " & Norden, "T")
         Next
         _MSG.Conect.Consultar("Update TansferenciaOrden set Status_Transfer=1 where Norden=@p0", Norden)
         _MSG.SetMessage("Transferencia completada", True, "POSTrax")

@@ -5,8 +5,8 @@ Partial Public Class Receiving_Production
     Public Shared _codigoProducto As String
     Dim _MSG As New My_Data
 
-    Friend Shared Sub MoverStock(Codigo As String, Cantidad As Integer, Origen As Object, Destino As String, Empresa As Integer, Descripcion As String, Tipo As String)
-        Call New My_Data().Conect.Consultar("Exec dbo.SP_MoveStock @p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7", Codigo, Cantidad, Origen, Destino, Empresa, Form1.CboUsuario.SelectedValue.ToString, Descripcion, Tipo)
+    Friend Shared Sub MoverStock(Codigo As String, Cantidad As Integer, Origen As Object, EmpresaOrigen As Object, Destino As String, Empresa As Integer, Descripcion As String, Tipo As String)
+        Call New My_Data().Conect.Consultar("Exec dbo.SP_MoveStock @p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8", Codigo, Cantidad, Origen, EmpresaOrigen, Destino, Empresa, Form1.CboUsuario.SelectedValue.ToString, Descripcion, Tipo)
     End Sub
 
     Friend Shared Sub Ubicaciones(Empresa As ComboBox, Ubicacion As ComboBox)
@@ -53,7 +53,7 @@ Partial Public Class Receiving_Production
             _MSG.SetMessage("Debe indicar producto, ubicación y una cantidad válida", True, "POSTrax")
             Exit Sub
         End If
-        MoverStock(Codigo.Text.Trim, Qty, Nothing, CStr(cboUbicacion.SelectedValue), CInt(cboEmpresa.SelectedValue), "Recibo: " & Referencia.Text, "R")
+        MoverStock(Codigo.Text.Trim, Qty, Nothing, Nothing, CStr(cboUbicacion.SelectedValue), CInt(cboEmpresa.SelectedValue), "Recibo: " & Referencia.Text, "R")
         _MSG.SetMessage("Producto recibido en inventario", True, "POSTrax")
         Codigo.Text = "" : Descripcion.Text = "" : Cantidad.Text = "" : Referencia.Text = ""
         LoadData()

@@ -51,15 +51,17 @@ Public Class Transfercias_Proceso_Completar
     End Sub
 
     Private Sub RadMenuItem2_Click(sender As Object, e As EventArgs) Handles RadMenuItem2.Click
-        If Lineas.Rows.Count = 0 OrElse cboUbicacionOrigen.SelectedValue Is Nothing OrElse cboUbicacionDestino.SelectedValue Is Nothing OrElse CStr(cboUbicacionOrigen.SelectedValue) = CStr(cboUbicacionDestino.SelectedValue) Then
+        If Lineas.Rows.Count = 0 OrElse cboUbicacionOrigen.SelectedValue Is Nothing OrElse cboUbicacionDestino.SelectedValue Is Nothing OrElse (CStr(cboUbicacionOrigen.SelectedValue) = CStr(cboUbicacionDestino.SelectedValue) AndAlso CStr(cboEmpresaOrigen.SelectedValue) = CStr(cboEmpresaDestino.SelectedValue)) Then
             _MSG.SetMessage("Debe elegir ubicaciones de origen y destino distintas y agregar al menos un producto", True, "POSTrax")
             Exit Sub
         End If
-        Dim Norden As Integer = CInt(_MSG.Conect.Consultar("Select isnull(max(Norden),0)+1 from TansferenciaOrden").Rows(0)(0))
+        ' All lines of the order carry one number and one date.
+        Dim Nueva = _MSG.Conect.Consultar("Select isnull(max(Norden),0)+1, GETDATE() from TansferenciaOrden").Rows(0)
+        Dim Norden As Integer = CInt(Nueva(0))
         For Each r As DataRow In Lineas.Rows
-            _MSG.Conect.Consultar("Insert into TansferenciaOrden (Norden,FechaOrden,Comentario,Idbusiness,Codigo,Cantidad,Origen,Ubicacion,Users,Status_Transfer) values (@p0,GETDATE(),@p1,@p2,@p3,@p4,@p5,@p6,@p7,0)",
+            _MSG.Conect.Consultar("Insert into TansferenciaOrden (Norden,FechaOrden,Comentario,Idbusiness,Codigo,Cantidad,Origen,Ubicacion,Users,Status_Transfer,IdbusinessOrigen) values (@p0,@p9,@p1,@p2,@p3,@p4,@p5,@p6,@p7,0,@p8)",
                 Norden, "De " & cboEmpresaOrigen.Text & " / " & cboUbicacionOrigen.Text & " a " & cboEmpresaDestino.Text & " / " & cboUbicacionDestino.Text,
-                cboEmpresaDestino.SelectedValue, r("Codigo"), r("Cantidad"), cboUbicacionOrigen.SelectedValue, cboUbicacionDestino.SelectedValue, Form1.CboUsuario.SelectedValue.ToString)
+                cboEmpresaDestino.SelectedValue, r("Codigo"), r("Cantidad"), cboUbicacionOrigen.SelectedValue, cboUbicacionDestino.SelectedValue, Form1.CboUsuario.SelectedValue.ToString, cboEmpresaOrigen.SelectedValue, Nueva(1))
         Next
         _MSG.SetMessage("Orden de Transferencia creada con numero: " & Norden, True, "POSTrax")
         Lineas.Rows.Clear()

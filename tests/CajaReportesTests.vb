@@ -13,17 +13,6 @@ Public Class CajaReportesTests
         Return Lista
     End Function
 
-    ' The rows the newest report window shows in its preview, each as its values joined by "|"; the window is closed.
-    Private Shared Function Reporte(ByVal Nombre As String) As List(Of String)
-        Pantalla.Esperar()
-        Dim Ventana = Application.OpenForms.OfType(Of Form_ContainerReports).Last
-        Assert.Equal("Reporte " & Nombre, Ventana.Text)
-        Dim Datos = CType(Ventana.DocumentViewer1.Controls("Data"), DataGridView)
-        Dim Filas = Datos.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))).ToList
-        Ventana.Close()
-        Return Filas
-    End Function
-
     Private Shared Function CajasAbiertasHoy() As Integer
         Return Pantalla.Sql("Select * from CAJA.Apertura_Caja where CAST(Fecha as date)=CAST(GETDATE() as date) and Status=1").Rows.Count
     End Function
@@ -74,7 +63,7 @@ Public Class CajaReportesTests
         Assert.Contains("Proceso realizado exitosamente, caja aperturada.", Pantalla.Mensajes)
         Assert.Equal(0, CajasAbiertasHoy())
         Assert.Equal(15D, CDec(Pantalla.Sql("Select TotalRetiros from CAJA.Apertura_Caja where Ncaja=" & Ncaja).Rows(0)(0)))
-        Dim Cierre = Reporte("Cierre")
+        Dim Cierre = Pantalla.Reporte("Cierre")
         Assert.Contains(Cierre, Function(f) f.Contains("Apertura|Monto inicial|400"))
         Assert.Contains(Cierre, Function(f) f.Contains("Cerrado") AndAlso f.Contains("Retiro|Compra de cinta|-15"))
 
@@ -82,7 +71,7 @@ Public Class CajaReportesTests
         Lista.MenuAnularFact.PerformClick()
         Assert.Contains("Advertencia: Imposible continuar con el cierre indicado, debido a que ya fue efectuado.", Pantalla.Mensajes)
         Lista.MenuPrintFacOriginal.PerformClick()
-        Assert.Equal(Cierre, Reporte("Cierre"))
+        Assert.Equal(Cierre, Pantalla.Reporte("Cierre"))
     End Sub
 
     <Fact>
@@ -145,7 +134,7 @@ Public Class CajaReportesTests
                 If Empresa.DataSource IsNot Nothing Then Empresa.SelectedValue = 1
             Next
             Parametros.BarButtonItem1.PerformClick()
-            Dim Filas = Reporte(Boton.Value(0))
+            Dim Filas = Pantalla.Reporte(Boton.Value(0))
             Assert.True(Filas.Any(Function(f) f.Contains(Boton.Value(1))), Boton.Key & ": " & String.Join(" / ", Filas))
             Parametros.Close()
         Next
@@ -160,7 +149,7 @@ Public Class CajaReportesTests
                                          "911015;OrderTransfer;91101|Tornillo Reportes|5|Bodega Reportes"} Select d.Split(";"c)
             Dim Ventana As New Form_ContainerReports(Documento(0), Documento(1), "", "", "", "", "", "", "")
             Ventana.Show()
-            Dim Filas = Reporte(Documento(1))
+            Dim Filas = Pantalla.Reporte(Documento(1))
             Assert.True(Filas.Any(Function(f) f.Contains(Documento(2))), Documento(1) & ": " & String.Join(" / ", Filas))
         Next
     End Sub

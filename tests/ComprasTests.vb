@@ -160,57 +160,69 @@ Public Class ComprasTests
         Assert.Contains("@Cotizacion = 94343", Reporte())
     End Sub
 
-    Private Shared Sub Ubicaciones()
+    ' Company 1's locations 97601 and 97602, and company "Norte 76" whose location 97601 has the
+    ' same code, as each company numbers its own; returns Norte 76's ID.
+    Private Shared Function Ubicaciones() As Integer
         If Pantalla.Sql("select * from Location where Code='97602'").Rows.Count = 0 Then
             Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, IDBusiness, Status) values ('91076', 'Mesa', 1, 1)
                           insert into Location (Code, Description, IDBusiness) values ('97601', 'Bodega 76', 1)
-                          insert into Location (Code, Description, IDBusiness) values ('97602', 'Tienda 76', 1)")
+                          insert into Location (Code, Description, IDBusiness) values ('97602', 'Tienda 76', 1)
+                          insert into Business (ShortName, Business_Name, Status) values ('Norte 76', 'Norte 76', 1)
+                          insert into Location (Code, Description, IDBusiness) select '97601', 'Bodega Norte 76', ID from Business where ShortName='Norte 76'")
         End If
-    End Sub
+        Return CInt(Pantalla.Sql("select ID from Business where ShortName='Norte 76'").Rows(0)(0))
+    End Function
 
     <Fact>
     Public Sub OrdenesDeTransferenciaSeListanYReimprimen()
         Pantalla.Entrar()
-        Ubicaciones()
-        Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (761, 'Orden 761', 1, '91076', 1, '97601', '97602', 1)")
+        Dim Norte = Ubicaciones()
+        Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, IdbusinessOrigen, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (761, 'Orden 761', " & Norte & ", 1, '91076', 1, '97601', '97601', 1)")
         Dim Log = CType(Pantalla.Abrir("Ordenes de Transferencia"), LogTransfers)
         Log.RadGridView1.CurrentRow = Log.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 761)
         Assert.Equal("Orden 761", Log.RadGridView1.CurrentRow.Cells("Comentario").Value)
         Log.RadMenuItem1.PerformClick()
-        Dim Reportes = Application.OpenForms.OfType(Of Form_ContainerReports).ToList
-        Assert.NotEmpty(Reportes)
-        Reportes.ForEach(Sub(f) f.Close())
+        Dim Lineas = Pantalla.Reporte("OrderTransfer").Select(Function(f) String.Join("|", f.Split("|"c).Skip(6).Take(3)))
+        Assert.Equal({"1|Bodega 76|Bodega Norte 76"}, Lineas)
     End Sub
 
+    ' From company 1's 97601 to Norte 76's 97601: two lines, one order with one date, listed once
+    ' among the pending transfers.
     <Fact>
     Public Sub OrdenDeTransferenciaSeCreaDesdeElHistorico()
         Pantalla.Entrar()
-        Ubicaciones()
+        Dim Norte = Ubicaciones()
         Dim Log = CType(Pantalla.Abrir("Ordenes de Transferencia"), LogTransfers)
         Log.RadMenuItem2.PerformClick()
         Pantalla.Esperar()
         Dim Nueva = CType(F.Container.Panel1.Controls(0).Controls(0), Transfercias_Proceso_Completar)
         Nueva.cboUbicacionOrigen.SelectedValue = "97601"
-        Nueva.cboUbicacionDestino.SelectedValue = "97602"
-        Pantalla.AlAbrir("ShowDialoGeneral", Sub(f)
-                                                 Dim Linea = CType(f, ShowDialoGeneral).Transfer_Object1
-                                                 Linea.Codigo.Text = "91076"
-                                                 Linea.Cantidad.Text = "4"
-                                                 Linea.RadButton2.PerformClick()
-                                             End Sub)
-        Nueva.RadMenuItem3.PerformClick()
+        Nueva.cboEmpresaDestino.SelectedValue = Norte
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Nueva.cboEmpresaDestino, {EventArgs.Empty})
+        Nueva.cboUbicacionDestino.SelectedValue = "97601"
+        For Each Cantidad In {"4", "1"}
+            Pantalla.AlAbrir("ShowDialoGeneral", Sub(f)
+                                                     Dim Linea = CType(f, ShowDialoGeneral).Transfer_Object1
+                                                     Linea.Codigo.Text = "91076"
+                                                     Linea.Cantidad.Text = Cantidad
+                                                     Linea.RadButton2.PerformClick()
+                                                 End Sub)
+            Nueva.RadMenuItem3.PerformClick()
+        Next
         Assert.Equal("Mesa", Nueva.RadGridView1.Rows(0).Cells("Producto").Value)
         Nueva.RadMenuItem2.PerformClick()
-        Dim Orden = Pantalla.Sql("select Cantidad, Status_Transfer from TansferenciaOrden where Origen='97601' and Ubicacion='97602' and Codigo='91076' and Comentario like 'De MIBENIA / Bodega 76%'")
-        Assert.Equal(4, CInt(Orden.Rows(0)(0)))
-        Assert.Equal(0, CInt(Orden.Rows(0)(1)))
+        Dim Orden = Pantalla.Sql("select Cantidad, Status_Transfer, IdbusinessOrigen, Idbusiness, Norden, FechaOrden from TansferenciaOrden where Origen='97601' and Ubicacion='97601' and Codigo='91076' and Comentario like 'De MIBENIA / Bodega 76 a Norte 76 / Bodega Norte 76%' order by ID")
+        Assert.Equal({"4:0:1:" & Norte, "1:0:1:" & Norte}, Orden.Rows.Cast(Of DataRow).Select(Function(r) String.Join(":", r.ItemArray.Take(4))))
+        Assert.Equal(Orden.Rows(0)("FechaOrden"), Orden.Rows(1)("FechaOrden"))
+        Dim Pendientes = CType(Pantalla.Abrir("Transferencias Pendientes"), Transferencias_Proceso)
+        Assert.Single(Pendientes.RadGridView1.Rows, Function(r) CInt(r.Cells(0).Value) = CInt(Orden.Rows(0)("Norden")))
     End Sub
 
     <Fact>
     Public Sub TransferenciaPendienteSeCompletaMoviendoInventario()
         Pantalla.Entrar()
-        Ubicaciones()
-        Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (783, 'Pendiente 783', 1, '91076', 5, '97601', '97602', 0)")
+        Dim Norte = Ubicaciones()
+        Pantalla.Sql("insert into TansferenciaOrden (Norden, Comentario, Idbusiness, IdbusinessOrigen, Codigo, Cantidad, Origen, Ubicacion, Status_Transfer) values (783, 'Pendiente 783', " & Norte & ", 1, '91076', 5, '97601', '97601', 0)")
         Dim Recibo = CType(Pantalla.Abrir("Recibir Productos"), Receiving_Production)
         Recibo.cboUbicacion.SelectedValue = "97601"
         Recibo.Codigo.Text = "91076"
@@ -230,8 +242,8 @@ Public Class ComprasTests
         Orden.RadMenuItem1.PerformClick()
         F.DisplayWindows.Close()
         Assert.Contains("Transferencia completada", Pantalla.Mensajes)
-        Dim Stock = Pantalla.Sql("select Location, sum(Quantity) from Object where Serial=91076 group by Location order by Location")
-        Assert.Equal({"97601:0", "97602:5"}, Stock.Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & CInt(r(1))))
+        Dim Stock = Pantalla.Sql("select idbusiness, Location, sum(Quantity) from Object where Serial=91076 group by idbusiness, Location order by idbusiness")
+        Assert.Equal({"1:97601:0", Norte & ":97601:5"}, Stock.Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1) & ":" & CInt(r(2))))
         Assert.Equal(1, CInt(Pantalla.Sql("select Status_Transfer from TansferenciaOrden where Norden=783").Rows(0)(0)))
     End Sub
 End Class

@@ -96,6 +96,17 @@ Public Module Pantalla
         Celdas.EndEdit()
     End Sub
 
+    ' The rows the newest report window shows in its preview, each as its values joined by "|"; the window is closed.
+    Public Function Reporte(ByVal Nombre As String) As List(Of String)
+        Esperar()
+        Dim Ventana = Application.OpenForms.OfType(Of MIBENIA.Form_ContainerReports).Last
+        Assert.Equal("Reporte " & Nombre, Ventana.Text)
+        Dim Datos = CType(Ventana.DocumentViewer1.Controls("Data"), DataGridView)
+        Dim Filas = Datos.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))).ToList
+        Ventana.Close()
+        Return Filas
+    End Function
+
     ' Runs SQL for a test's own data.
     Public Function Sql(ByVal Texto As String) As DataTable
         Return New SQLOperations.My_Data().Conect.SQLDataTable(Texto)
