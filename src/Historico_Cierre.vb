@@ -9,4 +9,8 @@ Public Class Historico_Cierre
 	Private Sub Historico_Cierre_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 		RadDateTimePicker1.Value = Date.Now
 	End Sub
+
+	Private Sub RadButton2_Click(sender As Object, e As EventArgs) Handles RadButton2.Click
+		Close()
+	End Sub
 End Class

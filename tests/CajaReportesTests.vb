@@ -88,7 +88,8 @@ Public Class CajaReportesTests
         Historico.RadButton1.PerformClick()
         Assert.Contains("Cierre_Diario.rpt", Texto)
         Assert.Contains("@Fecha = " & New Date(2026, 3, 9).ToShortDateString, Texto)
-        Historico.Close()
+        Historico.RadButton2.PerformClick()
+        Assert.False(Historico.Visible)
 
         Using Visor As New RportViwer With {.NameReport = "ReportFromShiiper", .NameParameter1 = "01/03/2026", .NameParameter2 = "31/03/2026"}
             Visor.Show()
