@@ -233,12 +233,6 @@ Namespace DevExpress.XtraWaitForm
             ShowInTaskbar = False
             TopMost = True
         End Sub
-        Public Overridable Sub SetCaption(caption As String)
-        End Sub
-        Public Overridable Sub SetDescription(description As String)
-        End Sub
-        Public Overridable Sub ProcessCommand(cmd As [Enum], arg As Object)
-        End Sub
     End Class
 End Namespace
 

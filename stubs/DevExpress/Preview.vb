@@ -37,12 +37,6 @@ Namespace DevExpress.XtraPrinting.Preview
             End Set
         End Property
 
-        Friend Shared Function PreviewForm(r As XtraReport) As Form
-            Dim f As New Form With {.Text = r.GetType().Name, .Size = New Size(1000, 700), .StartPosition = FormStartPosition.CenterScreen}
-            f.Controls.Add(New DocumentViewer With {.Dock = DockStyle.Fill, .DocumentSource = r})
-            Return f
-        End Function
-
         Private Sub ShowTexts()
             Dim r = TryCast(_source, XtraReport)
             If r Is Nothing Then _texts.Text = "" : Return

@@ -154,8 +154,8 @@ Namespace DevExpress.XtraReports.UI
         Public Property PrintAtBottom As Boolean
     End Class
 
-    ''' <summary>Base of the program's reports. Shown with ShowPreview/ShowPreviewDialog or a
-    ''' DocumentViewer; CreateDocument raises BeforePrint, where the reports load their data.</summary>
+    ''' <summary>Base of the program's reports. Shown in a DocumentViewer; CreateDocument raises
+    ''' BeforePrint, where the reports load their data.</summary>
     Public Class XtraReport
         Inherits Component
         Implements ISupportInitialize
@@ -212,15 +212,5 @@ Namespace DevExpress.XtraReports.UI
             If l Is Nothing OrElse CurrentRowIndex < 0 OrElse CurrentRowIndex >= l.Count Then Return Nothing
             Return l(CurrentRowIndex)
         End Function
-
-        Public Sub ShowPreview()
-            DevExpress.XtraPrinting.Preview.DocumentViewer.PreviewForm(Me).Show()
-        End Sub
-
-        Public Sub ShowPreviewDialog()
-            Using f = DevExpress.XtraPrinting.Preview.DocumentViewer.PreviewForm(Me)
-                f.ShowDialog()
-            End Using
-        End Sub
     End Class
 End Namespace
