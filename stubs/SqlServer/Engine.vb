@@ -55,7 +55,6 @@ Public Class Engine
     Private ReadOnly Views As New Dictionary(Of String, ViewStatementBody)
     Private ReadOnly Procs As New Dictionary(Of String, ProcedureStatementBody)
     Private ReadOnly Funcs As New Dictionary(Of String, FunctionStatementBody)
-    Private RowCount As Long
     Private Identity As Object
     Private Depth As Integer
 
@@ -202,13 +201,7 @@ Public Class Engine
 
     Private Function GetVar(f As Frame, name As String) As Object
         Select Case name
-            Case "@@rowcount" : Return RowCount
             Case "@@identity" : Return Identity
-            Case "@@error", "@@trancount" : Return 0L
-            Case "@@fetch_status" : Return -1L
-            Case "@@spid" : Return 51L
-            Case "@@version" : Return "Microsoft SQL Server stand-in (SQLite)"
-            Case "@@servername" : Return "MIBENIA"
         End Select
         Dim v As Var = Nothing
         If f IsNot Nothing AndAlso f.Vars.TryGetValue(name, v) Then Return v.V
@@ -287,7 +280,6 @@ Public Class Engine
     End Function
 
     Private Sub Done(f As Frame, n As Long)
-        RowCount = n
         If Not f.NoCount AndAlso Not f.IsFunc Then Sink?.StmtDone(n, True, f.InProc, False)
     End Sub
 
@@ -305,12 +297,10 @@ Public Class Engine
                             SetVar(f, r.Assign(i), rows.Last()(i))
                         Next
                     End If
-                    RowCount = rows.Count
                     Return Flow.Normal
                 End If
                 If f.IsFunc Then Return Flow.Normal
                 Sink?.Result(r.Cols, rows)
-                RowCount = rows.Count
                 Sink?.StmtDone(rows.Count, Not f.NoCount, f.InProc, True)
             Case TypeOf st Is InsertStatement
                 Dim ins = CType(st, InsertStatement).InsertSpecification
@@ -561,14 +551,12 @@ Public Class Engine
             Dim t = Tx.TypeOfRef(pp.DataType, 1)
             f.Vars(pp.VariableName.Value) = New Var(t, If(i < args.Length, Fn.Convert(args(i), t), If(pp.Value IsNot Nothing, Eval(pp.Value, f, t), Nothing)))
         Next
-        Dim savedRc = RowCount
         Depth += 1
         Try
             If Depth > 32 Then Throw New SqlErr("Maximum stored procedure, function, trigger, or view nesting level exceeded (limit 32).", 217)
             ExecList(fb.StatementList.Statements, f, Nothing)
         Finally
             Depth -= 1
-            RowCount = savedRc
         End Try
         Return ToLite(Fn.Convert(f.Ret, FuncType(k)))
     End Function

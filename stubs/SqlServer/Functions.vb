@@ -424,15 +424,6 @@ Public Module Fn
         If TypeOf x Is String AndAlso Not IsNumber(x) Then
             Dim d = ParseDate(x)
             If Not d.HasValue Then Return Nothing
-            If p.Length = 1 Then
-                Select Case p
-                    Case "d" : Return d.Value.ToString("M/d/yyyy", Inv)
-                    Case "D" : Return d.Value.ToString("dddd, MMMM d, yyyy", Inv)
-                    Case "t" : Return d.Value.ToString("h:mm tt", Inv)
-                    Case "g" : Return d.Value.ToString("M/d/yyyy h:mm tt", Inv)
-                    Case "G" : Return d.Value.ToString("M/d/yyyy h:mm:ss tt", Inv)
-                End Select
-            End If
             Return d.Value.ToString(p, ci)
         End If
         Dim v = Num(x)
@@ -494,14 +485,6 @@ Public Module Fn
                                   st = Math.Max(st, 1)
                                   Return If(e < st, "", s.Substring(st - 1, e - st + 1))
                               End Function
-        t("tsql_charindex") = Function(a)
-                                  If IsNull(a(0)) OrElse IsNull(a(1)) Then Return Nothing
-                                  Dim s = Txt(a(1)), st = If(a.Length > 2 AndAlso Not IsNull(a(2)), Math.Max(1, CInt(ToDbl(a(2)))), 1)
-                                  If st > s.Length Then Return 0L
-                                  Return CLng(s.IndexOf(Txt(a(0)), st - 1, StringComparison.OrdinalIgnoreCase) + 1)
-                              End Function
-        t("tsql_upper") = Function(a) If(IsNull(a(0)), Nothing, Txt(a(0)).ToUpperInvariant())
-        t("tsql_lower") = Function(a) If(IsNull(a(0)), Nothing, Txt(a(0)).ToLowerInvariant())
         t("tsql_ltrim") = Function(a) If(IsNull(a(0)), Nothing, Txt(a(0)).TrimStart(" "c))
         t("tsql_rtrim") = Function(a) If(IsNull(a(0)), Nothing, Txt(a(0)).TrimEnd(" "c))
         t("tsql_replace") = Function(a) If(IsNull(a(0)) OrElse IsNull(a(1)) OrElse IsNull(a(2)), Nothing,

@@ -480,9 +480,6 @@ Public Class Tx
             Case TypeOf e Is VariableReference
                 Dim n = CType(e, VariableReference).Name
                 Return New X(Param(n), VarType(n))
-            Case TypeOf e Is GlobalVariableExpression
-                Dim n = CType(e, GlobalVariableExpression).Name.ToLowerInvariant()
-                Return New X(Param(n), If(n = "@@identity", New TType("decimal", 0, 38, 0), If(n = "@@version" OrElse n = "@@servername", StrT(), IntT())))
             Case TypeOf e Is ParenthesisExpression
                 Dim x = Ex(CType(e, ParenthesisExpression).Expression, s)
                 Return New X("(" & x.Sql & ")", x.T, x.Name)
@@ -503,14 +500,8 @@ Public Class Tx
             Case TypeOf e Is CastCall
                 Dim c = CType(e, CastCall)
                 Return Conv(TypeOfRef(c.DataType, 30), Ex(c.Parameter, s), Nothing, s)
-            Case TypeOf e Is TryCastCall
-                Dim c = CType(e, TryCastCall)
-                Return Conv(TypeOfRef(c.DataType, 30), Ex(c.Parameter, s), Nothing, s)
             Case TypeOf e Is ConvertCall
                 Dim c = CType(e, ConvertCall)
-                Return Conv(TypeOfRef(c.DataType, 30), Ex(c.Parameter, s), c.Style, s)
-            Case TypeOf e Is TryConvertCall
-                Dim c = CType(e, TryConvertCall)
                 Return Conv(TypeOfRef(c.DataType, 30), Ex(c.Parameter, s), c.Style, s)
             Case TypeOf e Is SearchedCaseExpression
                 Dim c = CType(e, SearchedCaseExpression)
@@ -543,24 +534,13 @@ Public Class Tx
                     sb.Append(" ELSE ").Append(el.Sql)
                 End If
                 Return New X(sb.Append(" END").ToString(), t)
-            Case TypeOf e Is CoalesceExpression
-                Dim xs = CType(e, CoalesceExpression).Expressions.Select(Function(a) Ex(a, s)).ToList()
-                Return New X("coalesce(" & String.Join(", ", xs.Select(Function(a) a.Sql)) & ")", xs.Select(Function(a) a.T).Aggregate(CType(Nothing, TType), Function(a, b) TType.Merge(a, b)))
             Case TypeOf e Is NullIfExpression
                 Dim c = CType(e, NullIfExpression)
                 Dim a = Ex(c.FirstExpression, s), b = Ex(c.SecondExpression, s)
                 Return New X("nullif(" & a.Sql & ", " & CoerceTo(a, b).Sql & ")", a.T)
-            Case TypeOf e Is IIfCall
-                Dim c = CType(e, IIfCall)
-                Dim a = Ex(c.ThenExpression, s), b = Ex(c.ElseExpression, s)
-                Return New X("CASE WHEN " & Pred(c.Predicate, s) & " THEN " & a.Sql & " ELSE " & b.Sql & " END", TType.Merge(a.T, b.T))
             Case TypeOf e Is ScalarSubquery
                 Dim r = Query(CType(e, ScalarSubquery).QueryExpression, s)
                 Return New X("(" & r.Sql & ")", If(r.Cols.Count > 0, r.Cols(0).T, Nothing))
-            Case TypeOf e Is ParameterlessCall
-                Dim c = CType(e, ParameterlessCall)
-                If c.ParameterlessCallType = ParameterlessCallType.CurrentTimestamp Then Return New X("tsql_getdate()", New TType("datetime"))
-                Return New X("'dbo'", New TType("nvarchar", 128))
         End Select
         Throw New SqlErr("Unsupported expression: " & e.GetType().Name)
     End Function
@@ -659,31 +639,27 @@ Public Class Tx
             Case "ISNULL"
                 Dim a0 = A(0), a1 = A(1)
                 Return New X("ifnull(" & a0.Sql & ", " & CoerceTo(a0, a1).Sql & ")", If(a0.T, a1.T))
-            Case "GETDATE", "SYSDATETIME", "CURRENT_TIMESTAMP" : Return New X("tsql_getdate()", New TType("datetime"))
+            Case "GETDATE" : Return New X("tsql_getdate()", New TType("datetime"))
             Case "DATEADD" : Return New X("tsql_dateadd(" & Part() & ", " & A(1).Sql & ", " & A(2).Sql & ")", If(A(2).T IsNot Nothing AndAlso A(2).T.IsDate, A(2).T, New TType("datetime")))
             Case "DATEDIFF" : Return New X("tsql_datediff(" & Part() & ", " & A(1).Sql & ", " & A(2).Sql & ")", IntT())
             Case "DATEPART" : Return New X("tsql_datepart(" & Part() & ", " & A(1).Sql & ")", IntT())
             Case "DATENAME" : Return New X("tsql_datename(" & Part() & ", " & A(1).Sql & ")", New TType("nvarchar", 30))
-            Case "DAY", "MONTH", "YEAR" : Return New X("tsql_datepart('" & name.ToLowerInvariant() & "', " & A(0).Sql & ")", IntT())
-            Case "LEN", "CHARINDEX" : Return New X("tsql_" & name.ToLowerInvariant() & "(" & All() & ")", IntT())
-            Case "SUBSTRING", "LTRIM", "RTRIM", "UPPER", "LOWER", "REPLACE", "FORMAT"
+            Case "DAY" : Return New X("tsql_datepart('" & name.ToLowerInvariant() & "', " & A(0).Sql & ")", IntT())
+            Case "LEN" : Return New X("tsql_" & name.ToLowerInvariant() & "(" & All() & ")", IntT())
+            Case "SUBSTRING", "LTRIM", "RTRIM", "REPLACE", "FORMAT"
                 Dim t = If(p.Count > 0, A(0).T, Nothing)
                 Return New X("tsql_" & name.ToLowerInvariant() & "(" & All() & ")", If(t IsNot Nothing AndAlso t.IsStr AndAlso name <> "REPLACE" AndAlso name <> "FORMAT", t, New TType("nvarchar", 4000)))
             Case "ROUND" : Return New X("tsql_round(" & All() & ")", A(0).T)
-            Case "ABS" : Return New X("abs(" & All() & ")", A(0).T)
-            Case "SCOPE_IDENTITY", "IDENT_CURRENT" : Return New X(Param("@@identity"), New TType("decimal", 0, 38, 0))
-            Case "DB_NAME" : Return New X("'MIBENIA'", New TType("nvarchar", 128))
-            Case "USER_NAME", "SUSER_SNAME", "SUSER_NAME", "HOST_NAME", "APP_NAME", "CURRENT_USER" : Return New X("'dbo'", New TType("nvarchar", 128))
+            Case "SCOPE_IDENTITY" : Return New X(Param("@@identity"), New TType("decimal", 0, 38, 0))
             Case "COUNT"
                 Dim inner = If(p.Count = 0, "*", A(0).Sql)
                 Return New X("count(" & If(f.UniqueRowFilter = UniqueRowFilter.Distinct, "DISTINCT ", "") & inner & ")", IntT())
-            Case "SUM", "AVG", "MIN", "MAX"
+            Case "SUM", "MIN", "MAX"
                 Dim a0 = A(0)
                 Dim t = a0.T
-                If (name = "SUM" OrElse name = "AVG") AndAlso t IsNot Nothing AndAlso t.Name = "decimal" Then t = New TType("decimal", 0, 38, If(name = "AVG", Math.Max(6, t.Scale), t.Scale))
-                If (name = "SUM" OrElse name = "AVG") AndAlso t IsNot Nothing AndAlso (t.Name = "smallint" OrElse t.Name = "tinyint" OrElse t.Name = "bit") Then t = IntT()
+                If name = "SUM" AndAlso t IsNot Nothing AndAlso t.Name = "decimal" Then t = New TType("decimal", 0, 38, t.Scale)
+                If name = "SUM" AndAlso t IsNot Nothing AndAlso (t.Name = "smallint" OrElse t.Name = "tinyint" OrElse t.Name = "bit") Then t = IntT()
                 Dim sql = name.ToLowerInvariant() & "(" & If(f.UniqueRowFilter = UniqueRowFilter.Distinct, "DISTINCT ", "") & a0.Sql & ")"
-                If name = "AVG" AndAlso t IsNot Nothing AndAlso t.IsInt Then sql = "CAST(" & sql & " AS INTEGER)"
                 If t IsNot Nothing AndAlso t.IsStr AndAlso (name = "MIN" OrElse name = "MAX") Then sql = name.ToLowerInvariant() & "((" & a0.Sql & ") COLLATE TSQL)"
                 Return New X(sql, t)
         End Select
