@@ -520,8 +520,19 @@ BEGIN
 END
 GO
 
+-- A line added to a quotation takes the date of its first line: one quotation carries one date.
+CREATE TRIGGER dbo.TR_Quotation_Fecha ON dbo.Quotation AFTER INSERT
+AS
+BEGIN
+    SET NOCOUNT ON
+    UPDATE Q SET DateQuotation = (SELECT MIN(F.DateQuotation) FROM dbo.Quotation F WHERE F.NQuotation = Q.NQuotation)
+    FROM dbo.Quotation Q JOIN inserted I ON I.ID = Q.ID
+END
+GO
+
 -- Moves @Qty of product @Part into location @To of company @ToBusiness, taking it out of location
--- @From first (oldest stock rows first) when @From is given; logs the move in Audit_trial.
+-- @From of company @FromBusiness first (oldest stock rows first) when @From is given; logs the move
+-- in Audit_trial.
 CREATE PROCEDURE dbo.SP_MoveStock @Part varchar(50), @Qty int, @From varchar(10), @FromBusiness int, @To varchar(10), @ToBusiness int, @Users varchar(10), @Description varchar(250), @Type char(1)
 AS
 BEGIN

@@ -111,7 +111,7 @@ Public Class CajaReportesTests
             insert into Payment_Shipper (N_shipper, Type_Payment, Value_Payment) values (911011, 'Efectivo', 345)
             insert into Shipper_Proforma (N_Shipper, Type_Shipper, ID_Client, IdCliente, Name, Seller, Serial_Product, Quantity, ID_Business, Users) select 911013, 1, 'RPT-1', ID, 'Cliente Reportes', 1, 91101, 4, 1, '1' from Cliente where Cod_Client='RPT-1'
             insert into Shipper_Dev (N_Shipper, Type_Shipper, ID_Client, IdCliente, Name, Seller, Serial_Product, Quantity_Complete, ID_Business, Users) select 911014, 1, 'RPT-1', ID, 'Cliente Reportes', 1, 91101, 1, 1, '1' from Cliente where Cod_Client='RPT-1'
-            insert into TansferenciaOrden (Norden, Comentario, Idbusiness, Codigo, Cantidad, Origen, Ubicacion, Users, Status_Transfer) values (911015, 'Traslado Reportes', 1, '91101', 5, '91101', '91101', '1', 0)
+            insert into TansferenciaOrden (Norden, Comentario, Idbusiness, IdbusinessOrigen, Codigo, Cantidad, Origen, Ubicacion, Users, Status_Transfer) values (911015, 'Traslado Reportes', 1, 1, '91101', 5, '91101', '91101', '1', 0)
             insert into Quotation (NQuotation, ID_Client, Name_Client, Type_Quotation, Serial_Product, Quantity, Status, ID_Business, Paypal, Seller, Users) values (911016, 'RPT-1', 'Cliente Reportes', 1, 91101, 6, 1, 1, 1, 1, '1')")
     End Sub
 

@@ -132,7 +132,12 @@ Public Class VentasTests
     Public Sub CotizacionListadaImpresaAbiertaEnviadaYBorrada()
         Datos()
         Dim N = Cotizacion(1)
+        ' A second line, typed five seconds after the first: the quotation is listed once.
+        Sql("update Quotation set DateQuotation=DATEADD(second,-5,DateQuotation) where NQuotation=" & N & "
+             insert into Quotation (NQuotation, ID_Client, idCliente, Serial_Product, Quantity, Status, ID_Business, Paypal, Seller, Users, Name_Client)
+             select NQuotation, ID_Client, idCliente, Serial_Product, 2, Status, ID_Business, Paypal, Seller, Users, Name_Client from Quotation where NQuotation=" & N)
         Dim Lista = CType(Pantalla.Abrir("Cotizaciones"), ListViewQuotation1)
+        Assert.Single(Lista.RadGridView2.Rows, Function(r) r.Cells(0).Value.ToString.Trim = N.ToString)
         Fila(Lista.RadGridView2, 0, N.ToString)
         Dim Antes = Reportes()
         Lista.MenuPrintCoti.PerformClick()
@@ -141,8 +146,8 @@ Public Class VentasTests
         AlAbrir("Contenedor_Create_Quotation_New", Sub(f) Lineas = CType(CType(f, Contenedor_Create_Quotation_New).Panel2.Controls(0), Create_Quotation__New).DataGridView2.Rows.Count)
         Dim v = Lista.RadGridView2.Controls.OfType(Of DataGridView).First
         Evento(v, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, v.CurrentRow.Index))
-        Assert.Equal(1, Lineas)
-        Assert.Equal(1D, Valor("select Status from Quotation where NQuotation=" & N))
+        Assert.Equal(2, Lineas)
+        Assert.Equal(1D, Valor("select max(Status) from Quotation where NQuotation=" & N))
         Lista.MenuCotiMail.PerformClick()
         Dim Correo = MIBENIA.My.MyProject.Forms.SendEmail
         Assert.Equal({"c9@x.hn", "Cotizacion " & N}, {Correo.txtPara.Text, Correo.txtAsunto.Text})

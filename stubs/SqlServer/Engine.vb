@@ -55,6 +55,8 @@ Public Class Engine
     Private ReadOnly Views As New Dictionary(Of String, ViewStatementBody)
     Private ReadOnly Procs As New Dictionary(Of String, ProcedureStatementBody)
     Private ReadOnly Funcs As New Dictionary(Of String, FunctionStatementBody)
+    ' AFTER INSERT triggers by the key of their table.
+    Private ReadOnly Triggers As New Dictionary(Of String, TriggerStatementBody)
     Private Identity As Object
     Private Depth As Integer
 
@@ -310,6 +312,7 @@ Public Class Engine
                 Dim n = NonQuery(sql, tx, f)
                 If ti.Identity IsNot Nothing AndAlso n > 0 Then Identity = Query("SELECT last_insert_rowid()", Nothing, Nothing)(0)(0)
                 Done(f, n)
+                If n > 0 AndAlso Triggers.ContainsKey(ti.Name.ToLowerInvariant()) Then FireInsert(ti, n, f)
             Case TypeOf st Is UpdateStatement
                 Dim tx = NewTx(f)
                 Done(f, NonQuery(tx.Update(CType(st, UpdateStatement).UpdateSpecification), tx, f))
@@ -362,7 +365,7 @@ Public Class Engine
             Case TypeOf st Is ExecuteStatement
                 ExecProc(CType(st, ExecuteStatement).ExecuteSpecification, f)
             Case TypeOf st Is CreateTableStatement : CreateTable(CType(st, CreateTableStatement))
-            Case TypeOf st Is ProcedureStatementBody, TypeOf st Is FunctionStatementBody, TypeOf st Is ViewStatementBody
+            Case TypeOf st Is ProcedureStatementBody, TypeOf st Is FunctionStatementBody, TypeOf st Is ViewStatementBody, TypeOf st Is TriggerStatementBody
                 Register(st, src.Substring(st.StartOffset, st.FragmentLength))
             Case TypeOf st Is DropObjectsStatement
                 Dim d = CType(st, DropObjectsStatement)
@@ -458,6 +461,13 @@ Public Class Engine
             Dim fb = CType(st, FunctionStatementBody)
             k = Key(fb.Name) : kind = "FN"
             Funcs(k) = fb
+        ElseIf TypeOf st Is TriggerStatementBody Then
+            Dim tb = CType(st, TriggerStatementBody)
+            If tb.TriggerType = TriggerType.InsteadOf OrElse tb.TriggerActions.Any(Function(a) a.TriggerActionType <> TriggerActionType.Insert) Then
+                Throw New SqlErr("Only AFTER INSERT triggers are supported by this server.")
+            End If
+            k = Key(tb.Name) : kind = "TR"
+            Triggers(Key(tb.TriggerObject.Name)) = tb
         Else
             Dim v = CType(st, ViewStatementBody)
             k = Key(v.SchemaObjectName) : kind = "V"
@@ -476,6 +486,22 @@ Public Class Engine
     End Sub
 
     ' ---------------- procedures and functions ----------------
+
+    ''' <summary>Runs the table's AFTER INSERT trigger with the n rows just inserted as the table "inserted".</summary>
+    Private Sub FireInsert(ti As TableInfo, n As Integer, caller As Frame)
+        Dim tb = Triggers(ti.Name.ToLowerInvariant())
+        NonQuery($"CREATE TEMP TABLE inserted AS SELECT * FROM {ti.SqlName} WHERE rowid > (SELECT max(rowid) FROM {ti.SqlName}) - {n}", Nothing, Nothing)
+        LoadTable("inserted", True)
+        Depth += 1
+        Try
+            If Depth > 32 Then Throw New SqlErr("Maximum stored procedure, function, trigger, or view nesting level exceeded (limit 32).", 217)
+            ExecList(tb.StatementList.Statements, New Frame With {.InProc = True, .NoCount = True}, Nothing)
+        Finally
+            Depth -= 1
+            Tables.Remove("inserted")
+            NonQuery("DROP TABLE temp.inserted", Nothing, Nothing)
+        End Try
+    End Sub
 
     Private Function ExecProc(es As ExecuteSpecification, f As Frame) As Integer
         Dim pr = CType(es.ExecutableEntity, ExecutableProcedureReference)
