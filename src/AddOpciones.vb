@@ -109,10 +109,10 @@ Public Class AddOpciones
     Sub RemoveOption()
         _script = ""
         ' Only a Yes to both prompts runs the delete.
-        _script = "delete from Rol_a_Menu_Acceso where idMenu=" & Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value) & " and idRol=" & idnumber & If(Convert.ToInt32(ComboBox3.SelectedValue) > 0, " and Users=" & Convert.ToInt32(ComboBox3.SelectedValue), "")
+        _script = "delete from Rol_a_Menu_Acceso where idMenu=" & Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value) & " and idRol=@p0 and (@p1=0 or Users=@p1)"
         If MsgBox("Está seguro?", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "GarraLix") = vbYes Then
             If MsgBox("Está realmente seguro ?", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "GarraLix") = vbYes Then
-                iResult = _data.Conect.SQLCommand(_script)
+                iResult = _data.Conect.Consultar(_script, idnumber, Convert.ToInt32(ComboBox3.SelectedValue)) IsNot Nothing
             End If
 
         End If

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Partial Public Class Business_Empire
     Dim _SQL As New My_Data
     ' 0 registers a new company; an ID loads that company for editing.
@@ -26,18 +25,11 @@ Partial Public Class Business_Empire
         End If
         Dim Sql As String
         If ValueBusines > 0 Then
-            Sql = "update Business set " & String.Join(",", Campos.Select(Function(c) c & "=@" & c)) & " where ID=@ID select @ID"
+            Sql = "update Business set " & String.Join(",", Campos.Select(Function(c, i) c & "=@p" & i)) & " where ID=@p9 select @p9"
         Else
-            Sql = "insert into Business (" & String.Join(",", Campos) & ",Status) values (@" & String.Join(",@", Campos) & ",1) select SCOPE_IDENTITY()"
+            Sql = "insert into Business (" & String.Join(",", Campos) & ",Status) values (" & String.Join(",", Campos.Select(Function(c, i) "@p" & i)) & ",1) select SCOPE_IDENTITY()"
         End If
-        Using cn As New SqlConnection(_SQL.OldDataConnect), cmd As New SqlCommand(Sql, cn)
-            For Each Campo In Campos
-                cmd.Parameters.AddWithValue("@" & Campo, Caja(Campo).Text.Trim)
-            Next
-            cmd.Parameters.AddWithValue("@ID", ValueBusines)
-            cn.Open()
-            ValueBusines = Convert.ToInt32(cmd.ExecuteScalar())
-        End Using
+        ValueBusines = Convert.ToInt32(_SQL.Conect.Consultar(Sql, Campos.Select(Function(c) CObj(Caja(c).Text.Trim)).Concat({ValueBusines}).ToArray).Rows(0)(0))
         MsgBox("Registros salvados correctamente", MsgBoxStyle.Information, "POSTrax")
         ' The company list that opened this screen shows the change.
         For Each Lista In My.Forms.Container.Panel1.Controls.OfType(Of View_Business)()

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 ''' <summary>
 ''' Window that hosts a Create_Quotation__New control for a new quotation (ViewAllClient
 ''' "Facturar"), an edit (ListViewQuotation1 double-click) or an open (_OptionOperation 99 with the
@@ -15,14 +14,10 @@ Partial Public Class Contenedor_Create_Quotation_New
     Private Cotizacion As Create_Quotation__New
     Private _Siguiente As Object
 
-    Private Function Ejecutar(ByVal Texto As String) As Boolean
-        Using cn As New SqlConnection(_SQL.OldDataConnect), cmd As New SqlCommand(Texto, cn)
-            cmd.Parameters.AddWithValue("@N", CInt(Cotizacion.NCotizacion.Text))
-            cmd.Parameters.AddWithValue("@S", If(_Siguiente, DBNull.Value))
-            cn.Open()
-            Return cmd.ExecuteNonQuery() > 0
-        End Using
-    End Function
+    ' Runs Texto with @p0 the quotation's number and @p1 the next number kept while editing.
+    Private Sub Ejecutar(ByVal Texto As String)
+        _SQL.Conect.Consultar(Texto, CInt(Cotizacion.NCotizacion.Text), _Siguiente)
+    End Sub
 
     Private Function Editando() As Boolean
         Return _editarCotizacion > 0 Or _OptionOperation = 99
@@ -42,7 +37,7 @@ Partial Public Class Contenedor_Create_Quotation_New
             ' The hosted control shows draft lines (Status 0): an open quotation goes back to draft
             ' until it is saved again, and the next number is kept.
             _Siguiente = _SQL.Conect.SQLDlookup("N_Quotation", "Parameters", "")
-            Ejecutar("Update Quotation set Status=0 where NQuotation=@N and Status=1")
+            Ejecutar("Update Quotation set Status=0 where NQuotation=@p0 and Status=1")
             Cotizacion.Mostrar()
         End If
     End Sub
@@ -50,9 +45,9 @@ Partial Public Class Contenedor_Create_Quotation_New
     Private Sub Contenedor_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         If Cotizacion Is Nothing Then Exit Sub
         If Editando() And Cotizacion._IngresoSalvarFactura Then
-            Ejecutar("Update Parameters set N_Quotation=@S")
+            Ejecutar("Update Parameters set N_Quotation=@p1")
         ElseIf Editando() Then
-            Ejecutar("Update Quotation set Status=1 where NQuotation=@N and Status=0")
+            Ejecutar("Update Quotation set Status=1 where NQuotation=@p0 and Status=0")
         End If
         ' An unsaved new quotation is deleted by the control when its handle goes.
         Cotizacion._ISClosing = Not Editando()
@@ -81,7 +76,7 @@ Partial Public Class Contenedor_Create_Quotation_New
     ' A senior client (identity given) gets the Parameters.DescuentoMayorEdad percent on every line.
     Private Sub txtIdentidad_KeyDown(sender As Object, e As KeyEventArgs) Handles txtIdentidad.KeyDown
         If e.KeyCode <> Keys.Enter Or txtIdentidad.Text.Trim = "" Then Exit Sub
-        Ejecutar("Update Quotation set Discount=(Select max(DescuentoMayorEdad) from Parameters) where NQuotation=@N")
+        Ejecutar("Update Quotation set Discount=(Select max(DescuentoMayorEdad) from Parameters) where NQuotation=@p0")
         Cotizacion.Mostrar()
     End Sub
 End Class

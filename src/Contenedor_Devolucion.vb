@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 ''' <summary>
 ''' Return of goods of an issued invoice: the user writes in "Devolver" how much of each line comes
 ''' back. Saving writes the lines to Shipper_Dev under the next Parameters.N_Credito number, with the
@@ -14,29 +13,19 @@ Partial Public Class Contenedor_Devolucion
         InitializeComponent()
         _NShipper = CInt(nShipper)
         Title_Name1.LblTituloVenta.Text = "Devolucion de Factura " & _NShipper
-        Dim dt As New DataTable
-        Using cn As New SqlConnection(_SQL.OldDataConnect), da As New SqlDataAdapter("Select S.ID, Codigo=S.Serial_Product, Descripcion=PD.Description, Facturado=isnull(S.Quantity,S.Quantity_Complete), Devolver=0
-                                                                                       from Shipper S left join Part_Definition PD on PD.Cod_Product=cast(S.Serial_Product as varchar(50))
-                                                                                       where S.N_Shipper=@N and S.Status='Emitida' order by S.ID", cn)
-            da.SelectCommand.Parameters.AddWithValue("@N", _NShipper)
-            da.Fill(dt)
-        End Using
-        RadGridView1.DataSource = dt
+        RadGridView1.DataSource = _SQL.Conect.Consultar("Select S.ID, Codigo=S.Serial_Product, Descripcion=PD.Description, Facturado=isnull(S.Quantity,S.Quantity_Complete), Devolver=0
+                                                         from Shipper S left join Part_Definition PD on PD.Cod_Product=cast(S.Serial_Product as varchar(50))
+                                                         where S.N_Shipper=@p0 and S.Status='Emitida' order by S.ID", _NShipper)
         For i As Integer = 0 To 3
             RadGridView1.Columns(i).ReadOnly = True
         Next
         RadGridView1.Columns(0).IsVisible = False
     End Sub
 
-    Private Sub Ejecutar(ByVal cn As SqlConnection, ByVal Texto As String, ByVal ID As Object, ByVal Cantidad As Integer, ByVal Termino As String)
-        Using cmd As New SqlCommand(Texto, cn)
-            cmd.Parameters.AddWithValue("@D", _NDevolucion)
-            cmd.Parameters.AddWithValue("@ID", ID)
-            cmd.Parameters.AddWithValue("@Q", Cantidad)
-            cmd.Parameters.AddWithValue("@T", Termino)
-            cmd.Parameters.AddWithValue("@U", Form1.CboUsuario.SelectedValue.ToString)
-            cmd.ExecuteNonQuery()
-        End Using
+    ' Runs Texto with @p0 the return's number, @p1 the invoice line's ID, @p2 the quantity, @p3 Total
+    ' or Parcial and @p4 the user.
+    Private Sub Ejecutar(ByVal Texto As String, ByVal ID As Object, ByVal Cantidad As Integer, ByVal Termino As String)
+        _SQL.Conect.Consultar(Texto, _NDevolucion, ID, Cantidad, Termino, Form1.CboUsuario.SelectedValue.ToString)
     End Sub
 
     Private Sub RadMenuItem1_Click(sender As Object, e As EventArgs) Handles RadMenuItem1.Click
@@ -51,25 +40,22 @@ Partial Public Class Contenedor_Devolucion
         End If
         Dim Termino As String = If(RadGridView1.Rows.All(Function(r) Val(r.Cells(4).Value) = Val(r.Cells(3).Value)), "Total", "Parcial")
         _NDevolucion = CInt(_SQL.Conect.SQLDlookup("isnull(max(N_Credito),1)", "Parameters", ""))
-        Using cn As New SqlConnection(_SQL.OldDataConnect)
-            cn.Open()
-            For Each r In Lineas
-                Dim ID = r.Cells(0).Value, Cantidad = CInt(Val(r.Cells(4).Value))
-                Ejecutar(cn, "Insert into Shipper_Dev (N_Shipper,ID_Quotation,Type_Shipper,ID_Client,IdCliente,Name,Seller,Serial_Product,Part_Complete,Quantity_Complete,Status,Discount,ID_Business,Users)
-                              Select @D,S.N_Shipper,S.Type_Shipper,S.ID_Client,S.IdCliente,isnull(S.Name,C.Name),S.Seller,S.Serial_Product,@T,@Q,'Emitida',S.Discount,S.ID_Business,@U
-                              from Shipper S left join Cliente C on C.Cod_Client=S.ID_Client where S.ID=@ID", ID, Cantidad, Termino)
-                ' The goods go back to the sales warehouse of the invoice's seller, as a void does.
-                Ejecutar(cn, "Insert into Object (Serial,Part,Location,Quantity,idbusiness,Users,Description)
-                              Select S.Serial_Product,cast(S.Serial_Product as varchar(50)),B.Locacion,0,S.ID_Business,@U,'Devolucion: '+cast(@D as varchar(20))
-                              from Shipper S join bodegaventa B on B.users=S.Seller and B.empresa=S.ID_Business
-                              where S.ID=@ID and not exists (Select * from Object O where O.Serial=S.Serial_Product and O.Location=B.Locacion)", ID, Cantidad, Termino)
-                Ejecutar(cn, "Update Object set Quantity=Quantity+@Q where ID_Object_Stock=(Select min(O.ID_Object_Stock) from Object O join Shipper S on S.Serial_Product=O.Serial
-                              join bodegaventa B on B.users=S.Seller and B.empresa=S.ID_Business and B.Locacion=O.Location where S.ID=@ID)", ID, Cantidad, Termino)
-                Ejecutar(cn, "Insert into Audit_trial (Serial,Part,To_From,To_Loc,Description,Quantity,Users,TransferATType,Date_Stamp)
-                              Select Serial_Product,cast(Serial_Product as varchar(50)),'','','Devolucion '+cast(@D as varchar(20))+' de Factura: '+cast(N_Shipper as varchar(20)),@Q,@U,'D',GETDATE() from Shipper where ID=@ID", ID, Cantidad, Termino)
-            Next
-            Ejecutar(cn, "Update Parameters set N_Credito=@D+1", 0, 0, Termino)
-        End Using
+        For Each r In Lineas
+            Dim ID = r.Cells(0).Value, Cantidad = CInt(Val(r.Cells(4).Value))
+            Ejecutar("Insert into Shipper_Dev (N_Shipper,ID_Quotation,Type_Shipper,ID_Client,IdCliente,Name,Seller,Serial_Product,Part_Complete,Quantity_Complete,Status,Discount,ID_Business,Users)
+                          Select @p0,S.N_Shipper,S.Type_Shipper,S.ID_Client,S.IdCliente,isnull(S.Name,C.Name),S.Seller,S.Serial_Product,@p3,@p2,'Emitida',S.Discount,S.ID_Business,@p4
+                          from Shipper S left join Cliente C on C.Cod_Client=S.ID_Client where S.ID=@p1", ID, Cantidad, Termino)
+            ' The goods go back to the sales warehouse of the invoice's seller, as a void does.
+            Ejecutar("Insert into Object (Serial,Part,Location,Quantity,idbusiness,Users,Description)
+                          Select S.Serial_Product,cast(S.Serial_Product as varchar(50)),B.Locacion,0,S.ID_Business,@p4,'Devolucion: '+cast(@p0 as varchar(20))
+                          from Shipper S join bodegaventa B on B.users=S.Seller and B.empresa=S.ID_Business
+                          where S.ID=@p1 and not exists (Select * from Object O where O.Serial=S.Serial_Product and O.Location=B.Locacion)", ID, Cantidad, Termino)
+            Ejecutar("Update Object set Quantity=Quantity+@p2 where ID_Object_Stock=(Select min(O.ID_Object_Stock) from Object O join Shipper S on S.Serial_Product=O.Serial
+                          join bodegaventa B on B.users=S.Seller and B.empresa=S.ID_Business and B.Locacion=O.Location where S.ID=@p1)", ID, Cantidad, Termino)
+            Ejecutar("Insert into Audit_trial (Serial,Part,To_From,To_Loc,Description,Quantity,Users,TransferATType,Date_Stamp)
+                          Select Serial_Product,cast(Serial_Product as varchar(50)),'','','Devolucion '+cast(@p0 as varchar(20))+' de Factura: '+cast(N_Shipper as varchar(20)),@p2,@p4,'D',GETDATE() from Shipper where ID=@p1", ID, Cantidad, Termino)
+        Next
+        Ejecutar("Update Parameters set N_Credito=@p0+1", 0, 0, Termino)
         RadMenuItem1.Enabled = False
         RadMenuItem2.Enabled = True
         If MsgBox("Devolucion generada, numero: " & _NDevolucion & ". ¿Desea imprimirla?", MsgBoxStyle.YesNo, "POSTrax") = MsgBoxResult.Yes Then RadMenuItem2.PerformClick()

@@ -77,14 +77,9 @@ Public Class Pago
     End Sub
 
     Private Function Pagar(ByVal Tipo As String, ByVal Numero As Object, ByVal Monto As Object) As Boolean
-        Using cn As New System.Data.SqlClient.SqlConnection(_SQL.OldDataConnect), cmd As New System.Data.SqlClient.SqlCommand("Insert into Payment_Shipper (N_shipper,DatePayment,Type_Payment,Check_Number,Value_Payment) values (@N,GETDATE(),@T,@C,@V)", cn)
-            cmd.Parameters.AddWithValue("@N", CInt(NShipper.Text))
-            cmd.Parameters.AddWithValue("@T", Tipo)
-            cmd.Parameters.AddWithValue("@C", Convert.ToString(Numero))
-            cmd.Parameters.AddWithValue("@V", CDec(Val(Convert.ToString(Monto))))
-            cn.Open()
-            Return cmd.ExecuteNonQuery() > 0
-        End Using
+        _SQL.Conect.Consultar("Insert into Payment_Shipper (N_shipper,DatePayment,Type_Payment,Check_Number,Value_Payment) values (@p0,GETDATE(),@p1,@p2,@p3)",
+                              CInt(NShipper.Text), Tipo, Convert.ToString(Numero), CDec(Val(Convert.ToString(Monto))))
+        Return True
     End Function
 
     Private Sub _ReadCheck()

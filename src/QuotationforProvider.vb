@@ -6,6 +6,8 @@ Imports CrystalDecisions.CrystalReports.Engine
 Public Class QuotationforProvider
     Public _IDQuotation As Integer
     Private Sub RadMenuItem1_Click(sender As Object, e As EventArgs) Handles RadMenuItem1.Click
+
+
         If _IDQuotation = 0 Then Exit Sub
         RportViwer.NameParameter1 = CStr(_IDQuotation)
         RportViwer.NameReport = "Quotation_Purchase"
@@ -13,6 +15,8 @@ Public Class QuotationforProvider
     End Sub
 
     Private Sub QuotationforProvider_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+      
         ' With no quotation given, the latest one is shown.
         If _IDQuotation = 0 Then _IDQuotation = CInt(New My_Data().Conect.SQLDlookup("isnull(max(quotation_provider),0)", "Quotation_Header_Provider", ""))
         Cotizacion_ProveedorTableAdapter.Fill(DsConection.Cotizacion_Proveedor)

@@ -10,7 +10,7 @@ Partial Public Class VendedorABodega
 
     Private Sub VendedorABodega_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Title_Name1.LblTituloVenta.Text = "Asignar Bodega de Venta"
-        lblVendedor.Text = _CodEmpleado & " - " & _SQL.Conect.SQLDlookup("Name+' '+LastName", "Employe", "Cod_Empleoye=" & _CodEmpleado).ToString
+        lblVendedor.Text = _CodEmpleado & " - " & _SQL.Conect.Consultar("select Name+' '+LastName from Employe where Cod_Empleoye=@p0", _CodEmpleado).Rows(0)(0).ToString
         ComboBox1.DisplayMember = "ShortName"
         ComboBox1.ValueMember = "ID"
         ComboBox1.DataSource = _SQL.Conect.SQLDataTable("select ID,ShortName from Business")
