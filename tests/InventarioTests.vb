@@ -239,4 +239,23 @@ Public Class InventarioTests
         End Using
         Assert.Contains("KIT8/Llanta Ocho", Kits)
     End Sub
+
+    ' A client's wholesale price is saved, changed by a second save and removed.
+    <Fact>
+    Public Sub PrecioMayoristaSeGuardaCambiaYQuita()
+        Pantalla.Entrar()
+        Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8207', 'Tuerca Ocho', 12)
+            insert into Cliente (Cod_Client, Name, Status, IdBusiness) values ('HN-M8', 'Mayorista Ocho', 1, 1)")
+        Dim Precios = CType(Pantalla.Abrir("Precios Mayoristas"), AddDetailMayoreo)
+        Precios.ComboBox1.SelectedValue = CInt(Pantalla.Sql("select ID from Cliente where Cod_Client='HN-M8'").Rows(0)(0))
+        Precios.txtCodigo.Text = "8207"
+        For Each Precio In {"10", "9.5"}
+            Precios.txtPrecio.Text = Precio
+            Precios.RadMenuItem2.PerformClick()
+        Next
+        Assert.Equal({"8207=9.50"}, Precios.RadGridView1.Rows.Select(Function(r) r.Cells("Codigo").Value.ToString & "=" & CDec(r.Cells("Precio").Value).ToString(Globalization.CultureInfo.InvariantCulture)))
+        Precios.RadGridView1.CurrentRow = Precios.RadGridView1.Rows(0)
+        Precios.RadMenuItem3.PerformClick()
+        Assert.Equal(0, Precios.RadGridView1.Rows.Count)
+    End Sub
 End Class
