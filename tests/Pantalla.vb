@@ -47,9 +47,10 @@ Public Module Pantalla
     Public Function Entrar(Optional ByVal usuario As String = "1", Optional ByVal clave As String = "admin") As MIBENIA.Form1
         Preparar()
         Dim principal As MIBENIA.Form1 = MIBENIA.My.MyProject.Forms.Form1
-        ' Each test starts from the main window alone: what an earlier test left open is closed.
+        ' Each test starts from the main window alone: what an earlier test left open on this
+        ' thread is closed (a second session's thread leaves the first session's windows alone).
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If f IsNot principal Then f.Close()
+            If f IsNot principal AndAlso Not f.InvokeRequired Then f.Close()
         Next
         If principal.MenuPrincipal.Items.Count = 0 Then
             principal.Show()
