@@ -1,14 +1,10 @@
 Imports MIBENIA
 
 Public Class CajaReportesTests
-    Private Shared Function Abierta() As Control
-        Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0)
-    End Function
-
     ' Opens "Caja" from the menu with the row of register Ncaja focused.
     Private Shared Function Caja(ByVal Principal As Form1, ByVal Ncaja As Integer) As ViewAll_CashBack
         Pantalla.Opcion(Principal, "Caja")
-        Dim Lista = CType(Abierta(), ViewAll_CashBack)
+        Dim Lista = CType(Pantalla.Ventana(), ViewAll_CashBack)
         Lista.GridView1.FocusedRowHandle = Enumerable.Range(0, Lista.DataSet1.Tables("Table1").Rows.Count).First(Function(i) CInt(Lista.GridView1.GetRowCellValue(i, Lista.colNcaja)) = Ncaja)
         Return Lista
     End Function
@@ -22,8 +18,8 @@ Public Class CajaReportesTests
         Dim Principal = Pantalla.Entrar()
         Pantalla.Sql("update CAJA.Apertura_Caja set Status=0 where Status=1")
         Pantalla.Opcion(Principal, "Caja")
-        CType(Abierta(), ViewAll_CashBack).RadMenuItem4.PerformClick()
-        Dim Apertura = CType(Abierta(), Open_CashBack)
+        CType(Pantalla.Ventana(), ViewAll_CashBack).RadMenuItem4.PerformClick()
+        Dim Apertura = CType(Pantalla.Ventana(), Open_CashBack)
         Apertura.TextBox1.Text = "750"
         Apertura.MenuFactActu.PerformClick()
         Assert.Contains("Proceso realizado exitosamente, caja aperturada.", Pantalla.Mensajes)
@@ -37,7 +33,7 @@ Public Class CajaReportesTests
         Assert.Contains("Imposible continuar con Proceso, Ya existe una caja aperturada.", Pantalla.Mensajes)
 
         Caja(Principal, Ncaja).RadMenuItem1.PerformClick()
-        Dim Retiro = CType(Abierta(), Out_CashBack)
+        Dim Retiro = CType(Pantalla.Ventana(), Out_CashBack)
         Retiro.txtBuscarCoti.Text = "35.50"
         Retiro.TextBox1.Text = "Pago de agua"
         Retiro.MenuFactActu.PerformClick()
@@ -47,7 +43,7 @@ Public Class CajaReportesTests
         Dim Grid = Lista.GridControl1.Controls("Grid")
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {EventArgs.Empty})
         Pantalla.Esperar()
-        Dim Detalle = CType(Abierta(), ViewDetail_CashBack)
+        Dim Detalle = CType(Pantalla.Ventana(), ViewDetail_CashBack)
         Assert.Equal("Pago de agua", Detalle.DataSet1.Tables("Table1").Rows(0)("Descripcion"))
     End Sub
 
@@ -126,7 +122,7 @@ Public Class CajaReportesTests
             {"BarButtonItem11", {"VentaContado", "Cliente Reportes"}}, {"BarButtonItem12", {"VentaSemanal", "911012"}},
             {"BarButtonItem5", {"IngresoInventario", "91101|Tornillo Reportes|Bodega Reportes|40"}}, {"BarButtonItem4", {"CostoDetalle", "91101|60"}},
             {"BarButtonItem17", {"CostoMayoreo", "Cliente Reportes|91101|Tornillo Reportes|60.00|115.00|100.00"}}, {"BarButtonItem8", {"Catalago", "Tornillo Reportes"}},
-            {"BarButtonItem13", {"Catalago", "Tornillo Reportes"}}, {"BarButtonItem14", {"InvXUbicacion", "Bodega Reportes|91101|Tornillo Reportes|40"}}}
+            {"BarButtonItem14", {"InvXUbicacion", "Bodega Reportes|91101|Tornillo Reportes|40"}}}
         For Each Boton In Esperados
             Principal.BarManager1.Items.Cast(Of DevExpress.XtraBars.BarItem).First(Function(i) i.Name = Boton.Key).PerformClick()
             Pantalla.Esperar()

@@ -3,21 +3,12 @@ Imports MIBENIA
 ' Jobs 18-35: clients, suppliers, products, stock and kits, through the main window's options.
 Public Class InventarioTests
     Private Const Oculto = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-    Private Shared Function Pantalla_() As Control
-        Pantalla.Esperar()
-        Return MIBENIA.My.MyProject.Forms.Container.Panel1.Controls(0)
-    End Function
-
-    Private Shared Sub Fila(ByVal Grid As Telerik.WinControls.UI.RadGridView, ByVal Columna As Integer, ByVal Valor As String)
-        Grid.CurrentRow = Grid.Rows.First(Function(r) Convert.ToString(r.Cells(Columna).Value).Trim = Valor)
-    End Sub
-
     <Fact>
     Public Sub AgregarEditarClienteYVerSuEstadoDeCuenta()
         Dim Lista = CType(Pantalla.Abrir("Clientes"), ViewAllClient)
         Dim Numero = CInt(Pantalla.Sql("select Cod_Client from Parameters").Rows(0)(0))
         Lista.RadMenuItem3.PerformClick()
-        Dim Nuevo = CType(Pantalla_(), AddClient)
+        Dim Nuevo = CType(Pantalla.Ventana(), AddClient)
         Nuevo.Nombre.Text = "Cliente Prueba 8"
         Nuevo.Identidad.Text = "0801-1990-00008"
         Nuevo.Credito.Text = "5000"
@@ -29,7 +20,7 @@ Public Class InventarioTests
         Assert.Equal(Numero + 1, CInt(Pantalla.Sql("select Cod_Client from Parameters").Rows(0)(0)))
 
         ' Back in the list: export it to a folder, then edit the client and the list shows the new limit.
-        Lista = CType(Pantalla_(), ViewAllClient)
+        Lista = CType(Pantalla.Ventana(), ViewAllClient)
         Dim Carpeta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath, "inventario8")).FullName
         Pantalla.AlAbrir("", Sub(f)
             CType(f.GetType.GetField("owner", Oculto).GetValue(f), FolderBrowserDialog).SelectedPath = Carpeta
@@ -37,14 +28,14 @@ Public Class InventarioTests
         End Sub)
         Lista.RadMenuItem4.PerformClick()
         Assert.Contains(",Cliente Prueba 8,0801-1990-00008,5000", IO.File.ReadAllText(IO.Path.Combine(Carpeta, "Producto.csv")))
-        Fila(Lista.RadGridView1, 1, Codigo)
+        Pantalla.Elegir(Lista.RadGridView1, 1, Codigo)
         Pantalla.AlAbrir("", Sub(f)
             Dim Editar = CType(f.Controls(0), AddClient)
             Editar.Credito.Text = "7500"
             Editar.RadMenuItem1.PerformClick()
         End Sub)
         Lista.RadMenuItem6.PerformClick()
-        Fila(Lista.RadGridView1, 1, Codigo)
+        Pantalla.Elegir(Lista.RadGridView1, 1, Codigo)
         Assert.Equal(7500D, CDec(Lista.RadGridView1.CurrentRow.Cells(4).Value))
 
         ' One issued invoice of 2 x 115 gives a balance of 230.
@@ -97,7 +88,7 @@ Public Class InventarioTests
 
         ' Ver Detalle shows the saved supplier with its CAI range.
         Lista.RadMenuItem4.PerformClick()
-        Fila(Lista.RadGridView1, 1, "PRV8")
+        Pantalla.Elegir(Lista.RadGridView1, 1, "PRV8")
         Dim Visto As String = ""
         Pantalla.AlAbrir("", Sub(f)
             Dim Detalle = CType(f.Controls(0), Add_Provider)

@@ -108,6 +108,22 @@ Public Module Pantalla
         Return Filas
     End Function
 
+    ' The first value the query returns (Nothing when it returns no row).
+    Public Function Valor(ByVal Texto As String) As Object
+        Return Sql(Texto).Rows.Cast(Of DataRow).Select(Function(r) r(0)).FirstOrDefault
+    End Function
+
+    ' Makes current the first row of the grid whose cell in Columna (index or name) shows Valor.
+    Public Sub Elegir(ByVal Grid As Telerik.WinControls.UI.RadGridView, ByVal Columna As Object, ByVal Valor As Object)
+        Grid.CurrentRow = Grid.Rows.First(Function(r) Convert.ToString(r.Cells(Columna).Value).Trim = Valor.ToString)
+    End Sub
+
+    ' The screen shown in Container or in the given window (DisplayWindows).
+    Public Function Ventana(Optional ByVal Host As Form = Nothing) As Control
+        Esperar()
+        Return If(Host, MIBENIA.My.MyProject.Forms.Container).Controls("Panel1").Controls(0)
+    End Function
+
     ' Runs SQL for a test's own data.
     Public Function Sql(ByVal Texto As String) As DataTable
         Return New SQLOperations.My_Data().Conect.SQLDataTable(Texto)

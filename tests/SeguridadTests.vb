@@ -8,33 +8,19 @@ Public Class SeguridadTests
     ' Opens a main-window option and returns the screen it put in Container.
     Private Shared Function Abrir(ByVal Principal As Form1, ByVal Opcion As String) As Control
         Pantalla.Opcion(Principal, Opcion)
-        Return Ventana(MIBENIA.My.MyProject.Forms.Container)
+        Return Pantalla.Ventana()
     End Function
-
-    ' The screen shown in Container or (by default) DisplayWindows.
-    Private Shared Function Ventana(Optional ByVal Host As Form = Nothing) As Control
-        Pantalla.Esperar()
-        Return If(Host, MIBENIA.My.MyProject.Forms.DisplayWindows).Controls("Panel1").Controls(0)
-    End Function
-
-    Private Shared Sub Elegir(ByVal Grid As RadGridView, ByVal Columna As String, ByVal Valor As Object)
-        Grid.CurrentRow = Grid.Rows.First(Function(r) r.Cells(Columna).Value.ToString = Valor.ToString)
-    End Sub
 
     Private Shared Sub DobleClic(ByVal Grid As RadGridView)
         GetType(RadGridView).GetMethod("Surface_CellDoubleClick", Privado).Invoke(Grid, {Nothing, New DataGridViewCellEventArgs(1, Grid.CurrentRow.Index)})
         Pantalla.Esperar()
     End Sub
 
-    Private Shared Function Valor(ByVal Texto As String) As Object
-        Return Pantalla.Sql(Texto).Rows.Cast(Of DataRow).Select(Function(r) r(0)).FirstOrDefault
-    End Function
-
     <Fact>
     Public Sub UsuarioSeCreaSeEditaYSeDaDeBaja()
         Dim Lista = CType(Abrir(Pantalla.Entrar(), "Usuarios"), ViewSeller)
         Lista.RadMenuItem1.PerformClick()
-        Dim Ficha = CType(Ventana(), AddSeller)
+        Dim Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), AddSeller)
         Ficha.Nombre.Text = "Ana" : Ficha.Apellido.Text = "Seguridad7" : Ficha.txtEmail.Text = "ana@s7.hn" : Ficha.Clave.Text = "ana123"
         Ficha.RadGridView1.Rows(0).Cells("Activo").Value = True
         Ficha.RadMenuItem1.PerformClick()
@@ -47,7 +33,7 @@ Public Class SeguridadTests
         Lista.RadMenuItem3.PerformClick()
         Elegir(Lista.RadGridView1, "Codigo", Codigo)
         Lista.RadMenuItem2.PerformClick()
-        Ficha = CType(Ventana(), AddSeller)
+        Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), AddSeller)
         Assert.Equal("Ana", Ficha.Nombre.Text)
         Ficha.Telefo.Text = "2200-7007" : Ficha.Clave.Text = "otra77"
         Ficha.RadMenuItem1.PerformClick()
@@ -70,7 +56,7 @@ Public Class SeguridadTests
         Dim Lista = CType(Abrir(Principal, "Usuarios"), ViewSeller)
         Elegir(Lista.RadGridView1, "Codigo", 700)
         Lista.RadMenuItem4.PerformClick()
-        Dim Asignar = CType(Ventana(MIBENIA.My.MyProject.Forms.Container), VendedorABodega)
+        Dim Asignar = CType(Pantalla.Ventana(), VendedorABodega)
         Asignar.ComboBox1.SelectedValue = Empresa
         Asignar.ComboBox2.SelectedValue = "97001"
         Asignar.RadMenuItem1.PerformClick()
@@ -82,12 +68,12 @@ Public Class SeguridadTests
     Public Sub RolSeCreaYSeRenombraEnLaListaAbierta()
         Dim Roles = CType(Abrir(Pantalla.Entrar(), "Roles y Accesos"), View_Access)
         Roles.RadMenuItem1.PerformClick()
-        Dim Alta = CType(Ventana(), AddRoles)
+        Dim Alta = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), AddRoles)
         Alta.TextBox1.Text = "Cajero S7"
         Alta.RadMenuItem1.PerformClick()
         Elegir(Roles.RadGridView1, "Nombre de Rol", "Cajero S7")
         Roles.RadMenuItem2.PerformClick()
-        Dim Cambio = CType(Ventana(), AddRoles)
+        Dim Cambio = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), AddRoles)
         Assert.Equal("Cajero S7", Cambio.TextBox1.Text)
         Cambio.TextBox1.Text = "Supervisor S7"
         Cambio.RadMenuItem1.PerformClick()
@@ -104,7 +90,7 @@ Public Class SeguridadTests
         Dim Roles = CType(Abrir(Principal, "Roles y Accesos"), View_Access)
         Elegir(Roles.RadGridView1, "idnumber", 1)
         DobleClic(Roles.RadGridView1)
-        Dim Opciones = CType(Ventana(), AddOpciones)
+        Dim Opciones = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), AddOpciones)
         Opciones.ComboBox3.SelectedValue = 701
         Elegir(Opciones.RadGridView1, "Nombre Opcion", "Ciudades")
         Pantalla.Respuesta = DialogResult.Yes
@@ -117,13 +103,13 @@ Public Class SeguridadTests
     Public Sub EmpresaSeAgregaYSeModifica()
         Dim Lista = CType(Abrir(Pantalla.Entrar(), "Empresas"), View_Business)
         Lista.RadMenuItem1.PerformClick()
-        Dim Ficha = CType(Ventana(), Business_Empire)
+        Dim Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), Business_Empire)
         Ficha.txtShortName.Text = "S7 Norte" : Ficha.txtBusiness_Name.Text = "Norte S7 S.A." : Ficha.txtRTN.Text = "08019000000007"
         Ficha.RadMenuItem1.PerformClick()
         Assert.Equal("08019000000007", Valor("select RTN from Business where ShortName='S7 Norte'"))
         Elegir(Lista.RadGridView1, "Nombre Corto", "S7 Norte")
         Lista.RadMenuItem2.PerformClick()
-        Ficha = CType(Ventana(), Business_Empire)
+        Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), Business_Empire)
         Assert.Equal("Norte S7 S.A.", Ficha.txtBusiness_Name.Text)
         Ficha.txtPhone.Text = "2550-0007"
         Ficha.RadMenuItem1.PerformClick()
@@ -136,7 +122,7 @@ Public Class SeguridadTests
         Dim Activos = Pantalla.Sql("select ID from Cai_Header where Status=1").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToList
         Dim Lista = CType(Abrir(Principal, "Informacion CAI"), ViewSARInfo)
         Lista.RadMenuItem1.PerformClick()
-        Dim Ficha = CType(Ventana(), Add_InformationCai)
+        Dim Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), Add_InformationCai)
         Ficha.ComboBox1.SelectedValue = 1
         Ficha.txtCai.Text = "S7-CAI-0001" : Ficha.dtLimite.Value = Date.Today.AddDays(90) : Ficha.txtDesde.Text = "1001" : Ficha.txtHasta.Text = "1500"
         Ficha.RadMenuItem1.PerformClick()
@@ -146,7 +132,7 @@ Public Class SeguridadTests
             Assert.Equal(1, CInt(Valor("select count(*) from Cai_Header where Status=1 and ID_Empire=1")))
             Elegir(Lista.RadGridView1, "ID", Cai)
             Lista.RadMenuItem2.PerformClick()
-            Ficha = CType(Ventana(), Add_InformationCai)
+            Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), Add_InformationCai)
             Assert.Equal("S7-CAI-0001", Ficha.txtCai.Text)
         Finally
             ' Other tests' CAIs stay as they were.
@@ -199,14 +185,14 @@ Public Class SeguridadTests
     Public Sub FamiliaSeAgregaYSeEdita()
         Dim Lista = CType(Abrir(Pantalla.Entrar(), "Familias"), View_Family)
         Lista.RadMenuItem1.PerformClick()
-        Dim Ficha = CType(Ventana(), Family_Tor)
+        Dim Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), Family_Tor)
         Ficha.Descrip.Text = "Llantas S7" : Ficha.ComboBox1.SelectedValue = 1
         Ficha.RadMenuItem1.PerformClick()
         Assert.Equal(1, CInt(Valor("select IDBussines from Family_Part where Descripcion='Llantas S7'")))
         Lista.RadMenuItem2.PerformClick()
         Elegir(Lista.RadGridView1, "Categoria", "Llantas S7")
         Lista.RadMenuItem3.PerformClick()
-        Ficha = CType(Ventana(), Family_Tor)
+        Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), Family_Tor)
         Assert.Equal("Llantas S7", Ficha.Descrip.Text)
         Ficha.Descrip.Text = "Rines S7"
         Ficha.RadMenuItem1.PerformClick()

@@ -18,25 +18,17 @@ Public Class VentasTests
         Return Bodega
     End Function
 
-    Private Shared Function Sql(ByVal Texto As String) As DataTable
-        Return Pantalla.Sql(Texto)
-    End Function
-
-    Private Shared Function Valor(ByVal Texto As String) As Decimal
-        Return CDec(Sql(Texto).Rows(0)(0))
-    End Function
-
     Private Shared Function Pagado(ByVal F As Integer) As Decimal
-        Return Valor("select sum(Value_Payment) from Payment_Shipper where N_shipper=" & F)
+        Return CDec(Pantalla.Valor("select sum(Value_Payment) from Payment_Shipper where N_shipper=" & F))
     End Function
 
     Private Shared Function Stock() As Decimal
-        Return Valor("select sum(Quantity) from Object where Serial=9101")
+        Return CDec(Pantalla.Valor("select sum(Quantity) from Object where Serial=9101"))
     End Function
 
     ' A saved quotation of HN-T9 (Paypal 1 cash, 2 credit).
     Private Shared Function Cotizacion(ByVal Qty As Integer, Optional ByVal Paypal As Integer = 1) As Integer
-        Dim N = CInt(Valor("select N_Quotation from Parameters"))
+        Dim N = CInt(Pantalla.Valor("select N_Quotation from Parameters"))
         Sql("update Parameters set N_Quotation=N_Quotation+1
              insert into Quotation (NQuotation, ID_Client, idCliente, Serial_Product, Quantity, Status, ID_Business, Paypal, Seller, Users, Name_Client)
              select " & N & ", 'HN-T9', ID, 9101, " & Qty & ", 1, 1, " & Paypal & ", 1, '1', Name from Cliente where Cod_Client='HN-T9'")
@@ -47,22 +39,21 @@ Public Class VentasTests
     Private Shared Function Factura(ByVal Qty As Integer, Optional ByVal Paypal As Integer = 1) As Integer
         Dim N = Cotizacion(Qty, Paypal)
         Sql("declare @n int exec SP_CreateQuotation_Shipper " & N & ", 1, @n out")
-        Return CInt(Valor("select max(N_Shipper) from Shipper where ID_Quotation=" & N))
+        Return CInt(Pantalla.Valor("select max(N_Shipper) from Shipper where ID_Quotation=" & N))
     End Function
 
     Private Shared Function Facturas(ByVal F As Integer) As ListViewQuotation1
         Dim Lista = CType(Pantalla.Abrir("Facturas"), ListViewQuotation1)
-        Fila(Lista.RadGridView1, 0, F.ToString)
+        Pantalla.Elegir(Lista.RadGridView1, 0, F.ToString)
         Return Lista
     End Function
 
-    Private Shared Sub Fila(ByVal Grid As Telerik.WinControls.UI.RadGridView, ByVal Columna As Integer, ByVal Texto As String)
-        Grid.CurrentRow = Grid.Rows.First(Function(r) r.Cells(Columna).Value.ToString.Trim = Texto)
+    ' The report shown is the document Numero's (every row names it) and a row holds Linea.
+    Private Shared Sub Muestra(ByVal Nombre As String, ByVal Numero As Object, ByVal Linea As String)
+        Dim Filas = Pantalla.Reporte(Nombre)
+        Assert.All(Filas, Sub(f) Assert.Contains(Numero.ToString, f))
+        Assert.Contains(Filas, Function(f) f.Contains(Linea))
     End Sub
-
-    Private Shared Function Reportes() As Integer
-        Return Application.OpenForms.OfType(Of Form_ContainerReports).Count
-    End Function
 
     ' Acts in a modal window when it opens, then closes it whatever happens.
     Private Shared Sub AlAbrir(ByVal Ventana As String, ByVal Accion As Action(Of Form))
@@ -93,9 +84,9 @@ Public Class VentasTests
     <Fact>
     Public Sub CotizacionNuevaDesdeClientes()
         Datos()
-        Dim N = CInt(Valor("select N_Quotation from Parameters"))
+        Dim N = CInt(Pantalla.Valor("select N_Quotation from Parameters"))
         Dim Clientes = CType(Pantalla.Abrir("Clientes"), ViewAllClient)
-        Fila(Clientes.RadGridView1, 1, "HN-T9")
+        Pantalla.Elegir(Clientes.RadGridView1, 1, "HN-T9")
         Dim Total = "", Desc = "", Quedan As Integer() = {}
         Pantalla.AlAbrir("BuscarProducto", Sub(f) CType(f, BuscarProducto).FunctionGetValueDoble_or_Click("9101"))
         AlAbrir("Contenedor_Create_Quotation_New", Sub(f)
@@ -124,7 +115,7 @@ Public Class VentasTests
         Assert.Equal(10D, CDec(Desc))
         Dim Q = Sql("select Status, Quantity, Discount from Quotation where NQuotation=" & N).Rows(0)
         Assert.Equal({1D, 2D, 5D}, {CDec(Q(0)), CDec(Q(1)), CDec(Q(2))})
-        Assert.Equal(N + 1, CInt(Valor("select N_Quotation from Parameters")))
+        Assert.Equal(N + 1, CInt(Pantalla.Valor("select N_Quotation from Parameters")))
     End Sub
 
     ' Jobs 46-49, 51: listed, printed, opened (closing unsaved keeps it), mailed, deleted.
@@ -138,22 +129,21 @@ Public Class VentasTests
              select NQuotation, ID_Client, idCliente, Serial_Product, 2, Status, ID_Business, Paypal, Seller, Users, Name_Client from Quotation where NQuotation=" & N)
         Dim Lista = CType(Pantalla.Abrir("Cotizaciones"), ListViewQuotation1)
         Assert.Single(Lista.RadGridView2.Rows, Function(r) r.Cells(0).Value.ToString.Trim = N.ToString)
-        Fila(Lista.RadGridView2, 0, N.ToString)
-        Dim Antes = Reportes()
+        Pantalla.Elegir(Lista.RadGridView2, 0, N.ToString)
         Lista.MenuPrintCoti.PerformClick()
-        Assert.Equal(Antes + 1, Reportes())
+        Muestra("Cotizacion", N, "Tornillo 9|2|")
         Dim Lineas = 0
         AlAbrir("Contenedor_Create_Quotation_New", Sub(f) Lineas = CType(CType(f, Contenedor_Create_Quotation_New).Panel2.Controls(0), Create_Quotation__New).DataGridView2.Rows.Count)
         Dim v = Lista.RadGridView2.Controls.OfType(Of DataGridView).First
         Evento(v, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, v.CurrentRow.Index))
         Assert.Equal(2, Lineas)
-        Assert.Equal(1D, Valor("select max(Status) from Quotation where NQuotation=" & N))
+        Assert.Equal(1D, CDec(Pantalla.Valor("select max(Status) from Quotation where NQuotation=" & N)))
         Lista.MenuCotiMail.PerformClick()
         Dim Correo = MIBENIA.My.MyProject.Forms.SendEmail
         Assert.Equal({"c9@x.hn", "Cotizacion " & N}, {Correo.txtPara.Text, Correo.txtAsunto.Text})
         Correo.Close()
         Lista.MenuAnularCoti.PerformClick()
-        Assert.Equal(0D, Valor("select count(*) from Quotation where NQuotation=" & N))
+        Assert.Equal(0D, CDec(Pantalla.Valor("select count(*) from Quotation where NQuotation=" & N)))
     End Sub
 
     ' Jobs 50, 54, 58, 64: invoiced with its stock, paid in cash and printed; a second payment is refused.
@@ -162,8 +152,7 @@ Public Class VentasTests
         Datos()
         Dim N = Cotizacion(3)
         Dim Lista = CType(Pantalla.Abrir("Cotizaciones"), ListViewQuotation1)
-        Fila(Lista.RadGridView2, 0, N.ToString)
-        Dim Antes = Reportes()
+        Pantalla.Elegir(Lista.RadGridView2, 0, N.ToString)
         AlAbrir("Payments", Sub(w)
             Dim P = CType(w, Payments)
             P.cbTipoPago.Text = "Efectivo"
@@ -172,10 +161,10 @@ Public Class VentasTests
             P.RadMenuItem1.PerformClick()
         End Sub)
         Lista.MenuCrearFact.PerformClick()
-        Dim F = CInt(Valor("select max(N_Shipper) from Shipper where ID_Quotation=" & N))
+        Dim F = CInt(Pantalla.Valor("select max(N_Shipper) from Shipper where ID_Quotation=" & N))
         Assert.Equal(47D, Stock())
         Assert.Equal(345D, Pagado(F))
-        Assert.Equal(Antes + 1, Reportes())
+        Muestra("FDetalle", F, "|3|Tornillo 9|")
         Lista = Facturas(F)
         Assert.Equal("Pagada", Lista.RadGridView1.CurrentRow.Cells(9).Value)
         Lista.MenuPDFFact.PerformClick()
@@ -196,11 +185,11 @@ Public Class VentasTests
         P.Close()
         Assert.Equal(50D, Pagado(F))
         Lista.MenuPrintFacOriginal.PerformClick()
-        Assert.Equal(1D, Valor("select max(PrintCopie) from Shipper where N_Shipper=" & F))
+        Assert.Equal(1D, CDec(Pantalla.Valor("select max(PrintCopie) from Shipper where N_Shipper=" & F)))
         AlAbrir("RportViwer", Sub(w) w.Close())
         Lista.MenuPrintFactCopia.PerformClick()
         MIBENIA.My.MyProject.Forms.RportViwer.Dispose()
-        Assert.Equal(0D, Valor("select max(PrintCopie) from Shipper where N_Shipper=" & F))
+        Assert.Equal(0D, CDec(Pantalla.Valor("select max(PrintCopie) from Shipper where N_Shipper=" & F)))
         Lista.RadMenuItem2.PerformClick()
         Assert.EndsWith(F.ToString, MIBENIA.My.MyProject.Forms.ViewShipper.txtFactura.Text)
         MIBENIA.My.MyProject.Forms.ViewShipper.Close()
@@ -217,8 +206,8 @@ Public Class VentasTests
         Lista.MenuAnularFact.PerformClick()
         Assert.Equal("Anulada", Sql("select max(Status) from Shipper where N_Shipper=" & F).Rows(0)(0))
         Assert.Equal(50D, Stock())
-        Fila(CType(Pantalla.Abrir("Facturas Anuladas"), ListViewQuotation1).RadGridView1, 0, F.ToString)
-        Fila(CType(Pantalla.Abrir("Consulta de Anuladas"), VerFact_Anuladas).RadGridView1, 0, F.ToString)
+        Pantalla.Elegir(CType(Pantalla.Abrir("Facturas Anuladas"), ListViewQuotation1).RadGridView1, 0, F.ToString)
+        Pantalla.Elegir(CType(Pantalla.Abrir("Consulta de Anuladas"), VerFact_Anuladas).RadGridView1, 0, F.ToString)
     End Sub
 
     ' Jobs 60, 69: partial return puts stock back, a second is refused; listed and reprinted.
@@ -238,10 +227,9 @@ Public Class VentasTests
         Lista.RadMenuItem3.PerformClick()
         Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("ya tiene una Devolucion"))
         Dim Dev = CType(Pantalla.Abrir("Devoluciones"), ViewAllDevolution)
-        Fila(Dev.RadGridView1, 0, R(0).ToString)
-        Dim Antes = Reportes()
+        Pantalla.Elegir(Dev.RadGridView1, 0, R(0).ToString)
         Dev.RadMenuItem3.PerformClick()
-        Assert.Equal(Antes + 1, Reportes())
+        Muestra("Devolucion", F, "Tornillo 9|1|")
     End Sub
 
     ' Job 45: the legacy quotation's discount is approved with an administrator's password.
@@ -274,7 +262,7 @@ Public Class VentasTests
         End Sub)
         Dim N = C.NCotizacion.Text
         C.RadMenuItem1.PerformClick()
-        Assert.Equal(10D, Valor("select max(Discount) from Quotation where NQuotation=" & N))
+        Assert.Equal(10D, CDec(Pantalla.Valor("select max(Discount) from Quotation where NQuotation=" & N)))
     End Sub
 
     ' Job 53: a direct invoice takes its stock and advances the invoice number.
@@ -293,7 +281,7 @@ Public Class VentasTests
         Pantalla.Tecla(S.QTY, Keys.Enter)
         S.RadMenuButtonItem1.PerformClick()
         Assert.Equal(45D, Stock())
-        Assert.Equal(F + 1, CInt(Valor("select N_Shipper from Parameters")))
+        Assert.Equal(F + 1, CInt(Pantalla.Valor("select N_Shipper from Parameters")))
         Assert.Equal("Cliente de Paso", Sql("select max(Name) from Shipper where N_Shipper=" & F).Rows(0)(0))
     End Sub
 
@@ -313,7 +301,7 @@ Public Class VentasTests
         P.ValorEfectivo.Text = "100"
         P.RadMenuItem1.PerformClick()
         Assert.Equal(115D, Pagado(F))
-        Assert.Equal(77D, Valor("select Check_Number from Payment_Shipper where Type_Payment='Cheque' and N_shipper=" & F))
+        Assert.Equal(77D, CDec(Pantalla.Valor("select Check_Number from Payment_Shipper where Type_Payment='Cheque' and N_shipper=" & F)))
     End Sub
 
     ' Jobs 66-68: proforma listed, printed, invoiced "Contado" through FormYesNo and Payments.
@@ -326,10 +314,9 @@ Public Class VentasTests
         Dim V = CType(Pantalla.Abrir("Proformas"), ViewProformas)
         V.txtBuscarCoti.Text = "Nueve"
         Pantalla.Tecla(V.txtBuscarCoti, Keys.Enter)
-        Fila(V.RadGridView2, 0, "99001")
-        Dim Antes = Reportes()
+        Pantalla.Elegir(V.RadGridView2, 0, "99001")
         V.MenuPrintCoti.PerformClick()
-        Assert.Equal(Antes + 1, Reportes())
+        Muestra("FProforma", 99001, "Tornillo 9|2|")
         Pantalla.Respuesta = DialogResult.Yes
         Pantalla.AlAbrir("FormYesNo", Sub(f)
             f.Controls("cbTipoPago").Text = "Contado"
