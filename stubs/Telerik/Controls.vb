@@ -9,24 +9,20 @@ Namespace Telerik.WinControls.UI
 
     Public Enum MaskType
         None
-        Standard
         Numeric
     End Enum
 
     Public Enum RadGroupBoxStyle
-        Standard
         Office
     End Enum
 
     Public Enum HeaderAlignment
         Near
         Center
-        Far
     End Enum
 
     Public Enum RadSortOrder
         None
-        Ascending
         Descending
     End Enum
 

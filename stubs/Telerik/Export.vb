@@ -6,12 +6,10 @@ Imports System.Text
 Namespace Telerik.WinControls.UI.Export
 
     Public Enum HiddenOption
-        ExportAlways
         DoNotExport
     End Enum
 
     Public Enum SummariesOption
-        ExportAll
         DoNotExport
     End Enum
 
@@ -24,6 +22,7 @@ Namespace Telerik.WinControls.UI.Export
         End Sub
 
         Public Property FileExtension As String = "csv"
+        ''' <summary>Hidden columns and rows are never exported, the one option the program asks for.</summary>
         Public Property HiddenColumnOption As HiddenOption
         Public Property HiddenRowOption As HiddenOption
         ''' <summary>The grid has no summary rows, so there is nothing this leaves out.</summary>
@@ -34,11 +33,11 @@ Namespace Telerik.WinControls.UI.Export
             If Path.DirectorySeparatorChar <> "\"c Then fileName = fileName.Replace("\"c, Path.DirectorySeparatorChar)
             If Path.GetExtension(fileName) = "" AndAlso Not String.IsNullOrEmpty(FileExtension) Then fileName &= "." & FileExtension.TrimStart("."c)
             Dim cols = Enumerable.Range(0, _grid.Columns.Count).
-                Where(Function(i) _grid.Columns(i).IsVisible OrElse HiddenColumnOption = HiddenOption.ExportAlways).ToList()
+                Where(Function(i) _grid.Columns(i).IsVisible).ToList()
             Dim sb As New StringBuilder
             sb.AppendLine(String.Join(",", cols.Select(Function(i) Field(_grid.Columns(i).HeaderText))))
             For Each row In _grid.Rows
-                If Not row.Row.Visible AndAlso HiddenRowOption = HiddenOption.DoNotExport Then Continue For
+                If Not row.Row.Visible Then Continue For
                 sb.AppendLine(String.Join(",", cols.Select(Function(i) Field(row.Cells(i).Value))))
             Next
             File.WriteAllText(fileName, sb.ToString(), New UTF8Encoding(True))

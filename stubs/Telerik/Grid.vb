@@ -385,7 +385,7 @@ Namespace Telerik.WinControls.UI
             Dim value = CellValue(r, e.ColumnIndex)
             Dim text As Object = If(col.Expression = "", e.Value, value)
             If col.FormatString <> "" AndAlso value IsNot Nothing AndAlso Not TypeOf value Is DBNull Then text = String.Format(col.FormatString, value)
-            Dim el As New GridDataCellElement(Wrap(r), col, e.RowIndex, value, If(text Is Nothing OrElse TypeOf text Is DBNull, "", text.ToString()))
+            Dim el As New GridCellElement(Wrap(r), col, e.RowIndex, value, If(text Is Nothing OrElse TypeOf text Is DBNull, "", text.ToString()))
             RaiseEvent CellFormatting(Me, New CellFormattingEventArgs(el))
             RaiseEvent ViewCellFormatting(Me, New CellFormattingEventArgs(el))
             If el.IsLocal("ForeColor") Then e.CellStyle.ForeColor = el.ForeColor
@@ -576,12 +576,6 @@ Namespace Telerik.WinControls.UI
             _row = row
             _col = col
         End Sub
-
-        Public ReadOnly Property RowInfo As GridViewRowInfo
-            Get
-                Return _row
-            End Get
-        End Property
 
         Public ReadOnly Property ColumnInfo As GridViewDataColumn
             Get

@@ -95,14 +95,6 @@ Namespace Telerik.WinControls.UI
         Public ReadOnly Property Value As Object
     End Class
 
-    Public Class GridDataCellElement
-        Inherits GridCellElement
-
-        Friend Sub New(row As GridViewRowInfo, column As GridViewColumn, rowIndex As Integer, value As Object, text As String)
-            MyBase.New(row, column, rowIndex, value, text)
-        End Sub
-    End Class
-
     ''' <summary>The header cell at the start of a row.</summary>
     Public Class GridRowHeaderCellElement
         Inherits GridCellElement
