@@ -13,7 +13,6 @@ Namespace DevExpress.Utils
         [Default]
         Near
         Center
-        Far
     End Enum
 
     Public Enum DefaultBoolean

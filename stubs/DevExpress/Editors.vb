@@ -31,7 +31,6 @@ Namespace DevExpress.XtraEditors.Controls
     End Enum
 
     Public Enum TextEditStyles
-        Standard
         DisableTextEditor
     End Enum
 
@@ -39,12 +38,9 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Class EditorButton
-        Public ReadOnly Property Kind As ButtonPredefines
         Public ReadOnly Property Caption As String
-        Public ReadOnly Property ToolTip As String
 
         Public Sub New(kind As ButtonPredefines)
-            Me.Kind = kind
         End Sub
 
         Public Sub New(kind As ButtonPredefines, caption As String, width As Integer, enabled As Boolean, visible As Boolean,
@@ -52,7 +48,7 @@ Namespace DevExpress.XtraEditors.Controls
                        appearance As SerializableAppearanceObject, appearanceHovered As SerializableAppearanceObject,
                        appearancePressed As SerializableAppearanceObject, appearanceDisabled As SerializableAppearanceObject,
                        toolTip As String, tag As Object, superTip As Object, toolTipAnchor As ToolTipAnchor)
-            Me.Kind = kind : Me.Caption = caption : Me.ToolTip = toolTip
+            Me.Caption = caption
         End Sub
     End Class
 End Namespace

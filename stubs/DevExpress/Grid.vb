@@ -8,7 +8,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 
 Namespace DevExpress.XtraGrid
     Public Class GridSummaryItem
-        Public Property SummaryType As SummaryItemType
         Public Property FieldName As String
         Public Property DisplayFormat As String
     End Class
@@ -16,7 +15,7 @@ Namespace DevExpress.XtraGrid
     Public Class GridColumnSummaryItem
         Inherits GridSummaryItem
         Public Sub New(summaryType As SummaryItemType, fieldName As String, displayFormat As String)
-            Me.SummaryType = summaryType : Me.FieldName = fieldName : Me.DisplayFormat = displayFormat
+            Me.FieldName = fieldName : Me.DisplayFormat = displayFormat
         End Sub
     End Class
 
@@ -152,7 +151,6 @@ Namespace DevExpress.XtraGrid
                 Select Case a.TextOptions.HAlignment
                     Case HorzAlignment.Near : s.Alignment = DataGridViewContentAlignment.MiddleLeft
                     Case HorzAlignment.Center : s.Alignment = DataGridViewContentAlignment.MiddleCenter
-                    Case HorzAlignment.Far : s.Alignment = DataGridViewContentAlignment.MiddleRight
                 End Select
             End If
         End Sub

@@ -21,16 +21,14 @@ Namespace DevExpress.XtraReports.UI
     End Enum
 
     Public Enum ReportUnit
-        HundredthsOfAnInch
         TenthsOfAMillimeter
     End Enum
 
     Public Class ExpressionBinding
-        Public ReadOnly Property EventName As String
         Public ReadOnly Property PropertyName As String
         Public ReadOnly Property Expression As String
         Public Sub New(eventName As String, propertyName As String, expression As String)
-            Me.EventName = eventName : Me.PropertyName = propertyName : Me.Expression = expression
+            Me.PropertyName = propertyName : Me.Expression = expression
         End Sub
     End Class
 
