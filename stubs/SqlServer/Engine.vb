@@ -27,7 +27,6 @@ Public Class Arg
     Public Value As Object
     Public T As TType
     Public IsOut As Boolean
-    Public IsDefault As Boolean
     Public Target As String
     Public OutValue As Object
     Public OutType As TType
@@ -43,8 +42,6 @@ End Interface
 Public Enum Flow
     Normal
     Ret
-    Brk
-    Cont
 End Enum
 
 Public Class Engine
@@ -330,12 +327,6 @@ Public Class Engine
                 Dim name = sv.Variable.Name
                 If Not f.Vars.ContainsKey(name) Then Throw New SqlErr($"Must declare the scalar variable ""{name}"".", 137)
                 Dim v = Eval(sv.Expression, f)
-                Dim old = f.Vars(name).V
-                Select Case sv.AssignmentKind
-                    Case AssignmentKind.AddEquals : v = Fn.Add(old, v)
-                    Case AssignmentKind.SubtractEquals : v = If(Fn.IsNull(old) OrElse Fn.IsNull(v), Nothing, Fn.ToDbl(old) - Fn.ToDbl(v))
-                    Case AssignmentKind.MultiplyEquals : v = If(Fn.IsNull(old) OrElse Fn.IsNull(v), Nothing, Fn.ToDbl(old) * Fn.ToDbl(v))
-                End Select
                 SetVar(f, name, v)
             Case TypeOf st Is PredicateSetStatement
                 Dim ps = CType(st, PredicateSetStatement)
@@ -351,13 +342,10 @@ Public Class Engine
                     guard += 1
                     If guard > 1000000 Then Throw New SqlErr("WHILE loop ran too long.")
                     Dim r = Exec(w.Statement, f, src)
-                    If r = Flow.Brk Then Exit While
                     If r = Flow.Ret Then Return r
                 End While
             Case TypeOf st Is BeginEndBlockStatement
                 Return ExecList(CType(st, BeginEndBlockStatement).StatementList.Statements, f, src)
-            Case TypeOf st Is BreakStatement : Return Flow.Brk
-            Case TypeOf st Is ContinueStatement : Return Flow.Cont
             Case TypeOf st Is ReturnStatement
                 Dim e = CType(st, ReturnStatement).Expression
                 f.Ret = If(e Is Nothing, Nothing, Eval(e, f))
@@ -367,29 +355,7 @@ Public Class Engine
             Case TypeOf st Is CreateTableStatement : CreateTable(CType(st, CreateTableStatement))
             Case TypeOf st Is ProcedureStatementBody, TypeOf st Is FunctionStatementBody, TypeOf st Is ViewStatementBody, TypeOf st Is TriggerStatementBody
                 Register(st, src.Substring(st.StartOffset, st.FragmentLength))
-            Case TypeOf st Is DropObjectsStatement
-                Dim d = CType(st, DropObjectsStatement)
-                For Each o In d.Objects
-                    Dim k = Key(o)
-                    If TypeOf st Is DropTableStatement Then
-                        If Tables.ContainsKey(k) Then
-                            NonQuery("DROP TABLE " & Tables(k).SqlName, Nothing, Nothing) : Tables.Remove(k)
-                        ElseIf Not d.IsIfExists Then
-                            Throw New SqlErr($"Cannot drop the table '{Display(o)}', because it does not exist or you do not have permission.", 3701)
-                        End If
-                    Else
-                        Views.Remove(k) : Procs.Remove(k) : Funcs.Remove(k)
-                        NonQuery("DELETE FROM __tsql_objects WHERE name = " & Tx.Lit(k), Nothing, Nothing)
-                    End If
-                Next
-            Case TypeOf st Is SetCommandStatement
-                For Each c In CType(st, SetCommandStatement).Commands.OfType(Of GeneralSetCommand)().Where(Function(x) x.CommandType = GeneralSetCommandType.DateFormat)
-                    Fn.Dmy = Tx.RawText(c.Parameter).Trim("'"c).Equals("dmy", StringComparison.OrdinalIgnoreCase)
-                Next
-            Case TypeOf st Is CreateSchemaStatement, TypeOf st Is UseStatement, TypeOf st Is CreateDatabaseStatement,
-                 TypeOf st Is TransactionStatement, TypeOf st Is SetOnOffStatement,
-                 TypeOf st Is CreateIndexStatement, TypeOf st Is AlterTableStatement, TypeOf st Is PrintStatement, TypeOf st Is SetTransactionIsolationLevelStatement,
-                 TypeOf st Is AlterDatabaseStatement, TypeOf st Is GrantStatement
+            Case TypeOf st Is CreateSchemaStatement
             Case Else
                 Throw New SqlErr("Statement not supported by this server: " & st.GetType().Name)
         End Select
@@ -513,10 +479,7 @@ Public Class Engine
                 Dim c = CType(p.ParameterValue, ColumnReferenceExpression)
                 If c.ColumnType = ColumnType.Regular AndAlso c.MultiPartIdentifier.Count = 1 Then
                     a.Value = c.MultiPartIdentifier.Identifiers(0).Value : a.T = New TType("nvarchar")
-                    If a.Value.ToString().Equals("default", StringComparison.OrdinalIgnoreCase) Then a.IsDefault = True
                 End If
-            ElseIf TypeOf p.ParameterValue Is DefaultLiteral Then
-                a.IsDefault = True
             Else
                 If a.IsOut AndAlso TypeOf p.ParameterValue Is VariableReference Then a.Target = CType(p.ParameterValue, VariableReference).Name
                 Dim tx = NewTx(f)
@@ -525,9 +488,7 @@ Public Class Engine
             End If
             args.Add(a)
         Next
-        Dim rc = CallProc(Key(pr.ProcedureReference.ProcedureReference.Name), args, f)
-        If es.Variable IsNot Nothing Then SetVar(f, es.Variable.Name, rc)
-        Return rc
+        Return CallProc(Key(pr.ProcedureReference.ProcedureReference.Name), args, f)
     End Function
 
     Public Function CallProc(k As String, args As List(Of Arg), caller As Frame) As Integer
@@ -542,7 +503,7 @@ Public Class Engine
             Dim a = args.FirstOrDefault(Function(x) x.Name IsNot Nothing AndAlso x.Name.Equals(pname, StringComparison.OrdinalIgnoreCase))
             If a Is Nothing AndAlso i < args.Count AndAlso args(i).Name Is Nothing Then a = args(i)
             If a IsNot Nothing Then used.Add(a)
-            If a IsNot Nothing AndAlso Not a.IsDefault Then
+            If a IsNot Nothing Then
                 f.Vars(pname) = New Var(t, Fn.Convert(a.Value, t, a.T))
             ElseIf pp.Value IsNot Nothing Then
                 f.Vars(pname) = New Var(t, Eval(pp.Value, f, t))

@@ -13,10 +13,8 @@ Public Class TType
 
     Sub New(name As String, Optional len As Integer = 0, Optional prec As Integer = 0, Optional scale As Integer = 0)
         Me.Name = name.ToLowerInvariant() : Me.Len = len : Me.Prec = prec : Me.Scale = scale
-        If Me.Name = "numeric" Then Me.Name = "decimal"
         If Me.Name = "decimal" AndAlso Me.Prec = 0 Then Me.Prec = 18
         If Me.Name = "integer" Then Me.Name = "int"
-        If Me.Name = "sysname" Then Me.Name = "nvarchar" : Me.Len = 128
     End Sub
 
     Shared Function Parse(text As String) As TType
@@ -119,8 +117,6 @@ End Class
 Public Module Fn
     Public ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
     Public Const IsoFmt As String = "yyyy-MM-dd HH:mm:ss.fff"
-    ''' <summary>SET DATEFORMAT dmy: ambiguous n/n/yyyy strings are day first (default mdy, as us_english).</summary>
-    Public Dmy As Boolean
     Public Function IsNull(o As Object) As Boolean
         Return o Is Nothing OrElse TypeOf o Is DBNull
     End Function
@@ -130,7 +126,7 @@ Public Module Fn
     End Function
 
     ''' <summary>Reads a date the way SQL Server reads a string (ISO, yyyyMMdd, m/d/y or d/m/y when the day is over 12, with a time).</summary>
-    Public Function ParseDate(o As Object, Optional style As Integer = 0) As DateTime?
+    Public Function ParseDate(o As Object) As DateTime?
         If IsNull(o) Then Return Nothing
         If TypeOf o Is DateTime Then Return CDate(o)
         If TypeOf o Is Long OrElse TypeOf o Is Double Then Return New DateTime(1900, 1, 1).AddDays(CDbl(o))
@@ -149,8 +145,7 @@ Public Module Fn
                 If m.Success Then
                     Dim a = CInt(m.Groups(1).Value), b = CInt(m.Groups(2).Value)
                     y = CInt(m.Groups(3).Value) : If y < 100 Then y += If(y < 50, 2000, 1900)
-                    Dim dayFirst = a > 12 OrElse (b <= 12 AndAlso (Dmy AndAlso style = 0 OrElse style = 103 OrElse style = 3 OrElse style = 104 OrElse style = 4 OrElse style = 105 OrElse style = 5))
-                    If dayFirst Then d = a : mo = b Else mo = a : d = b
+                    If a > 12 Then d = a : mo = b Else mo = a : d = b
                     rest = m.Groups(4).Value
                 Else
                     Dim dt As DateTime
@@ -215,7 +210,6 @@ Public Module Fn
             If t.Name <> "decimal" Then
                 Select Case style
                     Case 1 : Return Math.Round(v, 2, MidpointRounding.AwayFromZero).ToString("#,##0.00", Inv)
-                    Case 2 : Return v.ToString("0.0000", Inv)
                     Case Else : Return Math.Round(v, 2, MidpointRounding.AwayFromZero).ToString("0.00", Inv)
                 End Select
             End If
@@ -246,21 +240,7 @@ Public Module Fn
             Case 1 : Return d.ToString("MM/dd/", Inv) & yy
             Case 2 : Return yy & d.ToString(".MM.dd", Inv)
             Case 3 : Return d.ToString("dd/MM/", Inv) & yy
-            Case 4 : Return d.ToString("dd.MM.", Inv) & yy
-            Case 5 : Return d.ToString("dd-MM-", Inv) & yy
-            Case 6 : Return d.ToString("dd ", Inv) & Mon(d.Month - 1) & " " & yy
-            Case 7 : Return Mon(d.Month - 1) & d.ToString(" dd, ", Inv) & yy
-            Case 8, 24 : Return d.ToString("HH:mm:ss", Inv)
-            Case 9 : Return $"{Mon(d.Month - 1)} {d.Day.ToString().PadLeft(2)} {d.Year} {h12}:{d:mm:ss}:{d:fff}{ampm}"
-            Case 10 : Return d.ToString("MM-dd-", Inv) & yy
-            Case 11 : Return yy & d.ToString("/MM/dd", Inv)
-            Case 12 : Return yy & d.ToString("MMdd", Inv)
-            Case 13 : Return d.ToString("dd ", Inv) & Mon(d.Month - 1) & d.ToString(" yyyy HH:mm:ss:fff", Inv)
-            Case 14 : Return d.ToString("HH:mm:ss:fff", Inv)
-            Case 20 : Return d.ToString("yyyy-MM-dd HH:mm:ss", Inv)
-            Case 21, 25 : Return d.ToString(IsoFmt, Inv)
-            Case 23 : Return d.ToString("yyyy-MM-dd", Inv)
-            Case 26, 27 : Return d.ToString("yyyy-MM-ddTHH:mm:ss.fff", Inv)
+            Case 8 : Return d.ToString("HH:mm:ss", Inv)
             Case Else : Return d.ToString(IsoFmt, Inv)
         End Select
     End Function
@@ -277,7 +257,7 @@ Public Module Fn
         End If
         If t.IsDate Then
             If TypeOf o Is String AndAlso CStr(o).Trim() = "" AndAlso t.Name = "date" Then Return FmtDate(New DateTime(1900, 1, 1))
-            Dim d = ParseDate(o, style)
+            Dim d = ParseDate(o)
             If Not d.HasValue Then Throw New SqlErr("Conversion failed when converting date and/or time from character string.", 241)
             Dim v = d.Value
             If t.Name = "date" Then v = v.Date
@@ -304,10 +284,6 @@ Public Module Fn
             Return If(v = Math.Floor(v) AndAlso Math.Abs(v) < 9.0E+18, CObj(CLng(v)), CObj(v))
         End If
         If t.Name = "float" OrElse t.Name = "real" Then Return ToDbl(o)
-        If t.IsBin Then
-            If TypeOf o Is Byte() Then Return o
-            Return Text.Encoding.Unicode.GetBytes(ToText(o))
-        End If
         Return o
     End Function
 
@@ -318,18 +294,11 @@ Public Module Fn
     Private Function Part(p As Object) As String
         Dim s = CStr(p).ToLowerInvariant()
         Select Case s
-            Case "yy", "yyyy", "year" : Return "year"
-            Case "qq", "q", "quarter" : Return "quarter"
-            Case "mm", "m", "month" : Return "month"
-            Case "dy", "y", "dayofyear" : Return "dayofyear"
-            Case "dd", "d", "day" : Return "day"
-            Case "wk", "ww", "week" : Return "week"
-            Case "dw", "w", "weekday" : Return "weekday"
-            Case "hh", "hour" : Return "hour"
-            Case "mi", "n", "minute" : Return "minute"
-            Case "ss", "s", "second" : Return "second"
-            Case "ms", "millisecond" : Return "millisecond"
-            Case "isowk", "isoww", "iso_week" : Return "iso_week"
+            Case "year" : Return "year"
+            Case "month" : Return "month"
+            Case "dd", "day" : Return "day"
+            Case "second" : Return "second"
+            Case "iso_week" : Return "iso_week"
             Case Else : Throw New SqlErr($"'{p}' is not a recognized datepart option.", 155)
         End Select
     End Function
@@ -337,16 +306,9 @@ Public Module Fn
     Public Function DatePart(p As Object, dv As DateTime) As Long
         Select Case Part(p)
             Case "year" : Return dv.Year
-            Case "quarter" : Return (dv.Month - 1) \ 3 + 1
             Case "month" : Return dv.Month
-            Case "dayofyear" : Return dv.DayOfYear
             Case "day" : Return dv.Day
-            Case "week" : Return (dv.DayOfYear + CInt(New DateTime(dv.Year, 1, 1).DayOfWeek) - 1) \ 7 + 1
-            Case "weekday" : Return CInt(dv.DayOfWeek) + 1
-            Case "hour" : Return dv.Hour
-            Case "minute" : Return dv.Minute
             Case "second" : Return dv.Second
-            Case "millisecond" : Return dv.Millisecond
             Case Else : Return ISOWeek.GetWeekOfYear(dv)
         End Select
     End Function
@@ -355,13 +317,8 @@ Public Module Fn
         Dim k = CInt(Math.Truncate(ToDbl(n)))
         Select Case Part(p)
             Case "year" : Return dv.AddYears(k)
-            Case "quarter" : Return dv.AddMonths(3 * k)
             Case "month" : Return dv.AddMonths(k)
-            Case "week" : Return dv.AddDays(7 * k)
-            Case "hour" : Return dv.AddHours(k)
-            Case "minute" : Return dv.AddMinutes(k)
             Case "second" : Return dv.AddSeconds(k)
-            Case "millisecond" : Return dv.AddMilliseconds(k)
             Case Else : Return dv.AddDays(k)
         End Select
     End Function
@@ -369,40 +326,25 @@ Public Module Fn
     Public Function DateDiff(p As Object, a As DateTime, b As DateTime) As Long
         Select Case Part(p)
             Case "year" : Return b.Year - a.Year
-            Case "quarter" : Return (b.Year - a.Year) * 4 + ((b.Month - 1) \ 3 - (a.Month - 1) \ 3)
             Case "month" : Return (b.Year - a.Year) * 12 + b.Month - a.Month
-            Case "week" : Return CLng((b.Date.AddDays(-CInt(b.DayOfWeek)) - a.Date.AddDays(-CInt(a.DayOfWeek))).TotalDays) \ 7
-            Case "hour" : Return CLng(Math.Floor((b - New DateTime(1900, 1, 1)).TotalHours) - Math.Floor((a - New DateTime(1900, 1, 1)).TotalHours))
-            Case "minute" : Return CLng(Math.Floor((b - New DateTime(1900, 1, 1)).TotalMinutes) - Math.Floor((a - New DateTime(1900, 1, 1)).TotalMinutes))
             Case "second" : Return CLng(Math.Floor((b - New DateTime(1900, 1, 1)).TotalSeconds) - Math.Floor((a - New DateTime(1900, 1, 1)).TotalSeconds))
-            Case "millisecond" : Return CLng((b - a).TotalMilliseconds)
             Case Else : Return CLng((b.Date - a.Date).TotalDays)
         End Select
     End Function
 
-    Public Function Round(x As Object, n As Object, f As Object) As Object
+    Public Function Round(x As Object, n As Object) As Object
         If IsNull(x) OrElse IsNull(n) Then Return Nothing
         Dim k = CInt(Math.Truncate(ToDbl(n)))
-        Dim trunc = Not IsNull(f) AndAlso ToDbl(f) <> 0
         Dim v = Num(x)
         If TypeOf v Is Long AndAlso k >= 0 Then Return v
         Dim dv = CDec(ToDbl(v))
-        Dim r As Decimal
-        If k >= 0 Then
-            Dim p = CDec(Math.Pow(10, Math.Min(k, 20)))
-            r = If(trunc, Math.Truncate(dv * p) / p, Math.Round(dv, Math.Min(k, 28), MidpointRounding.AwayFromZero))
-        Else
-            Dim p = CDec(Math.Pow(10, -k))
-            r = If(trunc, Math.Truncate(dv / p) * p, Math.Round(dv / p, MidpointRounding.AwayFromZero) * p)
-        End If
-        If TypeOf v Is Long Then Return CLng(r)
+        Dim r = Math.Round(dv, Math.Min(k, 28), MidpointRounding.AwayFromZero)
         Return CDbl(r)
     End Function
 
     Public Function Add(a As Object, b As Object) As Object
         If IsNull(a) OrElse IsNull(b) Then Return Nothing
         If TypeOf a Is String AndAlso TypeOf b Is String Then Return CStr(a) & CStr(b)
-        If TypeOf a Is Byte() OrElse TypeOf b Is Byte() Then Return CType(a, Byte()).Concat(CType(b, Byte())).ToArray()
         If (TypeOf a Is String AndAlso Not IsNumber(a)) OrElse (TypeOf b Is String AndAlso Not IsNumber(b)) Then Return ToText(a) & ToText(b)
         Dim x = Num(a), y = Num(b)
         If TypeOf x Is Long AndAlso TypeOf y Is Long Then Return CLng(x) + CLng(y)
@@ -417,18 +359,12 @@ Public Module Fn
         Return ToDbl(x) / ToDbl(y)
     End Function
 
-    Public Function Format(x As Object, pattern As Object, culture As Object) As Object
+    ''' <summary>FORMAT of a date, the one kind of value the program formats.</summary>
+    Public Function Format(x As Object, pattern As Object) As Object
         If IsNull(x) OrElse IsNull(pattern) Then Return Nothing
-        Dim ci = Inv
-        Dim p = CStr(pattern)
-        If TypeOf x Is String AndAlso Not IsNumber(x) Then
-            Dim d = ParseDate(x)
-            If Not d.HasValue Then Return Nothing
-            Return d.Value.ToString(p, ci)
-        End If
-        Dim v = Num(x)
-        If TypeOf v Is Long Then Return CLng(v).ToString(p, ci)
-        Return CDec(CDbl(v)).ToString(p, ci)
+        Dim d = ParseDate(x)
+        If Not d.HasValue Then Return Nothing
+        Return d.Value.ToString(CStr(pattern), Inv)
     End Function
 
     Public Function TsqlCompare(a As String, b As String) As Integer
@@ -453,7 +389,6 @@ Public Module Fn
                                  If dv Is Nothing Then Return Nothing
                                  Select Case Part(a(0))
                                      Case "month" : Return dv.Value.ToString("MMMM", Inv)
-                                     Case "weekday" : Return dv.Value.ToString("dddd", Inv)
                                      Case Else : Return DatePart(a(0), dv.Value).ToString()
                                  End Select
                              End Function
@@ -466,7 +401,7 @@ Public Module Fn
                                Return a(0)
                            End Try
                        End Function
-        t("tsql_format") = Function(a) Format(a(0), a(1), If(a.Length > 2, a(2), Nothing))
+        t("tsql_format") = Function(a) Format(a(0), a(1))
         t("tsql_len") = Function(a) If(IsNull(a(0)), Nothing, CObj(CLng(Txt(a(0)).TrimEnd(" "c).Length)))
         t("tsql_left") = Function(a)
                              If IsNull(a(0)) OrElse IsNull(a(1)) Then Return Nothing
@@ -487,9 +422,7 @@ Public Module Fn
                               End Function
         t("tsql_ltrim") = Function(a) If(IsNull(a(0)), Nothing, Txt(a(0)).TrimStart(" "c))
         t("tsql_rtrim") = Function(a) If(IsNull(a(0)), Nothing, Txt(a(0)).TrimEnd(" "c))
-        t("tsql_replace") = Function(a) If(IsNull(a(0)) OrElse IsNull(a(1)) OrElse IsNull(a(2)), Nothing,
-                                If(Txt(a(1)) = "", Txt(a(0)), Txt(a(0)).Replace(Txt(a(1)), Txt(a(2)), StringComparison.OrdinalIgnoreCase)))
-        t("tsql_round") = Function(a) Round(a(0), a(1), If(a.Length > 2, a(2), Nothing))
+        t("tsql_round") = Function(a) Round(a(0), a(1))
         Return t
     End Function
 

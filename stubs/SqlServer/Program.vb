@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft SQL Server for MIBENIA's tests and runs.
-' Usage: SqlServer --port N --db FILE --script FILE.sql [--reset] [--dateformat mdy|dmy]
+' Usage: SqlServer --port N --db FILE --script FILE.sql [--reset]
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -15,7 +15,6 @@ Module Program
                 Case "--db" : i += 1 : db = args(i)
                 Case "--script" : i += 1 : script = args(i)
                 Case "--reset" : reset = True
-                Case "--dateformat" : i += 1 : Fn.Dmy = args(i).Equals("dmy", StringComparison.OrdinalIgnoreCase)
             End Select
         Next
         If reset AndAlso File.Exists(db) Then File.Delete(db)

@@ -153,7 +153,6 @@ Public Class Tx
             If TypeOf el Is SelectSetVariable Then
                 Dim sv = CType(el, SelectSetVariable)
                 Dim x = Ex(sv.Expression, s)
-                If sv.AssignmentKind <> AssignmentKind.Equals Then x = Arith(New X(Param(sv.Variable.Name), VarType(sv.Variable.Name)), x, Kind(sv.AssignmentKind))
                 items.Add(x.Sql & " AS " & Q("v" & r.Assign.Count))
                 r.Assign.Add(sv.Variable.Name)
             ElseIf TypeOf el Is SelectStarExpression Then
@@ -227,10 +226,6 @@ Public Class Tx
             Dim l = FromRef(j.FirstTableReference, s), r = FromRef(j.SecondTableReference, s)
             Dim k = Select1(j.QualifiedJoinType)
             Return l & k & r & " ON " & Pred(j.SearchCondition, s)
-        ElseIf TypeOf t Is UnqualifiedJoin Then
-            Dim j = CType(t, UnqualifiedJoin)
-            If j.UnqualifiedJoinType <> UnqualifiedJoinType.CrossJoin Then Throw New SqlErr("APPLY is not supported by this server.")
-            Return FromRef(j.FirstTableReference, s) & " CROSS JOIN " & FromRef(j.SecondTableReference, s)
         ElseIf TypeOf t Is JoinParenthesisTableReference Then
             Return "(" & FromRef(CType(t, JoinParenthesisTableReference).Join, s) & ")"
         End If
@@ -268,10 +263,8 @@ Public Class Tx
             cols = ti.Cols.Where(Function(c) Not c.Name.Equals(ti.Identity, StringComparison.OrdinalIgnoreCase) AndAlso Not ti.Computed.Contains(c.Name)).ToList()
         End If
         Dim head = "INSERT INTO " & ti.SqlName & " (" & String.Join(", ", cols.Select(Function(c) Q(c.Name))) & ") "
-        If ins.InsertSource Is Nothing Then Return "INSERT INTO " & ti.SqlName & " DEFAULT VALUES"
         If TypeOf ins.InsertSource Is ValuesInsertSource Then
             Dim v = CType(ins.InsertSource, ValuesInsertSource)
-            If v.IsDefaultValues Then Return "INSERT INTO " & ti.SqlName & " DEFAULT VALUES"
             Dim rows = v.RowValues.Select(Function(rv)
                                               If rv.ColumnValues.Count <> cols.Count Then Throw New SqlErr("There are fewer columns in the INSERT statement than values specified in the VALUES clause.", 109)
                                               Return "(" & String.Join(", ", rv.ColumnValues.Select(Function(x, i) Coerce(Ex(x, New Scope()), cols(i).T))) & ")"
@@ -331,7 +324,6 @@ Public Class Tx
             Dim c = info.Find(n)
             If c Is Nothing Then Throw New SqlErr($"Invalid column name '{n}'.", 207)
             Dim x = Ex(a.NewValue, s)
-            If a.AssignmentKind <> AssignmentKind.Equals Then x = Arith(Ex(a.Column, s), x, Kind(a.AssignmentKind))
             If vals Is Nothing Then
                 r.Add(Q(c.Name) & " = " & Coerce(x, c.T))
             Else
@@ -342,7 +334,7 @@ Public Class Tx
         Return r
     End Function
 
-    ''' <summary>The FROM list of an UPDATE/DELETE ... FROM, with the target table added when the list
+    ''' <summary>The FROM list of an UPDATE ... FROM, with the target table added when the list
     ''' does not name it; returns the target's source.</summary>
     Private Function JoinTarget(ByVal fc As FromClause, ByVal tgt As NamedTableReference, ByVal s As Scope, ByRef from As String) As Src
         from = String.Join(", ", fc.TableReferences.Select(Function(t) FromRef(t, s)))
@@ -360,15 +352,9 @@ Public Class Tx
         Dim tgt = CType(d.Target, NamedTableReference)
         Dim baseName = tgt.SchemaObject.BaseIdentifier.Value
         Dim s As New Scope
-        If d.FromClause Is Nothing Then
-            Dim info = E.Table(tgt.SchemaObject)
-            s.Srcs.Add(New Src With {.AliasName = baseName, .Table = baseName, .Info = info, .Cols = info.Cols})
-            Return "DELETE FROM " & info.SqlName & " AS " & Q(baseName) & If(d.WhereClause IsNot Nothing, " WHERE " & Pred(d.WhereClause.SearchCondition, s), "")
-        End If
-        Dim from As String = Nothing
-        Dim tsrc = JoinTarget(d.FromClause, tgt, s, from)
-        Return "DELETE FROM " & tsrc.Info.SqlName & " WHERE rowid IN (SELECT " & Q(tsrc.AliasName) & ".rowid FROM " & from &
-            If(d.WhereClause IsNot Nothing, " WHERE " & Pred(d.WhereClause.SearchCondition, s), "") & ")"
+        Dim info = E.Table(tgt.SchemaObject)
+        s.Srcs.Add(New Src With {.AliasName = baseName, .Table = baseName, .Info = info, .Cols = info.Cols})
+        Return "DELETE FROM " & info.SqlName & " AS " & Q(baseName) & If(d.WhereClause IsNot Nothing, " WHERE " & Pred(d.WhereClause.SearchCondition, s), "")
     End Function
 
     ' ---------------- predicates ----------------
@@ -446,17 +432,6 @@ Public Class Tx
 
     ' ---------------- expressions ----------------
 
-    Private Shared Function Kind(k As AssignmentKind) As BinaryExpressionType
-        Select Case k
-            Case AssignmentKind.AddEquals : Return BinaryExpressionType.Add
-            Case AssignmentKind.SubtractEquals : Return BinaryExpressionType.Subtract
-            Case AssignmentKind.MultiplyEquals : Return BinaryExpressionType.Multiply
-            Case AssignmentKind.DivideEquals : Return BinaryExpressionType.Divide
-            Case AssignmentKind.ModEquals : Return BinaryExpressionType.Modulo
-            Case Else : Return BinaryExpressionType.Add
-        End Select
-    End Function
-
     Function Ex(e As ScalarExpression, s As Scope) As X
         Select Case True
             Case TypeOf e Is ColumnReferenceExpression : Return ColRef(CType(e, ColumnReferenceExpression), s)
@@ -468,15 +443,10 @@ Public Class Tx
                 Dim sc = If(v.Contains("."), v.Length - v.IndexOf("."c) - 1, 0)
                 If v.StartsWith(".") Then v = "0" & v
                 Return New X(v, New TType("decimal", 0, Math.Max(v.Replace(".", "").TrimStart("0"c).Length, sc + 1), sc))
-            Case TypeOf e Is RealLiteral : Return New X(CType(e, RealLiteral).Value, New TType("float"))
-            Case TypeOf e Is MoneyLiteral : Return New X(CType(e, MoneyLiteral).Value.TrimStart("$"c), New TType("money"))
             Case TypeOf e Is StringLiteral
                 Dim l = CType(e, StringLiteral)
                 Return New X(Lit(l.Value), New TType(If(l.IsNational, "nvarchar", "varchar"), Math.Max(1, l.Value.Length)))
             Case TypeOf e Is NullLiteral : Return New X("NULL", Nothing)
-            Case TypeOf e Is BinaryLiteral
-                Dim v = CType(e, BinaryLiteral).Value
-                Return New X("X'" & v.Substring(2) & If(v.Length Mod 2 = 1, "0", "") & "'", New TType("varbinary", -1))
             Case TypeOf e Is VariableReference
                 Dim n = CType(e, VariableReference).Name
                 Return New X(Param(n), VarType(n))
@@ -486,7 +456,7 @@ Public Class Tx
             Case TypeOf e Is UnaryExpression
                 Dim u = CType(e, UnaryExpression)
                 Dim x = Ex(u.Expression, s)
-                Return New X(If(u.UnaryExpressionType = UnaryExpressionType.Negative, "-", If(u.UnaryExpressionType = UnaryExpressionType.BitwiseNot, "~", "")) & x.Sql, x.T)
+                Return New X(If(u.UnaryExpressionType = UnaryExpressionType.Negative, "-", "") & x.Sql, x.T)
             Case TypeOf e Is BinaryExpression
                 Dim b = CType(e, BinaryExpression)
                 Return Arith(Ex(b.FirstExpression, s), Ex(b.SecondExpression, s), b.BinaryExpressionType)
@@ -589,10 +559,7 @@ Public Class Tx
                 If t Is Nothing Then Return New X("tsql_div(" & a.Sql & ", " & b.Sql & ")", Nothing)
                 If t.IsInt Then Return New X("(" & a.Sql & " / " & b.Sql & ")", t)
                 Return New X("(CAST(" & a.Sql & " AS REAL) / " & b.Sql & ")", t)
-            Case BinaryExpressionType.Modulo : Return New X("(" & a.Sql & " % " & b.Sql & ")", NumT(a.T, b.T, op))
-            Case BinaryExpressionType.BitwiseAnd : Return New X("(" & a.Sql & " & " & b.Sql & ")", NumT(a.T, b.T, op))
-            Case BinaryExpressionType.BitwiseOr : Return New X("(" & a.Sql & " | " & b.Sql & ")", NumT(a.T, b.T, op))
-            Case Else : Return New X("((" & a.Sql & " | " & b.Sql & ") - (" & a.Sql & " & " & b.Sql & "))", NumT(a.T, b.T, op))
+            Case Else : Return New X("(" & a.Sql & " % " & b.Sql & ")", NumT(a.T, b.T, op))
         End Select
     End Function
 
@@ -646,20 +613,20 @@ Public Class Tx
             Case "DATENAME" : Return New X("tsql_datename(" & Part() & ", " & A(1).Sql & ")", New TType("nvarchar", 30))
             Case "DAY" : Return New X("tsql_datepart('" & name.ToLowerInvariant() & "', " & A(0).Sql & ")", IntT())
             Case "LEN" : Return New X("tsql_" & name.ToLowerInvariant() & "(" & All() & ")", IntT())
-            Case "SUBSTRING", "LTRIM", "RTRIM", "REPLACE", "FORMAT"
+            Case "SUBSTRING", "LTRIM", "RTRIM", "FORMAT"
                 Dim t = If(p.Count > 0, A(0).T, Nothing)
-                Return New X("tsql_" & name.ToLowerInvariant() & "(" & All() & ")", If(t IsNot Nothing AndAlso t.IsStr AndAlso name <> "REPLACE" AndAlso name <> "FORMAT", t, New TType("nvarchar", 4000)))
+                Return New X("tsql_" & name.ToLowerInvariant() & "(" & All() & ")", If(t IsNot Nothing AndAlso t.IsStr, t, New TType("nvarchar", 4000)))
             Case "ROUND" : Return New X("tsql_round(" & All() & ")", A(0).T)
             Case "SCOPE_IDENTITY" : Return New X(Param("@@identity"), New TType("decimal", 0, 38, 0))
             Case "COUNT"
                 Dim inner = If(p.Count = 0, "*", A(0).Sql)
-                Return New X("count(" & If(f.UniqueRowFilter = UniqueRowFilter.Distinct, "DISTINCT ", "") & inner & ")", IntT())
+                Return New X("count(" & inner & ")", IntT())
             Case "SUM", "MIN", "MAX"
                 Dim a0 = A(0)
                 Dim t = a0.T
                 If name = "SUM" AndAlso t IsNot Nothing AndAlso t.Name = "decimal" Then t = New TType("decimal", 0, 38, t.Scale)
                 If name = "SUM" AndAlso t IsNot Nothing AndAlso (t.Name = "smallint" OrElse t.Name = "tinyint" OrElse t.Name = "bit") Then t = IntT()
-                Dim sql = name.ToLowerInvariant() & "(" & If(f.UniqueRowFilter = UniqueRowFilter.Distinct, "DISTINCT ", "") & a0.Sql & ")"
+                Dim sql = name.ToLowerInvariant() & "(" & a0.Sql & ")"
                 If t IsNot Nothing AndAlso t.IsStr AndAlso (name = "MIN" OrElse name = "MAX") Then sql = name.ToLowerInvariant() & "((" & a0.Sql & ") COLLATE TSQL)"
                 Return New X(sql, t)
         End Select
