@@ -14,7 +14,6 @@ Public Class TdsConn
     Private ReadOnly Sock As NetworkStream
     Private ReadOnly E As Engine
     Private Out As New MemoryStream
-    Private Tran As Long
 
     Sub New(client As TcpClient, engine As Engine)
         Sock = client.GetStream()
@@ -75,7 +74,6 @@ Public Class TdsConn
                     Case &H6
                         Done(&HFD, &H20, 0, 0)
                         Send(4)
-                    Case &HE : TranRequest(msg)
                     Case Else
                         Fail(New SqlErr("Unsupported TDS packet type " & type))
                         Send(4)
@@ -172,19 +170,6 @@ Public Class TdsConn
         B(1) : W({&H74, 0, 0, 4}) : BVarChar("Microsoft SQL Server") : W({15, 0, 7, &HD0})
         Out = save
         B(&HAD) : U16(CInt(body.Length)) : W(body.ToArray())
-        Done(&HFD, 0, 0, 0)
-        Send(4)
-    End Sub
-
-    Private Sub TranRequest(msg As Byte())
-        Dim p = BitConverter.ToInt32(msg, 0)
-        Dim req = BitConverter.ToUInt16(msg, p)
-        If req = 5 Then
-            Tran += 1
-            EnvChangeBin(8, BitConverter.GetBytes(Tran), Array.Empty(Of Byte)())
-        ElseIf req = 7 OrElse req = 8 Then
-            EnvChangeBin(If(req = 7, 9, 10), Array.Empty(Of Byte)(), BitConverter.GetBytes(Tran))
-        End If
         Done(&HFD, 0, 0, 0)
         Send(4)
     End Sub
@@ -311,18 +296,6 @@ Public Class TdsConn
     Private Shared Function ReadValue(r As BinaryReader, ByRef t As TType) As Object
         Dim tok = r.ReadByte()
         Select Case tok
-            Case &H1F : t = Nothing : Return Nothing
-            Case &H30 : t = New TType("tinyint") : Return CLng(r.ReadByte())
-            Case &H34 : t = New TType("smallint") : Return CLng(r.ReadInt16())
-            Case &H38 : t = New TType("int") : Return CLng(r.ReadInt32())
-            Case &H7F : t = New TType("bigint") : Return r.ReadInt64()
-            Case &H32 : t = New TType("bit") : Return CLng(r.ReadByte())
-            Case &H3E : t = New TType("float") : Return r.ReadDouble()
-            Case &H3B : t = New TType("real") : Return CDbl(r.ReadSingle())
-            Case &H3C : t = New TType("money") : Return Money8(r)
-            Case &H7A : t = New TType("smallmoney") : Return r.ReadInt32() / 10000.0
-            Case &H3D : t = New TType("datetime") : Return DateTime8(r)
-            Case &H3A : t = New TType("smalldatetime") : Return Fn.FmtDate(New DateTime(1900, 1, 1).AddDays(r.ReadUInt16()).AddMinutes(r.ReadUInt16()))
             Case &H26
                 Dim ml = r.ReadByte() : Dim l = r.ReadByte()
                 t = New TType(If(ml = 1, "tinyint", If(ml = 2, "smallint", If(ml = 4, "int", "bigint"))))
@@ -350,36 +323,11 @@ Public Class TdsConn
                 r.ReadByte() : t = New TType("float")
                 Dim l = r.ReadByte()
                 Return If(l = 0, Nothing, If(l = 4, CObj(CDbl(r.ReadSingle())), CObj(r.ReadDouble())))
-            Case &H6E
-                r.ReadByte() : t = New TType("money")
-                Dim l = r.ReadByte()
-                Return If(l = 0, Nothing, If(l = 4, CObj(r.ReadInt32() / 10000.0), Money8(r)))
             Case &H6F
                 r.ReadByte() : t = New TType("datetime")
                 Dim l = r.ReadByte()
                 If l = 0 Then Return Nothing
-                If l = 4 Then Return Fn.FmtDate(New DateTime(1900, 1, 1).AddDays(r.ReadUInt16()).AddMinutes(r.ReadUInt16()))
                 Return DateTime8(r)
-            Case &H28
-                t = New TType("date")
-                Dim l = r.ReadByte()
-                Return If(l = 0, Nothing, Fn.FmtDate(Date3(r)))
-            Case &H29, &H2A, &H2B
-                Dim scale = r.ReadByte()
-                Dim l = r.ReadByte()
-                t = New TType(If(tok = &H29, "time", "datetime2"))
-                If l = 0 Then Return Nothing
-                Dim tl = If(scale <= 2, 3, If(scale <= 4, 4, 5))
-                Dim tb = r.ReadBytes(tl).Concat(New Byte(7 - tl) {}).ToArray()
-                Dim ticks = BitConverter.ToInt64(tb, 0) * CLng(Math.Pow(10, 7 - scale))
-                If tok = &H29 Then Return New TimeSpan(ticks).ToString("hh\:mm\:ss")
-                Dim d = Date3(r).AddTicks(ticks)
-                If tok = &H2B Then d = d.AddMinutes(r.ReadInt16())
-                Return Fn.FmtDate(d)
-            Case &H24
-                r.ReadByte() : t = New TType("uniqueidentifier")
-                Dim l = r.ReadByte()
-                Return If(l = 0, Nothing, New Guid(r.ReadBytes(16)).ToString().ToUpperInvariant())
             Case &HE7, &HEF, &HA7, &HAF
                 Dim ml = r.ReadUInt16() : r.ReadBytes(5)
                 Dim uni = tok = &HE7 OrElse tok = &HEF
@@ -393,35 +341,13 @@ Public Class TdsConn
                 End If
                 If bytes Is Nothing Then Return Nothing
                 Return If(uni, Encoding.Unicode.GetString(bytes), Ansi.GetString(bytes))
-            Case &HA5, &HAD
-                Dim ml = r.ReadUInt16()
-                t = New TType("varbinary", If(ml = &HFFFF, -1, ml))
-                If ml = &HFFFF Then Return ReadPlp(r)
-                Dim l = r.ReadUInt16()
-                Return If(l = &HFFFF, Nothing, r.ReadBytes(l))
-            Case &H23, &H63, &H22
-                r.ReadInt32()
-                If tok <> &H22 Then r.ReadBytes(5)
-                t = New TType(If(tok = &H23, "text", If(tok = &H63, "ntext", "image")))
-                Dim l = r.ReadInt32()
-                If l = -1 Then Return Nothing
-                Dim bytes = r.ReadBytes(l)
-                Return If(tok = &H22, CObj(bytes), If(tok = &H63, Encoding.Unicode.GetString(bytes), Ansi.GetString(bytes)))
         End Select
         Throw New SqlErr($"Parameter type 0x{tok:X2} is not supported by this server.")
     End Function
 
-    Private Shared Function Money8(r As BinaryReader) As Double
-        Dim hi = CLng(r.ReadInt32()), lo = CLng(r.ReadUInt32())
-        Return ((hi << 32) Or lo) / 10000.0
-    End Function
     Private Shared Function DateTime8(r As BinaryReader) As String
         Dim days = r.ReadInt32(), ticks = r.ReadUInt32()
         Return Fn.FmtDate(New DateTime(1900, 1, 1).AddDays(days).AddMilliseconds(Math.Round(ticks * 10 / 3.0)))
-    End Function
-    Private Shared Function Date3(r As BinaryReader) As DateTime
-        Dim b = r.ReadBytes(3)
-        Return New DateTime(1, 1, 1).AddDays(b(0) Or (CInt(b(1)) << 8) Or (CInt(b(2)) << 16))
     End Function
 
     ' ---------------- results ----------------
