@@ -309,7 +309,7 @@ Public Class Engine
                 Dim n = NonQuery(sql, tx, f)
                 If ti.Identity IsNot Nothing AndAlso n > 0 Then Identity = Query("SELECT last_insert_rowid()", Nothing, Nothing)(0)(0)
                 Done(f, n)
-                If n > 0 AndAlso Triggers.ContainsKey(ti.Name.ToLowerInvariant()) Then FireInsert(ti, n, f)
+                If n > 0 AndAlso Triggers.ContainsKey(ti.Name.ToLowerInvariant()) Then FireInsert(ti, n)
             Case TypeOf st Is UpdateStatement
                 Dim tx = NewTx(f)
                 Done(f, NonQuery(tx.Update(CType(st, UpdateStatement).UpdateSpecification), tx, f))
@@ -453,17 +453,25 @@ Public Class Engine
 
     ' ---------------- procedures and functions ----------------
 
-    ''' <summary>Runs the table's AFTER INSERT trigger with the n rows just inserted as the table "inserted".</summary>
-    Private Sub FireInsert(ti As TableInfo, n As Integer, caller As Frame)
-        Dim tb = Triggers(ti.Name.ToLowerInvariant())
-        NonQuery($"CREATE TEMP TABLE inserted AS SELECT * FROM {ti.SqlName} WHERE rowid > (SELECT max(rowid) FROM {ti.SqlName}) - {n}", Nothing, Nothing)
-        LoadTable("inserted", True)
+    ''' <summary>Runs a procedure's, function's or trigger's statements one nesting level deeper.</summary>
+    Private Sub Nested(list As IList(Of TSqlStatement), f As Frame)
         Depth += 1
         Try
             If Depth > 32 Then Throw New SqlErr("Maximum stored procedure, function, trigger, or view nesting level exceeded (limit 32).", 217)
-            ExecList(tb.StatementList.Statements, New Frame With {.InProc = True, .NoCount = True}, Nothing)
+            ExecList(list, f, Nothing)
         Finally
             Depth -= 1
+        End Try
+    End Sub
+
+    ''' <summary>Runs the table's AFTER INSERT trigger with the n rows just inserted as the table "inserted".</summary>
+    Private Sub FireInsert(ti As TableInfo, n As Integer)
+        Dim tb = Triggers(ti.Name.ToLowerInvariant())
+        NonQuery($"CREATE TEMP TABLE inserted AS SELECT * FROM {ti.SqlName} WHERE rowid > (SELECT max(rowid) FROM {ti.SqlName}) - {n}", Nothing, Nothing)
+        LoadTable("inserted", True)
+        Try
+            Nested(tb.StatementList.Statements, New Frame With {.InProc = True, .NoCount = True})
+        Finally
             Tables.Remove("inserted")
             NonQuery("DROP TABLE temp.inserted", Nothing, Nothing)
         End Try
@@ -516,13 +524,7 @@ Public Class Engine
         Next
         Dim extra = args.FirstOrDefault(Function(a) Not used.Contains(a))
         If extra IsNot Nothing Then Throw New SqlErr($"{If(extra.Name, "An argument")} is not a parameter for procedure {p.ProcedureReference.Name.BaseIdentifier.Value}.", 8145)
-        Depth += 1
-        Try
-            If Depth > 32 Then Throw New SqlErr("Maximum stored procedure, function, trigger, or view nesting level exceeded (limit 32).", 217)
-            ExecList(p.StatementList.Statements, f, Nothing)
-        Finally
-            Depth -= 1
-        End Try
+        Nested(p.StatementList.Statements, f)
         For Each a In args.Where(Function(x) x.IsOut)
             a.OutValue = f.Vars(a.Name).V
             If a.Target IsNot Nothing Then SetVar(caller, a.Target, a.OutValue, a.OutType)
@@ -538,13 +540,7 @@ Public Class Engine
             Dim t = Tx.TypeOfRef(pp.DataType, 1)
             f.Vars(pp.VariableName.Value) = New Var(t, If(i < args.Length, Fn.Convert(args(i), t), If(pp.Value IsNot Nothing, Eval(pp.Value, f, t), Nothing)))
         Next
-        Depth += 1
-        Try
-            If Depth > 32 Then Throw New SqlErr("Maximum stored procedure, function, trigger, or view nesting level exceeded (limit 32).", 217)
-            ExecList(fb.StatementList.Statements, f, Nothing)
-        Finally
-            Depth -= 1
-        End Try
+        Nested(fb.StatementList.Statements, f)
         Return ToLite(Fn.Convert(f.Ret, FuncType(k)))
     End Function
 End Class

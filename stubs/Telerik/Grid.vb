@@ -291,10 +291,8 @@ Namespace Telerik.WinControls.UI
             If r Is Nothing OrElse r.Index < 0 Then Return
             If ChangingAllowed() Then
                 RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
-            ElseIf TypeOf r.DataBoundItem Is DataRowView Then
-                DirectCast(r.DataBoundItem, DataRowView).Delete()
             Else
-                Surface.Rows.Remove(r)
+                RemoveRow(r)
             End If
         End Sub
 
@@ -318,13 +316,17 @@ Namespace Telerik.WinControls.UI
 
         Friend Sub DeleteRow(r As DataGridViewRow)
             If Not ChangingAllowed() Then Return
-            Dim item = r.DataBoundItem
-            If TypeOf item Is DataRowView Then
-                DirectCast(item, DataRowView).Delete()
+            RemoveRow(r)
+            RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
+        End Sub
+
+        ''' <summary>Takes a row out of the grid: its bound item out of the list, else the row itself.</summary>
+        Private Sub RemoveRow(r As DataGridViewRow)
+            If TypeOf r.DataBoundItem Is DataRowView Then
+                DirectCast(r.DataBoundItem, DataRowView).Delete()
             ElseIf r.DataGridView IsNot Nothing Then
                 Surface.Rows.Remove(r)
             End If
-            RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
         End Sub
 
         Private Function Args(row As Integer, col As Integer) As GridViewCellEventArgs
