@@ -5,12 +5,6 @@ Public Class SeguridadTests
     Private Shared ReadOnly Clave As New SQLOperations.My_Data.Encrypt
     Private Const Privado = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
-    ' Opens a main-window option and returns the screen it put in Container.
-    Private Shared Function Abrir(ByVal Principal As Form1, ByVal Opcion As String) As Control
-        Pantalla.Opcion(Principal, Opcion)
-        Return Pantalla.Ventana()
-    End Function
-
     Private Shared Sub DobleClic(ByVal Grid As RadGridView)
         GetType(RadGridView).GetMethod("Surface_CellDoubleClick", Privado).Invoke(Grid, {Nothing, New DataGridViewCellEventArgs(1, Grid.CurrentRow.Index)})
         Pantalla.Esperar()
@@ -18,7 +12,7 @@ Public Class SeguridadTests
 
     <Fact>
     Public Sub UsuarioSeCreaSeEditaYSeDaDeBaja()
-        Dim Lista = CType(Abrir(Pantalla.Entrar(), "Usuarios"), ViewSeller)
+        Dim Lista = CType(Pantalla.Abrir("Usuarios"), ViewSeller)
         Lista.RadMenuItem1.PerformClick()
         Dim Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), AddSeller)
         Ficha.Nombre.Text = "Ana" : Ficha.Apellido.Text = "Seguridad7" : Ficha.txtEmail.Text = "ana@s7.hn" : Ficha.Clave.Text = "ana123"
@@ -48,12 +42,12 @@ Public Class SeguridadTests
 
     <Fact>
     Public Sub VendedorRecibeSuBodegaDeVenta()
-        Dim Principal = Pantalla.Entrar()
+        Pantalla.Entrar()
         Pantalla.Sql("insert into Employe (Cod_Empleoye, Name, LastName, Status) values (700, 'Vendedor', 'S7', 0)
                       insert into Business (ShortName, Business_Name) values ('S7Bod', 'Bodegas S7')")
         Dim Empresa = CInt(Valor("select ID from Business where ShortName='S7Bod'"))
         Pantalla.Sql("insert into Location (Code, Description, IDBusiness, Area) values ('97001', 'Bodega Vendedor S7', " & Empresa & ", 1)")
-        Dim Lista = CType(Abrir(Principal, "Usuarios"), ViewSeller)
+        Dim Lista = CType(Pantalla.Abrir("Usuarios"), ViewSeller)
         Elegir(Lista.RadGridView1, "Codigo", 700)
         Lista.RadMenuItem4.PerformClick()
         Dim Asignar = CType(Pantalla.Ventana(), VendedorABodega)
@@ -66,7 +60,7 @@ Public Class SeguridadTests
 
     <Fact>
     Public Sub RolSeCreaYSeRenombraEnLaListaAbierta()
-        Dim Roles = CType(Abrir(Pantalla.Entrar(), "Roles y Accesos"), View_Access)
+        Dim Roles = CType(Pantalla.Abrir("Roles y Accesos"), View_Access)
         Roles.RadMenuItem1.PerformClick()
         Dim Alta = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), AddRoles)
         Alta.TextBox1.Text = "Cajero S7"
@@ -83,11 +77,11 @@ Public Class SeguridadTests
 
     <Fact>
     Public Sub OpcionSeRevocaSoloAlEmpleadoElegido()
-        Dim Principal = Pantalla.Entrar()
+        Pantalla.Entrar()
         Pantalla.Sql("insert into Employe (Cod_Empleoye, Name, LastName, Status) values (701, 'Cajera', 'S7', 0)
                       insert into Rol_a_Menu_Acceso (idRol, idMenu, Users) values (1, 2, 701)
                       insert into Rol_a_Menu_Acceso (idRol, idMenu, Users) values (1, 106, 701)")
-        Dim Roles = CType(Abrir(Principal, "Roles y Accesos"), View_Access)
+        Dim Roles = CType(Pantalla.Abrir("Roles y Accesos"), View_Access)
         Elegir(Roles.RadGridView1, "idnumber", 1)
         DobleClic(Roles.RadGridView1)
         Dim Opciones = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), AddOpciones)
@@ -101,7 +95,7 @@ Public Class SeguridadTests
 
     <Fact>
     Public Sub EmpresaSeAgregaYSeModifica()
-        Dim Lista = CType(Abrir(Pantalla.Entrar(), "Empresas"), View_Business)
+        Dim Lista = CType(Pantalla.Abrir("Empresas"), View_Business)
         Lista.RadMenuItem1.PerformClick()
         Dim Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), Business_Empire)
         Ficha.txtShortName.Text = "S7 Norte" : Ficha.txtBusiness_Name.Text = "Norte S7 S.A." : Ficha.txtRTN.Text = "08019000000007"
@@ -118,9 +112,9 @@ Public Class SeguridadTests
 
     <Fact>
     Public Sub CaiSeRegistraYSeVeEnLaLista()
-        Dim Principal = Pantalla.Entrar()
+        Pantalla.Entrar()
         Dim Activos = Pantalla.Sql("select ID from Cai_Header where Status=1").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToList
-        Dim Lista = CType(Abrir(Principal, "Informacion CAI"), ViewSARInfo)
+        Dim Lista = CType(Pantalla.Abrir("Informacion CAI"), ViewSARInfo)
         Lista.RadMenuItem1.PerformClick()
         Dim Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), Add_InformationCai)
         Ficha.ComboBox1.SelectedValue = 1
@@ -143,7 +137,7 @@ Public Class SeguridadTests
 
     <Fact>
     Public Sub ParametroSeEditaEnLaTabla()
-        Dim Pantalla_ = CType(Abrir(Pantalla.Entrar(), "Parametros"), ParametersDefinition)
+        Dim Pantalla_ = CType(Pantalla.Abrir("Parametros"), ParametersDefinition)
         Dim Antes = CInt(Valor("select N_Debito from Parameters"))
         Pantalla_.DataGridView1.Rows(0).Cells("N_Debito").Value = Antes + 7
         Pantalla.Esperar()
@@ -157,9 +151,9 @@ Public Class SeguridadTests
 
     <Fact>
     Public Sub CiudadSeAgregaSinTocarLasOtras()
-        Dim Principal = Pantalla.Entrar()
+        Pantalla.Entrar()
         Pantalla.Sql("insert into Citys (Descripcion) values ('S7 Danli')")
-        Dim Ciudades = CType(Abrir(Principal, "Ciudades"), AddCitys)
+        Dim Ciudades = CType(Pantalla.Abrir("Ciudades"), AddCitys)
         Ciudades.RadTextBox1.Text = "S7 Comayagua"
         Ciudades.RadMenuItem1.PerformClick()
         Assert.Equal(1, CInt(Valor("select count(*) from Citys where Descripcion='S7 Comayagua'")))
@@ -168,7 +162,7 @@ Public Class SeguridadTests
 
     <Fact>
     Public Sub UbicacionSeAgregaYSeEdita()
-        Dim Ubicaciones = CType(Abrir(Pantalla.Entrar(), "Ubicaciones"), MIBENIA.Location)
+        Dim Ubicaciones = CType(Pantalla.Abrir("Ubicaciones"), MIBENIA.Location)
         Ubicaciones.cboempresa.SelectedValue = 1 : Ubicaciones.cboArea.SelectedValue = 1 : Ubicaciones.Descrip.Text = "Bodega S7"
         Ubicaciones.RadMenuItem1.PerformClick()
         Dim Codigo = Valor("select Code from Location where Description='Bodega S7' and IDBusiness=1 and Area=1").ToString
@@ -183,7 +177,7 @@ Public Class SeguridadTests
 
     <Fact>
     Public Sub FamiliaSeAgregaYSeEdita()
-        Dim Lista = CType(Abrir(Pantalla.Entrar(), "Familias"), View_Family)
+        Dim Lista = CType(Pantalla.Abrir("Familias"), View_Family)
         Lista.RadMenuItem1.PerformClick()
         Dim Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), Family_Tor)
         Ficha.Descrip.Text = "Llantas S7" : Ficha.ComboBox1.SelectedValue = 1
