@@ -464,8 +464,7 @@ Public Class Create_Quotation__New
                 End Select
             Next
             ' The grid is shown again once every ticked line is deleted: rebinding it inside the loop ends the loop.
-            DataProduct(Me.NCotizacion.Text, Id_Cliente)
-            CalcMoney(Me.NCotizacion.Text)
+            Mostrar()
         Catch ex As Exception
             _MSG.SetMessage("Ocurrio siguiente error: " & ex.Message, True, "DELETE DATA")
         End Try
