@@ -41,7 +41,7 @@ Public Class CajaReportesTests
 
         Lista = Caja(Principal, Ncaja)
         Dim Grid = Lista.GridControl1.Controls("Grid")
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {EventArgs.Empty})
+        Pantalla.Evento(Grid, "OnDoubleClick", EventArgs.Empty)
         Pantalla.Esperar()
         Dim Detalle = CType(Pantalla.Ventana(), ViewDetail_CashBack)
         Assert.Equal("Pago de agua", Detalle.DataSet1.Tables("Table1").Rows(0)("Descripcion"))

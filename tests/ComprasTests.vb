@@ -10,13 +10,6 @@ Public Class ComprasTests
         End Get
     End Property
 
-    ' Clicks (OnCellClick) or double-clicks (OnCellDoubleClick) a row of a grid.
-    Private Shared Sub Clic(ByVal Tabla As DataGridView, ByVal Fila As Integer, Optional ByVal Evento As String = "OnCellDoubleClick")
-        Tabla.CurrentCell = Tabla.Rows(Fila).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-        GetType(DataGridView).GetMethod(Evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tabla, {New DataGridViewCellEventArgs(0, Fila)})
-        Pantalla.Esperar()
-    End Sub
-
     Private Shared Function Reporte() As String
         Dim Texto = F.RportViwer.CrystalReportViewer1.Text
         F.RportViwer.Close()
@@ -43,7 +36,7 @@ Public Class ComprasTests
         Dim Celdas = Compra.RadGridView1.Controls.OfType(Of DataGridView).First
         For Each Linea In {({"91036", "3", "12.5"}), ({"91037", "2", "10"})}
             Dim Tira = Compra.RadGridView1.Controls.OfType(Of Label).First(Function(l) l.Text = "Click here to add a new row")
-            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tira, {EventArgs.Empty})
+            Pantalla.Evento(Tira, "OnClick", EventArgs.Empty)
             For Columna = 2 To 4
                 Pantalla.Escribir(Celdas, Columna, Linea(Columna - 2))
             Next
@@ -115,7 +108,7 @@ Public Class ComprasTests
         Pantalla.Esperar()
         Dim Vista = F.FormGeneral_
         Dim Oc = Vista.View_OC1.DataGridView1
-        Clic(Oc, Oc.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "4040").Index, "OnCellClick")
+        Pantalla.Clic(Oc, Oc.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "4040").Index, "OnCellClick")
         Dim Recibos = Vista.RadGridView1.Rows.Select(Function(r) CStr(r.Cells("Nombre").Value)).ToList
         Vista.Close()
         Assert.Equal({"Recibe 40"}, Recibos)
@@ -199,7 +192,7 @@ Public Class ComprasTests
         Dim Nueva = CType(F.Container.Panel1.Controls(0).Controls(0), Transfercias_Proceso_Completar)
         Nueva.cboUbicacionOrigen.SelectedValue = "97601"
         Nueva.cboEmpresaDestino.SelectedValue = Norte
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Nueva.cboEmpresaDestino, {EventArgs.Empty})
+        Pantalla.Evento(Nueva.cboEmpresaDestino, "OnSelectionChangeCommitted", EventArgs.Empty)
         Nueva.cboUbicacionDestino.SelectedValue = "97601"
         For Each Cantidad In {"4", "1"}
             Pantalla.AlAbrir("ShowDialoGeneral", Sub(f)
@@ -231,7 +224,7 @@ Public Class ComprasTests
         Recibo.RadMenuItem2.PerformClick()
 
         Dim Pendientes = CType(Pantalla.Abrir("Transferencias Pendientes"), Transferencias_Proceso)
-        Clic(Pendientes.RadGridView1.Controls.OfType(Of DataGridView).First, Pendientes.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 783).Index)
+        Pantalla.Clic(Pendientes.RadGridView1.Controls.OfType(Of DataGridView).First, Pendientes.RadGridView1.Rows.First(Function(r) CInt(r.Cells(0).Value) = 783).Index)
         Dim Orden = CType(F.DisplayWindows.Panel1.Controls(0), Add_Transfers)
         Orden.RadMenuItem1.PerformClick()
         Assert.Contains("Inventario insuficiente del producto 91076 en la ubicación 97601", Pantalla.Mensajes)

@@ -128,7 +128,7 @@ Public Class InventarioTests
         Pantalla.AlAbrir("LogProvider", Sub(f)
             Dim Costos = CType(f, LogProvider)
             Costos.RadGridView1.CurrentRow = Costos.RadGridView1.Rows(0)
-            GetType(Control).GetMethod("OnDoubleClick", Oculto).Invoke(Costos.RadGridView1, {EventArgs.Empty})
+            Pantalla.Evento(Costos.RadGridView1, "OnDoubleClick", EventArgs.Empty)
             Costos.TextBox2.Text = "12.75"
             Costos.RadMenuItem1.PerformClick()
             f.Close()

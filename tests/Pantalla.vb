@@ -84,9 +84,21 @@ Public Module Pantalla
         If Fallo IsNot Nothing Then Throw New Exception(Fallo.ToString)
     End Sub
 
+    ' Raises an event of the control as the user's action does, through its protected On... method.
+    Public Sub Evento(ByVal Control As Control, ByVal Metodo As String, ByVal Args As EventArgs)
+        Control.GetType.GetMethod(Metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Args.GetType}, Nothing).Invoke(Control, {Args})
+    End Sub
+
     ' Raises the control's KeyDown as a key press does.
     Public Sub Tecla(ByVal Control As Control, ByVal Key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Control, {New KeyEventArgs(Key)})
+        Evento(Control, "OnKeyDown", New KeyEventArgs(Key))
+    End Sub
+
+    ' Clicks (OnCellClick) or double-clicks (OnCellDoubleClick) a row of a grid.
+    Public Sub Clic(ByVal Tabla As DataGridView, ByVal Fila As Integer, Optional ByVal Metodo As String = "OnCellDoubleClick")
+        Tabla.CurrentCell = Tabla.Rows(Fila).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        Evento(Tabla, Metodo, New DataGridViewCellEventArgs(0, Fila))
+        Esperar()
     End Sub
 
     ' Types a value into a cell of the grid's current row, as the user does.

@@ -3,12 +3,6 @@ Imports Telerik.WinControls.UI
 
 Public Class SeguridadTests
     Private Shared ReadOnly Clave As New SQLOperations.My_Data.Encrypt
-    Private Const Privado = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-
-    Private Shared Sub DobleClic(ByVal Grid As RadGridView)
-        GetType(RadGridView).GetMethod("Surface_CellDoubleClick", Privado).Invoke(Grid, {Nothing, New DataGridViewCellEventArgs(1, Grid.CurrentRow.Index)})
-        Pantalla.Esperar()
-    End Sub
 
     <Fact>
     Public Sub UsuarioSeCreaSeEditaYSeDaDeBaja()
@@ -83,7 +77,7 @@ Public Class SeguridadTests
                       insert into Rol_a_Menu_Acceso (idRol, idMenu, Users) values (1, 106, 701)")
         Dim Roles = CType(Pantalla.Abrir("Roles y Accesos"), View_Access)
         Elegir(Roles.RadGridView1, "idnumber", 1)
-        DobleClic(Roles.RadGridView1)
+        Pantalla.Clic(Roles.RadGridView1.Controls.OfType(Of DataGridView).First, Roles.RadGridView1.CurrentRow.Index)
         Dim Opciones = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), AddOpciones)
         Opciones.ComboBox3.SelectedValue = 701
         Elegir(Opciones.RadGridView1, "Nombre Opcion", "Ciudades")
@@ -167,7 +161,7 @@ Public Class SeguridadTests
         Ubicaciones.RadMenuItem1.PerformClick()
         Dim Codigo = Valor("select Code from Location where Description='Bodega S7' and IDBusiness=1 and Area=1").ToString
         Elegir(Ubicaciones.RadGridView1, "Descripcion", "Bodega S7")
-        GetType(Control).GetMethod("OnDoubleClick", Privado).Invoke(Ubicaciones.RadGridView1, {EventArgs.Empty})
+        Pantalla.Evento(Ubicaciones.RadGridView1, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal(Codigo, Ubicaciones.Codigo.Text)
         Ubicaciones.Descrip.Text = "Bodega S7 Centro" : Ubicaciones.cboArea.SelectedValue = 2
         Ubicaciones.RadMenuItem1.PerformClick()

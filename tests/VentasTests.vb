@@ -67,16 +67,12 @@ Public Class VentasTests
     End Sub
 
     ' An edited cell raises CellLeave while still editing, then CellParsing, as on Windows.
-    Private Shared Sub Evento(ByVal Grid As DataGridView, ByVal Metodo As String, ByVal Args As EventArgs)
-        GetType(DataGridView).GetMethod(Metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Args.GetType}, Nothing).Invoke(Grid, {Args})
-    End Sub
-
     Private Shared Sub Editar(ByVal Grid As DataGridView, ByVal Col As Integer, ByVal Valor As Object)
         Grid.CurrentCell = Grid.Rows(0).Cells(Col)
         Grid.BeginEdit(True)
-        Evento(Grid, "OnCellLeave", New DataGridViewCellEventArgs(Col, 0))
+        Pantalla.Evento(Grid, "OnCellLeave", New DataGridViewCellEventArgs(Col, 0))
         Grid.Rows(0).Cells(Col).Value = Valor
-        Evento(Grid, "OnCellParsing", New DataGridViewCellParsingEventArgs(0, Col, Valor, Valor.GetType, New DataGridViewCellStyle))
+        Pantalla.Evento(Grid, "OnCellParsing", New DataGridViewCellParsingEventArgs(0, Col, Valor, Valor.GetType, New DataGridViewCellStyle))
     End Sub
 
     ' Job 44: from ViewAllClient "Facturar", a product picked in BuscarProducto, its quantity (line and
@@ -135,7 +131,7 @@ Public Class VentasTests
         Dim Lineas = 0
         AlAbrir("Contenedor_Create_Quotation_New", Sub(f) Lineas = CType(CType(f, Contenedor_Create_Quotation_New).Panel2.Controls(0), Create_Quotation__New).DataGridView2.Rows.Count)
         Dim v = Lista.RadGridView2.Controls.OfType(Of DataGridView).First
-        Evento(v, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, v.CurrentRow.Index))
+        Pantalla.Evento(v, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, v.CurrentRow.Index))
         Assert.Equal(2, Lineas)
         Assert.Equal(1D, CDec(Pantalla.Valor("select max(Status) from Quotation where NQuotation=" & N)))
         Lista.MenuCotiMail.PerformClick()
@@ -276,7 +272,7 @@ Public Class VentasTests
         S.Vendedor.SelectedValue = 1
         S.txtBuscar.Text = "9101"
         Pantalla.Tecla(S.txtBuscar, Keys.Enter)
-        Evento(S.dtgObject, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+        Pantalla.Evento(S.dtgObject, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
         S.QTY.Text = "5"
         Pantalla.Tecla(S.QTY, Keys.Enter)
         S.RadMenuButtonItem1.PerformClick()
