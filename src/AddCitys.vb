@@ -25,6 +25,8 @@ Public Class AddCitys
             Exit Sub
         End If
 
+        Dim Actualizado As Boolean = False
+        Dim TodoOk As Boolean = True
         For Each Fila As DataGridViewRow In DataGridView1.Rows
             Dim Celda1 As New DataGridViewCheckBoxCell
             Celda1 = Fila.Cells(0)
@@ -36,13 +38,18 @@ Public Class AddCitys
 
             Select Case Celda1.Value.ToString
                 Case "True"
-                    Ingreso = SQL.Conect.SQLCommand("Update Citys set Descripcion='" & RadTextBox1.Text.ToString.Replace("'", "''") & "' where id =" & Celda2.Value & " ")
+                    TodoOk = SQL.Conect.SQLCommand("Update Citys set Descripcion='" & RadTextBox1.Text.ToString.Replace("'", "''") & "' where id =" & Celda2.Value & " ") And TodoOk
+                    Actualizado = True
 
 
             End Select
 
         Next
-        Ingreso = SQL.Conect.SQLCommand("Insert into Citys (Descripcion) values ('" & RadTextBox1.Text.ToString.Replace("'", "''") & "') ")
+        If Actualizado Then
+            Ingreso = TodoOk
+        Else
+            Ingreso = SQL.Conect.SQLCommand("Insert into Citys (Descripcion) values ('" & RadTextBox1.Text.ToString.Replace("'", "''") & "') ")
+        End If
 
 
         If Ingreso = True Then
