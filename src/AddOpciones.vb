@@ -109,6 +109,8 @@ Public Class AddOpciones
     Sub RemoveOption()
         _script = ""
         ' Only a Yes to both prompts runs the delete.
+        iResult = False
+        If RadGridView1.CurrentRow Is Nothing Then Exit Sub
         _script = "delete from Rol_a_Menu_Acceso where idMenu=" & Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value) & " and idRol=@p0 and (@p1=0 or Users=@p1)"
         If MsgBox("Está seguro?", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "GarraLix") = vbYes Then
             If MsgBox("Está realmente seguro ?", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "GarraLix") = vbYes Then
@@ -147,7 +149,7 @@ Public Class AddOpciones
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim dt As DataTable = New DataTable
         _script = ""
-        _script = "select * from Rol_a_Menu_Acceso where idMenu in ( Select idnumber from Menu_Acceso where Opcion=0 and idnumber=" & idnumber & ")"
+        _script = "select * from Rol_a_Menu_Acceso where idMenu in ( Select idnumber from Menu_Acceso where Opcion=0 and idnumber=" & Convert.ToInt32(ComboBox1.SelectedValue) & ")"
         dt = _data.Conect.SQLDataTable(_script)
         If dt.Rows.Count = 0 Then
             ComboBox3.Enabled = False
