@@ -72,7 +72,7 @@ Public Class AddSeller
                 RadMenu1.Enabled = True
                 Exit Sub
             End If
-            dtExisteEmple = _SQL.Conect.SQLDataTable("select * from users where users='" & SqlText(Cod_Employe.Text) & "'")
+            dtExisteEmple = _SQL.Conect.SQLDataTable("select * from Employe where Cod_Empleoye='" & SqlText(Cod_Employe.Text) & "'")
 
             If dtExisteEmple.Rows.Count = 0 Then
                 Cod_Employe.Text = _SQL.Conect.SQLDlookup("isnull(Cod_Empleoye,2016001)", "Parameters", "").ToString()
@@ -84,7 +84,7 @@ Public Class AddSeller
                                               values ('" & SqlText(Cod_Employe.Text) & "','" & SqlText(_Encry.encryptMe(Clave.Text.ToString())) & "',DATEADD(dd,30,GETDATE()),0,0)")
                 End If
             Else
-                _SQL.Conect.SQLCommand("update Employe set  Name='" & SqlText(Nombre.Text.ToString()) & "',Email='" & SqlText(txtEmail.Text.ToString()) & "'  ,LastName='" & SqlText(Apellido.Text.ToString()) & "',Identidad='" & SqlText(Identidad.Text) & "',Phone='" & SqlText(Telefo.Text.ToString()) & "' where Cod_Empleoye='" & SqlText(Cod_Employe.Text) & "'")
+                Ingreso = _SQL.Conect.SQLCommand("update Employe set  Name='" & SqlText(Nombre.Text.ToString()) & "',Email='" & SqlText(txtEmail.Text.ToString()) & "'  ,LastName='" & SqlText(Apellido.Text.ToString()) & "',Identidad='" & SqlText(Identidad.Text) & "',Phone='" & SqlText(Telefo.Text.ToString()) & "' where Cod_Empleoye='" & SqlText(Cod_Employe.Text) & "'")
                 If Clave.Text.Length > 0 Then
                     cambio = _SQL.Conect.SQLCommand("Update Users Set Password='" & SqlText(_Encry.encryptMe(Clave.Text.ToString())) & "',NextChangePaswords=DATEADD(dd,30,GETDATE()),IsFirtsTime=0 
                                               where Users='" & _EmployeCod & "'")
@@ -121,7 +121,8 @@ Public Class AddSeller
                 DisplayWindows.Hide()
             End If
         Catch ex As Exception
-
+            RadMenu1.Enabled = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "POSTrax")
         End Try
     End Sub
 
