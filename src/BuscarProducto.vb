@@ -143,7 +143,7 @@ Public Class BuscarProducto
         If _Marca = 0 Then
             _script = "Select Codigo=cast(Cod_Product as int),Producto=Description,[Inventario]=isnull(dbo.VerInventario_Venta(Cod_Product,IDBusiness,'" & Replace(Form1.CboUsuario.SelectedValue.ToString, "'", "''") & "'),0),[Venta]=UNV,IVA=IVAQuote
                        from Part_Definition
-                       where Description like '%" & SearchData & "%' and IDBusiness=" & _Empresa
+                       where Status=1 and Description like '%" & SearchData & "%' and IDBusiness=" & _Empresa
         Else
             _script = "Select Codigo=PM.Cod_Product,Producto=PD.Description,[Inventario]=isnull(dbo.VerInventario_Venta(PM.Cod_Product,PM.IDBusiness,'" & Replace(Form1.CboUsuario.SelectedValue.ToString, "'", "''") & "'),0),[Venta]=PM.UNV,IVA=PM.IVAQuote,Dato='Mayorista'
                        from PartClientMayoreo PM
@@ -156,7 +156,7 @@ Public Class BuscarProducto
                        union all
                        Select Codigo=PD.Cod_Product,Producto=PD.Description,[Inventario]=isnull(dbo.VerInventario_Venta(PD.Cod_Product,PD.IDBusiness,'" & Replace(Form1.CboUsuario.SelectedValue.ToString, "'", "''") & "'),0),[Precio Venta]=PD.UNV,IVA=PD.IVAQuote,Dato='Detalle'
                        from Part_Definition PD
-                       where PD.Status=1 and PD.idBusiness=" & _Empresa
+                       where PD.Status=1 and PD.idBusiness=" & _Empresa & " and PD.Description like '%" & SearchData & "%'"
         End If
 
         dt = _data.Conect.SQLDataTable(_script)
