@@ -21,6 +21,8 @@ Public Class CambiarInventario
 
         dt = _data.Conect.SQLDataTable(_sctipt)
         If dt.Rows.Count = 0 Then
+            lblNombre.Text = ""
+            Quantity.Enabled = False
             MsgBox("Imposible continuar, el código digitado no Existe o no es correcto favor revisar e intentar nuevamente.", MsgBoxStyle.Exclamation, "POSTrax")
         Else
             lblNombre.Text = dt.Rows(0)("Description").ToString
@@ -63,7 +65,12 @@ Public Class CambiarInventario
 
     Private Sub txtSerial_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSerial.KeyDown
         If e.KeyData = Keys.Enter Then
-            ShowData(Convert.ToInt32(txtSerial.Text))
+            Dim serial As Integer
+            If Integer.TryParse(txtSerial.Text, serial) Then
+                ShowData(serial)
+            Else
+                MsgBox("Imposible continuar, el código digitado no Existe o no es correcto favor revisar e intentar nuevamente.", MsgBoxStyle.Exclamation, "POSTrax")
+            End If
         End If
     End Sub
 
@@ -71,8 +78,13 @@ Public Class CambiarInventario
         SplashScreenManager1.ShowWaitForm()
         ' Empty fields are passed as 0, but ChangeQuantityInventory checks the text boxes itself,
         ' so a blank field never reaches the update.
-        ChangeQuantityInventory(If(txtSerial.Text.Length = 0, 0, Convert.ToInt32(txtSerial.Text)), If(Quantity.Text.Length = 0, 0, Convert.ToInt32(Quantity.Text)))
-        SplashScreenManager1.CloseWaitForm()
+        Try
+            ChangeQuantityInventory(If(txtSerial.Text.Length = 0, 0, Convert.ToInt32(txtSerial.Text)), If(Quantity.Text.Length = 0, 0, Convert.ToInt32(Quantity.Text)))
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
+            MsgBox("Imposible continuar, información no está completa favor revisar e intentar nuevamente.", vbExclamation, "POSTrax")
+        Finally
+            SplashScreenManager1.CloseWaitForm()
+        End Try
     End Sub
 
     Private Sub txtSerial_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSerial.KeyPress
