@@ -39,9 +39,9 @@ Public Class Change_Password
     Private Sub RadTextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles RadTextBox1.KeyDown
         ' KeyData includes modifier keys, so Shift+Enter or Ctrl+Enter does not trigger the check.
         If e.KeyData = Keys.Enter Then
-            ' The token is checked against the stored Password text exactly as saved. After a
-            ' change, that text is the encrypted form of the new password.
-            If RadTextBox1.Text.Trim <> token Then
+            ' The token is checked against the stored Password text both as typed and in encrypted
+            ' form. After a change, that text is the encrypted form of the new password.
+            If RadTextBox1.Text.Trim <> token AndAlso Encry.encryptMe(RadTextBox1.Text.Trim) <> token Then
                 MsgBox("Token ingresado no es correcto favor revisar, intentar nuevamente.", MsgBoxStyle.Information, "POSTrax")
             Else
                 Confirmar.Enabled = True
