@@ -41,7 +41,7 @@ Public Class Close_CashBack
 						MsgBox("Advertencia: Imposible continuar con el cierre indicado, debido a que ya fue efectuado.", vbExclamation, "POSTrax")
 						Exit Sub
 					End If
-					MyTable = _data.Conect.SQLDataTable("Select * from CAJA.Apertura_Caja where Status=1")
+					MyTable = _data.Conect.SQLDataTable("Select * from CAJA.Apertura_Caja where Status=1 and ncaja=" & _ncaja)
 					Dim _fecha As Date = Convert.ToDateTime(MyTable.Rows(0)("Fecha"))
 					' Short date strings are compared, so the time of day is ignored.
 					If _fecha.ToShortDateString <> DateTimePicker1.Value.ToShortDateString Then
@@ -58,17 +58,22 @@ Public Class Close_CashBack
 						My.Forms.Container.CloseAllForm("Container")
 						Dim CloseCashForm As New Form_ContainerReports(_ncaja.ToString(), "Cierre", "", "", "", "", "", "", "")
 						CloseCashForm.Show()
+					Else
+						SplashScreenManager1.CloseWaitForm()
+						MenuFactActu.Enabled = True
+						MsgBox("Advertencia: No fue posible realizar el cierre indicado.", vbExclamation, "POSTrax")
 					End If
 				End If
 			End If
 		Catch ex As SqlClient.SqlException
-			' Both handlers only hide the wait form and enable the menu again; no message is
-			' shown.
+			' Both handlers hide the wait form, enable the menu again and show the error.
 			SplashScreenManager1.CloseWaitForm()
 			MenuFactActu.Enabled = True
+			MsgBox("Error: " & ex.Message, vbCritical, "POSTrax")
 		Catch ex As Exception
 			SplashScreenManager1.CloseWaitForm()
 			MenuFactActu.Enabled = True
+			MsgBox("Error: " & ex.Message, vbCritical, "POSTrax")
 		End Try
 	End Sub
 End Class
