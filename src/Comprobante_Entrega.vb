@@ -74,7 +74,7 @@ Public Class Comprobante_Entrega
                 SQL.Conect.SQLCommand("Update Parameters set ID_Delivery=" + SqlNumero(Entrega.Text) + " ")
             End If
         Catch ex As Exception
-
+            MSG.SetMessage("No se pudo guardar el comprobante: " & ex.Message, True, "POSTrax")
         End Try
 
     End Sub
