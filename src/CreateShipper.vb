@@ -211,7 +211,7 @@ Public Class CreateShipper
             dt = _SQL.Conect.SQLDataTable("Select subtotal=Sum((Q.Quantity*PD.UNV)/1.15),  Imp=Sum(((PD.UNV/1.15)*Q.Quantity)*0.15),Total=Round(Sum(((PD.UNV/1.15)*Q.Quantity)*0.15) + Sum((Q.Quantity*PD.UNV)/1.15),0.5)  from Shipper Q join Object O  on Q.Serial_Product=O.Serial join Part_Definition PD on PD.Cod_Product=O.Part  where q.N_Shipper=" & NShipper & "")
             If dt.Rows.Count > 0 Then
                 subtotal.Text = dt.Rows(0)("Subtotal")
-                impuesto.Text = dt.Rows(0)("Imp") & "%"
+                impuesto.Text = dt.Rows(0)("Imp")
                 total.Text = dt.Rows(0)("Total")
 
             End If
@@ -280,6 +280,7 @@ Public Class CreateShipper
                 txtBuscar.Text = ""
                 QTY.Text = ""
                 _IsShipper = True
+                Ingreso = False
             End If
         Catch ex As Exception
             _MSG.SetMessage("Ocurrio siguiente error: " & ex.Message, True, "Create Shipper")
@@ -319,7 +320,7 @@ Public Class CreateShipper
 
             Next
         Catch ex As Exception
-
+            Throw
         End Try
 
 
@@ -363,6 +364,7 @@ Public Class CreateShipper
             End If
 
         Catch ex As Exception
+            _MSG.SetMessage("Ocurrio siguiente error: " & ex.Message, True, "Create Shipper")
         End Try
 
 
