@@ -3,9 +3,16 @@ Public Class DisplayWindows
 
         If Me.Panel1.Controls.Count > 0 Then
 
+            Dim anteriores(Me.Panel1.Controls.Count - 1) As Control
+            Me.Panel1.Controls.CopyTo(anteriores, 0)
+
             Me.Panel1.Controls.RemoveAt(0)
 
             Me.Panel1.Controls.Clear()
+
+            For Each anterior As Control In anteriores
+                If anterior IsNot Formhijo Then anterior.Dispose()
+            Next
 
         End If
 
