@@ -154,7 +154,7 @@ Namespace DsConectionTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "select"&Global.Microsoft.VisualBasic.ChrW(9)&"[Numeracion CAI]=CH.Cai,[Fecha Limite]=CH.Date_Limit,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&Global.Microsoft.VisualBasic.ChrW(9)&Global.Microsoft.VisualBasic.ChrW(9)&"[Nombre Documento]=cd.D"& _ 
                 "oc_Description,[Cantidad Otorgada]=CD.Qty_Otorgada,[Numero Inicio]=cd.Cai_Begin,["& _ 
-                "Numero Final]=cd.Cai_Begin"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"from Cai_Header CH"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&Global.Microsoft.VisualBasic.ChrW(9)&"join Cai_Detail CD"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&Global.Microsoft.VisualBasic.ChrW(9)&Global.Microsoft.VisualBasic.ChrW(9)&"on CH.ID=CD"& _ 
+                "Numero Final]=cd.Cai_End"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"from Cai_Header CH"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&Global.Microsoft.VisualBasic.ChrW(9)&"join Cai_Detail CD"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&Global.Microsoft.VisualBasic.ChrW(9)&Global.Microsoft.VisualBasic.ChrW(9)&"on CH.ID=CD"& _ 
                 ".ID_Cai_Header"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
