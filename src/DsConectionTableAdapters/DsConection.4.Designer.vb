@@ -492,7 +492,7 @@ Namespace DsConectionTableAdapters
                 Global.Microsoft.VisualBasic.ChrW(9)&Global.Microsoft.VisualBasic.ChrW(9)&Global.Microsoft.VisualBasic.ChrW(9)& _ 
                 "end,    "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "            Subtotal=case when q.Discount>0 then  "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                            case when Apply_Discount=1 then (PD.UNV)-(round((Q.Discount/100),4)*(PD.UNV))*(isnull(Q.Quantity,0))  "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                            case when Apply_Discount=1 then ((PD.UNV)-(round((Q.Discount/100),4)*(PD.UNV)))*(isnull(Q.Quantity,0))  "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                                else ((case when IVAQuote>0 then UNV-((CAST(UNV as decimal(18,4)) * (nullif(IVAQuote,0)/100))) else UNV end)-(round((Q.Discount/100),4)*(case when IVAQuote>0 then (PD.UNV-(PD.UNV* (nullif(PD.IVAQuote,0)/100))) else UNV end)))*(isnull(Q.Quantity,0)) end   "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                        else case when Apply_Discount=1 then (isnull(Q.Quantity,0)*(isnull(PD.UNV,0)))  "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                                else (isnull(Q.Quantity,0)*(isnull(case when IVAQuote>0 then UNV-((CAST(UNV as decimal(18,4)) * (nullif(IVAQuote,0)/100))) else UNV end,0))) end end"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
