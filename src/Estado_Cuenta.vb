@@ -23,7 +23,7 @@ Public Class Estado_Cuenta
                                        " join Object O   on O.Serial=S.Serial_Product " +
                                        " join Part_Definition PD	  on PD.Cod_Product=O.Part " +
                                        " where S.ID_Client='" + Replace(Cod_Client, "'", "''") + "' " +
-                                       " group by N_Shipper,CONVERT(date,s.Date_Shipper)")
+                                       " group by N_Shipper,CONVERT(char(10),s.Date_Shipper,102)")
 
         ' With no rows, the grid keeps no data source.
         If Tbl.Rows.Count > 0 Then
