@@ -11,14 +11,13 @@ Public Class FormYesNo
 
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
 
-        ' The combo box accepts typed text, so any non-empty value passes, not only Contado or
-        ' Crédito.
-        If cbTipoPago.Text.Length = 0 Then
+        ' The combo box accepts typed text, so only Contado or Crédito are allowed to pass.
+        If cbTipoPago.Text <> "Contado" AndAlso cbTipoPago.Text <> "Crédito" Then
             MsgBox("Favor indicar un método de pago valido, para continuar procesar proforma.", MsgBoxStyle.Exclamation, "POSTrax")
             Exit Sub
         End If
 
-        If MsgBox("Está seguro del método de pago para generar Proforma?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "POSTrax") = MsgBoxResult.Yes Then
+        If MsgBox("Está seguro del método de pago para generar Proforma?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "POSTrax") = MsgBoxResult.Yes Then
             Dim frmProformas As New ViewProformas()
             ' Set through the type name, so the value is shared and outlives this dialog.
             ViewProformas._FormaPago = cbTipoPago.Text
