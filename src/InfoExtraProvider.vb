@@ -17,24 +17,28 @@ Public Class InfoExtraProvider
     Private Sub RadMenuItem1_Click(sender As Object, e As EventArgs) Handles RadMenuItem1.Click
         Try
             Dim DT As DataTable = _SQL.Conect.SQLDataTable("Select name_provider,Phone_provider from dbo.Provider_DataExtra where Code_Provider='" & Replace(lblCodProvider.Text, "'", "''") & "'")
-            ' Insert or update is chosen once for the whole grid, by whether any record exists for
-            ' this code.
+            ' When records exist for this code they are removed first and every grid row is
+            ' inserted again; otherwise the grid rows are inserted directly.
+            _Result = True
             If DT.Rows.Count = 0 Then
                 For i As Integer = 0 To RadGridView1.Rows.Count - 1
-                    _Result = _SQL.Conect.SQLCommand("Insert Into Provider_DataExtra (Code_Provider,Name_Provider,Phone_Provider)  values ('" & Replace(lblCodProvider.Text, "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Name_Provider").Value), "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Phone_Provider").Value), "'", "''") & "')")
+                    _Result = _Result And _SQL.Conect.SQLCommand("Insert Into Provider_DataExtra (Code_Provider,Name_Provider,Phone_Provider)  values ('" & Replace(lblCodProvider.Text, "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Name_Provider").Value), "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Phone_Provider").Value), "'", "''") & "')")
                 Next
             Else
+                _Result = _SQL.Conect.SQLCommand("Delete from Provider_DataExtra where Code_Provider='" & Replace(lblCodProvider.Text, "'", "''") & "'")
                 For i As Integer = 0 To RadGridView1.Rows.Count - 1
-                    _Result = _SQL.Conect.SQLCommand("Update Provider_DataExtra set Name_Provider='" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Name_Provider").Value), "'", "''") & "',Phone_Provider='" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Phone_Provider").Value), "'", "''") & "' where Code_Provider='" & Replace(lblCodProvider.Text, "'", "''") & "'")
+                    _Result = _Result And _SQL.Conect.SQLCommand("Insert Into Provider_DataExtra (Code_Provider,Name_Provider,Phone_Provider)  values ('" & Replace(lblCodProvider.Text, "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Name_Provider").Value), "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Phone_Provider").Value), "'", "''") & "')")
                 Next
             End If
             If _Result Then
                 _MSG.SetMessage("Datos a Proveedor agregados correctamente", True, "POSTrax")
                 Me.Dispose()
                 Me.Hide()
+            Else
+                MsgBox("No se pudieron guardar todos los datos del Proveedor", MsgBoxStyle.Exclamation, "POSTrax")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "POSTrax")
         End Try
 
 
