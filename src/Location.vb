@@ -51,15 +51,15 @@ Public Class Location
             LoadData()
 
         Catch ex As Exception
-
+            MsgBox("Ocurrio el Siguiente error: " & ex.Message, MsgBoxStyle.Information, "Error Location")
         End Try
     End Sub
     Private Sub SaveData()
         Dim dt As New DataTable
 
-        ' If a stored row already has the shown code, the save is an update. Otherwise a new code
-        ' is generated and inserted.
-        dt = SQL.Conect.SQLDataTable("Select * from Location where Code='" & Codigo.Text.Replace("'", "''") & "'")
+        ' If a stored row of the chosen company already has the shown code, the save is an update.
+        ' Otherwise a new code is generated and inserted.
+        dt = SQL.Conect.SQLDataTable("Select * from Location where Code='" & Codigo.Text.Replace("'", "''") & "' and IDBusiness=" & cboempresa.SelectedValue)
 
         If dt.Rows.Count = 0 Then
             ' The next code is the highest numeric Code for the chosen company plus one, padded
@@ -84,7 +84,11 @@ Public Class Location
             Ingreso = SQL.Conect.SQLCommand(sql1)
         Else
             Dim sql1 As String
-            sql1 = "Update Location set Description='" & Descrip.Text.ToString.Replace("'", "''") & "',IDBusiness=" & cboempresa.SelectedValue & ",Area=" & cboArea.SelectedValue & " Where Code='" & Codigo.Text.Replace("'", "''") & "'"
+            If Codigo.Text = "" Or Descrip.Text = "" Or cboempresa.SelectedValue = 0 Or cboArea.SelectedValue = 0 Then
+                MsgBox("No puede dejar Campos vacios", MsgBoxStyle.Information, "POSTrax")
+                Exit Sub
+            End If
+            sql1 = "Update Location set Description='" & Descrip.Text.ToString.Replace("'", "''") & "',IDBusiness=" & cboempresa.SelectedValue & ",Area=" & cboArea.SelectedValue & " Where Code='" & Codigo.Text.Replace("'", "''") & "' and IDBusiness=" & cboempresa.SelectedValue
             Ingreso = SQL.Conect.SQLCommand(sql1)
         End If
 
