@@ -15,8 +15,8 @@ Public Class LogProvider
         ' fixes the grid indices used below: 0 ID, 1 CostProduct, 4 Part, 5 ID_Provider.
         dt = sql.Conect.SQLDataTable("Select CP.ID,CP.CostProduct,Name_Provider=P.Company,CP.DateRegister,CP.Part,CP.ID_Provider from [dbo].[CostLogProvider] CP join Provider P on cp.ID_Provider=P.ID where Part ='" & Replace(Me.Part, "'", "''") & "'")
         dtProvider = sql.Conect.SQLDataTable("Select ID=0,Proveedor='Sin Definir' union all Select dt.ID,Proveedor='Nombre: '+dt.Proveedor+'-- Compañia'+dt.Company  from (  select ID,Proveedor=case when Name_Provider='' then 'No Definido' else Name_Provider end,Company  from Provider)dt order by 2 desc ")
+        RadGridView1.DataSource = dt
         If dt.Rows.Count > 0 Then
-            RadGridView1.DataSource = dt
             lblCodigoProducto.Text = Me.Part
             Me.RadGridView1.Columns(0).IsVisible = False
             Me.RadGridView1.Columns(4).IsVisible = False
@@ -40,7 +40,7 @@ Public Class LogProvider
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -52,7 +52,7 @@ Public Class LogProvider
                 loaddata()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -60,7 +60,7 @@ Public Class LogProvider
         If Me.RadGridView1.CurrentRow Is Nothing Then Return
         ' The hidden lblID carries the selected row's ID to the save handler.
         lblID.Text = Me.RadGridView1.CurrentRow.Cells(0).Value
-        TextBox2.Text = Me.RadGridView1.CurrentRow.Cells(1).Value
+        TextBox2.Text = Convert.ToString(Me.RadGridView1.CurrentRow.Cells(1).Value, CultureInfo.InvariantCulture)
         ' Cells(5) is ID_Provider, which matches the combo's ValueMember "ID".
         ComboBox1.SelectedValue = Me.RadGridView1.CurrentRow.Cells(5).Value
 
