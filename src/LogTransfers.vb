@@ -42,7 +42,7 @@ Public Class LogTransfers
 							                 when LEN(T.Norden)=2 then   CONVERT(varchar(8),RIGHT('000' + Ltrim(Rtrim(T.Norden)),8))
 							                 when LEN(T.Norden)=3 then   CONVERT(varchar(8),RIGHT('00' + Ltrim(Rtrim(T.Norden)),8))
 							                 when LEN(T.Norden)=4 then   CONVERT(varchar(8),RIGHT('0' + Ltrim(Rtrim(T.Norden)),8)) end as varchar(20)),
-                        Fecha=FORMAT(T.FechaOrden, 'dd/MM/yyyy, hh:mm:ss'),T.Comentario
+                        Fecha=FORMAT(T.FechaOrden, 'dd/MM/yyyy, HH:mm:ss'),T.Comentario
                    from TansferenciaOrden T
 	                    join Business B
 		                    on T.Idbusiness=B.ID
@@ -80,7 +80,7 @@ Public Class LogTransfers
 							                 when LEN(T.Norden)=2 then   CONVERT(varchar(8),RIGHT('000' + Ltrim(Rtrim(T.Norden)),8))
 							                 when LEN(T.Norden)=3 then   CONVERT(varchar(8),RIGHT('00' + Ltrim(Rtrim(T.Norden)),8))
 							                 when LEN(T.Norden)=4 then   CONVERT(varchar(8),RIGHT('0' + Ltrim(Rtrim(T.Norden)),8)) end as varchar(20)),
-                        Fecha=FORMAT(T.FechaOrden, 'dd/MM/yyyy, hh:mm:ss'),T.Comentario
+                        Fecha=FORMAT(T.FechaOrden, 'dd/MM/yyyy, HH:mm:ss'),T.Comentario
                    from TansferenciaOrden T
 	                    join Business B
 		                    on T.Idbusiness=B.ID
