@@ -24,8 +24,8 @@ Public Class ParametersDefinition
         ingreso = SQL.Conect.SQLCommand("Update Parameters Set " & DataGridView1.Columns(e.ColumnIndex).Name & "='" & Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value).Replace("'", "''") & "'")
         If ingreso Then
             MsgBox("Parametro actualizado correctamente", MsgBoxStyle.Information, "POSTrax")
-            ' Rebinding shows the values as they are now stored.
-            LoadData()
+            ' Rebinding shows the values as they are now stored; it runs after the grid finishes its commit.
+            Me.BeginInvoke(New MethodInvoker(AddressOf LoadData))
         End If
     End Sub
 
