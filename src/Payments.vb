@@ -66,11 +66,11 @@ Public Class Payments
             iResult = _data.Conect.SQLCommand(_script)
         End If
         If iResult Then
+            txtCantidad.Text = ""
             DisplayData()
-            ' Completion is judged on the amount just entered alone, not on the stored sum, so two
-            ' partial payments that together reach the total do not reach this branch. It must run
-            ' before the field is cleared below.
-            If Convert.ToDecimal(txtCantidad.Text) >= Convert.ToDecimal(txtTotal.Text) Then
+            ' Completion is judged on the stored sum of payments, so partial payments that
+            ' together reach the total also reach this branch.
+            If Convert.ToDecimal(_data.Conect.SQLDlookup("sum(isnull(Value_Payment,0))", "Payment_Shipper", "N_shipper=" & _shipper)) >= Convert.ToDecimal(txtTotal.Text) Then
                 MsgBox("Proceso Completado, Favor proceder a Imprimir Factura.", MsgBoxStyle.Information, "Pos Trax")
                 PrintDocDetalle()
                 If tipofactura = "Crédito" Then
@@ -111,12 +111,15 @@ Public Class Payments
         RadGridView1.DataSource = _dt
         RadGridView1.Columns(0).IsVisible = False
         txtDiferencia.Text = _data.Conect.SQLDlookup("isnull(sum(Value_Payment),0)", "Payment_Shipper", "N_shipper=" & _shipper)
-        ' Balance equals the stored payments minus the amount still in the field. Right after an
-        ' add the field still holds that amount, so payments of 100 and 50 with "50" in the field
-        ' show 100. Val treats an empty field as 0.
+        ' Balance equals the stored payments minus the amount still in the field. An add clears
+        ' the field before refreshing, so the new payment is not subtracted. Val treats an empty
+        ' field as 0.
         txtDiferencia.Text = Val(txtDiferencia.Text) - Val(txtCantidad.Text)
     End Sub
     Public Sub OperationRest()
+        If RadGridView1.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         _script = "delete from Payment_Shipper where id=" & RadGridView1.CurrentRow.Cells(0).Value
         iResult = _data.Conect.SQLCommand(_script)
 
