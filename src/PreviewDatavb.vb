@@ -41,7 +41,10 @@ Public Class PreviewDatavb
     Private Sub RadMenuItem3_Click(sender As Object, e As EventArgs) Handles RadMenuItem3.Click
 
 
-        ' Opens with whatever IdEmpresa was saved last, even if no row was clicked here.
+        ' IdEmpresa comes from the highlighted row of this list (a click makes it current), not
+        ' from a value saved earlier.
+        If DataGridView1.CurrentRow Is Nothing Then Return
+        My.Settings.IdEmpresa = DataGridView1.CurrentRow.Cells(0).Value.ToString
         SetOptionView()
 
 
