@@ -14,6 +14,7 @@ Public Class RegistroCaja
     Private Sub RadMenuItem2_Click(sender As Object, e As EventArgs) Handles RadMenuItem2.Click
         Try
             Dim frm As New Pago
+            lstNShipper.Clear()
             ' Each checked row overwrites Pago._Pagos, so when several are checked only the last
             ' one's column 1 value is used.
             For Each row As DataGridViewRow In DataGridView1.Rows
@@ -29,12 +30,12 @@ Public Class RegistroCaja
                 Dim valor As String = chkcell.Value.ToString
                 If valor = "True" Then
                     Pago._Pagos = row.Cells(1).Value
-                    lstNShipper.Add(value)
+                    lstNShipper.Add(Convert.ToString(row.Cells(1).Value))
                 End If
             Next
             Pago.Show()
         Catch ex As Exception
-            _MSG.SetMessage("Ocurrio el siguiente error: ", ex.Message, "POSTrax")
+            _MSG.SetMessage("Ocurrio el siguiente error: " & ex.Message, True, "POSTrax")
         End Try
     End Sub
 
