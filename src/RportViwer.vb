@@ -72,7 +72,14 @@ Public Class RportViwer
             Me.Close()
         Catch ex As Exception
 
+            _MSG.SetMessage("Ocurrio siguiente error: " & ex.Message.ToString, True, "Rpt Viwer")
+
         End Try
+    End Sub
+
+    Private Sub RportViwer_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        Rpt.Close()
+        Rpt.Dispose()
     End Sub
 
     Public _IsClosed As Boolean = False

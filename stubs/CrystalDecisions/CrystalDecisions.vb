@@ -74,6 +74,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
             DataSourceConnections.Items.Add(New ConnectionInfo)
         End Sub
 
+        ''' <summary>Unloads the report: file, logon and values are forgotten.</summary>
+        Public Sub Close()
+            Load("")
+        End Sub
+
         Public Sub SetParameterValue(name As String, val As Object)
             _values.RemoveAll(Function(p) p.Key = name)
             _values.Add(New KeyValuePair(Of String, Object)(name, val))
