@@ -16,13 +16,13 @@ Public Class VerFact_Anuladas
         ' 15 = 85.
         DtFact = _SQL.Conect.SQLDataTable("SELECT         Q.N_Shipper AS NFactura, CASE WHEN Q.Type_Shipper = 0 THEN 'Cliente Detalle' ELSE 'Cliente Empresarial' END AS [Tipo Cotizacion], C.Name AS [Nombre Cliente], Q.Seller AS Vendedor, 
 			                                          SUM(Q.Quantity) AS Cantidad, 
-			                                          PD.UNV-(PD.UNV* (nullif(PD.IVAQuote,0)/100)) AS PrecionUni,
-			                                          SUM((Q.Quantity)*(PD.UNV-(PD.UNV* (nullif(PD.IVAQuote,0)/100)))) AS Subtotal, 
-			                                          case when PD.IVAQuote=0 then SUM((Q.Quantity)*(PD.UNV-(PD.UNV* (nullif(PD.IVAQuote,0)/100))))
-					                                        else SUM((Q.Quantity)*(PD.UNV-(PD.UNV* (nullif(PD.IVAQuote,0)/100)))) * (nullif(PD.IVAQuote,0)/100) end AS Imp,
-                                                      SUM((Q.Quantity)*(PD.UNV-(PD.UNV* (nullif(PD.IVAQuote,0)/100)))) + 
-			                                           (case when PD.IVAQuote=0 then SUM((Q.Quantity)*(PD.UNV-(PD.UNV* (nullif(PD.IVAQuote,0)/100))))
-					                                        else SUM((Q.Quantity)*(PD.UNV-(PD.UNV* (nullif(PD.IVAQuote,0)/100)))) * (nullif(PD.IVAQuote,0)/100) end ) AS Total
+			                                          PD.UNV-(PD.UNV* (PD.IVAQuote/100)) AS PrecionUni,
+			                                          SUM((Q.Quantity)*(PD.UNV-(PD.UNV* (PD.IVAQuote/100)))) AS Subtotal, 
+			                                          case when PD.IVAQuote=0 then 0
+					                                        else SUM((Q.Quantity)*(PD.UNV-(PD.UNV* (PD.IVAQuote/100)))) * (PD.IVAQuote/100) end AS Imp,
+                                                      SUM((Q.Quantity)*(PD.UNV-(PD.UNV* (PD.IVAQuote/100)))) + 
+			                                           (case when PD.IVAQuote=0 then 0
+					                                        else SUM((Q.Quantity)*(PD.UNV-(PD.UNV* (PD.IVAQuote/100)))) * (PD.IVAQuote/100) end ) AS Total
                                         FROM            Shipper AS Q INNER JOIN
                                                                  Object AS O ON Q.Serial_Product = O.Serial INNER JOIN
                                                                  Cliente AS C ON C.Cod_Client = Q.ID_Client INNER JOIN
