@@ -18,8 +18,8 @@ Public Class ViewAllClient
 
     Private Sub ViewAllClient_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' Every client query filters by this ID. If the lookup throws, the empty catch leaves
-            ' the grid unloaded and _IdEmpresa at 0.
+            ' Every client query filters by this ID. If the lookup throws, the catch shows the error
+            ' and leaves the grid unloaded and _IdEmpresa at 0.
             _IdEmpresa = Convert.ToInt32(_SQL.Conect.SQLDlookup("b.ID", "Business B", "").ToString)
             Title_Name1.Visible = True
             Title_Name1.LblTituloVenta.Text = "Gestion de Clientes"
@@ -27,7 +27,7 @@ Public Class ViewAllClient
             Me.RadGridView1.DataSource = dt
             Me.RadGridView1.Columns(0).IsVisible = False
         Catch ex As Exception
-
+            MsgBox("Ocurrio el siguiente error: " & ex.Message.ToString)
         End Try
 
     End Sub
@@ -108,6 +108,7 @@ Public Class ViewAllClient
     Private Sub RadMenuItem2_Click(sender As Object, e As EventArgs) Handles RadMenuItem2.Click
 
         'validaciones de CAI para continuar**
+        If RadGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim VerificarCai As Boolean = VerificaCAI()
         If VerificarCai = True Then
             Contenedor_Create_Quotation_New.Title_Name1.LblTituloVenta.Text = "Generacion de Cotizacion/Factura a Cliente"
@@ -141,7 +142,7 @@ Public Class ViewAllClient
                 MsgBox("Listado de Productos exportados, satisfactoriamente.", vbInformation, "POSTrax")
             End If
         Catch ex As Exception
-
+            MsgBox("Ocurrio el siguiente error: " & ex.Message.ToString)
         End Try
     End Sub
 
@@ -164,6 +165,7 @@ Public Class ViewAllClient
     End Sub
 
     Private Sub RadMenuItem6_Click(sender As Object, e As EventArgs) Handles RadMenuItem6.Click
+        If RadGridView1.CurrentRow Is Nothing Then Exit Sub
         Using _NewUserControl As New AddClient
             Using _Form As New System.Windows.Forms.Form With {.Width = _NewUserControl.Width, .Height = _NewUserControl.Height}
                 _NewUserControl._ViewAddClient = True
