@@ -106,6 +106,9 @@ Public Class ViewAllDevolution
     Private Sub RadMenuItem3_Click(sender As Object, e As EventArgs) Handles RadMenuItem3.Click
         ' This reads hidden column 0, the raw N_Shipper, not the formatted NFactura. The value is
         ' sent as its integer text.
+        If RadGridView1.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         Dim Form_Container As Form_ContainerReports = New Form_ContainerReports(CStr(Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value)), "Devolucion", "", "", "", "", "", "", "")
 
         Form_Container.Show()
