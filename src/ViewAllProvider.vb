@@ -17,7 +17,7 @@ Public Class ViewAllProvider
 
 
         Catch ex As Exception
-
+            MsgBox("Ocurrio el siguiente error: " & ex.Message, MsgBoxStyle.Critical, "CaltetoPOSTrax")
         End Try
     End Sub
 
@@ -81,7 +81,7 @@ Public Class ViewAllProvider
 
 
         Catch ex As Exception
-
+            MsgBox("Ocurrio el siguiente error: " & ex.Message, MsgBoxStyle.Critical, "CaltetoPOSTrax")
         End Try
     End Sub
 
