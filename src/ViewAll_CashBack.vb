@@ -49,8 +49,8 @@ Public Class ViewAll_CashBack
             Dim dtDatos As New DataTable
             Dim dt As New DataTable
             Dim dtSet As New DataSet
-            Dim cn As New SqlClient.SqlConnection(_data.OldDataConnect)
-            Dim cmd As New SqlClient.SqlCommand("CAJA.CierreCajaDiario", cn)
+            Using cn As New SqlClient.SqlConnection(_data.OldDataConnect)
+            Using cmd As New SqlClient.SqlCommand("CAJA.CierreCajaDiario", cn)
             cmd.CommandType = CommandType.StoredProcedure
             cmd.Parameters.Add("ncaja", SqlDbType.Int).Value = ncaja
             cmd.Parameters.Add("Usuario", SqlDbType.Int).Value = user
@@ -62,6 +62,8 @@ Public Class ViewAll_CashBack
             ' count becomes True. With 3 rows the result is True, and a -1 count is also True.
             result = Convert.ToBoolean(cmd.ExecuteNonQuery)
             cn.Close()
+            End Using
+            End Using
 
             If result = True Then
                 Return True
@@ -98,11 +100,15 @@ Public Class ViewAll_CashBack
             End If
         Catch ex As Exception
             Me.MenuFactActu.Enabled = True
+            MessageBox.Show("The followig Error:" & ex.Message.ToString(), "POSTrax", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Finally
+            Me.MenuFactActu.Enabled = True
         End Try
         Refrescar()
     End Sub
 
     Private Sub MenuPrintFacOriginal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuPrintFacOriginal.Click
+        If Me.GridView1.GetFocusedRowCellValue(colNcaja) Is Nothing Then Exit Sub
         Dim cash As String = Me.GridView1.GetFocusedRowCellValue(colNcaja).ToString
         Dim report As New Form_ContainerReports(cash, "Cierre", "", "", "", "", "", "", "")
         report.Show()
@@ -110,6 +116,7 @@ Public Class ViewAll_CashBack
 
 
     Private Sub GridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView1.DoubleClick
+        If Me.GridView1.GetFocusedRowCellValue(colNcaja) Is Nothing Then Exit Sub
         Dim registroform As New ViewDetail_CashBack(Me.GridView1.GetFocusedRowCellValue(colNcaja).ToString)
         My.Forms.Container.Width = registroform.Width
         My.Forms.Container.Height = registroform.Height
@@ -120,6 +127,7 @@ Public Class ViewAll_CashBack
 
 
     Private Sub RadMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadMenuItem1.Click
+        If Me.GridView1.GetFocusedRowCellValue(colNcaja) Is Nothing Then Exit Sub
         Dim registroform As New Out_CashBack(Me.GridView1.GetFocusedRowCellValue(colNcaja).ToString)
         My.Forms.Container.Width = registroform.Width
         My.Forms.Container.Height = registroform.Height
