@@ -97,6 +97,7 @@ Public Class ViewProformas
             Exit Sub
         End If
 
+        If RadGridView2.CurrentRow Is Nothing Then Exit Sub
         ' A proforma has one row per product, and each row is checked below.
         Dim q = "select * from shipper_proforma where n_shipper=" & CInt(RadGridView2.CurrentRow.Cells(0).Value).ToString()
         dt = _SQL.Conect.SQLDataTable(q)
@@ -106,6 +107,7 @@ Public Class ViewProformas
                 'validar existencias en bodega de venta
                 dtQuery = _SQL.Conect.SQLDataTable("Select idbusiness,Location, Quantity=sum(Quantity) from object where idbusiness=" & Convert.ToInt32(row("ID_Business").ToString) & " and serial=" & Convert.ToInt32(row("Serial_Product").ToString) & " and Location='" & Bodega.Replace("'", "''") & "' group by  idbusiness,Location")
                 dtServicio = _SQL.Conect.SQLDataTable(" Select Servicio=ISNULL(CAST(Is_Kit As int),0) from PartClientMayoreo where idCliente=" & Convert.ToInt32(row("IdCliente").ToString) & " And Cod_Product=" & Convert.ToInt32(row("Serial_Product").ToString))
+                Servicio = 0
                 If dtServicio.Rows.Count > 0 Then
                     Servicio = Convert.ToInt32(dtServicio.Rows(0)("Servicio"))
                 End If
@@ -182,7 +184,9 @@ Public Class ViewProformas
             End If
 
         Catch ex As Exception
-
+            MsgBox("Ocurrio el siguiente error: " & ex.Message)
+        Finally
+            RadMenuItem1.Enabled = True
         End Try
     End Sub
     Private Sub txtBuscarCoti_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBuscarCoti.KeyDown
