@@ -17,6 +17,7 @@ Public Class ViewSeller
     Private Sub RadMenuItem4_Click(sender As Object, e As EventArgs) Handles RadMenuItem4.Click
         ' Cells(0) is the Codigo column of the LoadData query, so the employee code sent to
         ' warehouse assignment depends on that column order.
+        If RadGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim _View As New VendedorABodega(Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value()))
 
         My.Forms.Container.Width = _View.Width
