@@ -24,12 +24,13 @@ Public Class View_Access
             DisplayWindows.AbrirControlUserInPanel(f)
             DisplayWindows.Show()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub RadMenuItem2_Click(sender As Object, e As EventArgs) Handles RadMenuItem2.Click
         ' The hidden idnumber of the selected row makes AddRoles load and rename that role.
+        If RadGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim f = New AddRoles(Convert.ToInt32(RadGridView1.CurrentRow.Cells(0).Value))
         DisplayWindows.Width = f.Width
         DisplayWindows.Height = f.Height
