@@ -245,7 +245,7 @@ Public Class XtraFact_Cotizacio
         Me.XrLabel13.SizeF = New System.Drawing.SizeF(350.8334!, 18.83331!)
         Me.XrLabel13.StylePriority.UseFont = False
         Me.XrLabel13.StylePriority.UseTextAlignment = False
-        Me.XrLabel13.Text = "Codigo"
+        Me.XrLabel13.Text = "Descripcion"
         Me.XrLabel13.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
         '
         'XrLabel12
@@ -766,8 +766,8 @@ Public Class XtraFact_Cotizacio
 
     ''' <summary>
     ''' Runs just before the report is laid out. It replaces the designer's empty Table1 with the
-    ''' quotation's rows, so the bands print the real data. Any exception is swallowed, and the
-    ''' report then prints whatever Table1 already holds.
+    ''' quotation's rows, so the bands print the real data. Any exception is shown in a message,
+    ''' and the report is then cancelled.
     ''' </summary>
     Private Sub XtraFact_Cotizacio_BeforePrint(sender As Object, e As ComponentModel.CancelEventArgs) Handles Me.BeforePrint
         Try
@@ -778,7 +778,7 @@ Public Class XtraFact_Cotizacio
             Dim da As New Data.SqlClient.SqlDataAdapter("SP_PrintQuotation", cn)
             da.SelectCommand.CommandType = Data.CommandType.StoredProcedure
             ' _prm must parse as an Int32. Non-numeric text throws a FormatException here, which
-            ' ends up in the empty Catch.
+            ' ends up in the Catch.
             da.SelectCommand.Parameters.AddWithValue("@NQuotation", Convert.ToInt32(_prm))
             da.Fill(dt)
 
@@ -795,7 +795,8 @@ Public Class XtraFact_Cotizacio
                 Dim DV As Data.DataRowView = TryCast(GetCurrentRow(), Data.DataRowView)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            e.Cancel = True
         End Try
     End Sub
 End Class
