@@ -9,7 +9,6 @@ Public Class XtraFact_Detalle
 
         ' Llamada necesaria para el diseñador.
         InitializeComponent()
-        Dim imgTest As New Bitmap(1, 1)
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
         _prm = Parameter
     End Sub
