@@ -360,7 +360,7 @@ Partial Class XtraVentaContado
         ' 
         ' XrLabel8
         ' 
-        XrLabel8.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[FInicial]")})
+        XrLabel8.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[FFinal]")})
         XrLabel8.LocationFloat = New DevExpress.Utils.PointFloat(708.8333F, 46.00001F)
         XrLabel8.Multiline = True
         XrLabel8.Name = "XrLabel8"
@@ -373,7 +373,7 @@ Partial Class XtraVentaContado
         ' 
         ' XrLabel7
         ' 
-        XrLabel7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[FFinal]")})
+        XrLabel7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[FInicial]")})
         XrLabel7.LocationFloat = New DevExpress.Utils.PointFloat(708.8333F, 10F)
         XrLabel7.Multiline = True
         XrLabel7.Name = "XrLabel7"
