@@ -287,11 +287,11 @@ Public Class Create_Quotation
                     End If
 
                     If Me.Descuento.Text.Length > 0 And Autorization._UserValidate = True Then
-                        Ingreso = _SQL.Conect.SQLCommand("Update Quotation set ID_Business=1, Type_Money=" & Moneda.SelectedValue & ",Validate_Quotation='" & Me.RadDateTimePicker1.Value.ToShortDateString & "'+ ' ' + CONVERT(varchar(25), GETDATE(), 108), " & _
+                        Ingreso = _SQL.Conect.SQLCommand("Update Quotation set ID_Business=1, Type_Money=" & Moneda.SelectedValue & ",Validate_Quotation='" & Me.RadDateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'+ ' ' + CONVERT(varchar(25), GETDATE(), 108), " & _
                                                                   " Seller=" & Vendedor.SelectedValue & ",Condition_Paypal=" & Condicion.SelectedValue & ",Paypal=" & Pago.SelectedValue & ",Users='" & Form1.CboUsuario.SelectedValue & "', " & _
                                                                   " Discount=" & Val(Me.Descuento.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & " where NQuotation=" & Me.NCotizacion.Text & "  ")
                     Else
-                        Ingreso = _SQL.Conect.SQLCommand("Update Quotation set ID_Business=1, Type_Money=" & Moneda.SelectedValue & ",Validate_Quotation='" & Me.RadDateTimePicker1.Value.ToShortDateString & "'+ ' ' + CONVERT(varchar(25), GETDATE(), 108), " & _
+                        Ingreso = _SQL.Conect.SQLCommand("Update Quotation set ID_Business=1, Type_Money=" & Moneda.SelectedValue & ",Validate_Quotation='" & Me.RadDateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'+ ' ' + CONVERT(varchar(25), GETDATE(), 108), " & _
                            " Seller=" & Vendedor.SelectedValue & ",Condition_Paypal=" & Condicion.SelectedValue & ",Paypal=" & Pago.SelectedValue & ",Users='" & Form1.CboUsuario.SelectedValue & "' " & _
                            " where NQuotation=" & Me.NCotizacion.Text & "  ")
 
@@ -321,12 +321,12 @@ Public Class Create_Quotation
                     End If
 
                     If Me.Descuento.Text.Length > 0 And Autorization._UserValidate = True Then
-                        Ingreso = _SQL.Conect.SQLCommand("Update Quotation set ID_Business=1, Type_Money=" & Moneda.SelectedValue & ",Validate_Quotation='" & Me.RadDateTimePicker1.Value.ToShortDateString & "'+ ' ' + CONVERT(varchar(25), GETDATE(), 108), " & _
+                        Ingreso = _SQL.Conect.SQLCommand("Update Quotation set ID_Business=1, Type_Money=" & Moneda.SelectedValue & ",Validate_Quotation='" & Me.RadDateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'+ ' ' + CONVERT(varchar(25), GETDATE(), 108), " & _
                                                                   " Seller=" & Vendedor.SelectedValue & ",Condition_Paypal=" & Condicion.SelectedValue & ",Paypal=" & Pago.SelectedValue & ",Users='" & Form1.CboUsuario.SelectedValue & "', " & _
                                                                   " Name_Client='" & Replace(Me.NameClient.Text.ToString, "'", "''") & "', Address_Client='" & Replace(Me.Address.Text.ToString, "'", "''") & "', Phone_Client='" & Replace(Me.Phone.Text.ToString, "'", "''") & "', " & _
                                                                   " Discount=" & Val(Me.Descuento.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & " where NQuotation=" & Me.NCotizacion.Text & "  ")
                     Else
-                        Ingreso = _SQL.Conect.SQLCommand("Update Quotation set ID_Business=1, Type_Money=" & Moneda.SelectedValue & ",Validate_Quotation='" & Me.RadDateTimePicker1.Value.ToShortDateString & "'+ ' ' + CONVERT(varchar(25), GETDATE(), 108), " & _
+                        Ingreso = _SQL.Conect.SQLCommand("Update Quotation set ID_Business=1, Type_Money=" & Moneda.SelectedValue & ",Validate_Quotation='" & Me.RadDateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'+ ' ' + CONVERT(varchar(25), GETDATE(), 108), " & _
                            " Seller=" & Vendedor.SelectedValue & ",Condition_Paypal=" & Condicion.SelectedValue & ",Paypal=" & Pago.SelectedValue & ",Users='" & Form1.CboUsuario.SelectedValue & "', " & _
                            " Name_Client='" & Replace(Me.NameClient.Text.ToString, "'", "''") & "', Address_Client='" & Replace(Me.Address.Text.ToString, "'", "''") & "', Phone_Client='" & Replace(Me.Phone.Text.ToString, "'", "''") & "', " & _
                            " Discount=" & Val(Me.Descuento.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & " where NQuotation=" & Me.NCotizacion.Text & "  ")

@@ -407,7 +407,7 @@ Public Class Create_Quotation__New
 
             _IngresoSalvarFactura = _SQL.Conect.SQLCommand("Update Quotation Set QuotatioToShipper=1, Address_Client='" & Replace(Me.txtrtn.Text, "'", "''") & "', Paypal='" & Me.Pago.SelectedValue & "', Name_Client='" & Replace(ClienteDetalle, "'", "''") & "', ID_Business=" & IDEmpresa & ", Number_Shipper=" & NumberShipper &
                                     ", " &
-                                    " Validate_Quotation='" & RadDateTimePicker1.Value.ToShortDateString & "',Seller=" & Vendedor.SelectedValue & ",Status=1,Users=" & Form1.CboUsuario.SelectedValue &
+                                    " Validate_Quotation='" & RadDateTimePicker1.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "',Seller=" & Vendedor.SelectedValue & ",Status=1,Users=" & Form1.CboUsuario.SelectedValue &
                                     " Where NQuotation=" & NCotizacion.Text)
             If _IngresoSalvarFactura = True Then
                 _FormatViewShipperorQuotation = "000-001-"
