@@ -70,7 +70,7 @@ Public Class ListViewQuotation1
                                                                               when LEN(Q.QuotationID)=7 then '000-001-01-'+CONVERT(varchar(8),RIGHT('0' + Ltrim(Rtrim(Q.QuotationID)),8))       
                                                                               when LEN(Q.QuotationID)=8 then '000-001-01-'+CONVERT(varchar(8),Ltrim(Rtrim(Q.QuotationID)),8) end AS NCotizacion, 
                                                                     Cliente=isnull(case when Q.ID_Client like '%HN-0002017389%' then Q.Name_Client else C.Name end,''),    
-                                                                    [Fecha Cotización]=FORMAT(Q.DateQuotation, 'dd/MM/yyyy, hh:mm:ss'),Vendedor=E.Name + ' ' + E.LastName, 
+                                                                    [Fecha Cotización]=FORMAT(Q.DateQuotation, 'dd/MM/yyyy, HH:mm:ss'),Vendedor=E.Name + ' ' + E.LastName, 
                                                                     Estatus=case when Q.Status=1 then 'Pendiente'   
                                                                                  when Q.Status=2 then 'Facturada' end,  
                                                                     [Total Factura]=cast(QD.Total as money) 
@@ -115,7 +115,7 @@ Public Class ListViewQuotation1
                                                     when LEN(Q.N_Shipper)=7 then '000-001-01-'+CONVERT(varchar(8),RIGHT('0' + Ltrim(Rtrim(Q.N_Shipper)),8))
                                                     when LEN(Q.N_Shipper)=8 then '000-001-01-'+CONVERT(varchar(8),Ltrim(Rtrim(Q.N_Shipper)),8) end AS NFactura, 
             CASE WHEN C.FormatPrinted = 0 THEN 'Cliente Detalle' ELSE 'Cliente Empresarial' END AS [Termino Factura],
-                  [Nombre Cliente]=CASE WHEN Q.Type_Shipper = 0 then Q.Name else C.Name end, FechaFactura=FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, hh:mm:ss'),
+                  [Nombre Cliente]=CASE WHEN Q.Type_Shipper = 0 then Q.Name else C.Name end, FechaFactura=FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, HH:mm:ss'),
                   E.Name  AS Vendedor,[Nombre Vendedor]=E.Name+' ' + E.LastName, SUM(Q.Quantity) AS Items, 
                   Estatus= Q.Status,[Estado Pago]=(Select EstdoPago=case when Fact.Total = isnull(Pag.Pagado,0) then 'Pagada' else 'Pendiente' end
 												   from (
@@ -136,7 +136,7 @@ Public Class ListViewQuotation1
                    Part_Definition AS PD ON PD.Cod_Product = Q.Serial_Product
            where Q.ID_Business=" & SQL.Conect.SQLDlookup("b.ID", "Business B", "").ToString & " and Convert(date,Q.Date_Shipper) between Convert(date,'" & RadDateTimePicker1.Value.ToString("yyyy-MM-dd") & "') and Convert(date,'" & RadDateTimePicker2.Value.ToString("yyyy-MM-dd") & "')
   GROUP BY Q.N_Shipper,Q.Type_Shipper,C.FormatPrinted, C.Name, Q.Seller, E.Name,
-					Q.Status,Q.TipoFactura,Q.Name,E.LastName,FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, hh:mm:ss'),Sd.Total  )data "
+					Q.Status,Q.TipoFactura,Q.Name,E.LastName,FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, HH:mm:ss'),Sd.Total  )data "
             dt = SQL.Conect.SQLDataTable(c)
             ' An empty result leaves the grid bound to whatever it showed before. The column
             ' settings below need the columns from a successful bind.
@@ -192,7 +192,7 @@ Public Class ListViewQuotation1
                                                                               when LEN(Q.QuotationID)=7 then '000-001-01-'+CONVERT(varchar(8),RIGHT('0' + Ltrim(Rtrim(Q.QuotationID)),8))       
                                                                               when LEN(Q.QuotationID)=8 then '000-001-01-'+CONVERT(varchar(8),Ltrim(Rtrim(Q.QuotationID)),8) end AS NCotizacion, 
                                                                     Cliente=isnull(case when Q.ID_Client like '%HN-0002017389%' then Q.Name_Client else C.Name end,''),    
-                                                                    [Fecha Cotización]=FORMAT(Q.DateQuotation, 'dd/MM/yyyy, hh:mm:ss'),Vendedor=E.Name + ' ' + E.LastName, 
+                                                                    [Fecha Cotización]=FORMAT(Q.DateQuotation, 'dd/MM/yyyy, HH:mm:ss'),Vendedor=E.Name + ' ' + E.LastName, 
                                                                     Estatus=case when Q.Status=1 then 'Pendiente'   
                                                                                  when Q.Status=2 then 'Facturada' end,  
                                                                     [Total Factura]=cast(QD.Total as money) 
@@ -386,7 +386,7 @@ Public Class ListViewQuotation1
                                                     when LEN(Q.N_Shipper)=7 then '000-001-01-'+CONVERT(varchar(8),RIGHT('0' + Ltrim(Rtrim(Q.N_Shipper)),8))
                                                     when LEN(Q.N_Shipper)=8 then '000-001-01-'+CONVERT(varchar(8),Ltrim(Rtrim(Q.N_Shipper)),8) end AS NFactura, 
             CASE WHEN C.FormatPrinted = 0 THEN 'Cliente Detalle' ELSE 'Cliente Empresarial' END AS [Termino Factura],
-                  [Nombre Cliente]=CASE WHEN Q.Type_Shipper = 0 then Q.Name else C.Name end, FechaFactura=FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, hh:mm:ss'),
+                  [Nombre Cliente]=CASE WHEN Q.Type_Shipper = 0 then Q.Name else C.Name end, FechaFactura=FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, HH:mm:ss'),
                   E.Name  AS Vendedor,[Nombre Vendedor]=E.Name+' ' + E.LastName, SUM(Q.Quantity) AS Items,  
                   Estatus= Q.Status,[Estado Pago]=(Select EstdoPago=case when Fact.Total = isnull(Pag.Pagado,0) then 'Pagada' else 'Pendiente' end
 												   from (
@@ -407,7 +407,7 @@ Public Class ListViewQuotation1
                    Part_Definition AS PD ON PD.Cod_Product = Q.Serial_Product
            where Q.ID_Business=" & SQL.Conect.SQLDlookup("b.ID", "Business B", "").ToString & " and Convert(date,Q.Date_Shipper) between Convert(date,'" & RadDateTimePicker1.Value.ToString("yyyy-MM-dd") & "') and Convert(date,'" & RadDateTimePicker2.Value.ToString("yyyy-MM-dd") & "')
   GROUP BY Q.N_Shipper,Q.Type_Shipper,C.FormatPrinted, C.Name, Q.Seller, E.Name,
-					Q.Status,Q.TipoFactura,Q.Name,E.LastName,FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, hh:mm:ss'),Sd.Total  )data "
+					Q.Status,Q.TipoFactura,Q.Name,E.LastName,FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, HH:mm:ss'),Sd.Total  )data "
                 dt = SQL.Conect.SQLDataTable(c)
                 If dt.Rows.Count > 0 Then
                     RadGridView1.DataSource = dt
@@ -443,7 +443,7 @@ Public Class ListViewQuotation1
                                                     when LEN(Q.N_Shipper)=7 then '000-001-01-'+CONVERT(varchar(8),RIGHT('0' + Ltrim(Rtrim(Q.N_Shipper)),8))
                                                     when LEN(Q.N_Shipper)=8 then '000-001-01-'+CONVERT(varchar(8),Ltrim(Rtrim(Q.N_Shipper)),8) end AS NFactura, 
             CASE WHEN C.FormatPrinted = 0 THEN 'Cliente Detalle' ELSE 'Cliente Empresarial' END AS [Termino Factura],
-                  [Nombre Cliente]=CASE WHEN Q.Type_Shipper = 0 then Q.Name else C.Name end, FechaFactura=FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, hh:mm:ss'),
+                  [Nombre Cliente]=CASE WHEN Q.Type_Shipper = 0 then Q.Name else C.Name end, FechaFactura=FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, HH:mm:ss'),
                   E.Name  AS Vendedor,[Nombre Vendedor]=E.Name+' ' + E.LastName, SUM(Q.Quantity) AS Items,  
                   Estatus= Q.Status,[Estado Pago]=(Select EstdoPago=case when Fact.Total = isnull(Pag.Pagado,0) then 'Pagada' else 'Pendiente' end
 												   from (
@@ -463,7 +463,7 @@ Public Class ListViewQuotation1
                    Employe AS E ON E.Cod_Empleoye = Q.Seller INNER JOIN 
                    Part_Definition AS PD ON PD.Cod_Product = Q.Serial_Product  		
             where Q.ID_Business=" & SQL.Conect.SQLDlookup("b.ID", "Business B", "").ToString & "
-  GROUP BY Q.N_Shipper,Q.Type_Shipper,C.FormatPrinted, C.Name, Q.Seller, E.Name,Q.Status,Q.TipoFactura,Q.Name,E.LastName,Q.Discount,FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, hh:mm:ss'),Sd.Total  )data  where data.FechaFactura between '" & RadDateTimePicker1.Value.ToString("yyyy-MM-dd") & "' and '" & RadDateTimePicker2.Value.ToString("yyyy-MM-dd") & "' and ([Nombre Cliente] like '%" & txtBuscarFactura.Text.Replace("'", "''") & "%' or NFactura like '%" & txtBuscarFactura.Text.Replace("'", "''") & "%')"
+  GROUP BY Q.N_Shipper,Q.Type_Shipper,C.FormatPrinted, C.Name, Q.Seller, E.Name,Q.Status,Q.TipoFactura,Q.Name,E.LastName,Q.Discount,FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, HH:mm:ss'),Sd.Total  )data  where data.FechaFactura between '" & RadDateTimePicker1.Value.ToString("yyyy-MM-dd") & "' and '" & RadDateTimePicker2.Value.ToString("yyyy-MM-dd") & "' and ([Nombre Cliente] like '%" & txtBuscarFactura.Text.Replace("'", "''") & "%' or NFactura like '%" & txtBuscarFactura.Text.Replace("'", "''") & "%')"
                     dt = SQL.Conect.SQLDataTable(c)
                     If dt.Rows.Count > 0 Then
                         RadGridView1.DataSource = dt
