@@ -32,6 +32,18 @@ Public Class SeguridadTests
         Ficha.RadMenuItem2.PerformClick()
         Assert.Equal(1, CInt(Valor("select Status from Employe where Cod_Empleoye=" & Codigo)))
         Assert.True(CBool(Valor("select Status from Users where Users='" & Codigo & "'")))
+
+        ' An employee with no user account is saved in place, not again under a new code.
+        Pantalla.Sql("insert into Employe (Cod_Empleoye, Name, LastName, Email, Status) values (702, 'Luis', 'SinUsuario7', 'luis@s7.hn', 0)")
+        Lista.RadMenuItem3.PerformClick()
+        Elegir(Lista.RadGridView1, "Codigo", 702)
+        Lista.RadMenuItem2.PerformClick()
+        Ficha = CType(Pantalla.Ventana(MIBENIA.My.MyProject.Forms.DisplayWindows), AddSeller)
+        Ficha.Telefo.Text = "2200-7702"
+        Ficha.RadMenuItem1.PerformClick()
+        Assert.Equal(1, CInt(Valor("select count(*) from Employe where LastName='SinUsuario7'")))
+        Assert.Equal("2200-7702", Valor("select Phone from Employe where Cod_Empleoye=702"))
+        Assert.False(MIBENIA.My.MyProject.Forms.DisplayWindows.Visible)
     End Sub
 
     <Fact>
@@ -152,6 +164,12 @@ Public Class SeguridadTests
         Ciudades.RadMenuItem1.PerformClick()
         Assert.Equal(1, CInt(Valor("select count(*) from Citys where Descripcion='S7 Comayagua'")))
         Assert.Equal(1, CInt(Valor("select count(*) from Citys where Descripcion='S7 Danli'")))
+        ' A ticked city is renamed, and no city is added.
+        Ciudades.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells(2).Value) = "S7 Danli").Cells(0).Value = True
+        Ciudades.RadTextBox1.Text = "S7 Danli Centro"
+        Ciudades.RadMenuItem1.PerformClick()
+        Assert.Equal(1, CInt(Valor("select count(*) from Citys where Descripcion='S7 Danli Centro'")))
+        Assert.Equal(0, CInt(Valor("select count(*) from Citys where Descripcion='S7 Danli'")))
     End Sub
 
     <Fact>
@@ -163,10 +181,13 @@ Public Class SeguridadTests
         Elegir(Ubicaciones.RadGridView1, "Descripcion", "Bodega S7")
         Pantalla.Evento(Ubicaciones.RadGridView1, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal(Codigo, Ubicaciones.Codigo.Text)
+        ' Another company's location with the same code is left as it is.
+        Pantalla.Sql("insert into Location (Code, Description, IDBusiness, Area) values ('" & Codigo & "', 'Bodega S7 Otra', 2, 1)")
         Ubicaciones.Descrip.Text = "Bodega S7 Centro" : Ubicaciones.cboArea.SelectedValue = 2
         Ubicaciones.RadMenuItem1.PerformClick()
         Assert.Equal("Bodega S7 Centro", Valor("select Description from Location where Area=2 and Code='" & Codigo & "'"))
         Assert.Equal(0, CInt(Valor("select count(*) from Location where Description='Bodega S7'")))
+        Assert.Equal(1, CInt(Valor("select count(*) from Location where Description='Bodega S7 Otra' and IDBusiness=2 and Area=1")))
     End Sub
 
     <Fact>

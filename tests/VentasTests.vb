@@ -167,7 +167,8 @@ Public Class VentasTests
         Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("ya tiene Pago realizado"))
     End Sub
 
-    ' Jobs 55, 56, 59, 61: credit invoice: first partial payment, original, copy, quick view.
+    ' Jobs 55, 56, 59, 61: credit invoice: first partial payment, original, copy, quick view; a
+    ' second payment that completes the total lets the invoice be printed.
     <Fact>
     Public Sub CreditoAbonadoImpresoYVisto()
         Datos()
@@ -178,6 +179,7 @@ Public Class VentasTests
         P.cbTipoPago.Text = "Efectivo"
         P.txtCantidad.Text = "50"
         P.RadMenuItem1.PerformClick()
+        Assert.Equal(50D, CDec(P.txtDiferencia.Text))
         P.Close()
         Assert.Equal(50D, Pagado(F))
         Lista.MenuPrintFacOriginal.PerformClick()
@@ -189,6 +191,13 @@ Public Class VentasTests
         Lista.RadMenuItem2.PerformClick()
         Assert.EndsWith(F.ToString, MIBENIA.My.MyProject.Forms.ViewShipper.txtFactura.Text)
         MIBENIA.My.MyProject.Forms.ViewShipper.Close()
+        Lista.RadMenuItem4.PerformClick()
+        P = Application.OpenForms.OfType(Of Payments).Last
+        P.cbTipoPago.Text = "Efectivo"
+        P.txtCantidad.Text = "65"
+        P.RadMenuItem1.PerformClick()
+        Assert.True(P.RadMenuItem3.Enabled)
+        P.Close()
     End Sub
 
     ' Jobs 57, 63: voiding returns the stock; both voided lists show the invoice.
@@ -261,7 +270,7 @@ Public Class VentasTests
         Assert.Equal(10D, CDec(Pantalla.Valor("select max(Discount) from Quotation where NQuotation=" & N)))
     End Sub
 
-    ' Job 53: a direct invoice takes its stock and advances the invoice number.
+    ' Job 53: a direct invoice takes its stock and advances the invoice number once.
     <Fact>
     Public Sub FacturaDirecta()
         Datos()
@@ -275,6 +284,8 @@ Public Class VentasTests
         Pantalla.Evento(S.dtgObject, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
         S.QTY.Text = "5"
         Pantalla.Tecla(S.QTY, Keys.Enter)
+        S.RadMenuButtonItem1.PerformClick()
+        ' Saving again with no new line makes no second invoice.
         S.RadMenuButtonItem1.PerformClick()
         Assert.Equal(45D, Stock())
         Assert.Equal(F + 1, CInt(Pantalla.Valor("select N_Shipper from Parameters")))
