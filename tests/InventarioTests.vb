@@ -79,12 +79,18 @@ Public Class InventarioTests
             End Sub)
             Nuevo.RadMenuItem3.PerformClick()
             Pantalla.Esperar(30)
+            ' Saved again with two stored contacts, each keeps its own values.
+            Pantalla.Sql("insert into Provider_DataExtra (Code_Provider, Name_Provider, Phone_Provider) values ('PRV8', 'Luis Ocho', '3333-8888')")
+            Pantalla.AlAbrir("InfoExtraProvider", Sub(c) CType(c, InfoExtraProvider).RadMenuItem1.PerformClick())
+            Nuevo.RadMenuItem3.PerformClick()
+            Pantalla.Esperar(30)
             f.Close()
         End Sub)
         Lista.RadMenuItem1.PerformClick()
         Dim Id = CInt(Pantalla.Sql("select ID from Provider where Code_Provider='PRV8'").Rows(0)(0))
         Assert.Equal("CAI-8-XYZ", Pantalla.Sql("select CAI from Provider_DataCAI where ID_Proveedor=" & Id).Rows(0)(0))
         Assert.Equal(1, Pantalla.Sql("select ID from Provider_DataExtra where Code_Provider='PRV8' and Name_Provider='Ana Ocho' and Phone_Provider='2222-8888'").Rows.Count)
+        Assert.Equal(1, Pantalla.Sql("select ID from Provider_DataExtra where Code_Provider='PRV8' and Name_Provider='Luis Ocho' and Phone_Provider='3333-8888'").Rows.Count)
 
         ' Ver Detalle shows the saved supplier with its CAI range.
         Lista.RadMenuItem4.PerformClick()
@@ -170,6 +176,10 @@ Public Class InventarioTests
         Pantalla.Sql("insert into Part_Definition (Cod_Product, Description, UNV) values ('8202', 'Cable Ocho', 50)
             insert into Object (Serial, Part, Location, Description, Quantity) values (8202, '8202', 'B8', 'Cable Ocho', 9)")
         Dim Cambio = CType(Pantalla.Abrir("Cambiar Inventario"), CambiarInventario)
+        ' A code typed with letters is refused with a message.
+        Cambio.txtSerial.Text = "82O2"
+        Pantalla.Tecla(Cambio.txtSerial, Keys.Enter)
+        Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("no Existe"))
         Cambio.txtSerial.Text = "8202"
         Pantalla.Tecla(Cambio.txtSerial, Keys.Enter)
         Assert.Equal("Cable Ocho", Cambio.lblNombre.Text)

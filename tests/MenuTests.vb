@@ -62,6 +62,13 @@ Public Class MenuTests
                             Dim Principal = Pantalla.Entrar("501", "nueva1")
                             Assert.True(Principal.MenuPrincipal.Visible)
                             Assert.Empty(Pantalla.Mensajes)
+                            ' The current password, typed as it is, also opens the change fields.
+                            Dim Cambio = MIBENIA.My.MyProject.Forms.Change_Password
+                            Cambio.Show()
+                            Cambio.RadTextBox1.Text = "nueva1"
+                            Pantalla.Tecla(Cambio.RadTextBox1, Keys.Enter)
+                            Assert.True(Cambio.Nueva.Enabled)
+                            Cambio.Close()
                         End Sub)
     End Sub
 End Class
