@@ -145,7 +145,7 @@ Public Class ComprasTests
         Pantalla.Esperar()
         Assert.Contains("@Cotizacion = 94343", Reporte())
 
-        ' Job 81: the supplier quotations list ("Envios") prints the chosen one too.
+        ' The supplier quotations list ("Envios") prints the chosen one too.
         Dim Lista = CType(Pantalla.Abrir("Envios"), ListViewShipper)
         Assert.True(Lista.RadGridView1.Top >= Lista.RadMenu1.Bottom)
         Lista.RadGridView1.CurrentRow = Lista.RadGridView1.Rows.First(Function(r) CStr(r.Cells("NCotizacion").Value) = "94343")

@@ -1,6 +1,6 @@
 Imports MIBENIA
 
-' Jobs 18-35: clients, suppliers, products, stock and kits, through the main window's options.
+' Clients, suppliers, products, stock and kits, through the main window's options.
 Public Class InventarioTests
     Private Const Oculto = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
     <Fact>

@@ -1,6 +1,6 @@
 Imports MIBENIA
 
-' Sales jobs 44-69 through their screens.
+' Sales jobs through their screens.
 Public Class VentasTests
     ' Client HN-T9, product 9101 (115 with tax, 50 in the sales warehouse), CAI range, open register.
     Private Shared Function Datos() As String
@@ -75,7 +75,7 @@ Public Class VentasTests
         Pantalla.Evento(Grid, "OnCellParsing", New DataGridViewCellParsingEventArgs(0, Col, Valor, Valor.GetType, New DataGridViewCellStyle))
     End Sub
 
-    ' Job 44: from ViewAllClient "Facturar", a product picked in BuscarProducto, its quantity (line and
+    ' From ViewAllClient "Facturar", a product picked in BuscarProducto, its quantity (line and
     ' totals), a 5% discount stored as 5, "Salvar".
     <Fact>
     Public Sub CotizacionNuevaDesdeClientes()
@@ -114,7 +114,7 @@ Public Class VentasTests
         Assert.Equal(N + 1, CInt(Pantalla.Valor("select N_Quotation from Parameters")))
     End Sub
 
-    ' Jobs 46-49, 51: listed, printed, opened (closing unsaved keeps it), mailed, deleted.
+    ' A quotation listed, printed, opened (closing unsaved keeps it), mailed, deleted.
     <Fact>
     Public Sub CotizacionListadaImpresaAbiertaEnviadaYBorrada()
         Datos()
@@ -142,7 +142,7 @@ Public Class VentasTests
         Assert.Equal(0D, CDec(Pantalla.Valor("select count(*) from Quotation where NQuotation=" & N)))
     End Sub
 
-    ' Jobs 50, 54, 58, 64: invoiced with its stock, paid in cash and printed; a second payment is refused.
+    ' A quotation invoiced with its stock, paid in cash and printed; a second payment is refused.
     <Fact>
     Public Sub CotizacionFacturadaYPagadaAlContado()
         Datos()
@@ -167,7 +167,7 @@ Public Class VentasTests
         Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("ya tiene Pago realizado"))
     End Sub
 
-    ' Jobs 55, 56, 59, 61: credit invoice: first partial payment, original, copy, quick view; a
+    ' Credit invoice: first partial payment, original, copy, quick view; a
     ' second payment that completes the total lets the invoice be printed.
     <Fact>
     Public Sub CreditoAbonadoImpresoYVisto()
@@ -200,7 +200,7 @@ Public Class VentasTests
         P.Close()
     End Sub
 
-    ' Jobs 57, 63: voiding returns the stock; both voided lists show the invoice.
+    ' Voiding returns the stock; both voided lists show the invoice.
     <Fact>
     Public Sub FacturaAnuladaDevuelveInventario()
         Datos()
@@ -215,7 +215,7 @@ Public Class VentasTests
         Pantalla.Elegir(CType(Pantalla.Abrir("Consulta de Anuladas"), VerFact_Anuladas).RadGridView1, 0, F.ToString)
     End Sub
 
-    ' Jobs 60, 69: partial return puts stock back, a second is refused; listed and reprinted.
+    ' Partial return puts stock back, a second is refused; listed and reprinted.
     <Fact>
     Public Sub DevolucionParcialListadaYReimpresa()
         Datos()
@@ -237,7 +237,7 @@ Public Class VentasTests
         Muestra("Devolucion", F, "Tornillo 9|1|")
     End Sub
 
-    ' Job 45: the legacy quotation's discount is approved with an administrator's password.
+    ' The legacy quotation's discount is approved with an administrator's password.
     <Fact>
     Public Sub CotizacionRapidaConDescuentoAutorizado()
         Datos()
@@ -270,7 +270,7 @@ Public Class VentasTests
         Assert.Equal(10D, CDec(Pantalla.Valor("select max(Discount) from Quotation where NQuotation=" & N)))
     End Sub
 
-    ' Job 53: a direct invoice takes its stock and advances the invoice number once.
+    ' A direct invoice takes its stock and advances the invoice number once.
     <Fact>
     Public Sub FacturaDirecta()
         Datos()
@@ -292,7 +292,7 @@ Public Class VentasTests
         Assert.Equal("Cliente de Paso", Sql("select max(Name) from Shipper where N_Shipper=" & F).Rows(0)(0))
     End Sub
 
-    ' Job 65: the cash desk pays a picked invoice with a cheque and cash.
+    ' The cash desk pays a picked invoice with a cheque and cash.
     <Fact>
     Public Sub CajaPagaConChequeYEfectivo()
         Datos()
@@ -311,7 +311,7 @@ Public Class VentasTests
         Assert.Equal(77D, CDec(Pantalla.Valor("select Check_Number from Payment_Shipper where Type_Payment='Cheque' and N_shipper=" & F)))
     End Sub
 
-    ' Jobs 66-68: proforma listed, printed, invoiced "Contado" through FormYesNo and Payments.
+    ' Proforma listed, printed, invoiced "Contado" through FormYesNo and Payments.
     <Fact>
     Public Sub ProformaListadaImpresaYFacturada()
         Dim Bodega = Datos()
@@ -336,7 +336,7 @@ Public Class VentasTests
         Assert.Equal(53D, Stock())
         Assert.Equal("Facturada", V.RadGridView2.Rows.First(Function(r) r.Cells(0).Value.ToString = "99001").Cells(8).Value)
     End Sub
-    ' Jobs 52, 62: "Exportar" writes the list on screen (quotations, invoices) as Producto.csv.
+    ' "Exportar" writes the list on screen (quotations, invoices) as Producto.csv.
     <Fact>
     Public Sub ListasSeExportan()
         Datos()
