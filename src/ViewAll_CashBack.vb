@@ -30,7 +30,7 @@ Public Class ViewAll_CashBack
                                              where CAST(Fecha AS date)=CAST(GETDATE() AS date)
 	                                             and Status=1")
         If dt.Rows.Count > 0 Then
-            MsgBox("Imposible continuar con Proceso, Ya existe una caja aperturada.", 64 + 0, "POSTrax")
+            MsgBox("Imposible continuar con Proceso, Ya existe una caja aperturada.", MsgBoxStyle.Information, "POSTrax")
         Else
             Dim registroform As New Open_CashBack
 
@@ -85,14 +85,14 @@ Public Class ViewAll_CashBack
             ' Status=0 marks a closed opening, the same rule the Estado text uses.
             Dim dt As DataTable = _data.Conect.SQLDataTable("Select * from CAJA.Apertura_Caja where Status=0 and ncaja=" & Convert.ToInt32(cash).ToString)
             If dt.Rows.Count > 0 Then
-                MsgBox("Advertencia: Imposible continuar con el cierre indicado, debido a que ya fue efectuado.", 48 + 0, "POSTrax")
+                MsgBox("Advertencia: Imposible continuar con el cierre indicado, debido a que ya fue efectuado.", MsgBoxStyle.Exclamation, "POSTrax")
                 Exit Sub
             Else
                 ' The closing user's ID comes from Form1's user combo and must convert to an
                 ' integer.
                 If CloseCashBack(Convert.ToInt32(cash), Convert.ToInt32(Form1.CboUsuario.SelectedValue.ToString)) Then
                     Me.MenuFactActu.Enabled = True
-                    MsgBox("Proceso realizado exitosamente, caja aperturada.", 64 + 0, "POSTrax")
+                    MsgBox("Proceso realizado exitosamente, caja aperturada.", MsgBoxStyle.Information, "POSTrax")
                     My.Forms.Container.CloseAllForm("Container")
                     Dim report As New Form_ContainerReports(cash.ToString, "Cierre", "", "", "", "", "", "", "")
                     report.Show()
