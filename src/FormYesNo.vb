@@ -18,7 +18,6 @@ Public Class FormYesNo
         End If
 
         If MsgBox("Está seguro del método de pago para generar Proforma?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "POSTrax") = MsgBoxResult.Yes Then
-            Dim frmProformas As New ViewProformas()
             ' Set through the type name, so the value is shared and outlives this dialog.
             ViewProformas._FormaPago = cbTipoPago.Text
             Me.DialogResult = DialogResult.OK

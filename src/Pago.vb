@@ -11,7 +11,6 @@ Public Class Pago
         _ReadCheck()
     End Sub
     Private Sub _ListShipper(ByVal Shipper As String)
-        Dim FM As New RegistroCaja
         Dim dt As New DataTable
         dt = _SQL.Conect.SQLDataTable("SELECT        Q.N_Shipper AS NFactura, CASE WHEN Q.Type_Shipper = 0 THEN 'Cliente Credito' ELSE 'Cliente Detalle' END AS [Tipo Cotizacion], C.Name AS [Nombre Cliente], Q.Seller AS Vendedor,E.Name, SUM(Q.Quantity)  AS Cantidad, ROUND(PD.UNV / 1.15, 0.5) AS PrecionUni, ROUND(SUM(Q.Quantity * PD.UNV / 1.15), 0.5) AS Subtotal, ROUND(SUM(PD.UNV / 1.15 * Q.Quantity * 0.15), 0.5) AS Imp,   ROUND(ROUND(SUM(PD.UNV / 1.15 * Q.Quantity * 0.15), 0.5) + ROUND(SUM(Q.Quantity * PD.UNV / 1.15), 0.5),2) AS Total FROM            Shipper AS Q INNER JOIN  Object AS O ON Q.Serial_Product = O.Serial INNER JOIN  Cliente AS C ON C.Cod_Client = Q.ID_Client INNER JOIN  Employe AS E ON E.Cod_Empleoye = Q.Seller INNER JOIN  Part_Definition AS PD ON PD.Cod_Product = O.Part  where Q.N_Shipper in ('" & Shipper.Replace("'", "''") & "')  GROUP BY Q.N_Shipper, Q.Type_Shipper, C.Name, Q.Seller, PD.UNV,E.Name")
         If dt.Rows.Count > 0 Then
@@ -154,7 +153,6 @@ Public Class Pago
 
     Private Sub btnBorrarCheque_Click(sender As Object, e As EventArgs) Handles btnBorrarCheque.Click
         Try
-            Dim GeneralPOS As New Pago
             For Each row As DataGridViewRow In DtCheques.Rows.Cast(Of DataGridViewRow).ToList
                 Dim marcado As New DataGridViewCheckBoxCell
                 marcado = row.Cells(0)

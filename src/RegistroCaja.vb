@@ -13,7 +13,6 @@ Public Class RegistroCaja
 
     Private Sub RadMenuItem2_Click(sender As Object, e As EventArgs) Handles RadMenuItem2.Click
         Try
-            Dim frm As New Pago
             lstNShipper.Clear()
             ' Each checked row overwrites Pago._Pagos, so when several are checked only the last
             ' one's column 1 value is used.
