@@ -17,19 +17,14 @@ Public Class InfoExtraProvider
     Private Sub RadMenuItem1_Click(sender As Object, e As EventArgs) Handles RadMenuItem1.Click
         Try
             Dim DT As DataTable = _SQL.Conect.SQLDataTable("Select name_provider,Phone_provider from dbo.Provider_DataExtra where Code_Provider='" & Replace(lblCodProvider.Text, "'", "''") & "'")
-            ' When records exist for this code they are removed first and every grid row is
-            ' inserted again; otherwise the grid rows are inserted directly.
+            ' Records stored for this code are removed first, then every grid row is inserted.
             _Result = True
-            If DT.Rows.Count = 0 Then
-                For i As Integer = 0 To RadGridView1.Rows.Count - 1
-                    _Result = _Result And _SQL.Conect.SQLCommand("Insert Into Provider_DataExtra (Code_Provider,Name_Provider,Phone_Provider)  values ('" & Replace(lblCodProvider.Text, "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Name_Provider").Value), "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Phone_Provider").Value), "'", "''") & "')")
-                Next
-            Else
+            If DT.Rows.Count > 0 Then
                 _Result = _SQL.Conect.SQLCommand("Delete from Provider_DataExtra where Code_Provider='" & Replace(lblCodProvider.Text, "'", "''") & "'")
-                For i As Integer = 0 To RadGridView1.Rows.Count - 1
-                    _Result = _Result And _SQL.Conect.SQLCommand("Insert Into Provider_DataExtra (Code_Provider,Name_Provider,Phone_Provider)  values ('" & Replace(lblCodProvider.Text, "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Name_Provider").Value), "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Phone_Provider").Value), "'", "''") & "')")
-                Next
             End If
+            For i As Integer = 0 To RadGridView1.Rows.Count - 1
+                _Result = _Result And _SQL.Conect.SQLCommand("Insert Into Provider_DataExtra (Code_Provider,Name_Provider,Phone_Provider)  values ('" & Replace(lblCodProvider.Text, "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Name_Provider").Value), "'", "''") & "','" & Replace(Convert.ToString(RadGridView1.Rows(i).Cells("Phone_Provider").Value), "'", "''") & "')")
+            Next
             If _Result Then
                 _MSG.SetMessage("Datos a Proveedor agregados correctamente", True, "POSTrax")
                 Me.Dispose()
