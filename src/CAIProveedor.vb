@@ -12,7 +12,7 @@ Public Class CAIProveedor
             End If
             ' Doubling single quotes keeps a quote typed in the CAI inside the SQL literal. CLng
             ' throws on non-numeric text, and the Catch shows the error message.
-            Ingreso = _SQL.Conect.SQLCommand("Insert into Provider_DataCAI (ID_Proveedor,Validar_Desde,Validar_Hasta,CAI,Desde,Hasta)  values (" & If(_IsView = 1, CLng(_IDProveedor), CLng(Label1.Text)) & ",'" & Desde.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "','" & DHasta.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "','" & CAI.Text.ToString.Replace("'", "''") & "'," & CLng(NumeroDesde.Text) & "," & CLng(NumeroHasta.Text) & ")")
+            Ingreso = _SQL.Conect.SQLCommand("Insert into Provider_DataCAI (ID_Proveedor,Validar_Desde,Validar_Hasta,CAI,Desde,Hasta)  values (" & If(_IsView = 1, _IDProveedor, CLng(Label1.Text)) & ",'" & Desde.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "','" & DHasta.Value.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "','" & CAI.Text.ToString.Replace("'", "''") & "'," & CLng(NumeroDesde.Text) & "," & CLng(NumeroHasta.Text) & ")")
             If Ingreso = True Then
                 _MSG.SetMessage("Datos Actualizados Correctamente", True, "GarraLix")
                 ' The form hides only after a successful insert; otherwise the entered values
@@ -31,7 +31,6 @@ Public Class CAIProveedor
         If _IsView = 1 AndAlso Long.TryParse(Label1.Text, IDRegistro) Then
             Dim DT As DataTable = _SQL.Conect.SQLDataTable("Select * from Provider_DataCAI where ID=" & IDRegistro)
             If DT.Rows.Count > 0 Then
-                _IDProveedor = CInt(DT.Rows(0).Item("ID_Proveedor"))
                 Desde.Value = DT.Rows(0).Item("Validar_Desde")
                 DHasta.Value = DT.Rows(0).Item("Validar_Hasta")
                 CAI.Text = DT.Rows(0).Item("CAI")
