@@ -99,7 +99,6 @@ Public Class ViewAll_CashBack
                 End If
             End If
         Catch ex As Exception
-            Me.MenuFactActu.Enabled = True
             MessageBox.Show("The followig Error:" & ex.Message.ToString(), "POSTrax", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
             Me.MenuFactActu.Enabled = True

@@ -179,8 +179,6 @@ Public Class ViewProformas
 
                 ' The reload makes Estatus show the quote as Facturada.
                 LoadData()
-
-                RadMenuItem1.Enabled = True
             End If
 
         Catch ex As Exception
