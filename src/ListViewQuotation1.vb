@@ -160,7 +160,7 @@ Public Class ListViewQuotation1
 		                                            SUM(Q.Quantity) AS Items, Estatus= Q.Status,
                                             Total= SD.Total
                                             FROM  Shipper AS Q join Shipper_Details SD on SD.IdQuotatio=Q.N_Shipper INNER JOIN  
-	                                            Object AS O ON Q.Serial_Product = O.Serial Left JOIN   
+	                                            (select distinct Serial from Object) AS O ON Q.Serial_Product = O.Serial Left JOIN   
 	                                            Cliente AS C ON C.Cod_Client = Q.ID_Client INNER JOIN  
 	                                            Employe AS E ON E.Cod_Empleoye = Q.Seller INNER JOIN  
 	                                            Part_Definition AS PD ON PD.Cod_Product = O.Serial  
@@ -227,8 +227,8 @@ Public Class ListViewQuotation1
     Private Sub MenuCrearFact_Click(sender As Object, e As EventArgs) Handles MenuCrearFact.Click
         Try
             Dim dtQuotaion As New DataTable
-            ' Refresh stays disabled while the invoice is being built. It is turned back on only
-            ' after a successful creation and reload.
+            ' Refresh stays disabled while the invoice is being built and is turned back on when
+            ' it ends, whatever the outcome.
             RadMenuItem1.Enabled = False
             Dim sBodegaVenta As String = ""
             'Validate Bodega de Venta para este usuario
@@ -268,14 +268,15 @@ Public Class ListViewQuotation1
                 dt = SQL.Conect.SQLDataTable(queryStr)
                 'Validation 
                 Dim QuantityO As Integer = Convert.ToInt32(dt.Rows(0).Item("Quantity"))
-                ' The first product with no stock in the sales warehouse aborts the whole invoice
-                ' before the procedure runs.
+                ' The first product with no stock in the sales warehouse, or with less than the
+                ' quotation asks for, aborts the whole invoice before the procedure runs.
                 If QuantityO = 0 Then
                     MsgBox("El codigo: " & dr("Serial_Product").ToString & " no se encuentra en la bodega de venta correcta.", vbExclamation, "GarraLix")
                     Return
                 Else
                     If Convert.ToInt32(dr("Quantity")) > QuantityO Then
                         MsgBox("Canitidad Ingresada es mayor que el inventario para el codigo del producto: " & Convert.ToString(dr("Serial_Product")) & ", Facturar una cantidad menor.")
+                        Return
                     End If
 
                 End If
@@ -304,9 +305,11 @@ Public Class ListViewQuotation1
 
                 End If
                 LoadData()
-                RadMenuItem1.Enabled = True
             End If
         Catch ex As Exception
+            MsgBox("Ocurrio el siguiente error: " & ex.Message)
+        Finally
+            RadMenuItem1.Enabled = True
         End Try
 
     End Sub
@@ -462,8 +465,8 @@ Public Class ListViewQuotation1
                    Cliente AS C ON C.Cod_Client = Q.ID_Client INNER JOIN 
                    Employe AS E ON E.Cod_Empleoye = Q.Seller INNER JOIN 
                    Part_Definition AS PD ON PD.Cod_Product = Q.Serial_Product  		
-            where Q.ID_Business=" & SQL.Conect.SQLDlookup("b.ID", "Business B", "").ToString & "
-  GROUP BY Q.N_Shipper,Q.Type_Shipper,C.FormatPrinted, C.Name, Q.Seller, E.Name,Q.Status,Q.TipoFactura,Q.Name,E.LastName,Q.Discount,FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, HH:mm:ss'),Sd.Total  )data  where data.FechaFactura between '" & RadDateTimePicker1.Value.ToString("yyyy-MM-dd") & "' and '" & RadDateTimePicker2.Value.ToString("yyyy-MM-dd") & "' and ([Nombre Cliente] like '%" & txtBuscarFactura.Text.Replace("'", "''") & "%' or NFactura like '%" & txtBuscarFactura.Text.Replace("'", "''") & "%')"
+            where Q.ID_Business=" & SQL.Conect.SQLDlookup("b.ID", "Business B", "").ToString & " and Convert(date,Q.Date_Shipper) between Convert(date,'" & RadDateTimePicker1.Value.ToString("yyyy-MM-dd") & "') and Convert(date,'" & RadDateTimePicker2.Value.ToString("yyyy-MM-dd") & "')
+  GROUP BY Q.N_Shipper,Q.Type_Shipper,C.FormatPrinted, C.Name, Q.Seller, E.Name,Q.Status,Q.TipoFactura,Q.Name,E.LastName,Q.Discount,FORMAT(Q.Date_Shipper, 'dd/MM/yyyy, HH:mm:ss'),Sd.Total  )data  where ([Nombre Cliente] like '%" & txtBuscarFactura.Text.Replace("'", "''") & "%' or NFactura like '%" & txtBuscarFactura.Text.Replace("'", "''") & "%')"
                     dt = SQL.Conect.SQLDataTable(c)
                     If dt.Rows.Count > 0 Then
                         RadGridView1.DataSource = dt
