@@ -44,7 +44,7 @@ Public Class Create_Quotation
                 Me.Moneda.ValueMember = "value"
             End If
 
-             dtPago = _SQL.Conect.SQLDataTable("Select value=0,data='Efectivo' union all Select value=0,data='Credito' union all Select value=0,data='Tarjeta Credito'")
+             dtPago = _SQL.Conect.SQLDataTable("Select value=1,data='Efectivo' union all Select value=2,data='Credito' union all Select value=3,data='Tarjeta Credito'")
             If dtPago.Rows.Count > 0 Then
                 Me.Pago.DataSource = dtPago
 
@@ -52,7 +52,7 @@ Public Class Create_Quotation
                 Me.Pago.ValueMember = "value"
             End If
 
-             dtCondicion = _SQL.Conect.SQLDataTable("Select value=0,data='Inmediata' union all Select value=0,data='Programada'")
+             dtCondicion = _SQL.Conect.SQLDataTable("Select value=0,data='Inmediata' union all Select value=1,data='Programada'")
             If dtCondicion.Rows.Count > 0 Then
                 Me.Condicion.DataSource = dtCondicion
 
@@ -93,7 +93,7 @@ Public Class Create_Quotation
             Dim dtQuotation As New DataTable
             dtQuotation = _SQL.Conect.SQLDataTable("Select Q.ID_Client,Q.ID, Codigo=Q.Serial_Product,O.Description,Q.Quantity,Discount, Precio=Round(SUm((PD.UNV/1.15)),0.5),  Subtotal=Round(Sum((Q.Quantity*PD.UNV)/1.15),0.5)  from Quotation Q  join Object O  on Q.Serial_Product=O.Serial  join Part_Definition PD  on PD.Cod_Product=o.Part  where Q.NQuotation=" & _ViewQuotation & " and Type_Quotation=0 group by Q.ID_Client, Q.ID,Q.Serial_Product,O.Description,Q.Quantity,Discount")
             If dtQuotation.Rows.Count > 0 Then
-                Descuento.Text = dtQuotation.Rows(0).Item("Discount")
+                Descuento.Text = dtQuotation.Rows(0).Item("Discount").ToString
                 DataGridView1.DataSource = dtQuotation
                 NCotizacion.Text = _ViewQuotation
                 CalcMoney(_ViewQuotation)
@@ -197,7 +197,7 @@ Public Class Create_Quotation
         _ISV = 15
 
         Dim dtCalc As New DataTable
-        dtCalc = _SQL.Conect.SQLDataTable("Select subtotal=Round(Sum((Q.Quantity*PD.UNV)/1.15),0.5),  Imp=Round(Sum(((PD.UNV/1.15)*Q.Quantity)*0.15),0.5),Total=Round(Sum(((PD.UNV/1.15)*Q.Quantity)*0.15),0.5)+Round(Sum((Q.Quantity*PD.UNV)/1.15),0.5)  from Quotation Q join Object O  on Q.Serial_Product=O.Serial  join Part_Definition PD  on PD.Cod_Product=O.Part where NQuotation=" & NQuotation & "")
+        dtCalc = _SQL.Conect.SQLDataTable("Select subtotal=isnull(Round(Sum((Q.Quantity*PD.UNV)/1.15),0.5),0),  Imp=isnull(Round(Sum(((PD.UNV/1.15)*Q.Quantity)*0.15),0.5),0),Total=isnull(Round(Sum(((PD.UNV/1.15)*Q.Quantity)*0.15),0.5)+Round(Sum((Q.Quantity*PD.UNV)/1.15),0.5),0)  from Quotation Q join Object O  on Q.Serial_Product=O.Serial  join Part_Definition PD  on PD.Cod_Product=O.Part where NQuotation=" & NQuotation & "")
         If dtCalc.Rows.Count > 0 Then
             subtotal.Text = dtCalc.Rows(0).Item("Subtotal")
             impuesto.Text = dtCalc.Rows(0).Item("Imp") & "%"
@@ -225,7 +225,7 @@ Public Class Create_Quotation
     Private Sub ComboBox2_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedValueChanged
         Try
             Dim dtQty As New DataTable
-            dtQty = _SQL.Conect.SQLDataTable("Select Serial,o.Description,Quantity=sum(Quantity),L.Stock_MinimoB  from Object o   join Location L   on o.Location=l.Code  where o.location='" & Replace(ComboBox2.Text, "'", "''") & "' group  by Serial,o.Description,L.Stock_MinimoB")
+            dtQty = _SQL.Conect.SQLDataTable("Select Serial,o.Description,Quantity=sum(Quantity),L.Stock_MinimoB  from Object o   join Location L   on o.Location=l.Code  where o.Part='" & Replace(ComboBox2.Text, "'", "''") & "' group  by Serial,o.Description,L.Stock_MinimoB")
             If dtQty.Rows.Count > 0 Then
                 Me.RadLabel16.Text = "Qty Disponible: " & dtQty.Rows(0).Item("Quantity")
                 QuantityProduct = dtQty.Rows(0).Item("Quantity")
@@ -268,7 +268,7 @@ Public Class Create_Quotation
     End Sub
     Private Sub RadMenuItem1_Click(sender As Object, e As EventArgs) Handles RadMenuItem1.Click
         Try
-
+            Ingreso = False
             If Type_Qout = 0 Then
                 If Vendedor.Text = "Seleccione" Then
                     _MSG.SetMessage("Es necesario Indicar Vendedor valido para Procesar Cotizacion", True, "POSTrax")
