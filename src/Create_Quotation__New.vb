@@ -301,7 +301,7 @@ Public Class Create_Quotation__New
         Dim Part As String
         If dtProduct.Rows.Count > 0 Then
             For Each item In dtProduct.Rows
-                If CInt(_SQL.Conect.SQLDlookup("Serial", "Object", "Part='" & Replace(item("Part_KitSon").ToString, "'", "''") & "'")) = 0 Then
+                If CInt(_SQL.Conect.SQLDlookup("isnull(sum(Quantity),0)", "Object", "Part='" & Replace(item("Part_KitSon").ToString, "'", "''") & "'")) = 0 Then
                     _MSG.SetMessage("No se puede agregar el KIT:" & _CodigoProduct & "una medida ingresada no contiene cantidad de Inventario", True, "POSTrax")
                     Exit Sub
                 End If
@@ -324,11 +324,11 @@ Public Class Create_Quotation__New
         _dtKitsAdd = _SQL.Conect.SQLDataTable("Select * from Quotation where Status=0 and idCliente=" & Id_Cliente & " and NQuotation=" & NQuotation & " and Part_Product is not null")
         If _dtKitsAdd.Rows.Count = 0 Then
             Dim _dtViewMoney As New DataTable()
-            _dtViewMoney = _SQL.Conect.SQLDataTable("Select Subtotal=Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15))), " &
-                                                    " Imp=Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15, " &
-                                                    " Descuento= case when sum(isnull(Q.Discount,0))=0 then 0 else sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),0)) end, " &
-                                                    " Total=Round(case when sum(isnull(Q.Discount,0))>0 then Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15)-sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),2)) " &
-                                                    " else Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15) end,2) " &
+            _dtViewMoney = _SQL.Conect.SQLDataTable("Select Subtotal=isnull(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15))),0), " &
+                                                    " Imp=isnull(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15,0), " &
+                                                    " Descuento=isnull(case when sum(isnull(Q.Discount,0))=0 then 0 else sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),0)) end,0), " &
+                                                    " Total=isnull(Round(case when sum(isnull(Q.Discount,0))>0 then Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15)-sum(round((isnull(Discount,0)/100*isnull(Q.Quantity,Q.Quantity_Complete)*(isnull(PD.UNV,0)/1.15)),2)) " &
+                                                    " else Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))+(Sum((isnull(Q.Quantity,0)*(isnull(PD.UNV,0)/1.15)))*0.15) end,2),0) " &
                                                     " from Quotation Q" &
                                                     " join Object O " &
                                                     " on Q.Serial_Product=O.Serial " &
