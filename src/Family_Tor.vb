@@ -5,7 +5,10 @@ Public Class Family_Tor
     Dim Ingreso As Boolean
     Private Sub RadMenuItem1_Click(sender As Object, e As EventArgs) Handles RadMenuItem1.Click
         Try
-
+            If Descrip.Text.Length = 0 Or ComboBox1.SelectedValue = 0 Then
+                MsgBox("No puede dejar en blanco, Favor revisar",  vbInformation, "BralaRen")
+                Exit Sub
+            End If
             If ID > 0 Then
                 ' Single quotes are doubled so a quote in the description does not end the SQL
                 ' string.
@@ -14,11 +17,6 @@ Public Class Family_Tor
                     MSG.SetMessage("Actualizacion Exitosa", True, "POSTrax")
                 End If
             Else
-                If Descrip.Text.Length = 0 Or ComboBox1.SelectedValue = 0 Then
-                    MsgBox("No puede dejar en blanco, Favor revisar",  vbInformation, "BralaRen")
-                    Exit Sub
-                End If
-
                 Ingreso = SQL.Conect.SQLCommand("Insert into Family_Part (Descripcion,IDBussines) values ('" & Descrip.Text.ToString.Replace("'", "''") & "','" & ComboBox1.SelectedValue & "')")
                 If Ingreso Then
                     MsgBox("Ingreso Exitosamente", vbInformation, "BralaRen")
