@@ -28,10 +28,8 @@ Public Class List_ComprobanteEntrega
             SQLstring += CodigoWhere + NombreWhere
         End If
         dt = SQL.Conect.SQLDataTable(SQLstring)
-        ' When no rows match, the grid keeps the previous result.
-        If dt.Rows.Count > 0 Then
-            RadGridView1.DataSource = dt
-        End If
+        ' When no rows match, the grid is emptied.
+        RadGridView1.DataSource = dt
     End Sub
 
     Private Sub RadMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadMenuItem1.Click
