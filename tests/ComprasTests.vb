@@ -131,6 +131,10 @@ Public Class ComprasTests
         Pantalla.Respuesta = DialogResult.Yes
         Lista.RadMenuItem3.PerformClick()
         Assert.Equal("No", Lista.RadGridView1.Rows(0).Cells("Existe Comprobante").Value)
+        ' A search that matches nothing leaves the list empty.
+        Lista.RadTextBox1.Text = "4242999"
+        Pantalla.Tecla(Lista.RadTextBox1, Keys.Enter)
+        Assert.Equal(0, Lista.RadGridView1.Rows.Count)
     End Sub
 
     <Fact>

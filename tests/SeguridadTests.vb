@@ -207,5 +207,9 @@ Public Class SeguridadTests
         Ficha.RadMenuItem1.PerformClick()
         Assert.Equal(0, CInt(Valor("select count(*) from Family_Part where Descripcion='Llantas S7'")))
         Assert.Equal(1, CInt(Valor("select IDBussines from Family_Part where Descripcion='Rines S7'")))
+        ' An edit with the description cleared is refused, as a new family is.
+        Ficha.Descrip.Text = ""
+        Ficha.RadMenuItem1.PerformClick()
+        Assert.Equal(1, CInt(Valor("select count(*) from Family_Part where Descripcion='Rines S7'")))
     End Sub
 End Class

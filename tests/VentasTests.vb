@@ -11,7 +11,7 @@ Public Class VentasTests
                  insert into Cai_Header (Cai, Date_Limit, Status, ID_Empire) values ('CAI-9', DATEADD(year,1,GETDATE()), 1, 1)
                  insert into Cai_Detail (ID_Cai_Header, Doc_Description, Cai_Begin, Cai_End, Status) select max(ID), 'Factura', 1, 99999999, 1 from Cai_Header
                  insert into CAJA.Apertura_Caja (Idempresa, Ncaja, Fecha, Monto, Usuario, Status) values (1, 90, GETDATE(), 100, 1, 1)")
-            If Sql("select * from bodegaventa where users=1 and empresa=1").Rows.Count = 0 Then Sql("insert into bodegaventa (users, empresa, Locacion) values (1, 1, 'T9V')")
+            If Sql("select * from bodegaventa where users=1 and empresa=1").Rows.Count = 0 Then Sql("insert into bodegaventa (users, empresa, Locacion) values (1, 1, 'T9V') insert into Location (Code, Description, IDBusiness, Area) values ('T9V', 'Bodega Ventas 9', 1, 1)")
         End If
         Dim Bodega = Sql("select Locacion from bodegaventa where users=1 and empresa=1").Rows(0)(0).ToString
         Sql("delete from Object where Serial=9101 insert into Object (Serial, Part, Location, Quantity, idbusiness) values (9101, '9101', '" & Bodega & "', 50, 1)")
@@ -83,11 +83,25 @@ Public Class VentasTests
         Dim N = CInt(Pantalla.Valor("select N_Quotation from Parameters"))
         Dim Clientes = CType(Pantalla.Abrir("Clientes"), ViewAllClient)
         Pantalla.Elegir(Clientes.RadGridView1, 1, "HN-T9")
-        Dim Total = "", Desc = "", Quedan As Integer() = {}
+        Dim Total = "", Desc = "", Cero = "", Quedan As Integer() = {}
+        Sql("insert into Part_Definition (Cod_Product, Description, UNV, Is_Kit, Status, IDBusiness) values ('9190', 'Kit Nueve', 50, 1, 1, 1)
+             insert into Part_Kits (Part_KitFather, Part_KitSon, Status) values ('9190', '9109', 1)
+             insert into Object (Serial, Part, Location, Quantity, idbusiness) values (9109, '9109', 'T9X', 0, 1)")
         Pantalla.AlAbrir("BuscarProducto", Sub(f) CType(f, BuscarProducto).FunctionGetValueDoble_or_Click("9101"))
         AlAbrir("Contenedor_Create_Quotation_New", Sub(f)
             Dim Cot = CType(CType(f, Contenedor_Create_Quotation_New).Panel2.Controls(0), Create_Quotation__New)
             CType(f, Contenedor_Create_Quotation_New).RadMenuItem1.PerformClick()
+            ' A line typed and removed alone leaves the totals at zero.
+            Editar(Cot.DataGridView1, 2, "3")
+            Cot.DataGridView2.Rows(0).Cells(0).Value = True
+            Cot.RadMenuItem2.PerformClick()
+            Cero = Cot.total.Text
+            ' A kit whose part has no stock is refused.
+            Cot.RadTextBox2.Text = "9190"
+            Pantalla.Tecla(Cot.RadTextBox2, Keys.Enter)
+            Editar(Cot.DataGridView1, 2, "1")
+            Cot.RadTextBox2.Text = "9101"
+            Pantalla.Tecla(Cot.RadTextBox2, Keys.Enter)
             ' Two of three lines typed are ticked and removed with "Borrar".
             For Each Cantidad In {"1", "2", "1"}
                 Editar(Cot.DataGridView1, 2, Cantidad)
@@ -106,6 +120,9 @@ Public Class VentasTests
         End Sub)
         Clientes.RadMenuItem2.PerformClick()
         Assert.Equal({2}, Quedan)
+        Assert.Equal(0D, CDec(Cero))
+        Assert.Contains(Pantalla.Mensajes, Function(m) m.StartsWith("No se puede agregar el KIT:9190"))
+        Assert.Equal(0, CInt(Pantalla.Valor("select count(*) from Quotation where Part_Product='9109'")))
         Assert.DoesNotContain(Pantalla.Mensajes, Function(m) m.StartsWith("Ocurrio"))
         Assert.Equal(230D, CDec(Total))
         Assert.Equal(10D, CDec(Desc))
@@ -161,8 +178,21 @@ Public Class VentasTests
         Assert.Equal(47D, Stock())
         Assert.Equal(345D, Pagado(F))
         Muestra("FDetalle", F, "|3|Tornillo 9|")
+        ' More units than the sales warehouse holds: no invoice, and the list can be refreshed.
+        Dim Mucha = Cotizacion(60, 2)
+        Lista.RadMenuItem1.PerformClick()
+        Pantalla.Elegir(Lista.RadGridView2, 0, Mucha.ToString)
+        Lista.MenuCrearFact.PerformClick()
+        Assert.Equal(0, CInt(Pantalla.Valor("select count(*) from Shipper where ID_Quotation=" & Mucha)))
+        Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("mayor que el inventario"))
+        Assert.True(Lista.RadMenuItem1.Enabled)
         Lista = Facturas(F)
         Assert.Equal("Pagada", Lista.RadGridView1.CurrentRow.Cells(9).Value)
+        ' Enter searches the client's invoices in the dates shown.
+        Lista.txtBuscarFactura.Text = "Nueve"
+        Pantalla.Tecla(Lista.txtBuscarFactura, Keys.Enter)
+        Assert.DoesNotContain(Pantalla.Mensajes, Function(m) m.StartsWith("No hay facturas"))
+        Pantalla.Elegir(Lista.RadGridView1, 0, F.ToString)
         Lista.MenuPDFFact.PerformClick()
         Assert.Contains(Pantalla.Mensajes, Function(m) m.Contains("ya tiene Pago realizado"))
     End Sub
@@ -211,7 +241,11 @@ Public Class VentasTests
         Lista.MenuAnularFact.PerformClick()
         Assert.Equal("Anulada", Sql("select max(Status) from Shipper where N_Shipper=" & F).Rows(0)(0))
         Assert.Equal(50D, Stock())
-        Pantalla.Elegir(CType(Pantalla.Abrir("Facturas Anuladas"), ListViewQuotation1).RadGridView1, 0, F.ToString)
+        ' The product is also stocked in a second location: the voided list counts 4 items.
+        Sql("insert into Object (Serial, Part, Location, Quantity, idbusiness) values (9101, '9101', 'T9X', 1, 1)")
+        Dim Anuladas = CType(Pantalla.Abrir("Facturas Anuladas"), ListViewQuotation1)
+        Pantalla.Elegir(Anuladas.RadGridView1, 0, F.ToString)
+        Assert.Equal(4D, CDec(Anuladas.RadGridView1.CurrentRow.Cells("Items").Value))
         Pantalla.Elegir(CType(Pantalla.Abrir("Consulta de Anuladas"), VerFact_Anuladas).RadGridView1, 0, F.ToString)
     End Sub
 
@@ -244,6 +278,14 @@ Public Class VentasTests
         Dim C = CType(Pantalla.Abrir("Cotizacion Rapida"), Create_Quotation)
         C.ComboBox1.Text = "Cliente Nueve"
         C.Vendedor.SelectedValue = 1
+        ' A line added and removed alone leaves the totals at zero.
+        C.txtMedida.Text = "9101"
+        Pantalla.Tecla(C.txtMedida, Keys.Enter)
+        C.QTY.Text = "3"
+        Pantalla.Tecla(C.QTY, Keys.Enter)
+        C.DataGridView1.Rows(0).Cells(6).Value = True
+        C.RadMenuItem3.PerformClick()
+        Assert.Equal(0D, CDec(C.total.Text))
         ' Two of three lines are ticked and removed with "Eliminar".
         For Each Cantidad In {"1", "2", "1"}
             C.txtMedida.Text = "9101"
@@ -251,6 +293,7 @@ Public Class VentasTests
             C.QTY.Text = Cantidad
             Pantalla.Tecla(C.QTY, Keys.Enter)
         Next
+        Assert.Equal("Qty Disponible: 50", C.RadLabel16.Text)
         For Each Linea As DataGridViewRow In C.DataGridView1.Rows
             Linea.Cells(6).Value = CInt(Linea.Cells(3).Value) = 1
         Next
@@ -259,15 +302,30 @@ Public Class VentasTests
         Assert.Empty(Pantalla.Mensajes)
         C.CheckBox1.Checked = True
         C.Descuento.Text = "10"
+        C.Pago.SelectedIndex = 1
+        C.Condicion.SelectedIndex = 1
+        Dim N = C.NCotizacion.Text
+        ' Answering No saves nothing and keeps the lines.
+        Pantalla.Respuesta = DialogResult.No
+        C.RadMenuItem1.PerformClick()
+        Assert.Equal(CInt(N), CInt(Pantalla.Valor("select N_Quotation from Parameters")))
+        Assert.Equal(1, C.DataGridView1.Rows.Count)
         Pantalla.Respuesta = DialogResult.Yes
         AlAbrir("Autorization", Sub(w)
             CType(w, Autorization).Usuario.SelectedValue = "1"
             CType(w, Autorization).Clave.Text = "admin"
             CType(w, Autorization).RadButton1.PerformClick()
         End Sub)
-        Dim N = C.NCotizacion.Text
         C.RadMenuItem1.PerformClick()
-        Assert.Equal(10D, CDec(Pantalla.Valor("select max(Discount) from Quotation where NQuotation=" & N)))
+        Assert.Equal("10|2|1", String.Join("|", Sql("select max(Discount), max(Paypal), max(Condition_Paypal) from Quotation where NQuotation=" & N).Rows(0).ItemArray.Select(Function(v) CInt(v))))
+        ' A quotation whose discount is empty opens in view mode.
+        Dim Q = Cotizacion(1)
+        Sql("update Quotation set Type_Quotation=0, Discount=NULL where NQuotation=" & Q)
+        Using Host As New Form, Vista As New Create_Quotation With {._ViewType = True, ._ViewQuotation = Q}
+            Host.Controls.Add(Vista)
+            Host.Show()
+            Assert.Equal({"", "Cliente Nueve"}, {Vista.Descuento.Text, Vista.Clinet_Information1.Nombre.Text})
+        End Using
     End Sub
 
     ' A direct invoice takes its stock and advances the invoice number once.
