@@ -11,7 +11,7 @@ Public Class VentasTests
                  insert into Cai_Header (Cai, Date_Limit, Status, ID_Empire) values ('CAI-9', DATEADD(year,1,GETDATE()), 1, 1)
                  insert into Cai_Detail (ID_Cai_Header, Doc_Description, Cai_Begin, Cai_End, Status) select max(ID), 'Factura', 1, 99999999, 1 from Cai_Header
                  insert into CAJA.Apertura_Caja (Idempresa, Ncaja, Fecha, Monto, Usuario, Status) values (1, 90, GETDATE(), 100, 1, 1)")
-            If Sql("select * from bodegaventa where users=1 and empresa=1").Rows.Count = 0 Then Sql("insert into bodegaventa (users, empresa, Locacion) values (1, 1, 'T9V') insert into Location (Code, Description, IDBusiness, Area) values ('T9V', 'Bodega Ventas 9', 1, 1)")
+            If Sql("select * from bodegaventa where users=1 and empresa=1").Rows.Count = 0 Then Sql("insert into bodegaventa (users, empresa, Locacion) values (1, 1, '99009') insert into Location (Code, Description, IDBusiness, Area) values ('99009', 'Bodega Ventas 9', 1, 1)")
         End If
         Dim Bodega = Sql("select Locacion from bodegaventa where users=1 and empresa=1").Rows(0)(0).ToString
         Sql("delete from Object where Serial=9101 insert into Object (Serial, Part, Location, Quantity, idbusiness) values (9101, '9101', '" & Bodega & "', 50, 1)")
